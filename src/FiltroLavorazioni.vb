@@ -1,0 +1,33 @@
+''' <summary>
+''' Only the checked radio button's pickers stay enabled; RadioButton3 starts checked, so all start
+''' disabled.
+''' </summary>
+Public Class FiltroLavorazioni
+
+    Private Sub RadioButton3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton3.CheckedChanged
+        ' Unchecking the previous button also fires this event, so act only when checked.
+        If sender.checked Then
+            TxtDal.Enabled = False
+            TxtAl.Enabled = False
+            TxtData.Enabled = False
+        End If
+
+    End Sub
+
+    Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton2.CheckedChanged
+        If sender.checked Then
+            TxtDal.Enabled = True
+            TxtAl.Enabled = True
+            TxtData.Enabled = False
+        End If
+
+    End Sub
+
+    Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
+        If sender.checked Then
+            TxtDal.Enabled = False
+            TxtAl.Enabled = False
+            TxtData.Enabled = True
+        End If
+    End Sub
+End Class

@@ -1,0 +1,9 @@
+Public Class SelezioniMultiple
+
+    ''' <summary>
+    ''' Button1 sets no DialogResult, so ShowDialog returns Cancel here.
+    ''' </summary>
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Me.Close()
+    End Sub
+End Class

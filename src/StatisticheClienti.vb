@@ -1,0 +1,127 @@
+Imports System.Data.OleDb
+
+Public Class StatisticheClienti
+
+    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
+        Dim Indice As Integer
+        Dim cmd As New OleDbCommand
+        Dim strConn As New OleDbConnection
+        Dim myReader As OleDbDataReader
+        Dim somma, totale As Integer
+        Chart1.Series.Clear()
+        Chart1.Series.Add("Quantità")
+        Chart1.Series.Add("Totale")
+        ' Eleven slots: indexes 0 to 9 for single customers, index 10 for the "Altro" group.
+        Dim ValoriY As Double() = New Double(10) {}
+        Dim Categorie As String() = New String(10) {}
+        Dim TotaleY As Double() = New Double(10) {}
+
+        DataGridView2.Rows.Clear()
+        strConn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source='" & PathArchivio & DBName & "'"
+        cmd.Connection = strConn
+
+        cmd.Connection.Open()
+        ' The same form serves two reports. Any title other than this one switches to closed
+        ' supplier orders.
+        If Me.Text = "Statistiche vendite per cliente" Then
+            ' A detail row belongs to a document when IDDocumento equals Numero, Tipo and Anno
+            ' joined together. Only closed documents count.
+            cmd.CommandText = "SELECT documenti.[ragione sociale],  Sum([Dettagli-Documenti].Quantita) AS somma,sum([dettagli-documenti].importo)as totale FROM Documenti INNER JOIN [Dettagli-Documenti] ON (Documenti.Numero+ Documenti.Tipo+  Documenti.Anno = [Dettagli-Documenti].IDDocumento)where year(data)= ? and (documenti.tipo='fattura' or documenti.tipo='ricevuta fiscale') and quantita<>'' and [stato documento]='chiuso'  GROUP BY documenti.[ragione sociale]"
+        Else
+            cmd.CommandText = "SELECT documenti.[ragione sociale],  Sum([Dettagli-Documenti].Quantita) AS somma,sum([dettagli-documenti].importo)as totale FROM Documenti INNER JOIN [Dettagli-Documenti] ON (Documenti.Numero+ Documenti.Tipo+  Documenti.Anno = [Dettagli-Documenti].IDDocumento)where year(data)= ? and (documenti.tipo='ordine a fornitore') and quantita<>'' and [stato documento]='chiuso'  GROUP BY documenti.[ragione sociale]"
+        End If
+        ' OleDb parameters are matched by position, so this value fills the single ? placeholder.
+        cmd.Parameters.AddWithValue("?", CInt(ComboBox1.Text))
+
+        myReader = cmd.ExecuteReader()
+        While myReader.Read()
+
+            If Not IsDBNull(myReader("ragione sociale")) Then
+                Dim cliente As String
+                If Not IsDBNull(myReader("ragione sociale")) Then
+                    cliente = myReader("ragione sociale")
+                Else
+                    cliente = ""
+                End If
+
+                ' The purchases column holds summed line quantities, not a count of documents.
+                DataGridView2.Rows.Add(cliente, myReader("somma"), Format(myReader("totale"), "#,0.00"))
+
+            End If
+        End While
+
+        cmd.Connection.Close()
+        cmd.Dispose()
+        strConn.Dispose()
+
+        ' Example: with 15 rows, Indice is 10. Rows 0 to 9 are charted singly, and rows 10 to 14
+        ' are summed into slot 10.
+        Indice = DataGridView2.RowCount - 1
+        Dim NomeCampo As String = "Altro"
+        If Indice > 10 Then
+            Indice = 10
+        End If
+
+        If Indice < 0 Then Indice = -1
+
+        For row As Integer = 0 To Indice
+            Categorie(row) = DataGridView2.Rows(row).Cells(0).Value
+            ValoriY(row) = DataGridView2.Rows(row).Cells(1).Value
+            TotaleY(row) = DataGridView2.Rows(row).Cells(2).Value
+        Next
+
+        ' With no rows, slot 0 ends up as a zero point.
+        If Indice < 0 Then
+            Indice = 0
+        End If
+        ' This starts at Indice, which the loop above already filled, so slot Indice is
+        ' overwritten with the sum from that row onward.
+        For row As Integer = Indice To DataGridView2.RowCount - 1
+            somma += DataGridView2.Rows(row).Cells(1).Value
+            totale += DataGridView2.Rows(row).Cells(2).Value
+        Next
+        ' The label becomes "Altro" only when rows remain beyond slot Indice. Otherwise the last
+        ' slot keeps the customer name.
+        If DataGridView2.RowCount > Indice + 1 Then Categorie(Indice) = NomeCampo
+        ValoriY(Indice) = somma
+        TotaleY(Indice) = totale
+        Chart1.Series("Quantità").Points.DataBindXY(Categorie, ValoriY)
+        Chart1.Series("Totale").Points.DataBindXY(Categorie, TotaleY)
+        Chart1.ChartAreas(0).AxisX.LabelStyle.Interval = 1
+
+    End Sub
+
+    Private Sub StatisticheClienti_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Chart1.Series.Clear()
+        ComboBox1.Items.Add(Year(Today()) - 5)
+        ComboBox1.Items.Add(Year(Today()) - 4)
+        ComboBox1.Items.Add(Year(Today()) - 3)
+        ComboBox1.Items.Add(Year(Today()) - 2)
+        ComboBox1.Items.Add(Year(Today()) - 1)
+        ComboBox1.Items.Add(Year(Today()))
+        ComboBox2.SelectedItem = "Colonne"
+        ' Selecting the current year runs the query for it.
+        ComboBox1.SelectedIndex = ComboBox1.Items.Count - 1
+    End Sub
+
+    Private Sub ComboBox2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox2.SelectedIndexChanged
+        ' Load sets the chart type before any series exist, so this skips that first call.
+        If Chart1.Series.Count = 0 Then Exit Sub
+        Select Case ComboBox2.SelectedItem
+            Case "Punti"
+                Chart1.Series(0).ChartType = DataVisualization.Charting.SeriesChartType.Point
+                Chart1.Series(1).ChartType = DataVisualization.Charting.SeriesChartType.Point
+            Case "Linee"
+                Chart1.Series(0).ChartType = DataVisualization.Charting.SeriesChartType.Line
+                Chart1.Series(1).ChartType = DataVisualization.Charting.SeriesChartType.Line
+            Case "Colonne"
+                Chart1.Series(0).ChartType = DataVisualization.Charting.SeriesChartType.Column
+                Chart1.Series(1).ChartType = DataVisualization.Charting.SeriesChartType.Column
+            Case "Radar"
+                Chart1.Series(0).ChartType = DataVisualization.Charting.SeriesChartType.Radar
+                Chart1.Series(1).ChartType = DataVisualization.Charting.SeriesChartType.Radar
+            Case "Area"
+                Chart1.Series(0).ChartType = DataVisualization.Charting.SeriesChartType.Area
+        End Select
+    End Sub
+End Class
