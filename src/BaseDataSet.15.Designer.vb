@@ -292,6 +292,7 @@ Partial Public Class BaseDataSet
             Me.columnClienteFornitore = MyBase.Columns("ClienteFornitore")
             Me.columnNRata = MyBase.Columns("NRata")
             Me.columnPagato = MyBase.Columns("Pagato")
+            Me.columnAnnotazioni = MyBase.Columns("Annotazioni")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -317,6 +318,8 @@ Partial Public Class BaseDataSet
             MyBase.Columns.Add(Me.columnNRata)
             Me.columnPagato = New Global.System.Data.DataColumn("Pagato", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPagato)
+            Me.columnAnnotazioni = New Global.System.Data.DataColumn("Annotazioni", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAnnotazioni)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnID}, true))
             Me.columnID.AutoIncrement = true
             Me.columnID.AutoIncrementSeed = -1
@@ -330,6 +333,7 @@ Partial Public Class BaseDataSet
             Me.columnCodiceDestinatario.MaxLength = 255
             Me.columnClienteFornitore.MaxLength = 50
             Me.columnNRata.MaxLength = 50
+            Me.columnAnnotazioni.MaxLength = 536870910
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -1,0 +1,93 @@
+' What every test shares: a fresh copy of the empty archives, and a hand that answers the program's dialogs.
+Imports System.Globalization
+Imports System.IO
+Imports System.Threading
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+Module Prova
+    Public ReadOnly Cartella As String = AppDomain.CurrentDomain.BaseDirectory
+    Private vuoto As String
+
+    ' Copies Base.mdb and Rptdata.mdb into a new folder and points the program at it, as MDIParent1 does at start.
+    Public Function NuovoArchivio() As String
+        Thread.CurrentThread.CurrentCulture = New CultureInfo("it-IT")
+        Thread.CurrentThread.CurrentUICulture = New CultureInfo("it-IT")
+        Dim dir As String = Path.Combine(Path.GetTempPath(), "prova-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(dir)
+        File.Copy(Path.Combine(Cartella, "Base.mdb"), Path.Combine(dir, "Base.mdb"))
+        ' The print code writes into the program's own ComponenteStampa\Rptdata.mdb: each test starts from an empty one.
+        Dim rpt As String = Path.Combine(Cartella, "ComponenteStampa", "Rptdata.mdb")
+        If vuoto Is Nothing Then
+            vuoto = Path.Combine(dir, "Rptdata.vuoto")
+            File.Copy(rpt, vuoto)
+        End If
+        File.Copy(vuoto, rpt, True)
+        Common.PathArchivio = dir
+        Common.DBName = "\Base.mdb"
+        Return dir
+    End Function
+
+    ' Runs a query on the test's archive and gives back the first column of the first row.
+    Public Function Valore(ByVal sql As String, Optional ByVal archivio As String = Nothing) As Object
+        Dim con As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source='" & If(archivio, Common.PathArchivio & Common.DBName) & "'")
+        Dim cmd As New OleDb.OleDbCommand(sql, con)
+        con.Open()
+        Try
+            Return cmd.ExecuteScalar()
+        Finally
+            con.Close()
+        End Try
+    End Function
+
+    Public Function Report(ByVal sql As String) As Object
+        Return Valore(sql, Path.Combine(Cartella, "ComponenteStampa", "Rptdata.mdb"))
+    End Function
+End Module
+
+' Answers, in order, the message boxes and modal dialogs that the program opens while an action runs,
+' the way a user would: each answer is the caption of the button to press, or an action on the dialog.
+Public Class Risposte
+    Implements IDisposable
+    Private ReadOnly answers As New Queue(Of Object)
+    Private WithEvents timer As New System.Windows.Forms.Timer With {.Interval = 50}
+    Public ReadOnly Visti As New List(Of String)
+
+    Public Sub New(ByVal ParamArray risposte() As Object)
+        For Each r In risposte
+            answers.Enqueue(r)
+        Next
+        timer.Start()
+    End Sub
+
+    Private Sub Tick(ByVal sender As Object, ByVal e As EventArgs) Handles timer.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If Not f.Modal OrElse Not f.Visible Then Continue For
+            ' Mono's message box draws its text itself, in the field msgbox_text.
+            Dim campo = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            Visti.Add(f.Text & ": " & If(campo IsNot Nothing, CStr(campo.GetValue(f)), String.Join(" ", Testi(f))))
+            Dim r As Object = If(answers.Count > 0, answers.Dequeue(), "OK")
+            If TypeOf r Is Action(Of Form) Then
+                CType(r, Action(Of Form))(f)
+            Else
+                Dim b As Button = Bottoni(f).FirstOrDefault(Function(x) String.Equals(x.Text.Replace("&", ""), CStr(r), StringComparison.OrdinalIgnoreCase))
+                If b Is Nothing Then Throw New InvalidOperationException("Nessun bottone " & CStr(r) & " in " & Visti.Last)
+                b.PerformClick()
+            End If
+            Exit For
+        Next
+    End Sub
+
+    Private Shared Function Bottoni(ByVal c As Control) As IEnumerable(Of Button)
+        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) If(TypeOf x Is Button, {CType(x, Button)}, Bottoni(x)))
+    End Function
+
+    Private Shared Function Testi(ByVal c As Control) As IEnumerable(Of String)
+        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x.Text}.Concat(Testi(x)))
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        timer.Stop()
+        timer.Dispose()
+    End Sub
+End Class
