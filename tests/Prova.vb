@@ -30,8 +30,11 @@ Module Prova
 
     ' Runs a query on the test's archive and gives back the first column of the first row.
     Public Function Valore(ByVal sql As String, Optional ByVal archivio As String = Nothing) As Object
-        Dim con As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source='" & If(archivio, Common.PathArchivio & Common.DBName) & "'")
-        Dim cmd As New OleDb.OleDbCommand(sql, con)
+        ' The program's own OleDb connection (the test project also sees System.Data's, so it is reached through an adapter).
+        Dim con As System.Data.Common.DbConnection = New BaseDataSetTableAdapters.PasswordTableAdapter().Connection
+        con.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source='" & If(archivio, Common.PathArchivio & Common.DBName) & "'"
+        Dim cmd = con.CreateCommand()
+        cmd.CommandText = sql
         con.Open()
         Try
             Return cmd.ExecuteScalar()
@@ -91,3 +94,16 @@ Public Class Risposte
         timer.Dispose()
     End Sub
 End Class
+
+Module Moduli
+    ' Mono does not carry a text set in code into its bound row until the control is validated, as a user's
+    ' move to the next field does: this writes every bound control's value into its row.
+    Public Sub Scrivi(ByVal c As Control)
+        For Each b As Binding In c.DataBindings
+            b.WriteValue()
+        Next
+        For Each figlio As Control In c.Controls
+            Scrivi(figlio)
+        Next
+    End Sub
+End Module
