@@ -7,22 +7,30 @@ Imports System.Threading
 
 Module Prova
     Public ReadOnly Cartella As String = AppDomain.CurrentDomain.BaseDirectory
+    ' Under dotnet test the program's folder, Application.StartupPath, is the test host's: the first test lays the
+    ' program's own files there (print stand-ins, report archive, Base.dat) as the build lays them beside the program.
+    Public ReadOnly Programma As String = Application.StartupPath
     Private vuoto As String
 
-    ' Copies Base.mdb and Rptdata.mdb into a new folder and points the program at it, as MDIParent1 does at start.
+    ' Copies Base.mdb into a new folder and points the program at it, as MDIParent1 does at start.
     Public Function NuovoArchivio() As String
         Thread.CurrentThread.CurrentCulture = New CultureInfo("it-IT")
         Thread.CurrentThread.CurrentUICulture = New CultureInfo("it-IT")
         Dim dir As String = Path.Combine(Path.GetTempPath(), "prova-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(dir)
         File.Copy(Path.Combine(Cartella, "Base.mdb"), Path.Combine(dir, "Base.mdb"))
-        ' The print code writes into the program's own ComponenteStampa\Rptdata.mdb: each test starts from an empty one.
-        Dim rpt As String = Path.Combine(Cartella, "ComponenteStampa", "Rptdata.mdb")
         If vuoto Is Nothing Then
             vuoto = Path.Combine(dir, "Rptdata.vuoto")
-            File.Copy(rpt, vuoto)
+            File.Copy(Path.Combine(Cartella, "ComponenteStampa", "Rptdata.mdb"), vuoto)
+            If Path.GetFullPath(Cartella).TrimEnd("/"c) <> Programma.TrimEnd("/"c) Then
+                For Each f In {"ComponenteStampa/printprw.exe", "ComponenteStampa/rptmanager.exe", "cbarre.exe", "CBarre.exe", "backup.exe", "Base.dat"}
+                    Directory.CreateDirectory(Path.GetDirectoryName(Path.Combine(Programma, f)))
+                    File.Copy(Path.Combine(Cartella, f), Path.Combine(Programma, f), True)
+                Next
+            End If
         End If
-        File.Copy(vuoto, rpt, True)
+        ' The print code writes into the program's own ComponenteStampa\Rptdata.mdb: each test starts from an empty one.
+        File.Copy(vuoto, Path.Combine(Programma, "ComponenteStampa", "Rptdata.mdb"), True)
         Common.PathArchivio = dir
         Common.DBName = "\Base.mdb"
         Return dir
@@ -44,7 +52,7 @@ Module Prova
     End Function
 
     Public Function Report(ByVal sql As String) As Object
-        Return Valore(sql, Path.Combine(Cartella, "ComponenteStampa", "Rptdata.mdb"))
+        Return Valore(sql, Path.Combine(Programma, "ComponenteStampa", "Rptdata.mdb"))
     End Function
 End Module
 
