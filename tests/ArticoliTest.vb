@@ -1,0 +1,278 @@
+Public Class ArticoliTest
+    ' Clicks the first button of a modal dialog whose caption is one of the given ones.
+    Private Shared Function Premi(ByVal ParamArray testi() As String) As Action(Of Form)
+        Return Sub(d) Bottoni(d).First(Function(b) testi.Contains(b.Text.Replace("&", ""))).PerformClick()
+    End Function
+
+    Private Shared Function Fai(ByVal a As Action(Of Form)) As Action(Of Form)
+        Return a
+    End Function
+
+    ' Types a path into Mono's file dialog and opens it.
+    Private Shared Function Scegli(ByVal file As String) As Action(Of Form)
+        Return Sub(d)
+                   Tutti(d).OfType(Of ComboBox)().First(Function(c) c.Text = "").Text = file
+                   Premi("Open")(d)
+               End Sub
+    End Function
+
+    Private Shared Function Tutti(ByVal c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(Tutti(x)))
+    End Function
+
+    Private Shared Function Bottoni(ByVal c As Control) As IEnumerable(Of Button)
+        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) If(TypeOf x Is Button, {CType(x, Button)}, Bottoni(x)))
+    End Function
+
+    <Fact>
+    Public Sub ArticoloNuovoSiSalvaConFornitoriImmaginiEDati()
+        Dim dir = NuovoArchivio()
+        Valore("insert into fornitori (codice,[ragione sociale]) values ('FO00001','Carta Srl')")
+        Dim img = IO.Path.Combine(dir, "foto.png")
+        Using b As New Bitmap(4, 4)
+            b.Save(img)
+        End Using
+        Dim f As New AArticoli
+        f.Show()
+        f.BtnNuovo.PerformClick()
+        Assert.Equal("AR00000", f.CodiceTextBox.Text)
+        f.DescrizioneTextBox.Text = "Penna"
+        f.TxtTipologia.Text = "Cancelleria"
+        f.TxtMarca.Text = "Bic"
+        f.TxtUM.Text = "pz"
+        f.TxtReparto.Text = "Ufficio"
+        Using New Risposte(Fai(Sub(d) CType(d, AFornitori).BtnSeleziona.PerformClick()),
+                           Fai(Sub(d)
+                               CType(d, ArticoliFornitori).TxtPrezzo.Text = "1,5"
+                               CType(d, ArticoliFornitori).Button1.PerformClick()
+                           End Sub))
+            f.Button3.PerformClick()
+        End Using
+        f.TabControl1.SelectedTab = f.TabPage3
+        Using New Risposte(Scegli(img))
+            f.Button8.PerformClick()
+        End Using
+        Scrivi(f)
+        Using New Risposte("No")
+            f.BtnSalva.PerformClick()
+        End Using
+        Assert.Equal("Penna", Valore("select descrizione from aarticoli where codice='AR00000'"))
+        Assert.Equal("1,50", Valore("select prezzo from [articoli-fornitori] where [codice articolo]='AR00000' and codice='FO00001'"))
+        Assert.Equal(1L, Valore("select count(*) from datiarticoli where tipologia='Cancelleria'"))
+        Assert.Equal(img, Valore("select percorso from [articoli-immagini] where [codice articolo]='AR00000'"))
+        Assert.NotNull(f.PictureBox1.Image)
+        f.BtnNuovo.PerformClick()
+        Assert.Equal("AR00001", f.CodiceTextBox.Text)
+    End Sub
+
+    ' An article as the archive holds it, with the rate text that LoadFields builds.
+    Private Shared Sub Articolo(ByVal codice As String, ByVal descrizione As String, Optional ByVal prezzo As String = "10,00")
+        Valore("insert into aarticoli (codice,descrizione,valore,[aliquota iva],[codice a barre]) values ('" & codice & "','" & descrizione & "','" & prezzo & "','(Cod. 22) Ordinaria','800" & codice & "')")
+    End Sub
+
+    ' Waits for the line that the stand-in of a started program writes to its log.
+    Private Shared Function Lanciato(ByVal cartella As String, ByVal testo As String) As Boolean
+        Dim log = IO.Path.Combine(Prova.Cartella, cartella, "ProgrammaEsterno.log")
+        For i = 1 To 100
+            If IO.File.Exists(log) AndAlso IO.File.ReadAllText(log).Contains(testo) Then Return True
+            Threading.Thread.Sleep(100)
+        Next
+        Return False
+    End Function
+
+    <Fact>
+    Public Sub ArticoloModificatoAggiornaMovimentiEImmagini()
+        Dim dir = NuovoArchivio()
+        Articolo("AR00000", "Penna")
+        Valore("insert into magazzino ([codice articolo],articolo,movimento) values ('AR00000','Penna','Carico')")
+        Dim img = IO.Path.Combine(dir, "foto.png")
+        Using b As New Bitmap(4, 4)
+            b.Save(img)
+        End Using
+        Valore("insert into [articoli-immagini] ([codice articolo],percorso) values ('AR00000','" & img & "')")
+        Dim f As New AArticoli
+        f.Show()
+        f.TabControl1.SelectedTab = f.TabPage3
+        f.BtnModifica.PerformClick()
+        f.CodiceTextBox.Text = "AR00009"
+        f.DescrizioneTextBox.Text = "Penna rossa"
+        f.Button7.PerformClick()
+        Scrivi(f)
+        Using New Risposte("Yes", "Yes")
+            f.BtnSalva.PerformClick()
+        End Using
+        Assert.Equal("Penna rossa", Valore("select articolo from magazzino where [codice articolo]='AR00009'"))
+        Assert.Equal(0L, Valore("select count(*) from [articoli-immagini] where [codice articolo]='AR00009'"))
+        Assert.Equal(1L, Valore("select count(*) from aarticoli where codice='AR00009'"))
+    End Sub
+
+    <Fact>
+    Public Sub ArticoloNuovoOffreIlPrimoMovimento()
+        NuovoArchivio()
+        Valore("insert into magazzini (nome) values ('Centrale')")
+        Dim f As New AArticoli
+        f.Show()
+        f.BtnNuovo.PerformClick()
+        f.DescrizioneTextBox.Text = "Quaderno"
+        Scrivi(f)
+        Using New Risposte("Yes")
+            f.BtnSalva.PerformClick()
+        End Using
+        Dim m = Application.OpenForms.OfType(Of Magazzino)().Single()
+        Assert.Equal("AR00000", m.Codice_articoloTextBox.Text)
+        Assert.Equal("Quaderno", m.ArticoloTextBox.Text)
+        m.QuantitaTextBox.Text = "5"
+        Scrivi(m)
+        Using New Risposte("OK")
+            m.BtnSalva.PerformClick()
+        End Using
+        Assert.Equal("5", Valore("select quantita from magazzino where [codice articolo]='AR00000'"))
+        m.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ArticoloEliminatoConISuoiFornitori()
+        NuovoArchivio()
+        Articolo("AR00000", "Penna")
+        Articolo("AR00001", "Matita")
+        Valore("insert into [articoli-fornitori] (codice,descrizione,prezzo,[codice articolo]) values ('FO00001','Carta Srl','4,00','AR00000')")
+        Valore("insert into [articoli-fornitori] (codice,descrizione,prezzo,[codice articolo]) values ('FO00001','Carta Srl','4,00','AR00001')")
+        Dim f As New AArticoli
+        f.Show()
+        Using New Risposte("Yes")
+            f.BtnElimina.PerformClick()
+        End Using
+        Assert.Equal("AR00001", Valore("select group_concat(codice) from aarticoli"))
+        Assert.Equal("AR00001", Valore("select group_concat([codice articolo]) from [articoli-fornitori]"))
+    End Sub
+
+    <Fact>
+    Public Sub CercaConFiltroArticoliEPoiTogliLoFiltro()
+        NuovoArchivio()
+        Articolo("AR00000", "Penna")
+        Articolo("AR00001", "Matita")
+        Articolo("AR00002", "Pennarello")
+        Dim f As New AArticoli
+        f.Show()
+        Using New Risposte(Fai(Sub(d)
+                                   CType(d, Filtro_articoli).TxtDescrizione.Text = "penn"
+                                   CType(d, Filtro_articoli).Button6.PerformClick()
+                               End Sub))
+            f.BtnCerca.PerformClick()
+        End Using
+        Assert.Equal(2, f.AArticoliBindingSource.Count)
+        f.BtnCerca.PerformClick()
+        Assert.Equal(3, f.AArticoliBindingSource.Count)
+    End Sub
+
+    <Fact>
+    Public Sub AliquoteIvaNuoveDannoIPrezziDeiListini()
+        NuovoArchivio()
+        Articolo("AR00000", "Penna")
+        Valore("insert into listini (nome,ricarico,sconto) values ('Dettaglio','30','10')")
+        Valore("insert into listini (nome,ricarico,sconto) values ('Ingrosso','0','0')")
+        Dim f As New AArticoli
+        f.Show()
+        f.BtnModifica.PerformClick()
+        Using New Risposte(Fai(Sub(d)
+                                   Dim t = CType(d, TabIva)
+                                   t.BtnNuovo.PerformClick()
+                                   t.CodiceTextBox.Text = "22"
+                                   t.AliquotaTextBox.Text = "22"
+                                   t.DescrizioneTextBox.Text = "Ordinaria"
+                                   Scrivi(t)
+                                   t.BtnSalva.PerformClick()
+                                   t.Close()
+                               End Sub))
+            f.Button1.PerformClick()
+        End Using
+        Assert.Equal("(Cod. 22) Ordinaria", f.Aliquota_IVAComboBox.Text)
+        Scrivi(f)
+        f.BtnSalva.PerformClick()
+        Dim righe = f.ListView1.Items.Cast(Of ListViewItem).Select(Function(i) String.Join(" ", i.SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(x) x.Text)))
+        Assert.Equal({"Dettaglio 11,70 14,27", "Ingrosso 10,00 12,20"}, righe)
+    End Sub
+
+    <Fact>
+    Public Sub AiutoPrezzoDaIlValore()
+        NuovoArchivio()
+        Articolo("AR00000", "Penna")
+        Valore("insert into [articoli-fornitori] (codice,descrizione,prezzo,[codice articolo]) values ('FO00001','Carta Srl','4,00','AR00000')")
+        Valore("insert into [articoli-fornitori] (codice,descrizione,prezzo,[codice articolo]) values ('FO00002','Inchiostri','6,00','AR00000')")
+        Dim f As New AArticoli
+        f.Show()
+        f.BtnModifica.PerformClick()
+        Dim medio As String = Nothing
+        Using New Risposte(Fai(Sub(d)
+                                   Dim a = CType(d, AiutoPrezzo)
+                                   medio = a.TxtPrezzo.Text
+                                   a.TxtCosto.Text = "4"
+                                   a.TxtSpese.Text = "1"
+                                   a.TxtPrezzo.Text = "5"
+                                   a.TxtRicarico.Text = "20"
+                                   a.Button1.PerformClick()
+                               End Sub))
+            f.Button2.PerformClick()
+        End Using
+        Assert.Equal("5,00", medio)
+        Assert.Equal("12,00", f.ValoreTextBox.Text)
+    End Sub
+
+    <Fact>
+    Public Sub StampeEPersonalizza()
+        NuovoArchivio()
+        Articolo("AR00000", "Penna")
+        Articolo("AR00001", "Matita")
+        Valore("insert into listini (nome,ricarico,sconto) values ('Dettaglio','0','0')")
+        Valore("insert into [articoli-fornitori] (codice,descrizione,prezzo,[codice articolo]) values ('FO00001','Carta Srl','4,00','AR00000')")
+        Valore("insert into [articoli-fornitori] (codice,descrizione,prezzo,[codice articolo]) values ('FO00002','Inchiostri','6,00','AR00000')")
+        Dim f As New AArticoli
+        f.Show()
+        IO.File.WriteAllText("/tmp/j2/dbg.txt", Application.StartupPath & "|" & Application.ExecutablePath)
+        f.ElencoToolStripMenuItem2.PerformClick()
+        Assert.Equal("AR00000,AR00001", Report("select group_concat(codice) from [anagrafica articoli-dettagli]"))
+        Assert.True(Lanciato("ComponenteStampa", "printprw.exe"))
+        f.SchedaToolStripMenuItem1.PerformClick()
+        Assert.Equal("Penna", Report("select descrizione from [scheda anagrafica articoli-intestazione]"))
+        Assert.Equal("FO00001 Dettaglio,FO00002 ", Report("select group_concat([codice fornitore] || ' ' || listino) from [scheda anagrafica articoli-dettagli]"))
+        f.CodiciABarreToolStripMenuItem.PerformClick()
+        Assert.True(Lanciato("", "!800AR00000!10,00"))
+        f.ElencoToolStripMenuItem.PerformClick()
+        f.SchedaToolStripMenuItem.PerformClick()
+        Assert.True(Lanciato("ComponenteStampa", "Scheda anagrafica articoli"))
+    End Sub
+
+    <Fact>
+    Public Sub ScelteDaiDettagliDelDocumento()
+        NuovoArchivio()
+        Articolo("AR00000", "Penna")
+        Articolo("AR00001", "Matita", "2,50")
+        Dim d As New DettagliDocumenti
+        d.Owner = New Form With {.Text = "Fattura"}
+        Using New Risposte(Fai(Sub(a)
+                                   CType(a, AArticoli).AArticoliBindingSource.Position = 1
+                                   CType(a, AArticoli).BtnSeleziona.PerformClick()
+                               End Sub))
+            d.Show()
+        End Using
+        Assert.Equal("AR00001", d.TxtCodice.Text)
+        Assert.Equal("Matita", d.TxtDescrizione.Text)
+        Assert.Equal("2,50", d.TxtPrezzo.Text)
+        d.Close()
+    End Sub
+
+    <Fact>
+    Public Sub SalvaSenzaCodiceRifiuta()
+        NuovoArchivio()
+        Dim f As New AArticoli
+        f.Show()
+        f.BtnNuovo.PerformClick()
+        f.CodiceTextBox.Text = ""
+        f.DescrizioneTextBox.Text = "Penna"
+        Using r As New Risposte("OK")
+            f.BtnSalva.PerformClick()
+            Assert.Contains("Inserire un codice.", r.Visti.Single())
+        End Using
+        Assert.Equal(0L, Valore("select count(*) from aarticoli"))
+    End Sub
+End Class
