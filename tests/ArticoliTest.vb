@@ -24,6 +24,11 @@ Public Class ArticoliTest
         Return c.Controls.Cast(Of Control)().SelectMany(Function(x) If(TypeOf x Is Button, {CType(x, Button)}, Bottoni(x)))
     End Function
 
+    ' Mono's BindingSource.AddNew leaves Position on the old row; .NET moves it to the new one, as the screens expect.
+    Private Shared Sub AggiungiComeWindows(ByVal bs As BindingSource)
+        AddHandler bs.ListChanged, Sub(s, e) If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then bs.Position = e.NewIndex
+    End Sub
+
     <Fact>
     Public Sub ArticoloNuovoSiSalvaConFornitoriImmaginiEDati()
         Dim dir = NuovoArchivio()
@@ -67,14 +72,14 @@ Public Class ArticoliTest
 
     ' An article as the archive holds it, with the rate text that LoadFields builds.
     Private Shared Sub Articolo(ByVal codice As String, ByVal descrizione As String, Optional ByVal prezzo As String = "10,00")
-        Valore("insert into aarticoli (codice,descrizione,valore,[aliquota iva],[codice a barre]) values ('" & codice & "','" & descrizione & "','" & prezzo & "','(Cod. 22) Ordinaria','800" & codice & "')")
+        Valore("insert into aarticoli (codice,descrizione,valore,[aliquota iva],[codice a barre]) values ('" & codice & "','" & descrizione.Replace("'", "''") & "','" & prezzo & "','(Cod. 22) Ordinaria','800" & codice & "')")
     End Sub
 
-    ' Waits for the line that the stand-in of a started program writes to its log.
-    Private Shared Function Lanciato(ByVal cartella As String, ByVal testo As String) As Boolean
+    ' Waits for the line that the stand-in of a started program writes to its log beside itself.
+    Private Shared Function Lanciato(ByVal cartella As String, ByVal programma As String, ByVal fine As String) As Boolean
         Dim log = IO.Path.Combine(Prova.Cartella, cartella, "ProgrammaEsterno.log")
         For i = 1 To 100
-            If IO.File.Exists(log) AndAlso IO.File.ReadAllText(log).Contains(testo) Then Return True
+            If IO.File.Exists(log) AndAlso IO.File.ReadAllLines(log).Any(Function(l) l.StartsWith(programma & " ") AndAlso l.EndsWith(fine)) Then Return True
             Threading.Thread.Sleep(100)
         Next
         Return False
@@ -149,13 +154,13 @@ Public Class ArticoliTest
     <Fact>
     Public Sub CercaConFiltroArticoliEPoiTogliLoFiltro()
         NuovoArchivio()
-        Articolo("AR00000", "Penna")
-        Articolo("AR00001", "Matita")
-        Articolo("AR00002", "Pennarello")
+        Articolo("AR00000", "Carta d'Italia")
+        Articolo("AR00001", "Carta da pacchi")
+        Articolo("AR00002", "Carta d'Egitto")
         Dim f As New AArticoli
         f.Show()
         Using New Risposte(Fai(Sub(d)
-                                   CType(d, Filtro_articoli).TxtDescrizione.Text = "penn"
+                                   CType(d, Filtro_articoli).TxtDescrizione.Text = "carta d'"
                                    CType(d, Filtro_articoli).Button6.PerformClick()
                                End Sub))
             f.BtnCerca.PerformClick()
@@ -226,20 +231,23 @@ Public Class ArticoliTest
         Valore("insert into listini (nome,ricarico,sconto) values ('Dettaglio','0','0')")
         Valore("insert into [articoli-fornitori] (codice,descrizione,prezzo,[codice articolo]) values ('FO00001','Carta Srl','4,00','AR00000')")
         Valore("insert into [articoli-fornitori] (codice,descrizione,prezzo,[codice articolo]) values ('FO00002','Inchiostri','6,00','AR00000')")
+        IO.File.Delete(IO.Path.Combine(Prova.Cartella, "ProgrammaEsterno.log"))
+        IO.File.Delete(IO.Path.Combine(Prova.Cartella, "ComponenteStampa", "ProgrammaEsterno.log"))
         Dim f As New AArticoli
         f.Show()
-        IO.File.WriteAllText("/tmp/j2/dbg.txt", Application.StartupPath & "|" & Application.ExecutablePath)
         f.ElencoToolStripMenuItem2.PerformClick()
         Assert.Equal("AR00000,AR00001", Report("select group_concat(codice) from [anagrafica articoli-dettagli]"))
-        Assert.True(Lanciato("ComponenteStampa", "printprw.exe"))
+        Assert.True(Lanciato("ComponenteStampa", "printprw.exe", "Anagrafica articoli|Anagrafica articoli"))
         f.SchedaToolStripMenuItem1.PerformClick()
         Assert.Equal("Penna", Report("select descrizione from [scheda anagrafica articoli-intestazione]"))
         Assert.Equal("FO00001 Dettaglio,FO00002 ", Report("select group_concat([codice fornitore] || ' ' || listino) from [scheda anagrafica articoli-dettagli]"))
         f.CodiciABarreToolStripMenuItem.PerformClick()
-        Assert.True(Lanciato("", "!800AR00000!10,00"))
+        Assert.True(Lanciato("ComponenteStampa", "printprw.exe", "scheda anagrafica articoli|scheda anagrafica articoli"))
+        Assert.True(Lanciato("", "cbarre.exe", "!800AR00000!10,00"))
         f.ElencoToolStripMenuItem.PerformClick()
         f.SchedaToolStripMenuItem.PerformClick()
-        Assert.True(Lanciato("ComponenteStampa", "Scheda anagrafica articoli"))
+        Assert.True(Lanciato("ComponenteStampa", "rptmanager.exe", "Anagrafica articoli|Anagrafica articoli"))
+        Assert.True(Lanciato("ComponenteStampa", "rptmanager.exe", "Scheda anagrafica articoli|Scheda anagrafica articoli"))
     End Sub
 
     <Fact>
@@ -274,5 +282,128 @@ Public Class ArticoliTest
             Assert.Contains("Inserire un codice.", r.Visti.Single())
         End Using
         Assert.Equal(0L, Valore("select count(*) from aarticoli"))
+    End Sub
+
+    ' Servizi (APrestazioni).
+    Private Shared Sub Servizio(ByVal codice As String, ByVal descrizione As String, Optional ByVal costo As String = "100,00")
+        Valore("insert into aprestazioni (codice,descrizione,[costo orario],[aliquota iva]) values ('" & codice & "','" & descrizione & "','" & costo & "','(Cod. 22) Ordinaria')")
+    End Sub
+
+    <Fact>
+    Public Sub ServizioNuovoAnnullaModificaSalva()
+        NuovoArchivio()
+        Servizio("PR00000", "Consulenza")
+        Dim f As New APrestazioni
+        f.Show()
+        AggiungiComeWindows(f.APrestazioniBindingSource)
+        f.BtnNuovo.PerformClick()
+        Assert.Equal("PR00001", f.CodiceTextBox.Text)
+        f.DescrizioneTextBox.Text = "Corso"
+        f.Costo_orarioTextBox.Text = "50,00"
+        Scrivi(f)
+        f.BtnSalva.PerformClick()
+        f.BtnNuovo.PerformClick()
+        Assert.Equal("PR00002", f.CodiceTextBox.Text)
+        f.DescrizioneTextBox.Text = "Scartato"
+        f.BtnAnnulla.PerformClick()
+        f.APrestazioniBindingSource.Position = 0
+        f.BtnModifica.PerformClick()
+        f.DescrizioneTextBox.Text = "Consulenza legale"
+        Scrivi(f)
+        f.BtnSalva.PerformClick()
+        Assert.Equal("Consulenza legale,Corso", Valore("select group_concat(descrizione) from (select descrizione from aprestazioni order by codice)"))
+        Assert.Equal("50,00", Valore("select [costo orario] from aprestazioni where codice='PR00001'"))
+    End Sub
+
+    <Fact>
+    Public Sub ServizioEliminato()
+        NuovoArchivio()
+        Servizio("PR00000", "Consulenza")
+        Servizio("PR00001", "Corso")
+        Dim f As New APrestazioni
+        f.Show()
+        f.APrestazioniBindingSource.Position = 1
+        Using New Risposte("Yes")
+            f.BtnElimina.PerformClick()
+        End Using
+        Assert.Equal("PR00000", Valore("select group_concat(codice) from aprestazioni"))
+    End Sub
+
+    <Fact>
+    Public Sub CercaServiziEPoiTogliLoFiltro()
+        NuovoArchivio()
+        Servizio("PR00000", "Consulenza")
+        Servizio("PR00001", "Corso")
+        Servizio("PR00002", "Corso serale")
+        Dim f As New APrestazioni
+        f.Show()
+        Using New Risposte(Fai(Sub(d)
+                                   CType(d, FiltroPrestazioni).TxtDescrizione.Text = "cors"
+                                   CType(d, FiltroPrestazioni).Button6.PerformClick()
+                               End Sub))
+            f.BtnCerca.PerformClick()
+        End Using
+        Assert.Equal(2, f.APrestazioniBindingSource.Count)
+        f.BtnCerca.PerformClick()
+        Assert.Equal(3, f.APrestazioniBindingSource.Count)
+    End Sub
+
+    <Fact>
+    Public Sub AliquoteIvaNuoveDannoIPrezziDelleTariffe()
+        NuovoArchivio()
+        Servizio("PR00000", "Consulenza")
+        Valore("insert into tariffe (nome,ricarico,sconto) values ('Soci','20','10')")
+        Dim f As New APrestazioni
+        f.Show()
+        f.BtnModifica.PerformClick()
+        Using New Risposte(Fai(Sub(d)
+                                   Dim t = CType(d, TabIva)
+                                   t.BtnNuovo.PerformClick()
+                                   t.CodiceTextBox.Text = "22"
+                                   t.AliquotaTextBox.Text = "22"
+                                   t.DescrizioneTextBox.Text = "Ordinaria"
+                                   Scrivi(t)
+                                   t.BtnSalva.PerformClick()
+                                   t.Close()
+                               End Sub))
+            f.Button1.PerformClick()
+        End Using
+        f.Aliquota_IVAComboBox.SelectedIndex = 0
+        Scrivi(f)
+        f.BtnSalva.PerformClick()
+        Dim riga = f.ListView1.Items(0)
+        Assert.Equal("Soci 108,00 131,76", String.Join(" ", riga.SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(x) x.Text)))
+    End Sub
+
+    <Fact>
+    Public Sub ServizioSceltoDaiDettagliDelDocumento()
+        NuovoArchivio()
+        Servizio("PR00000", "Consulenza")
+        Servizio("PR00001", "Corso", "40,00")
+        Dim d As New DettPrestazioniDocumento
+        Using New Risposte(Fai(Sub(a)
+                                   CType(a, APrestazioni).APrestazioniBindingSource.Position = 1
+                                   CType(a, APrestazioni).BtnSeleziona.PerformClick()
+                               End Sub))
+            d.Show()
+        End Using
+        Assert.Equal("PR00001", d.TxtCodice.Text)
+        Assert.Equal("Corso", d.TxtDescrizione.Text)
+        Assert.Equal("40,00", d.TxtPrezzo.Text)
+        d.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ServizioSenzaCodiceRifiutato()
+        NuovoArchivio()
+        Dim f As New APrestazioni
+        f.Show()
+        f.BtnNuovo.PerformClick()
+        f.CodiceTextBox.Text = ""
+        Using r As New Risposte("OK")
+            f.BtnSalva.PerformClick()
+            Assert.Contains("Inserire un codice.", r.Visti.Single())
+        End Using
+        Assert.Equal(0L, Valore("select count(*) from aprestazioni"))
     End Sub
 End Class
