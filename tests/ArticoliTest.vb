@@ -39,6 +39,7 @@ Public Class ArticoliTest
         End Using
         Dim f As New AArticoli
         f.Show()
+        AggiungiComeWindows(f.AArticoliBindingSource)
         f.BtnNuovo.PerformClick()
         Assert.Equal("AR00000", f.CodiceTextBox.Text)
         f.DescrizioneTextBox.Text = "Penna"
@@ -63,11 +64,17 @@ Public Class ArticoliTest
         End Using
         Assert.Equal("Penna", Valore("select descrizione from aarticoli where codice='AR00000'"))
         Assert.Equal("1,50", Valore("select prezzo from [articoli-fornitori] where [codice articolo]='AR00000' and codice='FO00001'"))
-        Assert.Equal(1L, Valore("select count(*) from datiarticoli where tipologia='Cancelleria'"))
+        Assert.Equal(4L, Valore("select count(*) from datiarticoli where tipologia='Cancelleria' or marca='Bic' or um='pz' or reparto='Ufficio'"))
         Assert.Equal(img, Valore("select percorso from [articoli-immagini] where [codice articolo]='AR00000'"))
         Assert.NotNull(f.PictureBox1.Image)
         f.BtnNuovo.PerformClick()
         Assert.Equal("AR00001", f.CodiceTextBox.Text)
+        f.DescrizioneTextBox.Text = "Matita"
+        Scrivi(f)
+        Using New Risposte("No")
+            f.BtnSalva.PerformClick()
+        End Using
+        Assert.Equal("AR00000 Penna,AR00001 Matita", Valore("select group_concat(codice || ' ' || descrizione) from (select * from aarticoli order by codice)"))
     End Sub
 
     ' An article as the archive holds it, with the rate text that LoadFields builds.
@@ -86,7 +93,7 @@ Public Class ArticoliTest
     End Function
 
     <Fact>
-    Public Sub ArticoloModificatoAggiornaMovimentiEImmagini()
+    Public Sub ArticoloModificatoAggiornaMovimentiFornitoriEImmagini()
         Dim dir = NuovoArchivio()
         Articolo("AR00000", "Penna")
         Valore("insert into magazzino ([codice articolo],articolo,movimento) values ('AR00000','Penna','Carico')")
@@ -95,6 +102,9 @@ Public Class ArticoliTest
             b.Save(img)
         End Using
         Valore("insert into [articoli-immagini] ([codice articolo],percorso) values ('AR00000','" & img & "')")
+        Valore("insert into fornitori (codice,[ragione sociale]) values ('FO00001','Carta Srl')")
+        Valore("insert into [articoli-fornitori] (codice,descrizione,prezzo,[codice articolo]) values ('FO00001','Carta Srl','4,00','AR00000')")
+        Valore("insert into [articoli-fornitori] (codice,descrizione,prezzo,[codice articolo]) values ('FO00002','Inchiostri','6,00','AR00000')")
         Dim f As New AArticoli
         f.Show()
         f.TabControl1.SelectedTab = f.TabPage3
@@ -102,12 +112,28 @@ Public Class ArticoliTest
         f.CodiceTextBox.Text = "AR00009"
         f.DescrizioneTextBox.Text = "Penna rossa"
         f.Button7.PerformClick()
+        f.TabControl1.SelectedTab = f.TabPage1
+        f.ListView2.Items(0).Selected = True
+        Using New Risposte(Fai(Sub(d)
+                                   CType(d, ArticoliFornitori).TxtPrezzo.Text = "4,5"
+                                   CType(d, ArticoliFornitori).Button1.PerformClick()
+                               End Sub))
+            f.Button5.PerformClick()
+        End Using
+        f.ListView2.Items(1).Selected = True
+        f.Button4.PerformClick()
+        ' The same supplier a second time is refused.
+        Using r As New Risposte(Fai(Sub(d) CType(d, AFornitori).BtnSeleziona.PerformClick()), "OK", "OK")
+            f.Button3.PerformClick()
+            Assert.Contains("Fornitore già inserito.", r.Visti.Last())
+        End Using
         Scrivi(f)
         Using New Risposte("Yes", "Yes")
             f.BtnSalva.PerformClick()
         End Using
         Assert.Equal("Penna rossa", Valore("select articolo from magazzino where [codice articolo]='AR00009'"))
         Assert.Equal(0L, Valore("select count(*) from [articoli-immagini] where [codice articolo]='AR00009'"))
+        Assert.Equal("FO00001 4,50", Valore("select group_concat(codice || ' ' || prezzo) from [articoli-fornitori] where [codice articolo]='AR00009'"))
         Assert.Equal(1L, Valore("select count(*) from aarticoli where codice='AR00009'"))
     End Sub
 
