@@ -64,11 +64,13 @@ Public Class Magazzino
         com.Parameters.AddWithValue("@codice", Me.Codice_articoloTextBox.Text)
         Dim r As OleDbDataReader = com.ExecuteReader
         LblGiacenza.Text = "(Giacenza: 0)"
+        TmpQuantita = 0
 
         ' The query gives one row per warehouse, and each row overwrites the label, so the label
         ' keeps the value of the last row read. With no rows it stays at 0.
         While r.Read
             LblGiacenza.Text = "(Giacenza: " & r("giacenza") & ")"
+            TmpQuantita += r("giacenza")
         End While
         com.Connection.Close()
         r.Close()
