@@ -20,6 +20,97 @@ Public Class MagazzinoTest
         f.Close()
     End Sub
 
+    <Fact>
+    Public Sub CercaFiltraPerCodiceEDataEUnSecondoClicAzzera()
+        NuovoArchivio()
+        Valore("insert into magazzino (data,movimento,quantita,magazzino,articolo,[codice articolo]) values (#03/01/2026#,'Carico','5','Centrale','Penna','A1')")
+        Valore("insert into magazzino (data,movimento,quantita,magazzino,articolo,[codice articolo]) values (#03/10/2026#,'Carico','2','Centrale','Matita','B2')")
+        Dim f As New Magazzino
+        f.Show()
+        Using New Risposte(New Action(Of Form)(Sub(d)
+                                                   CType(d, FiltroInventario).TxtNumero.Text = "A"
+                                                   CType(d, FiltroInventario).Button6.PerformClick()
+                                               End Sub))
+            f.BtnCerca.PerformClick()
+        End Using
+        Assert.Equal("Penna", CType(f.MagazzinoBindingSource.Current, DataRowView)("articolo"))
+        Assert.Equal(1, f.MagazzinoBindingSource.Count)
+        f.BtnCerca.PerformClick()
+        Assert.Equal(2, f.MagazzinoBindingSource.Count)
+        Using New Risposte(New Action(Of Form)(Sub(d)
+                                                   Dim fi = CType(d, FiltroInventario)
+                                                   fi.RadioButton2.Checked = True
+                                                   fi.TxtDal.Value = New Date(2026, 3, 9)
+                                                   fi.TxtAl.Value = New Date(2026, 3, 11)
+                                                   fi.Button6.PerformClick()
+                                               End Sub))
+            f.BtnCerca.PerformClick()
+        End Using
+        Assert.Equal("Matita", CType(f.MagazzinoBindingSource.Current, DataRowView)("articolo"))
+        Assert.Equal(1, f.MagazzinoBindingSource.Count)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ModificaAnnullaEliminaEMagazzini()
+        NuovoArchivio()
+        Valore("insert into magazzini (nome) values ('Centrale')")
+        Valore("insert into magazzino (data,movimento,quantita,magazzino,articolo,[codice articolo]) values (#03/01/2026#,'Carico','5','Centrale','Penna','A1')")
+        Dim f As New Magazzino
+        f.Show()
+        SuNuovo(f.MagazzinoBindingSource)
+        f.BtnModifica.PerformClick()
+        Using New Risposte(New Action(Of Form)(Sub(d)
+                                                   Dim m = CType(d, Magazzini)
+                                                   SuNuovo(m.MagazziniBindingSource)
+                                                   m.BtnNuovo.PerformClick()
+                                                   m.NomeTextBox.Text = "Retro"
+                                                   Scrivi(m)
+                                                   m.BtnSalva.PerformClick()
+                                                   m.BtnAdatta.PerformClick()
+                                               End Sub))
+            f.Button2.PerformClick()
+        End Using
+        Assert.Equal({"Centrale", "Retro"}, f.MagazzinoComboBox.Items.Cast(Of Object).Select(Function(x) x.ToString))
+        f.MagazzinoComboBox.Text = "Retro"
+        f.QuantitaTextBox.Text = "7"
+        Scrivi(f.MagazzinoComboBox)
+        Scrivi(f.QuantitaTextBox)
+        f.BtnSalva.PerformClick()
+        Assert.Equal("7", Valore("select quantita from magazzino where magazzino='Retro'"))
+        f.BtnNuovo.PerformClick()
+        f.BtnAnnulla.PerformClick()
+        Assert.Equal(1, f.MagazzinoBindingSource.Count)
+        Using New Risposte("Yes")
+            f.BtnElimina.PerformClick()
+        End Using
+        Assert.Equal(0L, Valore("select count(*) from magazzino"))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub PrimoMovimentoDiUnNuovoArticolo()
+        NuovoArchivio()
+        Valore("insert into magazzini (nome) values ('Centrale')")
+        Dim a As New AArticoli
+        a.Show()
+        a.BtnNuovo.PerformClick()
+        a.DescrizioneTextBox.Text = "Gomma"
+        Scrivi(a)
+        Using New Risposte("Yes")
+            a.BtnSalva.PerformClick()
+        End Using
+        Dim f As Magazzino = Application.OpenForms.OfType(Of Magazzino).Single()
+        Assert.Equal("Gomma", f.ArticoloTextBox.Text)
+        f.QuantitaTextBox.Text = "4"
+        Scrivi(f)
+        f.BtnSalva.PerformClick()
+        Assert.True(f.IsDisposed)
+        Assert.Equal("4", Valore("select [giacenza magazzino] from aarticoli where codice='AR00000'"))
+        Assert.Equal("Gomma", Valore("select articolo from magazzino where [codice articolo]='AR00000' and movimento='Carico' and magazzino='Centrale'"))
+        a.Close()
+    End Sub
+
     ' Chooses the article (the only one) in the AArticoli picker, then the movement, and saves.
     Private Shared Sub Movimento(ByVal f As Magazzino, ByVal tipo As Integer, ByVal mag As String, ByVal q As String, ByVal causale As String)
         f.BtnNuovo.PerformClick()
