@@ -238,6 +238,10 @@ Partial Public Class BaseDataSet
         
         Private columnNote As Global.System.Data.DataColumn
         
+        Private columnGiacenza As Global.System.Data.DataColumn
+        
+        Private columnImpegnato As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
@@ -476,6 +480,8 @@ Partial Public Class BaseDataSet
             Me.columnTaglia = MyBase.Columns("Taglia")
             Me.columnColore = MyBase.Columns("Colore")
             Me.columnNote = MyBase.Columns("Note")
+            Me.columnGiacenza = MyBase.Columns("Giacenza")
+            Me.columnImpegnato = MyBase.Columns("Impegnato")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -511,6 +517,10 @@ Partial Public Class BaseDataSet
             MyBase.Columns.Add(Me.columnColore)
             Me.columnNote = New Global.System.Data.DataColumn("Note", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnNote)
+            Me.columnGiacenza = New Global.System.Data.DataColumn("Giacenza", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnGiacenza)
+            Me.columnImpegnato = New Global.System.Data.DataColumn("Impegnato", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnImpegnato)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnID}, true))
             Me.columnID.AutoIncrement = true
             Me.columnID.AutoIncrementSeed = -1

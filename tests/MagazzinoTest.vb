@@ -111,6 +111,121 @@ Public Class MagazzinoTest
         a.Close()
     End Sub
 
+    <Fact>
+    Public Sub MagazziniRinominaEliminaMaiLUltimo()
+        NuovoArchivio()
+        Valore("insert into magazzino (movimento,quantita,magazzino,[codice articolo]) values ('Carico','5','Centrale','A1')")
+        Dim m As New Magazzini
+        m.Show()
+        SuNuovo(m.MagazziniBindingSource)
+        For Each nome In {"Centrale", "Retro"}
+            m.BtnNuovo.PerformClick()
+            m.NomeTextBox.Text = nome
+            Scrivi(m.NomeTextBox)
+            m.BtnSalva.PerformClick()
+        Next
+        m.MagazziniBindingSource.Position = m.MagazziniBindingSource.Find("Nome", "Centrale")
+        m.BtnModifica.PerformClick()
+        m.NomeTextBox.Text = "Sede"
+        Scrivi(m.NomeTextBox)
+        m.BtnSalva.PerformClick()
+        Assert.Equal("Sede", Valore("select magazzino from magazzino"))
+        Using New Risposte("Yes", "Yes")
+            m.BtnElimina.PerformClick()
+        End Using
+        Assert.Equal(0L, Valore("select count(*) from magazzino"))
+        Using r As New Risposte("OK")
+            m.BtnElimina.PerformClick()
+            Assert.Contains("unico magazzino", r.Visti.Single())
+        End Using
+        Assert.Equal("Retro", Valore("select nome from magazzini"))
+        m.Close()
+    End Sub
+
+    <Fact>
+    Public Sub InventarioPerMagazzinoEArticoloCercaStampa()
+        Movimenti()
+        Dim f As New Inventario
+        f.Show()
+        Assert.Equal({"Centrale|A1|Penna|3|1", "Retro|A1|Penna|4|0"}, Righe(f.MagazzinoDataGridView))
+        Using New Risposte(New Action(Of Form)(Sub(d)
+                                                   Dim fi = CType(d, FiltroInventario)
+                                                   fi.RadioButton1.Checked = True
+                                                   fi.TxtData.Value = New Date(2026, 3, 5)
+                                                   fi.Button6.PerformClick()
+                                               End Sub))
+            f.BtnCerca.PerformClick()
+        End Using
+        Assert.Equal({"Centrale|A1|Penna|9|1"}, Righe(f.MagazzinoDataGridView))
+        f.BtnCerca.PerformClick()
+        Assert.Equal(2, f.MagazzinoBindingSource.Count)
+        f.BtnStampa.PerformClick()
+        Assert.Equal("Centrale/A1 Penna/3/1,Retro/A1 Penna/4/0", Report("select group_concat(magazzino||'/'||articolo||'/'||giacenza||'/'||impegnato) from [inventario-dettagli]"))
+        Assert.True(Lanciato("printprw.exe", "Inventario"))
+        f.BtnPersonalizza.PerformClick()
+        Assert.True(Lanciato("rptmanager.exe", "Inventario"))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub SottoscortaSoloArticoliAlMinimo()
+        Movimenti()
+        Dim f As New Sottoscorta
+        f.Show()
+        Rilega(f.MagazzinoDataGridView)
+        Assert.Equal({"Centrale|Penna|3|1|3"}, Righe(f.MagazzinoDataGridView))
+        f.BtnStampa.PerformClick()
+        Assert.Equal("Centrale/Penna/3/1/3", Report("select group_concat(magazzino||'/'||articolo||'/'||giacenza||'/'||impegnato||'/'||[scorta minima]) from [sottoscorta-dettagli]"))
+        Assert.True(Lanciato("printprw.exe", "Sottoscorta"))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ValorizzazionePerArticoloETotaliStampa()
+        Movimenti()
+        Dim f As New Valorizzazione
+        f.Show()
+        Rilega(f.MagazzinoDataGridView)
+        Rilega(f.DataGridView1)
+        Assert.Equal({"Centrale|A1|Penna|3|7,5", "Retro|A1|Penna|4|10"}, Righe(f.MagazzinoDataGridView))
+        Assert.Equal({"Centrale|7,5", "Retro|10"}, Righe(f.DataGridView1))
+        f.BtnStampa.PerformClick()
+        f.BtnStampa.PerformClick()
+        Assert.Equal("Centrale/7,5,Retro/10,/,-----/,/,Totale Centrale/7,5,Totale Retro/10", Report("select group_concat(magazzino||'/'||[valore medio]) from [valorizzazione-dettagli]"))
+        f.Close()
+    End Sub
+
+    ' Penna (A1, minimum 3, value 2,50): in Centrale 5 and 4 loaded on 1 and 2 March, 6 unloaded on 10 March, 1 committed;
+    ' in Retro 4 loaded on 10 March.
+    Private Shared Sub Movimenti()
+        NuovoArchivio()
+        Valore("insert into aarticoli (codice,descrizione,[giacenza minima],valore) values ('A1','Penna','3','2,5')")
+        For Each m In {"#03/01/2026#,'Carico','5','Centrale',0", "#03/02/2026#,'Carico','4','Centrale',1", "#03/10/2026#,'Scarico','6','Centrale',0", "#03/10/2026#,'Carico','4','Retro',0"}
+            Valore("insert into magazzino (data,movimento,quantita,magazzino,qimpegnata,articolo,[codice articolo]) values (" & m & ",'Penna','A1')")
+        Next
+    End Sub
+
+    Private Shared Function Righe(ByVal g As DataGridView) As String()
+        Return g.Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join("|", r.Cells.Cast(Of DataGridViewCell).Select(Function(c) Convert.ToString(c.FormattedValue)))).ToArray()
+    End Function
+
+    ' Mono binds a grid's columns only when its DataSource is set, not the columns added afterwards.
+    Private Shared Sub Rilega(ByVal g As DataGridView)
+        Dim ds = g.DataSource
+        g.DataSource = Nothing
+        g.DataSource = ds
+    End Sub
+
+    ' The print stand-in logs each start beside itself; it runs apart, so the line may come a moment later.
+    Private Shared Function Lanciato(ByVal nome As String, ByVal testo As String) As Boolean
+        Dim log = IO.Path.Combine(Cartella, "ComponenteStampa", "ProgrammaEsterno.log")
+        For i = 1 To 50
+            If IO.File.Exists(log) AndAlso IO.File.ReadAllLines(log).Any(Function(l) l.StartsWith(nome) AndAlso l.Contains(testo)) Then Return True
+            Threading.Thread.Sleep(100)
+        Next
+        Return False
+    End Function
+
     ' Chooses the article (the only one) in the AArticoli picker, then the movement, and saves.
     Private Shared Sub Movimento(ByVal f As Magazzino, ByVal tipo As Integer, ByVal mag As String, ByVal q As String, ByVal causale As String)
         f.BtnNuovo.PerformClick()
