@@ -8,6 +8,12 @@ Public Class MagazzinoTest
         Dim f As New Magazzino
         f.Show()
         SuNuovo(f.MagazzinoBindingSource)
+        f.BtnNuovo.PerformClick()
+        Using r As New Risposte("OK")
+            f.BtnSalva.PerformClick()
+            Assert.Contains("Nessun articolo selezionato.", r.Visti.Single())
+        End Using
+        f.BtnAnnulla.PerformClick()
         Movimento(f, 0, "Centrale", "5", "Acquisto")
         Movimento(f, 0, "Retro", "3", "Acquisto")
         Movimento(f, 1, "Centrale", "2", "Vendita")
@@ -192,6 +198,42 @@ Public Class MagazzinoTest
         f.BtnStampa.PerformClick()
         f.BtnStampa.PerformClick()
         Assert.Equal("Centrale/7,5,Retro/10,/,-----/,/,Totale Centrale/7,5,Totale Retro/10", Report("select group_concat(magazzino||'/'||[valore medio]) from [valorizzazione-dettagli]"))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub CausaliDiMagazzino()
+        NuovoArchivio()
+        Dim f As New TabCausaliMagazzino
+        f.Show()
+        SuNuovo(f.TabCausaliMagazzinoBindingSource)
+        For Each c In {"Acquisto", "Reso"}
+            f.BtnNuovo.PerformClick()
+            f.DescrizioneTextBox.Text = c
+            Scrivi(f.DescrizioneTextBox)
+            Scrivi(f.MovimentoComboBox)
+            f.BtnSalva.PerformClick()
+        Next
+        f.TabCausaliMagazzinoBindingSource.Position = f.TabCausaliMagazzinoBindingSource.Find("Descrizione", "Reso")
+        f.BtnModifica.PerformClick()
+        f.MovimentoComboBox.SelectedIndex = 1
+        f.DescrizioneTextBox.Text = "Vendita"
+        Scrivi(f.DescrizioneTextBox)
+        Scrivi(f.MovimentoComboBox)
+        f.BtnSalva.PerformClick()
+        Assert.Equal("Scarico", Valore("select movimento from tabcausalimagazzino where descrizione='Vendita'"))
+        f.BtnModifica.PerformClick()
+        f.DescrizioneTextBox.Text = ""
+        Using r As New Risposte("OK")
+            f.BtnSalva.PerformClick()
+            Assert.Contains("Inserire una descrizione.", r.Visti.Single())
+        End Using
+        f.BtnAnnulla.PerformClick()
+        f.TabCausaliMagazzinoBindingSource.Position = f.TabCausaliMagazzinoBindingSource.Find("Descrizione", "Acquisto")
+        Using New Risposte("Yes")
+            f.BtnElimina.PerformClick()
+        End Using
+        Assert.Equal("Scarico/Vendita", Valore("select group_concat(movimento||'/'||descrizione) from tabcausalimagazzino"))
         f.Close()
     End Sub
 
