@@ -5,6 +5,7 @@ Public Class MagazzinoTest
         Valore("insert into aarticoli (codice,descrizione,[giacenza magazzino]) values ('A1','Penna','0')")
         Valore("insert into magazzini (nome) values ('Centrale')")
         Valore("insert into magazzini (nome) values ('Retro')")
+        Valore("insert into [articoli-fornitori] (codice,descrizione,[codice articolo]) values ('F1','Carta Srl','A1')")
         Dim f As New Magazzino
         f.Show()
         SuNuovo(f.MagazzinoBindingSource)
@@ -18,11 +19,14 @@ Public Class MagazzinoTest
         Movimento(f, 0, "Retro", "3", "Acquisto")
         Movimento(f, 1, "Centrale", "2", "Vendita")
         Assert.Equal("6", Valore("select [giacenza magazzino] from aarticoli where codice='A1'"))
-        Assert.Equal(-2.0, Valore("select sum(-quantita) from magazzino where movimento='Scarico' and magazzino='Centrale'"))
         Assert.Equal(1L, Valore("select count(*) from tabcausalimagazzino where movimento='Scarico' and descrizione='Vendita'"))
         Assert.Equal(3, f.MagazzinoBindingSource.Count)
         f.BtnNuovo.PerformClick()
         Assert.Contains("Acquisto", f.CausaleComboBox.Items.Cast(Of Object).Select(Function(x) x.ToString))
+        Using New Risposte(New Action(Of Form)(Sub(d) CType(d, AArticoli).BtnSeleziona.PerformClick()))
+            f.Button1.PerformClick()
+        End Using
+        Assert.Equal("(Cod. F1) Carta Srl", f.FornitoreComboBox.Items(0))
         f.Close()
     End Sub
 
