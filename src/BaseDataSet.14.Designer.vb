@@ -160,6 +160,8 @@ Partial Public Class BaseDataSet
         
         Private columnBanca1 As Global.System.Data.DataColumn
         
+        Private columnTotale As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
@@ -412,6 +414,7 @@ Partial Public Class BaseDataSet
             Me.columnBanca = MyBase.Columns("Banca")
             Me.columnCassa1 = MyBase.Columns("Cassa1")
             Me.columnBanca1 = MyBase.Columns("Banca1")
+            Me.columnTotale = MyBase.Columns("Totale")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -447,6 +450,8 @@ Partial Public Class BaseDataSet
             MyBase.Columns.Add(Me.columnCassa1)
             Me.columnBanca1 = New Global.System.Data.DataColumn("Banca1", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnBanca1)
+            Me.columnTotale = New Global.System.Data.DataColumn("Totale", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTotale)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnID}, true))
             Me.columnID.AutoIncrement = true
             Me.columnID.AutoIncrementSeed = -1
