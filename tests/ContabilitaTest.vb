@@ -4,10 +4,12 @@ Public Class ContabilitaTest
         Valore("insert into operazionicassa (data,descrizione,operazione,vocebilancio,cb1,cb2,contropartita) values ('" & data & "','" & descrizione & "','" & operazione & "','" & voce & "','" & importo & "','Cassa','(Cod. SO001) Anna Neri')")
     End Sub
 
-    Private Shared Function Lanciato(ByVal testo As String) As Boolean
-        Dim log = IO.Path.Combine(Cartella, "ComponenteStampa", "ProgrammaEsterno.log")
+    Private Shared ReadOnly Log As String = IO.Path.Combine(Cartella, "ComponenteStampa", "ProgrammaEsterno.log")
+
+    ' Whether the print stand-in logged a start of this program for this report.
+    Private Shared Function Lanciato(ByVal programma As String, ByVal report As String) As Boolean
         For i = 1 To 50
-            If IO.File.Exists(log) AndAlso IO.File.ReadAllText(log).Contains(testo) Then Return True
+            If IO.File.Exists(Log) AndAlso IO.File.ReadAllLines(Log).Any(Function(r) r.StartsWith(programma & " ") AndAlso r.EndsWith("|" & report)) Then Return True
             Threading.Thread.Sleep(100)
         Next
         Return False
@@ -192,6 +194,7 @@ Public Class ContabilitaTest
         Operazione("06/03/2026", "Quota Bianchi", "Entrata", "Quote", "50,50")
         Operazione("10/03/2026", "Affitto", "Uscita", "Affitto", "400,00")
         Operazione("10/04/2026", "Luce", "Uscita", "Utenze", "80,00")
+        IO.File.Delete(Log)
         Dim f As New LibroCassa
         f.Show()
         f.DateTimePicker1.Value = New Date(2026, 3, 1)
@@ -203,8 +206,8 @@ Public Class ContabilitaTest
         f.Close()
         Assert.Equal("900,50", Report("select [totale a pareggio] from [libro cassa-intestazione]"))
         Assert.Equal("Quota marzo 1.250,00,Quota Bianchi 50,50,Affitto 400,00", Report("select group_concat(descrizione||' '||importo) from [libro cassa-dettagli]"))
-        Assert.True(Lanciato("printprw.exe"))
-        Assert.True(Lanciato("rptmanager.exe"))
+        Assert.True(Lanciato("printprw.exe", "Libro cassa"))
+        Assert.True(Lanciato("rptmanager.exe", "Libro cassa"))
     End Sub
 
     <Fact>
@@ -215,6 +218,7 @@ Public Class ContabilitaTest
         Operazione("10/03/2026", "Affitto", "Uscita", "Affitto", "400,00")
         Operazione("10/04/2026", "Luce", "Uscita", "Utenze", "80,00")
         Operazione("10/05/2026", "Gas", "Uscita", "Utenze", "70,00")
+        IO.File.Delete(Log)
         Dim f As New Bilancio
         f.Show()
         f.DateTimePicker1.Value = New Date(2026, 3, 1)
@@ -225,6 +229,7 @@ Public Class ContabilitaTest
         f.Close()
         Assert.Equal("Quote 1.300,50 Affitto 400,00,  Utenze 80,00", Report("select group_concat([descrizione (entrate)]||' '||[importo (entrate)]||' '||[descrizione (uscite)]||' '||[importo (uscite)]) from [bilancio-dettagli]"))
         Assert.Equal("820,50", Report("select [totale a pareggio] from [bilancio-intestazione]"))
-        Assert.True(Lanciato("|Bilancio"))
+        Assert.True(Lanciato("printprw.exe", "Bilancio"))
+        Assert.True(Lanciato("rptmanager.exe", "Bilancio"))
     End Sub
 End Class
