@@ -291,8 +291,8 @@ Partial Public Class Documenti
     End Sub
 
     Private Sub ClientiDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles ClientiDataGridView.CellContentClick
-        ' Only column 4 of a data row is handled; RowIndex -1 is the header.
-        If e.ColumnIndex <> 4 Then Exit Sub
+        ' Only the Magazzino yes/no column of a data row is handled; RowIndex -1 is the header.
+        If e.ColumnIndex = -1 OrElse Me.ClientiDataGridView.Columns(e.ColumnIndex).DataPropertyName <> "Magazzino" Then Exit Sub
         If e.RowIndex = -1 Then Exit Sub
         ' The flag only goes from false to true; a set flag is never cleared here.
         If Me.ClientiDataGridView(e.ColumnIndex, e.RowIndex).Value = True Then Exit Sub

@@ -5,6 +5,8 @@ Partial Public Class Documenti
         ' While the number box is editable the lines and button states are left as they are, so a
         ' reload cannot overwrite a document being edited.
         If Me.NumeroTextBox.ReadOnly = False Then Exit Sub
+        ' Mono raises this while InitializeComponent ends, before Load has set the connection.
+        If Me.DocumentiTableAdapter.Connection.ConnectionString = "" Then Exit Sub
         ' OPEN SORGENTE DATI
         Dim OleDbCommand1 As New System.Data.OleDb.OleDbCommand
         Dim OleDbConnection1 As New System.Data.OleDb.OleDbConnection

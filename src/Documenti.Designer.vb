@@ -742,7 +742,7 @@ Partial Class Documenti
         '
         'Codice_IBANTextBox
         '
-        Me.Codice_IBANTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DocumentiBindingSource, "Codice BIC", True))
+        Me.Codice_IBANTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DocumentiBindingSource, "Codice IBAN", True))
         Me.Codice_IBANTextBox.Location = New System.Drawing.Point(324, 426)
         Me.Codice_IBANTextBox.MaxLength = 50
         Me.Codice_IBANTextBox.Name = "Codice_IBANTextBox"
@@ -751,7 +751,7 @@ Partial Class Documenti
         '
         'Codice_BICTextBox
         '
-        Me.Codice_BICTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DocumentiBindingSource, "Codice IBAN", True))
+        Me.Codice_BICTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DocumentiBindingSource, "Codice BIC", True))
         Me.Codice_BICTextBox.Location = New System.Drawing.Point(550, 427)
         Me.Codice_BICTextBox.MaxLength = 50
         Me.Codice_BICTextBox.Name = "Codice_BICTextBox"
