@@ -12,13 +12,17 @@ Public Class DocumentiTest
                                           If r IsNot Nothing AndAlso r(b.BindingMemberInfo.BindingField).ToString <> l.Text Then b.WriteValue()
                                       End Sub
         Next
+        ' .NET shows a yes/no column in a CheckState; Mono's binding cannot convert it and stops.
+        For Each c As CheckBox In {f.MagazzinoCheckBox, f.ChkRitenuta}
+            AddHandler c.DataBindings(0).Format, Sub(o, e) If TypeOf e.Value Is Boolean Then e.Value = If(CBool(e.Value), CheckState.Checked, CheckState.Unchecked)
+        Next
         f.Show()
         Return f
     End Function
 
     ' What a user types in the header reaches the row as .NET's EndEdit would carry it.
     Private Shared Sub Intestazione(ByVal f As Documenti)
-        For Each c As Control In {f.GroupBox2, f.NumeroTextBox, f.DataDateTimePicker, f.Condizioni_di_pagamentoComboBox, f.Spese_bancarieTextBox, f.Spese_di_trasportoTextBox, f.MagazzinoCheckBox, f.ChkRitenuta}
+        For Each c As Control In {f.GroupBox2, f.NumeroTextBox, f.DataDateTimePicker, f.Data_inizio_trasportoDateTimePicker, f.Ora_inizio_trasportoDateTimePicker, f.Condizioni_di_pagamentoComboBox, f.Spese_bancarieTextBox, f.Spese_di_trasportoTextBox, f.MagazzinoCheckBox, f.ChkRitenuta}
             Scrivi(c)
         Next
     End Sub
@@ -49,23 +53,67 @@ Public Class DocumentiTest
         Archivio()
         Dim f = Apri("Fattura")
         f.BtnNuovo.PerformClick()
-        Using r As New Risposte(Su(Of AClienti)(Sub(d) d.BtnSeleziona.PerformClick()))
+        Using New Risposte(Su(Of AClienti)(Sub(d) d.BtnSeleziona.PerformClick()))
             f.Button1.PerformClick()
-            Console.WriteLine(String.Join("|", r.Visti))
         End Using
-        Using r As New Risposte(Articolo("3"))
+        Using New Risposte(Articolo("3"))
             f.Button2.PerformClick()
-            Console.WriteLine(String.Join("|", r.Visti))
         End Using
         Intestazione(f)
-        Using r As New Risposte()
+        Using New Risposte()
             f.BtnSalva.PerformClick()
-            Console.WriteLine(String.Join("|", r.Visti))
         End Using
         f.Close()
-        Console.WriteLine("DIR " & Common.PathArchivio)
         Assert.Equal("Rossi srl", Valore("select [ragione sociale] from documenti where numero='0000001' and tipo='Fattura'"))
         Assert.Equal("36,60", Valore("select totale from documenti"))
         Assert.Equal("30,00", Valore("select importo from [dettagli-documenti] where iddocumento='0000001Fattura" & Now.Year & "'"))
+    End Sub
+
+    ' Under the test runner the program's folder (Application.StartupPath) is the runner's: its ComponenteStampa
+    ' is made to lead to the test folder's one, where Report() reads and the print stand-in logs.
+    Private Shared Function Stampante() As String
+        Dim c As String = IO.Path.Combine(Cartella, "ComponenteStampa")
+        Process.Start("ln", "-sfn """ & c & """ """ & IO.Path.Combine(Application.StartupPath, "ComponenteStampa") & """").WaitForExit()
+        Return IO.Path.Combine(c, "ProgrammaEsterno.log")
+    End Function
+
+    ' A new invoice with one article line, saved: the screen as a user leaves it before printing.
+    Private Shared Sub Fattura(ByVal condizioni As String)
+        Dim f = Apri("Fattura")
+        f.BtnNuovo.PerformClick()
+        f.Ragione_socialeTextBox.Text = "Bianchi"
+        f.Condizioni_di_pagamentoComboBox.Text = condizioni
+        f.MagazzinoCheckBox.Checked = True
+        Using New Risposte(Articolo("3"))
+            f.Button2.PerformClick()
+        End Using
+        Intestazione(f)
+        f.BtnSalva.PerformClick()
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub StampaChiudeScaricaEScadenze()
+        Archivio()
+        Valore("insert into magazzino (movimento,quantita,magazzino,articolo,[codice articolo]) values ('Carico','10','Centrale','Vite','AR00001')")
+        Valore("insert into magazzino (movimento,quantita,magazzino,articolo,[codice articolo]) values ('Carico','5','Negozio','Vite','AR00001')")
+        Valore("insert into condizionipagamento (descrizione,[numero rate],distanza,[rimessa immediata],decorrenzafattura) values ('30-60 gg','2','30',0,0)")
+        Fattura("30-60 gg")
+        Dim log = Stampante()
+        IO.File.Delete(log)
+        Dim f = Apri("Fattura")
+        Using New Risposte("Yes", Su(Of SelezioniMultiple)(Sub(d)
+                                                                    d.CmbSelezione.SelectedIndex = 1
+                                                                    d.Button1.PerformClick()
+                                                                End Sub))
+            f.BtnStampa.PerformClick()
+        End Using
+        f.Close()
+        Assert.Equal("Fattura accompagnatoria", Report("select [tipo di documento] from [documenti-intestazione]"))
+        Assert.Equal("30,00", Report("select importo from [documenti-dettagli] where codice='AR00001'"))
+        Assert.Contains("printprw.exe", IO.File.ReadAllText(log))
+        Assert.Equal("Chiuso", Valore("select [stato documento] from documenti"))
+        Assert.Equal("Negozio", Valore("select magazzino from magazzino where movimento='Scarico' and quantita='3'"))
+        Assert.Equal(2, CInt(Valore("select count(*) from scadenzario where numero='0000001' and documento='Fattura' and importo='18' and destinatario='Bianchi'")))
     End Sub
 End Class
