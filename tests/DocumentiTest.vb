@@ -16,9 +16,30 @@ Public Class DocumentiTest
         For Each c As CheckBox In {f.MagazzinoCheckBox, f.ChkRitenuta}
             AddHandler c.DataBindings(0).Format, Sub(o, e) If TypeOf e.Value Is Boolean Then e.Value = If(CBool(e.Value), CheckState.Checked, CheckState.Unchecked)
         Next
+        ' .NET's AddNew makes the new row the current one; Mono's leaves the position where it was.
+        AddHandler f.DocumentiBindingSource.ListChanged, Sub(o, e) If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then f.DocumentiBindingSource.Position = e.NewIndex
+        ' Mono raises PositionChanged before it shows the new row in the controls that the screen's handler reads:
+        ' the row is shown and the handler runs again, as under .NET.
+        Dim gestore = GetType(Documenti).GetMethod("DocumentiBindingSource_PositionChanged", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        AddHandler f.DocumentiBindingSource.PositionChanged, Sub()
+                                                                 Mostra(f)
+                                                                 gestore.Invoke(f, {f, EventArgs.Empty})
+                                                             End Sub
         f.Show()
         Return f
     End Function
+
+    Private Shared Sub Mostra(ByVal c As Control)
+        For Each b As Binding In c.DataBindings
+            Try
+                b.ReadValue()
+            Catch ex As InvalidCastException
+            End Try
+        Next
+        For Each figlio As Control In c.Controls
+            Mostra(figlio)
+        Next
+    End Sub
 
     ' What a user types in the header reaches the row as .NET's EndEdit would carry it.
     Private Shared Sub Intestazione(ByVal f As Documenti)
@@ -77,13 +98,13 @@ Public Class DocumentiTest
         Return IO.Path.Combine(c, "ProgrammaEsterno.log")
     End Function
 
-    ' A new invoice with one article line, saved: the screen as a user leaves it before printing.
-    Private Shared Sub Fattura(ByVal condizioni As String)
-        Dim f = Apri("Fattura")
+    ' A new document with one article line, saved and closed.
+    Private Shared Sub Documento(ByVal tipo As String, ByVal nome As String, Optional ByVal condizioni As String = "")
+        Dim f = Apri(tipo)
         f.BtnNuovo.PerformClick()
-        f.Ragione_socialeTextBox.Text = "Bianchi"
+        f.Ragione_socialeTextBox.Text = nome
         f.Condizioni_di_pagamentoComboBox.Text = condizioni
-        f.MagazzinoCheckBox.Checked = True
+        f.MagazzinoCheckBox.Checked = f.MagazzinoCheckBox.Visible
         Using New Risposte(Articolo("3"))
             f.Button2.PerformClick()
         End Using
@@ -98,7 +119,7 @@ Public Class DocumentiTest
         Valore("insert into magazzino (movimento,quantita,magazzino,articolo,[codice articolo]) values ('Carico','10','Centrale','Vite','AR00001')")
         Valore("insert into magazzino (movimento,quantita,magazzino,articolo,[codice articolo]) values ('Carico','5','Negozio','Vite','AR00001')")
         Valore("insert into condizionipagamento (descrizione,[numero rate],distanza,[rimessa immediata],decorrenzafattura) values ('30-60 gg','2','30',0,0)")
-        Fattura("30-60 gg")
+        Documento("Fattura", "Bianchi", "30-60 gg")
         Dim log = Stampante()
         IO.File.Delete(log)
         Dim f = Apri("Fattura")
@@ -115,5 +136,76 @@ Public Class DocumentiTest
         Assert.Equal("Chiuso", Valore("select [stato documento] from documenti"))
         Assert.Equal("Negozio", Valore("select magazzino from magazzino where movimento='Scarico' and quantita='3'"))
         Assert.Equal(2, CInt(Valore("select count(*) from scadenzario where numero='0000001' and documento='Fattura' and importo='18' and destinatario='Bianchi'")))
+    End Sub
+
+    <Fact>
+    Public Sub EliminaTogliePureLeRighe()
+        Archivio()
+        Documento("Preventivo", "Bianchi")
+        Documento("Preventivo", "Verdi")
+        Dim f = Apri("Preventivo")
+        f.DocumentiBindingSource.Position = 0
+        Using New Risposte("No")
+            f.BtnElimina.PerformClick()
+        End Using
+        Assert.Equal(2, CInt(Valore("select count(*) from documenti")))
+        Using New Risposte("Yes")
+            f.BtnElimina.PerformClick()
+        End Using
+        f.Close()
+        Assert.Equal("Verdi", Valore("select [ragione sociale] from documenti"))
+        Assert.Equal("0000002Preventivo" & Now.Year, Valore("select group_concat(iddocumento) from [dettagli-documenti]"))
+    End Sub
+
+    <Fact>
+    Public Sub CercaPerNumeroNomeEPeriodo()
+        Archivio()
+        Documento("DDT", "Bianchi")
+        Documento("DDT", "Verdi")
+        Documento("Fattura", "Verdi")
+        Dim f = Apri("DDT")
+        Dim cerca = Sub(azione As Action(Of FiltroDocumenti))
+                        Using New Risposte(Su(Of FiltroDocumenti)(Sub(d)
+                                                                      azione(d)
+                                                                      d.Button6.PerformClick()
+                                                                  End Sub))
+                            f.BtnCerca.PerformClick()
+                        End Using
+                    End Sub
+        cerca(Sub(d) d.TxtNumero.Text = "2")
+        Assert.Equal("Verdi", f.Ragione_socialeTextBox.Text)
+        Assert.Equal(1, f.DocumentiBindingSource.Count)
+        f.BtnCerca.PerformClick()
+        Assert.Equal(2, f.DocumentiBindingSource.Count)
+        cerca(Sub(d) d.TxtDestinatario.Text = "bianc")
+        Assert.Equal("0000001", f.NumeroTextBox.Text)
+        Assert.Equal(1, f.DocumentiBindingSource.Count)
+        f.BtnCerca.PerformClick()
+        cerca(Sub(d)
+                  d.RadioButton2.Checked = True
+                  d.TxtDal.Value = Today.AddDays(1)
+                  d.TxtAl.Value = Today.AddDays(9)
+              End Sub)
+        Assert.Equal(0, f.DocumentiBindingSource.Count)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub CompilaFatturaDaDDT()
+        Archivio()
+        Documento("DDT", "Bianchi")
+        Valore("update documenti set [stato documento]='Chiuso'")
+        Dim f = Apri("DDT")
+        f.CmbCompila.Text = "Fattura"
+        f.BtnCompila.PerformClick()
+        Dim g = Application.OpenForms.OfType(Of Documenti)().Last()
+        Assert.Equal("Fattura", g.Text)
+        Assert.Equal("Bianchi", g.Ragione_socialeTextBox.Text)
+        g.Close()
+        f.Close()
+        Global.WindowApplication1.My.MyProject.Forms.MDIParent1.RadioButton9.Checked = False
+        Assert.Equal("Aperto", Valore("select [stato documento] from documenti where tipo='Fattura' and numero='0000001'"))
+        Assert.Equal("Vite", Valore("select descrizione from [dettagli-documenti] where iddocumento='0000001Fattura" & Now.Year & "' and codicearticolo='AR00001'"))
+        Assert.Equal(2, CInt(Valore("select count(*) from [dettagli-documenti] where iddocumento='0000001Fattura" & Now.Year & "'")))
     End Sub
 End Class
