@@ -18,6 +18,10 @@ Public Class DocumentiTest
         Next
         ' .NET's AddNew makes the new row the current one; Mono's leaves the position where it was.
         AddHandler f.DocumentiBindingSource.ListChanged, Sub(o, e) If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then f.DocumentiBindingSource.Position = e.NewIndex
+        ' Modifica copies the transport date and time from text boxes into pickers: .NET parses any date text,
+        ' Mono's picker only its own format, which the text boxes are made to show.
+        AddHandler f.Data_inizio_trasportoTextBox.DataBindings(0).Format, Sub(o, e) If TypeOf e.Value Is Date Then e.Value = CDate(e.Value).ToShortDateString
+        AddHandler f.Ora_inizio_trasportoTextBox.DataBindings(0).Format, Sub(o, e) If TypeOf e.Value Is Date Then e.Value = CDate(e.Value).ToString("H:mm")
         ' Mono raises PositionChanged before it shows the new row in the controls that the screen's handler reads:
         ' the row is shown and the handler runs again, as under .NET.
         Dim gestore = GetType(Documenti).GetMethod("DocumentiBindingSource_PositionChanged", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
@@ -43,7 +47,7 @@ Public Class DocumentiTest
 
     ' What a user types in the header reaches the row as .NET's EndEdit would carry it.
     Private Shared Sub Intestazione(ByVal f As Documenti)
-        For Each c As Control In {f.GroupBox2, f.NumeroTextBox, f.DataDateTimePicker, f.Data_inizio_trasportoDateTimePicker, f.Ora_inizio_trasportoDateTimePicker, f.Condizioni_di_pagamentoComboBox, f.Spese_bancarieTextBox, f.Spese_di_trasportoTextBox, f.MagazzinoCheckBox, f.ChkRitenuta}
+        For Each c As Control In {f.GroupBox2, f.NumeroTextBox, f.DataDateTimePicker, f.Data_inizio_trasportoDateTimePicker, f.Ora_inizio_trasportoDateTimePicker, f.Condizioni_di_pagamentoComboBox, f.BancaLabelTextBox, f.Codice_IBANTextBox, f.Codice_BICTextBox, f.Spese_bancarieTextBox, f.Spese_di_trasportoTextBox, f.MagazzinoCheckBox, f.ChkRitenuta}
             Scrivi(c)
         Next
     End Sub
@@ -72,6 +76,8 @@ Public Class DocumentiTest
     <Fact>
     Public Sub FatturaNuovaConRigaSiSalva()
         Archivio()
+        Valore("update aazienda set banca='(Cod. B01) Banca Uno'")
+        Valore("insert into banche (codice,banca,iban,bic) values ('B01','Banca Uno','IT60X0542811101000000123456','BPPIITRR')")
         Dim f = Apri("Fattura")
         f.BtnNuovo.PerformClick()
         Using New Risposte(Su(Of AClienti)(Sub(d) d.BtnSeleziona.PerformClick()))
@@ -87,6 +93,8 @@ Public Class DocumentiTest
         f.Close()
         Assert.Equal("Rossi srl", Valore("select [ragione sociale] from documenti where numero='0000001' and tipo='Fattura'"))
         Assert.Equal("36,60", Valore("select totale from documenti"))
+        Assert.Equal("IT60X0542811101000000123456", Valore("select [codice iban] from documenti"))
+        Assert.Equal("BPPIITRR", Valore("select [codice bic] from documenti"))
         Assert.Equal("30,00", Valore("select importo from [dettagli-documenti] where iddocumento='0000001Fattura" & Now.Year & "'"))
     End Sub
 
@@ -207,5 +215,123 @@ Public Class DocumentiTest
         Assert.Equal("Aperto", Valore("select [stato documento] from documenti where tipo='Fattura' and numero='0000001'"))
         Assert.Equal("Vite", Valore("select descrizione from [dettagli-documenti] where iddocumento='0000001Fattura" & Now.Year & "' and codicearticolo='AR00001'"))
         Assert.Equal(2, CInt(Valore("select count(*) from [dettagli-documenti] where iddocumento='0000001Fattura" & Now.Year & "'")))
+    End Sub
+
+    ' A service, a free line, a note; the free line edited, the article line removed; costs and withholding.
+    <Fact>
+    Public Sub RigheTotaliERitenuta()
+        Archivio()
+        Valore("insert into tabellaiva (codice,aliquota,descrizione) values ('10','10','Ridotta')")
+        Valore("insert into aprestazioni (codice,descrizione,[aliquota iva],[costo orario]) values ('PR001','Consulenza','(Cod. 22) Ordinaria','50,00')")
+        Dim f = Apri("Ricevuta fiscale")
+        f.BtnNuovo.PerformClick()
+        f.Ragione_socialeTextBox.Text = "Rossi"
+        Using New Risposte(Articolo("3"))
+            f.Button2.PerformClick()
+        End Using
+        Using New Risposte(Su(Of APrestazioni)(Sub(d) d.BtnSeleziona.PerformClick()),
+                           Su(Of DettPrestazioniDocumento)(Sub(d)
+                                                               d.TxtQuantita.Text = "2"
+                                                               d.Button6.PerformClick()
+                                                           End Sub))
+            f.Button6.PerformClick()
+        End Using
+        Dim riga = Function(descrizione As String, nota As Boolean, quantita As String) Su(Of RigaDocumenti)(Sub(d)
+                                                                                                             d.TxtDescrizione.Text = descrizione
+                                                                                                             d.CheckNote.Checked = nota
+                                                                                                             d.TxtQuantita.Text = quantita
+                                                                                                             d.TxtPrezzo.Text = "20,00"
+                                                                                                             d.TxtSconto.Text = "10"
+                                                                                                             d.TxtCodiceIva.Text = "10"
+                                                                                                             d.TxtAliquotaIva.Text = "10"
+                                                                                                             d.TxtDescrizioneIva.Text = "Ridotta"
+                                                                                                             d.Button6.PerformClick()
+                                                                                                         End Sub)
+        Using New Risposte(riga("Trasferta", False, "1"), riga("Consegna a mano", True, ""))
+            f.Button5.PerformClick()
+            f.Button5.PerformClick()
+        End Using
+        f.ListView1.Items(2).Selected = True
+        Using New Risposte(riga("Trasferte", False, "2"))
+            f.Button3.PerformClick()
+        End Using
+        f.ListView1.Items(0).Selected = True
+        f.Button4.PerformClick()
+        f.Spese_di_trasportoTextBox.Text = "5,00"
+        f.ChkRitenuta.Checked = True
+        ' 100,00 at 22% + 36,00 at 10% + 5,00 of costs: 141,00 taxable, 25,60 tax; withholding 4% of 141,00.
+        Assert.Equal("166,60", f.TotaleLabel1.Text)
+        Assert.Equal("5,64", f.TxtRitenuta.Text)
+        Intestazione(f)
+        f.BtnSalva.PerformClick()
+        f.Close()
+        Assert.Equal("5,64", Valore("select ritenuta from documenti"))
+        Dim righe = "select group_concat(descrizione || ':' || importo, ';') from [dettagli-documenti]"
+        Assert.Equal("Consulenza:100,00;Trasferte:36,00;Consegna a mano:", Valore(righe))
+    End Sub
+
+    <Fact>
+    Public Sub ModificaAnnullaESalva()
+        Archivio()
+        Documento("Nota di credito", "Bianchi", "Contanti")
+        Dim f = Apri("Nota di credito")
+        f.BtnModifica.PerformClick()
+        f.Ragione_socialeTextBox.Text = "Neri"
+        f.BtnAnnulla.PerformClick()
+        Assert.Equal("Bianchi", f.Ragione_socialeTextBox.Text)
+        f.BtnModifica.PerformClick()
+        f.Ragione_socialeTextBox.Text = "Neri"
+        Intestazione(f)
+        f.BtnSalva.PerformClick()
+        f.Close()
+        Assert.Equal("Neri", Valore("select [ragione sociale] from documenti"))
+        ' The payment term typed for the document is remembered once.
+        Assert.Equal(1, CInt(Valore("select count(*) from condizionipagamento where descrizione='Contanti'")))
+    End Sub
+
+    <Fact>
+    Public Sub NumeroGiaPresenteNonSiSalva()
+        Archivio()
+        Documento("Fattura proforma", "Bianchi")
+        Dim f = Apri("Fattura proforma")
+        f.BtnNuovo.PerformClick()
+        f.NumeroTextBox.Text = "0000001"
+        f.Ragione_socialeTextBox.Text = "Verdi"
+        Intestazione(f)
+        Using r As New Risposte("OK")
+            f.BtnSalva.PerformClick()
+            Assert.Contains("'0000001' è già presente", r.Visti.Single())
+        End Using
+        f.Close()
+        Assert.Equal("Bianchi", Valore("select group_concat([ragione sociale]) from documenti"))
+    End Sub
+
+    <Fact>
+    Public Sub PersonalizzaECondizioniDiPagamento()
+        Archivio()
+        Documento("Ordine da cliente", "Bianchi")
+        Dim log = Stampante()
+        IO.File.Delete(log)
+        Dim f = Apri("Ordine da cliente")
+        f.BtnPersonalizza.PerformClick()
+        For i = 1 To 50
+            If IO.File.Exists(log) Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        Assert.Contains("rptmanager.exe", IO.File.ReadAllText(log))
+        f.BtnModifica.PerformClick()
+        Using New Risposte(Su(Of TapCondizioniPagamento)(Sub(d)
+                                                             d.BtnNuovo.PerformClick()
+                                                             d.DescrizioneTextBox.Text = "Bonifico 60 gg"
+                                                             d.DistanzaComboBox.SelectedIndex = 1
+                                                             Scrivi(d)
+                                                             d.BtnSalva.PerformClick()
+                                                             d.Close()
+                                                         End Sub))
+            f.Button7.PerformClick()
+        End Using
+        Assert.Contains("Bonifico 60 gg", f.Condizioni_di_pagamentoComboBox.Items.Cast(Of Object).Select(Function(x) CStr(x)))
+        f.BtnAnnulla.PerformClick()
+        f.Close()
     End Sub
 End Class
