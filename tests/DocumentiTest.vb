@@ -334,4 +334,47 @@ Public Class DocumentiTest
         f.BtnAnnulla.PerformClick()
         f.Close()
     End Sub
+
+    ' An order to a supplier: the supplier and its bank from the picker, the article at the supplier's price with the
+    ' low-stock warning; printed and closed, the stock is loaded and the due date falls at the end of the month.
+    <Fact>
+    Public Sub OrdineAFornitoreCaricaIlMagazzino()
+        Archivio()
+        Valore("update aarticoli set [giacenza minima]='20'")
+        Valore("insert into magazzino (movimento,quantita,magazzino,articolo,[codice articolo]) values ('Carico','10','Centrale','Vite','AR00001')")
+        Valore("insert into fornitori (codice,[ragione sociale],banca,[codice iban],[codice bic]) values ('F01','Ferramenta Spa','Banca Due','IT02L1234512345123456789012','BDUEITMM')")
+        Valore("insert into [articoli-fornitori] (codice,descrizione,prezzo,[codice articolo]) values ('F01','Ferramenta Spa','7,50','AR00001')")
+        Valore("insert into condizionipagamento (descrizione,[numero rate],distanza,[rimessa immediata],decorrenzafattura) values ('60 gg fm','1','60',0,-1)")
+        Dim f = Apri("Ordine a fornitore")
+        f.BtnNuovo.PerformClick()
+        Using New Risposte(Su(Of AFornitori)(Sub(d) d.BtnSeleziona.PerformClick()))
+            f.Button1.PerformClick()
+        End Using
+        Dim avviso As String = Nothing
+        Dim risposte = Articolo("4")
+        Using New Risposte(risposte(0), CType(Sub(d)
+                                                  Dim m = Application.OpenForms.Cast(Of Form)().Last()
+                                                  avviso = CStr(m.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(m))
+                                                  m.Close()
+                                              End Sub, Action(Of Form)), risposte(1))
+            f.Button2.PerformClick()
+        End Using
+        Assert.StartsWith("Avviso di giacenza minima raggiunta", avviso)
+        f.Condizioni_di_pagamentoComboBox.Text = "60 gg fm"
+        Intestazione(f)
+        f.BtnSalva.PerformClick()
+        f.Close()
+        Stampante()
+        f = Apri("Ordine a fornitore")
+        Using New Risposte("Yes")
+            f.BtnStampa.PerformClick()
+        End Using
+        f.Close()
+        Assert.Equal("IT02L1234512345123456789012", Valore("select [codice iban] from documenti"))
+        Assert.Equal("Banca Due", Report("select banca from [documenti-intestazione]"))
+        Assert.Equal("7,50", Report("select [prezzo unitario] from [documenti-dettagli]"))
+        Assert.Equal("(Cod. F01) Ferramenta Spa", Valore("select fornitore from magazzino where movimento='Carico' and quantita='4' and magazzino='Centrale'"))
+        Dim fineMese = New Date(Today.Year, Today.Month, 1).AddMonths(2).AddDays(-1)
+        Assert.Equal(fineMese, CDate(Valore("select scadenza from scadenzario where clientefornitore='fornitore' and importo='37' and destinatario='Ferramenta Spa'")))
+    End Sub
 End Class
