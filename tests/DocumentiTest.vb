@@ -377,4 +377,18 @@ Public Class DocumentiTest
         Dim fineMese = New Date(Today.Year, Today.Month, 1).AddMonths(2).AddDays(-1)
         Assert.Equal(fineMese, CDate(Valore("select scadenza from scadenzario where clientefornitore='fornitore' and importo='37' and destinatario='Ferramenta Spa'")))
     End Sub
+
+    ' The list's column 4 is the document's state, not a yes/no: a click on it asks nothing.
+    <Fact>
+    Public Sub ClicSulloStatoNonChiedeNulla()
+        Archivio()
+        Documento("DDT", "Bianchi")
+        Dim f = Apri("DDT")
+        Dim clic = GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Using r As New Risposte()
+            clic.Invoke(f.ClientiDataGridView, {New DataGridViewCellEventArgs(4, 0)})
+            Assert.Empty(r.Visti)
+        End Using
+        f.Close()
+    End Sub
 End Class
