@@ -7,7 +7,7 @@ Public Class StatisticheClienti
         Dim cmd As New OleDbCommand
         Dim strConn As New OleDbConnection
         Dim myReader As OleDbDataReader
-        Dim somma, totale As Integer
+        Dim somma, totale As Double
         Chart1.Series.Clear()
         Chart1.Series.Add("Quantità")
         Chart1.Series.Add("Totale")

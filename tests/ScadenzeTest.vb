@@ -99,6 +99,91 @@ Public Class ScadenzeTest
         f.BtnAdatta.PerformClick()
     End Sub
 
+    ' Vendite per cliente (Button14) over closed invoices and receipts of the chosen year, grid and chart; the year
+    ' combo and the chart type combo. Open documents, other years and supplier orders don't count.
+    <Fact>
+    Public Sub VenditePerCliente()
+        NuovoArchivio()
+        Dim anno As Integer = Year(Today())
+        Documento("1", "Fattura", anno, "Rossi", "chiuso", "A1", "Penna", "2", "10,50")
+        Documento("2", "Fattura", anno, "Rossi", "chiuso", "A2", "Matita", "1", "5,25")
+        Documento("1", "Ricevuta fiscale", anno, "Verdi", "chiuso", "A1", "Penna", "3", "7,50")
+        Documento("3", "Fattura", anno, "Bianchi", "aperto", "A1", "Penna", "1", "3,50")
+        Documento("1", "Ordine a fornitore", anno, "Neri", "chiuso", "A1", "Penna", "9", "20,00")
+        Documento("1", "Fattura", anno - 1, "Gialli", "chiuso", "A1", "Penna", "4", "14,00")
+        Dim f As New StatisticheClienti
+        f.Show()
+        Assert.Equal("Rossi 3 15,75|Verdi 3 7,50", Righe(f.DataGridView2))
+        Assert.Equal({15.75, 7.5}, f.Chart1.Series("Totale").Points.Y.Take(2).Cast(Of Double)())
+        f.ComboBox1.SelectedIndex = 4
+        Assert.Equal("Gialli 4 14,00", Righe(f.DataGridView2))
+        f.ComboBox2.SelectedItem = "Linee"
+        Assert.Equal(DataVisualization.Charting.SeriesChartType.Line, f.Chart1.Series(1).ChartType)
+        f.Close()
+
+        ' Acquisti per fornitore (Button16): the same screen on closed supplier orders.
+        f = New StatisticheClienti
+        f.Text = "Statistiche acquisti per fornitore"
+        f.Show()
+        Assert.Equal("Neri 9 20,00", Righe(f.DataGridView2))
+        f.Close()
+    End Sub
+
+    ' Fatturato (Button8): month by month turnover of closed invoices and receipts.
+    <Fact>
+    Public Sub Fatturato()
+        NuovoArchivio()
+        Dim anno As Integer = Year(Today())
+        Documento("1", "Fattura", anno, "Rossi", "chiuso", "A1", "Penna", "2", "10,50", 2)
+        Documento("2", "Ricevuta fiscale", anno, "Verdi", "chiuso", "A1", "Penna", "1", "4,00", 2)
+        Documento("3", "Fattura", anno, "Rossi", "chiuso", "A1", "Penna", "1", "1.000,00", 11)
+        Documento("4", "Fattura", anno, "Rossi", "aperto", "A1", "Penna", "1", "9,00", 11)
+        Dim f As New Statistiche
+        f.Show()
+        Assert.Equal("0,00", f.DataGridView2.Rows(0).Cells(1).Value)
+        Assert.Equal("14,50", f.DataGridView2.Rows(1).Cells(1).Value)
+        Assert.Equal("1.000,00", f.DataGridView2.Rows(10).Cells(1).Value)
+        Assert.Equal("Totale anno 1.014,50", String.Join(" ", f.DataGridView2.Rows(12).Cells.Cast(Of DataGridViewCell).Select(Function(c) c.Value)))
+        Assert.Equal(14.5, f.Chart1.Series("Fatturato").Points.Y(1))
+        f.Close()
+    End Sub
+
+    ' Vendite per articolo (Button10) and per tipologia (Button18, by the title it sets).
+    <Fact>
+    Public Sub VenditePerArticolo()
+        NuovoArchivio()
+        Dim anno As Integer = Year(Today())
+        Valore("insert into aarticoli (codice, descrizione, tipologia) values ('A1', 'Penna', 'Scrittura')")
+        Valore("insert into aarticoli (codice, descrizione, tipologia) values ('A2', 'Matita', 'Scrittura')")
+        Valore("insert into aarticoli (codice, descrizione, tipologia) values ('A3', 'Colla', 'Ufficio')")
+        Documento("1", "Fattura", anno, "Rossi", "chiuso", "A1", "Penna", "2", "10,50")
+        Documento("2", "Fattura", anno, "Rossi", "chiuso", "A2", "Matita", "1", "5,25")
+        Documento("3", "Ricevuta fiscale", anno, "Verdi", "chiuso", "A3", "Colla", "3", "7,50")
+        Documento("4", "Fattura", anno, "Verdi", "aperto", "A3", "Colla", "5", "9,00")
+        Dim f As New StatisticheArticoli
+        f.Show()
+        Assert.Equal("Colla 3 7,50|Matita 1 5,25|Penna 2 10,50", Righe(f.DataGridView2))
+        f.Close()
+        f = New StatisticheArticoli
+        f.Text = "Statistiche vendite per tipologia articoli"
+        f.Show()
+        Assert.Equal("Tipologia", f.Column1.HeaderText)
+        Assert.Equal("Scrittura 3 15,75|Ufficio 3 7,50", Righe(f.DataGridView2))
+        f.Close()
+    End Sub
+
+    ' A document of the archive with one line, as Documenti leaves it.
+    Private Shared Sub Documento(ByVal numero As String, ByVal tipo As String, ByVal anno As Integer, ByVal nome As String, ByVal stato As String,
+                                 ByVal articolo As String, ByVal descrizione As String, ByVal quantita As String, ByVal importo As String,
+                                 Optional ByVal mese As Integer = 1)
+        Valore(String.Format("insert into documenti (numero, tipo, anno, data, [ragione sociale], [stato documento]) values ('{0}', '{1}', '{2}', #{3:00}/01/{2}#, '{4}', '{5}')", numero, tipo, anno, mese, nome, stato))
+        Valore(String.Format("insert into [dettagli-documenti] (codicearticolo, descrizione, quantita, importo, iddocumento) values ('{0}', '{1}', '{2}', '{3}', '{4}')", articolo, descrizione, quantita, importo, numero & tipo & anno))
+    End Sub
+
+    Private Shared Function Righe(ByVal g As DataGridView) As String
+        Return String.Join("|", g.Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join(" ", r.Cells.Cast(Of DataGridViewCell).Select(Function(c) c.Value))))
+    End Function
+
     ' .NET's BindingSource.AddNew moves to the new row; Mono's stays where it was: this moves it as .NET does.
     Private Shared Sub NuovoInFondo(ByVal bs As BindingSource)
         AddHandler bs.ListChanged, Sub(o, e) If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then bs.Position = e.NewIndex
