@@ -325,7 +325,7 @@ Partial Class AgendaGrafica
         '
         'FinoTextBox
         '
-        Me.FinoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AppuntamentiBindingSource, "Fino", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "t"))
+        Me.FinoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AppuntamentiBindingSource, "Fino", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "H:mm"))
         Me.FinoTextBox.Location = New System.Drawing.Point(397, 16)
         Me.FinoTextBox.Name = "FinoTextBox"
         Me.FinoTextBox.Size = New System.Drawing.Size(85, 20)
@@ -353,7 +353,7 @@ Partial Class AgendaGrafica
         '
         'OraTextBox
         '
-        Me.OraTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AppuntamentiBindingSource, "Ora", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "t"))
+        Me.OraTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AppuntamentiBindingSource, "Ora", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "H:mm"))
         Me.OraTextBox.Location = New System.Drawing.Point(241, 17)
         Me.OraTextBox.Name = "OraTextBox"
         Me.OraTextBox.Size = New System.Drawing.Size(83, 20)

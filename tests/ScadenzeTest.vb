@@ -172,6 +172,116 @@ Public Class ScadenzeTest
         f.Close()
     End Sub
 
+    ' Agenda appuntamenti (Button15): the week from the chosen day, an appointment shown when its slot is entered, Nuovo at
+    ' the clicked day and time with the free times offered, customer and member from their pickers, Salva (refused with
+    ' neither), Modifica, Annulla, Elimina, Chiudi.
+    <Fact>
+    Public Sub Agenda()
+        NuovoArchivio()
+        Valore("insert into clienti (codice, [ragione sociale]) values ('C1', 'Rossi')")
+        Valore("insert into soci (codice, nome, cognome) values ('S1', 'Mario', 'Verdi')")
+        Valore("insert into appuntamenti (data, ora, fino, cliente) values (#03/03/2026#, #03/03/2026 09:00:00#, #03/03/2026 10:00:00#, 'Bianchi')")
+        Dim f As New AgendaGrafica
+        Formati(f)
+        f.Show()
+        NuovoInFondo(f.AppuntamentiBindingSource)
+        f.DateTimePicker1.Value = New Date(2026, 3, 2)
+        Assert.Equal("Bianchi", f.DataGridView1.Rows(4).Cells(1).Value)
+        Entra(f, 1, 4)
+        Assert.False(f.Panel1.Visible)
+        Assert.Equal("Bianchi", f.ClienteTextBox.Text)
+
+        Entra(f, 1, 2)
+        Assert.True(f.Panel1.Visible)
+        f.BtnNuovo.PerformClick()
+        Assert.Equal("8:30", f.OraComboBox.Text)
+        Assert.DoesNotContain("9:30", f.OraComboBox.Items.Cast(Of String))
+        Assert.Equal({"8:45", "9:00"}, f.FinoComboBox.Items.Cast(Of String))
+        Dim r As New Risposte()
+        Using r
+            ScriviVisibili(f)
+            f.BtnSalva.PerformClick()
+        End Using
+        Assert.Contains("Selezionare un socio o un cliente.", r.Visti(0))
+        f.FinoComboBox.SelectedIndex = 1
+        Using New Risposte(New Action(Of Form)(Sub(c) CType(c, AClienti).BtnSeleziona.PerformClick()),
+                           New Action(Of Form)(Sub(c)
+                                                                    SiNo(c)
+                                                                    CType(c, Soci).BtnSeleziona.PerformClick()
+                                                                End Sub))
+            f.Button1.PerformClick()
+            f.Button2.PerformClick()
+        End Using
+        ScriviVisibili(f)
+        f.BtnSalva.PerformClick()
+        Assert.Equal("(Cod. C1) Rossi|(Cod. S1) Mario Verdi|09:00", Valore("select cliente || '|' || collaboratore || '|' || strftime('%H:%M', fino) from appuntamenti where strftime('%H:%M', ora) = '08:30'"))
+        Assert.Equal("(Cod. C1) Rossi", f.DataGridView1.Rows(2).Cells(1).Value)
+
+        Entra(f, 1, 4)
+        f.BtnModifica.PerformClick()
+        f.AnnotazioniTextBox.Text = "Prima visita"
+        ScriviVisibili(f)
+        f.BtnSalva.PerformClick()
+        Dim bianchi = "select annotazioni || strftime(' %H:%M', ora) || strftime(' %H:%M', fino) from appuntamenti where cliente = 'Bianchi'"
+        Assert.Equal("Prima visita 09:00 10:00", Valore(bianchi))
+        f.BtnModifica.PerformClick()
+        f.AnnotazioniTextBox.Text = "Annullata"
+        ScriviVisibili(f)
+        f.BtnAnnulla.PerformClick()
+        Assert.Equal("Prima visita 09:00 10:00", Valore(bianchi))
+        Using New Risposte("Yes")
+            f.BtnElimina.PerformClick()
+        End Using
+        Assert.Equal("(Cod. C1) Rossi", Valore("select group_concat(cliente) from appuntamenti"))
+        Assert.Null(f.DataGridView1.Rows(4).Cells(1).Value)
+        f.BtnAdatta.PerformClick()
+        Assert.True(f.IsDisposed)
+    End Sub
+
+    ' A user's click on a cell of the week. .NET selects the cell before it raises CellEnter, Mono after: this selects
+    ' it first. And a cell selected in code leaves the others of a MultiSelect=False grid selected under Mono, not
+    ' under .NET: this clears both grids (CellEnter selects the same cell in the hidden one).
+    Private Shared Sub Entra(ByVal f As AgendaGrafica, ByVal col As Integer, ByVal riga As Integer)
+        Dim g As DataGridView = f.DataGridView1
+        g.ClearSelection()
+        f.DataGridView2.ClearSelection()
+        g.Rows(riga).Cells(col).Selected = True
+        g.CurrentCell = g.Rows(riga).Cells(col)
+    End Sub
+
+    ' Mono's Binding constructor that takes a format string drops its formattingEnabled argument: this gives it back.
+    Private Shared Sub Formati(ByVal c As Control)
+        For Each b As Binding In c.DataBindings
+            If b.FormatString <> "" Then b.FormattingEnabled = True
+        Next
+        For Each figlio As Control In c.Controls
+            Formati(figlio)
+        Next
+    End Sub
+
+    ' Scrivi for a screen where a hidden box shares its column with the visible one: only what a user can tab to.
+    Private Shared Sub ScriviVisibili(ByVal c As Control)
+        If Not c.Visible Then Return
+        For Each b As Binding In c.DataBindings
+            b.WriteValue()
+        Next
+        For Each figlio As Control In c.Controls
+            ScriviVisibili(figlio)
+        Next
+    End Sub
+
+    ' .NET's Binding turns a yes/no value into a CheckBox's CheckState; Mono's throws, and stops before the form's other
+    ' controls get their values. This converts it as .NET does and reads every binding again.
+    Private Shared Sub SiNo(ByVal c As Control)
+        For Each b As Binding In c.DataBindings
+            If b.PropertyName = "CheckState" Then AddHandler b.Format, Sub(o, e) If TypeOf e.Value Is Boolean Then e.Value = If(CBool(e.Value), CheckState.Checked, CheckState.Unchecked)
+            b.ReadValue()
+        Next
+        For Each figlio As Control In c.Controls
+            SiNo(figlio)
+        Next
+    End Sub
+
     ' A document of the archive with one line, as Documenti leaves it.
     Private Shared Sub Documento(ByVal numero As String, ByVal tipo As String, ByVal anno As Integer, ByVal nome As String, ByVal stato As String,
                                  ByVal articolo As String, ByVal descrizione As String, ByVal quantita As String, ByVal importo As String,
