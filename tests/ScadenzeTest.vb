@@ -63,6 +63,7 @@ Public Class ScadenzeTest
         End Using
         Assert.Equal(0L, Valore("select count(*) from scadenzario where numero='1'"))
         f.BtnAdatta.PerformClick()
+        Assert.True(f.IsDisposed)
     End Sub
 
     ' Scadenze fornitori as Button12 opens it: only suppliers' rows, the supplier picked from Fornitori, Cerca by date.
@@ -186,6 +187,7 @@ Public Class ScadenzeTest
         f.Show()
         NuovoInFondo(f.AppuntamentiBindingSource)
         f.DateTimePicker1.Value = New Date(2026, 3, 2)
+        Assert.Equal("martedì 3", f.DataGridView1.Columns(1).HeaderText)
         Assert.Equal("Bianchi", f.DataGridView1.Rows(4).Cells(1).Value)
         Entra(f, 1, 4)
         Assert.False(f.Panel1.Visible)
