@@ -82,15 +82,6 @@ Public Class ArticoliTest
         Valore("insert into aarticoli (codice,descrizione,valore,[aliquota iva],[codice a barre]) values ('" & codice & "','" & descrizione.Replace("'", "''") & "','" & prezzo & "','(Cod. 22) Ordinaria','800" & codice & "')")
     End Sub
 
-    ' Waits for the line that the stand-in of a started program writes to its log beside itself.
-    Private Shared Function Lanciato(ByVal cartella As String, ByVal programma As String, ByVal fine As String) As Boolean
-        Dim log = IO.Path.Combine(Prova.Cartella, cartella, "ProgrammaEsterno.log")
-        For i = 1 To 100
-            If IO.File.Exists(log) AndAlso IO.File.ReadAllLines(log).Any(Function(l) l.StartsWith(programma & " ") AndAlso l.EndsWith(fine)) Then Return True
-            Threading.Thread.Sleep(100)
-        Next
-        Return False
-    End Function
 
     <Fact>
     Public Sub ArticoloModificatoAggiornaMovimentiFornitoriEImmagini()
@@ -257,23 +248,21 @@ Public Class ArticoliTest
         Valore("insert into listini (nome,ricarico,sconto) values ('Dettaglio','0','0')")
         Valore("insert into [articoli-fornitori] (codice,descrizione,prezzo,[codice articolo]) values ('FO00001','Carta Srl','4,00','AR00000')")
         Valore("insert into [articoli-fornitori] (codice,descrizione,prezzo,[codice articolo]) values ('FO00002','Inchiostri','6,00','AR00000')")
-        IO.File.Delete(IO.Path.Combine(Prova.Cartella, "ProgrammaEsterno.log"))
-        IO.File.Delete(IO.Path.Combine(Prova.Cartella, "ComponenteStampa", "ProgrammaEsterno.log"))
         Dim f As New AArticoli
         f.Show()
         f.ElencoToolStripMenuItem2.PerformClick()
         Assert.Equal("AR00000,AR00001", Report("select group_concat(codice) from [anagrafica articoli-dettagli]"))
-        Assert.True(Lanciato("ComponenteStampa", "printprw.exe", "Anagrafica articoli|Anagrafica articoli"))
+        Assert.True(Lanciato("printprw.exe", "Anagrafica articoli|Anagrafica articoli"))
         f.SchedaToolStripMenuItem1.PerformClick()
         Assert.Equal("Penna", Report("select descrizione from [scheda anagrafica articoli-intestazione]"))
         Assert.Equal("FO00001 Dettaglio,FO00002 ", Report("select group_concat([codice fornitore] || ' ' || listino) from [scheda anagrafica articoli-dettagli]"))
         f.CodiciABarreToolStripMenuItem.PerformClick()
-        Assert.True(Lanciato("ComponenteStampa", "printprw.exe", "scheda anagrafica articoli|scheda anagrafica articoli"))
-        Assert.True(Lanciato("", "cbarre.exe", "!800AR00000!10,00"))
+        Assert.True(Lanciato("printprw.exe", "scheda anagrafica articoli|scheda anagrafica articoli"))
+        Assert.True(Lanciato("cbarre.exe", "!800AR00000!10,00", ""))
         f.ElencoToolStripMenuItem.PerformClick()
         f.SchedaToolStripMenuItem.PerformClick()
-        Assert.True(Lanciato("ComponenteStampa", "rptmanager.exe", "Anagrafica articoli|Anagrafica articoli"))
-        Assert.True(Lanciato("ComponenteStampa", "rptmanager.exe", "Scheda anagrafica articoli|Scheda anagrafica articoli"))
+        Assert.True(Lanciato("rptmanager.exe", "Anagrafica articoli|Anagrafica articoli"))
+        Assert.True(Lanciato("rptmanager.exe", "Scheda anagrafica articoli|Scheda anagrafica articoli"))
     End Sub
 
     <Fact>

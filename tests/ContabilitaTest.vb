@@ -4,16 +4,6 @@ Public Class ContabilitaTest
         Valore("insert into operazionicassa (data,descrizione,operazione,vocebilancio,cb1,cb2,contropartita) values ('" & data & "','" & descrizione & "','" & operazione & "','" & voce & "','" & importo & "','Cassa','(Cod. SO001) Anna Neri')")
     End Sub
 
-    Private Shared ReadOnly Log As String = IO.Path.Combine(Cartella, "ComponenteStampa", "ProgrammaEsterno.log")
-
-    ' Whether the print stand-in logged a start of this program for this report.
-    Private Shared Function Lanciato(ByVal programma As String, ByVal report As String) As Boolean
-        For i = 1 To 50
-            If IO.File.Exists(Log) AndAlso IO.File.ReadAllLines(Log).Any(Function(r) r.StartsWith(programma & " ") AndAlso r.EndsWith("|" & report)) Then Return True
-            Threading.Thread.Sleep(100)
-        Next
-        Return False
-    End Function
 
     ' Clicks Nuovo as .NET runs it: Mono's BindingSource.AddNew leaves Position on the old row, where the fields that
     ' Nuovo fills would then be written; .NET moves to the new row, as this does.
@@ -194,7 +184,6 @@ Public Class ContabilitaTest
         Operazione("06/03/2026", "Quota Bianchi", "Entrata", "Quote", "50,50")
         Operazione("10/03/2026", "Affitto", "Uscita", "Affitto", "400,00")
         Operazione("10/04/2026", "Luce", "Uscita", "Utenze", "80,00")
-        IO.File.Delete(Log)
         Dim f As New LibroCassa
         f.Show()
         f.DateTimePicker1.Value = New Date(2026, 3, 1)
@@ -218,7 +207,6 @@ Public Class ContabilitaTest
         Operazione("10/03/2026", "Affitto", "Uscita", "Affitto", "400,00")
         Operazione("10/04/2026", "Luce", "Uscita", "Utenze", "80,00")
         Operazione("10/05/2026", "Gas", "Uscita", "Utenze", "70,00")
-        IO.File.Delete(Log)
         Dim f As New Bilancio
         f.Show()
         f.DateTimePicker1.Value = New Date(2026, 3, 1)

@@ -98,14 +98,6 @@ Public Class DocumentiTest
         Assert.Equal("30,00", Valore("select importo from [dettagli-documenti] where iddocumento='0000001Fattura" & Now.Year & "'"))
     End Sub
 
-    ' Under the test runner the program's folder (Application.StartupPath) is the runner's: its ComponenteStampa
-    ' is made to lead to the test folder's one, where Report() reads and the print stand-in logs.
-    Private Shared Function Stampante() As String
-        Dim c As String = IO.Path.Combine(Cartella, "ComponenteStampa")
-        Process.Start("ln", "-sfn """ & c & """ """ & IO.Path.Combine(Application.StartupPath, "ComponenteStampa") & """").WaitForExit()
-        Return IO.Path.Combine(c, "ProgrammaEsterno.log")
-    End Function
-
     ' A new document with one article line, saved and closed.
     Private Shared Sub Documento(ByVal tipo As String, ByVal nome As String, Optional ByVal condizioni As String = "")
         Dim f = Apri(tipo)
@@ -128,8 +120,6 @@ Public Class DocumentiTest
         Valore("insert into magazzino (movimento,quantita,magazzino,articolo,[codice articolo]) values ('Carico','5','Negozio','Vite','AR00001')")
         Valore("insert into condizionipagamento (descrizione,[numero rate],distanza,[rimessa immediata],decorrenzafattura) values ('30-60 gg','2','30',0,0)")
         Documento("Fattura", "Bianchi", "30-60 gg")
-        Dim log = Stampante()
-        IO.File.Delete(log)
         Dim f = Apri("Fattura")
         Using New Risposte("Yes", Su(Of SelezioniMultiple)(Sub(d)
                                                                     d.CmbSelezione.SelectedIndex = 1
@@ -140,7 +130,7 @@ Public Class DocumentiTest
         f.Close()
         Assert.Equal("Fattura accompagnatoria", Report("select [tipo di documento] from [documenti-intestazione]"))
         Assert.Equal("30,00", Report("select importo from [documenti-dettagli] where codice='AR00001'"))
-        Assert.Contains("printprw.exe", IO.File.ReadAllText(log))
+        Assert.True(Lanciato("printprw.exe", "|Documenti"))
         Assert.Equal("Chiuso", Valore("select [stato documento] from documenti"))
         Assert.Equal("Negozio", Valore("select magazzino from magazzino where movimento='Scarico' and quantita='3'"))
         Assert.Equal(2, CInt(Valore("select count(*) from scadenzario where numero='0000001' and documento='Fattura' and importo='18' and destinatario='Bianchi'")))
@@ -310,15 +300,9 @@ Public Class DocumentiTest
     Public Sub PersonalizzaECondizioniDiPagamento()
         Archivio()
         Documento("Ordine da cliente", "Bianchi")
-        Dim log = Stampante()
-        IO.File.Delete(log)
         Dim f = Apri("Ordine da cliente")
         f.BtnPersonalizza.PerformClick()
-        For i = 1 To 50
-            If IO.File.Exists(log) Then Exit For
-            Threading.Thread.Sleep(100)
-        Next
-        Assert.Contains("rptmanager.exe", IO.File.ReadAllText(log))
+        Assert.True(Lanciato("rptmanager.exe", "|Documenti"))
         f.BtnModifica.PerformClick()
         Using New Risposte(Su(Of TapCondizioniPagamento)(Sub(d)
                                                              d.BtnNuovo.PerformClick()
@@ -364,7 +348,6 @@ Public Class DocumentiTest
         Intestazione(f)
         f.BtnSalva.PerformClick()
         f.Close()
-        Stampante()
         f = Apri("Ordine a fornitore")
         Using New Risposte("Yes")
             f.BtnStampa.PerformClick()

@@ -262,15 +262,6 @@ Public Class MagazzinoTest
         g.DataSource = ds
     End Sub
 
-    ' The print stand-in logs each start beside itself; it runs apart, so the line may come a moment later.
-    Private Shared Function Lanciato(ByVal nome As String, ByVal testo As String) As Boolean
-        Dim log = IO.Path.Combine(Cartella, "ComponenteStampa", "ProgrammaEsterno.log")
-        For i = 1 To 50
-            If IO.File.Exists(log) AndAlso IO.File.ReadAllLines(log).Any(Function(l) l.StartsWith(nome) AndAlso l.Contains(testo)) Then Return True
-            Threading.Thread.Sleep(100)
-        Next
-        Return False
-    End Function
 
     ' Chooses the article (the only one) in the AArticoli picker, then the movement, and saves.
     Private Shared Sub Movimento(ByVal f As Magazzino, ByVal tipo As Integer, ByVal mag As String, ByVal q As String, ByVal causale As String)

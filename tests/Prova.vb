@@ -29,8 +29,11 @@ Module Prova
                 Next
             End If
         End If
-        ' The print code writes into the program's own ComponenteStampa\Rptdata.mdb: each test starts from an empty one.
+        ' The print code writes into the program's own ComponenteStampa\Rptdata.mdb: each test starts from an empty one,
+        ' and with no start logged by the stand-ins of the external programs.
         File.Copy(vuoto, Path.Combine(Programma, "ComponenteStampa", "Rptdata.mdb"), True)
+        File.Delete(Path.Combine(Programma, "ComponenteStampa", "ProgrammaEsterno.log"))
+        File.Delete(Path.Combine(Programma, "ProgrammaEsterno.log"))
         Common.PathArchivio = dir
         Common.DBName = "\Base.mdb"
         Return dir
@@ -49,6 +52,17 @@ Module Prova
         Finally
             con.Close()
         End Try
+    End Function
+
+    ' Whether the stand-in of an external program (printprw.exe, rptmanager.exe in ComponenteStampa; cbarre.exe, backup.exe
+    ' in the program's folder) logged a start with this text in its arguments; it runs apart, so the line may come later.
+    Public Function Lanciato(ByVal nome As String, ByVal testo As String, Optional ByVal sotto As String = "ComponenteStampa") As Boolean
+        Dim log = Path.Combine(Programma, sotto, "ProgrammaEsterno.log")
+        For i = 1 To 50
+            If File.Exists(log) AndAlso File.ReadAllLines(log).Any(Function(l) l.StartsWith(nome & " ") AndAlso l.Contains(testo)) Then Return True
+            Thread.Sleep(100)
+        Next
+        Return False
     End Function
 
     Public Function Report(ByVal sql As String) As Object
