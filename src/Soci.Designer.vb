@@ -664,7 +664,7 @@ Partial Class Soci
         'AutDatiPersCheckBox
         '
         Me.AutDatiPersCheckBox.AutoSize = True
-        Me.AutDatiPersCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SociBindingSource, "AutDatiPers", True))
+        Me.AutDatiPersCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SociBindingSource, "AutDatiPers", True))
         Me.AutDatiPersCheckBox.Location = New System.Drawing.Point(8, 538)
         Me.AutDatiPersCheckBox.Name = "AutDatiPersCheckBox"
         Me.AutDatiPersCheckBox.Size = New System.Drawing.Size(424, 17)

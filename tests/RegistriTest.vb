@@ -1,0 +1,210 @@
+Imports System.IO
+
+Public Class RegistriTest
+    ' Clicks Nuovo. Mono's BindingSource.AddNew leaves Position on the old row (.NET moves to the new one):
+    ' this puts the old row back as it was, moves to the new one with the code and the cleared yes/no
+    ' boxes that Nuovo wrote, and gives that code back.
+    Private Shared Function Nuovo(ByVal b As ToolStripButton, ByVal bs As BindingSource, ByVal codice As TextBox) As String
+        b.PerformClick()
+        Dim c As String = codice.Text
+        If bs.Position < bs.Count - 1 Then
+            CType(bs.Current, DataRowView).CancelEdit()
+            CType(bs.Current, DataRowView).Row.RejectChanges()
+            Dim r As DataRowView = bs(bs.Count - 1)
+            For Each col As DataColumn In r.Row.Table.Columns
+                If col.DataType Is GetType(Boolean) Then r(col.ColumnName) = False
+            Next
+            bs.Position = bs.Count - 1
+            codice.Text = c
+        End If
+        Return c
+    End Function
+
+    Private Shared Sub Soci(ByVal ParamArray righe() As String)
+        For Each r In righe
+            Valore("insert into soci (codice, nome, cognome, [fino al], [ultimo rinnovo], cbarre, autdatipers) values (" & r & ", '2099-12-31 00:00:00', '2026-01-01 00:00:00', 'X1', 0)")
+        Next
+    End Sub
+
+    Private Shared Function Tutti(ByVal c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(Tutti(x)))
+    End Function
+
+    ' The print code writes beside the running program (Application.StartupPath), which under the test host is
+    ' not Cartella: the report rows and the stand-ins' log are read where the program puts them.
+    Private Shared ReadOnly Stampe As String = Path.Combine(Application.StartupPath, "ComponenteStampa")
+
+    Private Shared Function Stampato(ByVal sql As String) As Object
+        Return Valore(sql, Path.Combine(Stampe, "Rptdata.mdb"))
+    End Function
+
+    ' Waits for the stand-in's log line of a program started with arguments ending as given.
+    Private Shared Function Lanciato(ByVal programma As String, ByVal fine As String) As Boolean
+        Dim log As String = Path.Combine(Stampe, "ProgrammaEsterno.log")
+        For i = 1 To 50
+            If File.Exists(log) AndAlso File.ReadAllLines(log).Any(Function(l) l.StartsWith(programma & " ") AndAlso l.EndsWith(fine)) Then Return True
+            Threading.Thread.Sleep(100)
+        Next
+        Return False
+    End Function
+
+    <Fact>
+    Public Sub SociNuovoSalvaRicordaIValori()
+        NuovoArchivio()
+        Dim f As New Soci
+        f.Show()
+        Assert.Equal("SO00000", Nuovo(f.BtnNuovo, f.SociBindingSource, f.CodiceTextBox))
+        Assert.Equal(Date.Today, f.Fino_alDateTimePicker.Value.Date)
+        f.CognomeTextBox.Text = "Rossi"
+        ' The hidden text box shares the combo's column: both carry the value, as .NET's binding keeps them alike.
+        f.Tipo_socioComboBox.Text = "Ordinario"
+        f.Tipo_socioTextBox.Text = "Ordinario"
+        Scrivi(f)
+        f.BtnSalva.PerformClick()
+        Assert.Equal("SO00001", Nuovo(f.BtnNuovo, f.SociBindingSource, f.CodiceTextBox))
+        f.CognomeTextBox.Text = "Bianchi"
+        Scrivi(f)
+        f.BtnSalva.PerformClick()
+        f.Close()
+        Assert.Equal("Rossi,Bianchi", Valore("select group_concat(cognome) from soci"))
+        Assert.Equal("Ordinario", Valore("select [tipo socio] from datiarticoli where [tipo socio]<>''"))
+    End Sub
+
+    <Fact>
+    Public Sub SociSenzaCodiceNonSalva()
+        NuovoArchivio()
+        Dim f As New Soci
+        f.Show()
+        Nuovo(f.BtnNuovo, f.SociBindingSource, f.CodiceTextBox)
+        f.CodiceTextBox.Text = ""
+        f.CognomeTextBox.Text = "Rossi"
+        Scrivi(f)
+        Using r As New Risposte("OK")
+            f.BtnSalva.PerformClick()
+            Assert.Contains("Inserire un codice.", r.Visti.Single())
+        End Using
+        f.Close()
+        Assert.Equal(0L, CLng(Valore("select count(*) from soci")))
+    End Sub
+
+    <Fact>
+    Public Sub SociModificaAnnullaElimina()
+        NuovoArchivio()
+        Soci("'SO00000', 'Mario', 'Rossi'", "'SO00001', 'Anna', 'Bianchi'")
+        Dim f As New Soci
+        f.Show()
+        f.SociBindingSource.Position = 1
+        f.BtnModifica.PerformClick()
+        f.CognomeTextBox.Text = "Verdi"
+        Scrivi(f)
+        f.BtnSalva.PerformClick()
+        Assert.Equal("Verdi", Valore("select cognome from soci where codice='SO00001'"))
+        f.BtnModifica.PerformClick()
+        f.CognomeTextBox.Text = "Neri"
+        Scrivi(f)
+        f.BtnAnnulla.PerformClick()
+        Assert.Equal("Verdi", Valore("select cognome from soci where codice='SO00001'"))
+        f.SociBindingSource.Position = 0
+        Using New Risposte("Yes")
+            f.BtnElimina.PerformClick()
+        End Using
+        f.Close()
+        Assert.Equal("SO00001", Valore("select group_concat(codice) from soci"))
+    End Sub
+
+    <Fact>
+    Public Sub SociCercaPerPrefissoEScadenza()
+        NuovoArchivio()
+        Soci("'SO00000', 'Mario', 'Rossi'", "'SO00001', 'Anna', 'Rossetti'", "'SO00002', 'Luca', 'Bianchi'")
+        Valore("update soci set [fino al]='" & Date.Today.AddDays(5).ToString("yyyy-MM-dd") & " 00:00:00' where codice<>'SO00001'")
+        Dim f As New Soci
+        f.Show()
+        Using New Risposte(New Action(Of Form)(Sub(d)
+                                                   CType(d, FiltroSoci).Cognome.Text = "ross"
+                                                   CType(d, FiltroSoci).Button1.PerformClick()
+                                               End Sub))
+            f.BtnCerca.PerformClick()
+        End Using
+        Assert.Equal(2, f.SociBindingSource.Count)
+        f.BtnCerca.PerformClick()
+        Assert.Equal(3, f.SociBindingSource.Count)
+        Using New Risposte(New Action(Of Form)(Sub(d)
+                                                   CType(d, FiltroSoci).CheckBox1.Checked = True
+                                                   CType(d, FiltroSoci).NumericUpDown1.Value = 7
+                                                   CType(d, FiltroSoci).Button1.PerformClick()
+                                               End Sub))
+            f.BtnCerca.PerformClick()
+        End Using
+        Assert.Equal("Rossi Bianchi", String.Join(" ", f.SociBindingSource.Cast(Of DataRowView)().Select(Function(r) r("cognome"))))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub SociSfogliaMostraLaFoto()
+        NuovoArchivio()
+        Soci("'SO00000', 'Mario', 'Rossi'")
+        Dim foto As String = Path.Combine(Common.PathArchivio, "foto.png")
+        Using b As New Bitmap(4, 4)
+            b.Save(foto, Imaging.ImageFormat.Png)
+        End Using
+        Dim f As New Soci
+        f.Show()
+        f.BtnModifica.PerformClick()
+        Using New Risposte(New Action(Of Form)(Sub(d)
+                                                   ' Mono's file dialog: the name goes in its editable combo, then Open.
+                                                   Dim c = Tutti(d).OfType(Of ComboBox)().Single(Function(x) x.DropDownStyle = ComboBoxStyle.DropDown)
+                                                   c.Text = foto
+                                                   Tutti(d).OfType(Of Button)().Single(Function(x) x.Text = "Open").PerformClick()
+                                               End Sub))
+            f.Button1.PerformClick()
+        End Using
+        Assert.Equal(foto, f.PictureBox1.ImageLocation)
+        Assert.True(f.PictureBox1.Visible)
+        Scrivi(f)
+        f.BtnSalva.PerformClick()
+        f.Close()
+        Assert.Equal(foto, Valore("select foto from soci"))
+    End Sub
+
+    <Fact>
+    Public Sub SociStampeEPersonalizza()
+        NuovoArchivio()
+        Soci("'SO00000', 'Mario', 'Rossi'", "'SO00001', 'Anna', 'Bianchi'")
+        Valore("update aazienda set [ragione sociale]='Circolo', logo='logo.png'")
+        For Each t In {"[anagrafica soci-dettagli]", "[scheda anagrafica soci-intestazione]", "[tessera-intestazione]"}
+            Stampato("delete from " & t)
+        Next
+        File.Delete(Path.Combine(Stampe, "ProgrammaEsterno.log"))
+        Dim f As New Soci
+        f.Show()
+        f.ElencoToolStripMenuItem2.PerformClick()
+        Assert.Equal("Rossi,Bianchi", Stampato("select group_concat(cognome) from [anagrafica soci-dettagli]"))
+        Assert.True(Lanciato("printprw.exe", "Anagrafica soci|Anagrafica soci"))
+        f.SchedaToolStripMenuItem1.PerformClick()
+        Assert.Equal("Rossi", Stampato("select cognome from [scheda anagrafica soci-intestazione]"))
+        Assert.True(Lanciato("printprw.exe", "Scheda anagrafica soci|Scheda anagrafica soci"))
+        f.ElencoToolStripMenuItem.PerformClick()
+        f.SchedaToolStripMenuItem.PerformClick()
+        f.TesseraToolStripMenuItem1.PerformClick()
+        Assert.True(Lanciato("rptmanager.exe", "Anagrafica soci|Anagrafica soci"))
+        Assert.True(Lanciato("rptmanager.exe", "Scheda anagrafica soci|Scheda anagrafica soci"))
+        Assert.True(Lanciato("rptmanager.exe", "Tessera|Tessera"))
+        f.Close()
+    End Sub
+
+    ' Tessera starts CBarre.exe beside the program (Application.StartupPath) and waits for it.
+    <Fact>
+    Public Sub SociStampaTessera()
+        NuovoArchivio()
+        Soci("'SO00000', 'Mario', 'Rossi'")
+        Valore("update aazienda set [ragione sociale]='Circolo', logo='logo.png'")
+        Stampato("delete from [tessera-intestazione]")
+        Dim f As New Soci
+        f.Show()
+        f.TesseraToolStripMenuItem.PerformClick()
+        f.Close()
+        Assert.True(Lanciato("CBarre.exe", "!X1!CB!" & CStr(Stampato("select [codice a barre] from [tessera-intestazione]"))))
+        Assert.Equal("Circolo", Stampato("select associazione from [tessera-intestazione] where codice='SO00000'"))
+        Assert.True(Lanciato("printprw.exe", "Tessera|Tessera"))
+    End Sub
+End Class
