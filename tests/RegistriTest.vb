@@ -207,4 +207,111 @@ Public Class RegistriTest
         Assert.Equal("Circolo", Stampato("select associazione from [tessera-intestazione] where codice='SO00000'"))
         Assert.True(Lanciato("printprw.exe", "Tessera|Tessera"))
     End Sub
+    <Fact>
+    Public Sub ClientiNuovoSalvaCercaElimina()
+        NuovoArchivio()
+        Dim f As New AClienti
+        f.Show()
+        Assert.Equal("CL00000", Nuovo(f.BtnNuovo, f.ClientiBindingSource, f.CodiceTextBox))
+        f.Ragione_socialeTextBox.Text = "Alfa srl"
+        Scrivi(f)
+        f.BtnSalva.PerformClick()
+        Assert.Equal("CL00001", Nuovo(f.BtnNuovo, f.ClientiBindingSource, f.CodiceTextBox))
+        f.Ragione_socialeTextBox.Text = "Beta spa"
+        Scrivi(f)
+        f.BtnSalva.PerformClick()
+        Assert.Equal("CL00000 Alfa srl,CL00001 Beta spa", Valore("select group_concat(codice||' '||[ragione sociale]) from clienti"))
+        Using New Risposte(New Action(Of Form)(Sub(d)
+                                                   CType(d, FiltroNC).Nome.Text = "bet"
+                                                   CType(d, FiltroNC).Button1.PerformClick()
+                                               End Sub))
+            f.BtnCerca.PerformClick()
+        End Using
+        Assert.Equal(1, f.ClientiBindingSource.Count)
+        f.BtnCerca.PerformClick()
+        Assert.Equal(2, f.ClientiBindingSource.Count)
+        Using New Risposte("Yes")
+            f.BtnElimina.PerformClick()
+        End Using
+        f.Close()
+        Assert.Equal("Beta spa", Valore("select group_concat([ragione sociale]) from clienti"))
+    End Sub
+
+    <Fact>
+    Public Sub ClientiModificaAnnullaEStampe()
+        NuovoArchivio()
+        Valore("insert into clienti (codice, [ragione sociale], [condizioni di pagamento], autdatipers) values ('CL00000', 'Alfa srl', 'Rimessa diretta', 0), ('CL00001', 'Beta spa', '', 0)")
+        Stampato("delete from [anagrafica clienti-dettagli]")
+        Stampato("delete from [scheda anagrafica clienti-intestazione]")
+        Dim f As New AClienti
+        f.Show()
+        f.BtnModifica.PerformClick()
+        f.Ragione_socialeTextBox.Text = "Gamma snc"
+        Scrivi(f)
+        f.BtnAnnulla.PerformClick()
+        Assert.Equal("Alfa srl", f.Ragione_socialeTextBox.Text)
+        f.BtnModifica.PerformClick()
+        f.CittaTextBox.Text = "Roma"
+        Scrivi(f)
+        f.BtnSalva.PerformClick()
+        Assert.Equal("Roma", Valore("select citta from clienti where codice='CL00000'"))
+        f.ElencoToolStripMenuItem2.PerformClick()
+        Assert.Equal("Alfa srl,Beta spa", Stampato("select group_concat([ragione sociale]) from [anagrafica clienti-dettagli]"))
+        Assert.True(Lanciato("printprw.exe", "Anagrafica clienti|Anagrafica clienti"))
+        f.SchedaToolStripMenuItem1.PerformClick()
+        Assert.Equal("Roma Rimessa diretta", Stampato("select città||' '||[condizioni di pagamento] from [scheda anagrafica clienti-intestazione]"))
+        Assert.True(Lanciato("printprw.exe", "Scheda anagrafica clienti|Scheda anagrafica clienti"))
+        f.ElencoToolStripMenuItem.PerformClick()
+        Assert.True(Lanciato("rptmanager.exe", "Anagrafica clienti|Anagrafica clienti"))
+        f.SchedaToolStripMenuItem.PerformClick()
+        Assert.True(Lanciato("rptmanager.exe", "Scheda anagrafica clienti|Scheda anagrafica clienti"))
+        f.Close()
+    End Sub
+    <Fact>
+    Public Sub FornitoriNuovoSalvaStampaCerca()
+        NuovoArchivio()
+        Stampato("delete from [scheda anagrafica fornitori-intestazione]")
+        Dim f As New AFornitori
+        f.Show()
+        Assert.Equal("FO00000", Nuovo(f.BtnNuovo, f.FornitoriBindingSource, f.CodiceTextBox))
+        f.Ragione_socialeTextBox.Text = "Alfa srl"
+        f.Partita_IVATextBox.Text = "0123"
+        Scrivi(f)
+        f.BtnSalva.PerformClick()
+        Assert.Equal("FO00001", Nuovo(f.BtnNuovo, f.FornitoriBindingSource, f.CodiceTextBox))
+        f.Ragione_socialeTextBox.Text = "Beta spa"
+        f.Partita_IVATextBox.Text = "0456"
+        Scrivi(f)
+        f.BtnSalva.PerformClick()
+        Assert.Equal("FO00000 Alfa srl,FO00001 Beta spa", Valore("select group_concat(codice||' '||[ragione sociale]) from fornitori"))
+        f.SchedaToolStripMenuItem1.PerformClick()
+        Assert.Equal("FO00001 Beta spa", Stampato("select codice||' '||[ragione sociale] from [scheda anagrafica fornitori-intestazione]"))
+        Assert.True(Lanciato("printprw.exe", "Scheda anagrafica fornitori|Scheda anagrafica fornitori"))
+        Using New Risposte(New Action(Of Form)(Sub(d)
+                                                   CType(d, FiltroNC).Cognome.Text = "045"
+                                                   CType(d, FiltroNC).Button1.PerformClick()
+                                               End Sub))
+            f.BtnCerca.PerformClick()
+        End Using
+        Assert.Equal("Beta spa", String.Join(" ", f.FornitoriBindingSource.Cast(Of DataRowView)().Select(Function(r) r("ragione sociale"))))
+        f.Close()
+    End Sub
+    ' The customer picker as OperazioniCassa opens it: the chosen row fills the counterparty.
+    <Fact>
+    Public Sub ClientiSceltoDaOperazioniCassa()
+        NuovoArchivio()
+        Valore("insert into clienti (codice, [ragione sociale], autdatipers) values ('CL00000', 'Alfa srl', 0), ('CL00001', 'Beta spa', 0)")
+        Dim f As New OperazioniCassa
+        f.Show()
+        f.BtnNuovo.PerformClick()
+        Using New Risposte(New Action(Of Form)(Sub(d)
+                                                   CType(d, AClienti).ClientiBindingSource.Position = 1
+                                                   CType(d, AClienti).BtnSeleziona.PerformClick()
+                                               End Sub))
+            f.Button1.PerformClick()
+        End Using
+        Assert.Equal("(Cod. CL00001) Beta spa", f.ContropartitaTextBox.Text)
+        f.BtnAnnulla.PerformClick()
+        f.Close()
+    End Sub
 End Class
