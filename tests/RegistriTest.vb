@@ -314,4 +314,55 @@ Public Class RegistriTest
         f.BtnAnnulla.PerformClick()
         f.Close()
     End Sub
+    <Fact>
+    Public Sub AziendaSalvaEAnnullaEChiudi()
+        NuovoArchivio()
+        Dim f As New AAzienda
+        f.Show()
+        f.Ragione_socialeTextBox.Text = "Circolo"
+        Scrivi(f)
+        f.BtnSalva.PerformClick()
+        Assert.True(f.IsDisposed)
+        f = New AAzienda
+        f.Show()
+        Assert.Equal("Circolo", f.Ragione_socialeTextBox.Text)
+        f.Ragione_socialeTextBox.Text = "Altro"
+        Scrivi(f)
+        f.BtnAnnulla.PerformClick()
+        Assert.True(f.IsDisposed)
+        Assert.Equal("Circolo", Valore("select group_concat([ragione sociale]) from aazienda"))
+    End Sub
+
+    ' Sfoglia... fills the logo; Banche... adds a bank that the list then offers.
+    <Fact>
+    Public Sub AziendaLogoEBanche()
+        NuovoArchivio()
+        Dim logo As String = Path.Combine(Common.PathArchivio, "logo.png")
+        File.WriteAllBytes(logo, {})
+        Dim f As New AAzienda
+        f.Show()
+        Using New Risposte(New Action(Of Form)(Sub(d)
+                                                   Tutti(d).OfType(Of ComboBox)().Single(Function(x) x.DropDownStyle = ComboBoxStyle.DropDown).Text = logo
+                                                   Tutti(d).OfType(Of Button)().Single(Function(x) x.Text = "Open").PerformClick()
+                                               End Sub))
+            f.Button1.PerformClick()
+        End Using
+        Assert.Equal(logo, f.LogoTextBox.Text)
+        Using New Risposte(New Action(Of Form)(Sub(d)
+                                                   Dim b = CType(d, Banche)
+                                                   b.BtnNuovo.PerformClick()
+                                                   b.BancaTextBox.Text = "Banca Uno"
+                                                   Scrivi(b)
+                                                   b.BtnSalva.PerformClick()
+                                                   b.Close()
+                                               End Sub))
+            f.Button2.PerformClick()
+        End Using
+        Assert.Contains("(Cod. BA00) Banca Uno", f.BancaComboBox.Items.Cast(Of String)())
+        f.BancaComboBox.Text = "(Cod. BA00) Banca Uno"
+        f.BancaTextBox.Text = f.BancaComboBox.Text
+        Scrivi(f)
+        f.BtnSalva.PerformClick()
+        Assert.Equal("(Cod. BA00) Banca Uno " & logo, Valore("select banca||' '||logo from aazienda"))
+    End Sub
 End Class
