@@ -244,3 +244,9 @@ INSERT INTO [AAzienda] ([Ragione sociale], Indirizzo, CAP, Citta, Provincia, Naz
     Web, [Codice fiscale], [Partita IVA], [Capitale sociale], [N istrizione al tribunale],
     [Tribunale di], [N iscrizione cciaa], Logo, Banca)
     VALUES ('', '', '', '', '', '', '', '', '', '', '', '', '', '', '', '', '', '', '');
+
+-- A code is given once in each registry: a second one is refused, as the screens' "già presente" message expects.
+CREATE UNIQUE INDEX [Soci codice] ON [Soci] (Codice);
+CREATE UNIQUE INDEX [Clienti codice] ON [Clienti] (Codice);
+CREATE UNIQUE INDEX [Fornitori codice] ON [Fornitori] (Codice);
+CREATE UNIQUE INDEX [Beni codice] ON [Beni] (Codice);

@@ -39,8 +39,8 @@ Public Class RegistriTest
     End Function
 
     ' Waits for the stand-in's log line of a program started with arguments ending as given.
-    Private Shared Function Lanciato(ByVal programma As String, ByVal fine As String) As Boolean
-        Dim log As String = Path.Combine(Stampe, "ProgrammaEsterno.log")
+    Private Shared Function Lanciato(ByVal programma As String, ByVal fine As String, Optional ByVal cartella As String = Nothing) As Boolean
+        Dim log As String = Path.Combine(If(cartella, Stampe), "ProgrammaEsterno.log")
         For i = 1 To 50
             If File.Exists(log) AndAlso File.ReadAllLines(log).Any(Function(l) l.StartsWith(programma & " ") AndAlso l.EndsWith(fine)) Then Return True
             Threading.Thread.Sleep(100)
@@ -71,20 +71,27 @@ Public Class RegistriTest
     End Sub
 
     <Fact>
-    Public Sub SociSenzaCodiceNonSalva()
+    Public Sub SociSenzaCodiceOGiaPresenteNonSalva()
         NuovoArchivio()
+        Soci("'SO00000', 'Mario', 'Rossi'")
         Dim f As New Soci
         f.Show()
         Nuovo(f.BtnNuovo, f.SociBindingSource, f.CodiceTextBox)
         f.CodiceTextBox.Text = ""
-        f.CognomeTextBox.Text = "Rossi"
+        f.CognomeTextBox.Text = "Bianchi"
         Scrivi(f)
         Using r As New Risposte("OK")
             f.BtnSalva.PerformClick()
             Assert.Contains("Inserire un codice.", r.Visti.Single())
         End Using
+        f.CodiceTextBox.Text = "SO00000"
+        Scrivi(f)
+        Using r As New Risposte("OK")
+            f.BtnSalva.PerformClick()
+            Assert.Contains("Il codice inserito 'SO00000' è già presente.", r.Visti.Single())
+        End Using
         f.Close()
-        Assert.Equal(0L, CLng(Valore("select count(*) from soci")))
+        Assert.Equal("Rossi", Valore("select group_concat(cognome) from soci"))
     End Sub
 
     <Fact>
@@ -203,7 +210,7 @@ Public Class RegistriTest
         f.Show()
         f.TesseraToolStripMenuItem.PerformClick()
         f.Close()
-        Assert.True(Lanciato("CBarre.exe", "!X1!CB!" & CStr(Stampato("select [codice a barre] from [tessera-intestazione]"))))
+        Assert.True(Lanciato("CBarre.exe", "!X1!CB!" & CStr(Stampato("select [codice a barre] from [tessera-intestazione]")), Application.StartupPath))
         Assert.Equal("Circolo", Stampato("select associazione from [tessera-intestazione] where codice='SO00000'"))
         Assert.True(Lanciato("printprw.exe", "Tessera|Tessera"))
     End Sub
@@ -213,16 +220,17 @@ Public Class RegistriTest
         Dim f As New AClienti
         f.Show()
         Assert.Equal("CL00000", Nuovo(f.BtnNuovo, f.ClientiBindingSource, f.CodiceTextBox))
+        Assert.False(f.Ragione_socialeTextBox.ReadOnly)
         f.Ragione_socialeTextBox.Text = "Alfa srl"
         Scrivi(f)
         f.BtnSalva.PerformClick()
         Assert.Equal("CL00001", Nuovo(f.BtnNuovo, f.ClientiBindingSource, f.CodiceTextBox))
-        f.Ragione_socialeTextBox.Text = "Beta spa"
+        f.Ragione_socialeTextBox.Text = "D'Amico spa"
         Scrivi(f)
         f.BtnSalva.PerformClick()
-        Assert.Equal("CL00000 Alfa srl,CL00001 Beta spa", Valore("select group_concat(codice||' '||[ragione sociale]) from clienti"))
+        Assert.Equal("CL00000 Alfa srl,CL00001 D'Amico spa", Valore("select group_concat(codice||' '||[ragione sociale]) from clienti"))
         Using New Risposte(New Action(Of Form)(Sub(d)
-                                                   CType(d, FiltroNC).Nome.Text = "bet"
+                                                   CType(d, FiltroNC).Nome.Text = "d'am"
                                                    CType(d, FiltroNC).Button1.PerformClick()
                                                End Sub))
             f.BtnCerca.PerformClick()
@@ -234,7 +242,7 @@ Public Class RegistriTest
             f.BtnElimina.PerformClick()
         End Using
         f.Close()
-        Assert.Equal("Beta spa", Valore("select group_concat([ragione sociale]) from clienti"))
+        Assert.Equal("D'Amico spa", Valore("select group_concat([ragione sociale]) from clienti"))
     End Sub
 
     <Fact>
@@ -364,5 +372,63 @@ Public Class RegistriTest
         Scrivi(f)
         f.BtnSalva.PerformClick()
         Assert.Equal("(Cod. BA00) Banca Uno " & logo, Valore("select banca||' '||logo from aazienda"))
+    End Sub
+    ' Nuovo numbers the goods; "Soci..." picks the member they are given to.
+    <Fact>
+    Public Sub BeniNuovoConSocioSalva()
+        NuovoArchivio()
+        Soci("'SO00000', 'Mario', 'Rossi'", "'SO00001', 'Anna', 'Bianchi'")
+        Dim f As New ABeni
+        f.Show()
+        Assert.Equal("BE00000", Nuovo(f.BtnNuovo, f.BeniBindingSource, f.CodiceTextBox))
+        f.DescrizioneTextBox.Text = "Canoa"
+        Using New Risposte(New Action(Of Form)(Sub(d)
+                                                   CType(d, Soci).SociBindingSource.Position = 1
+                                                   CType(d, Soci).BtnSeleziona.PerformClick()
+                                               End Sub))
+            f.Button1.PerformClick()
+        End Using
+        Assert.Equal("(Cod. SO00001) Anna Bianchi", f.Conferito_aTextBox.Text)
+        Scrivi(f)
+        f.BtnSalva.PerformClick()
+        Assert.Equal("BE00001", Nuovo(f.BtnNuovo, f.BeniBindingSource, f.CodiceTextBox))
+        f.DescrizioneTextBox.Text = "Remo"
+        Scrivi(f)
+        f.BtnSalva.PerformClick()
+        f.Close()
+        Assert.Equal("BE00000 Canoa (Cod. SO00001) Anna Bianchi,BE00001 Remo ", Valore("select group_concat(codice||' '||descrizione||' '||coalesce([conferito a],'')) from beni"))
+    End Sub
+
+    <Fact>
+    Public Sub BeniCercaModificaAnnullaElimina()
+        NuovoArchivio()
+        Valore("insert into beni (codice, descrizione, categoria) values ('BE00000', 'Canoa rossa', 'Nautica'), ('BE00001', 'Tenda', 'Campeggio'), ('BE00002', 'Canoa blu', 'Nautica')")
+        Dim f As New ABeni
+        f.Show()
+        Using New Risposte(New Action(Of Form)(Sub(d)
+                                                   CType(d, FiltroBeni).TxtDescrizione.Text = "noa"
+                                                   CType(d, FiltroBeni).Button1.PerformClick()
+                                               End Sub))
+            f.BtnCerca.PerformClick()
+        End Using
+        Assert.Equal(2, f.BeniBindingSource.Count)
+        f.BtnCerca.PerformClick()
+        Assert.Equal(3, f.BeniBindingSource.Count)
+        f.BeniBindingSource.Position = 1
+        f.BtnModifica.PerformClick()
+        f.ValoreTextBox.Text = "120"
+        Scrivi(f)
+        f.BtnSalva.PerformClick()
+        f.BtnModifica.PerformClick()
+        f.ValoreTextBox.Text = "5"
+        Scrivi(f)
+        f.BtnAnnulla.PerformClick()
+        Assert.Equal("120", Valore("select valore from beni where codice='BE00001'"))
+        f.BeniBindingSource.Position = 0
+        Using New Risposte("Yes")
+            f.BtnElimina.PerformClick()
+        End Using
+        f.Close()
+        Assert.Equal("BE00001,BE00002", Valore("select group_concat(codice) from beni"))
     End Sub
 End Class
