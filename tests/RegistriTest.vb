@@ -191,10 +191,10 @@ Public Class RegistriTest
         Assert.Equal("Rossi", Stampato("select cognome from [scheda anagrafica soci-intestazione]"))
         Assert.True(Lanciato("printprw.exe", "Scheda anagrafica soci|Scheda anagrafica soci"))
         f.ElencoToolStripMenuItem.PerformClick()
-        f.SchedaToolStripMenuItem.PerformClick()
-        f.TesseraToolStripMenuItem1.PerformClick()
         Assert.True(Lanciato("rptmanager.exe", "Anagrafica soci|Anagrafica soci"))
+        f.SchedaToolStripMenuItem.PerformClick()
         Assert.True(Lanciato("rptmanager.exe", "Scheda anagrafica soci|Scheda anagrafica soci"))
+        f.TesseraToolStripMenuItem1.PerformClick()
         Assert.True(Lanciato("rptmanager.exe", "Tessera|Tessera"))
         f.Close()
     End Sub
