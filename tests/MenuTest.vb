@@ -16,9 +16,70 @@ Public Class MenuTest
         Next
     End Sub
 
-    ' Button.PerformClick does nothing while the button's window is hidden: the click is raised as a user's click raises it.
-    Private Shared Sub Clic(ByVal b As Control)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(b, {EventArgs.Empty})
+    ' PerformClick does nothing while the window is hidden: the click is raised as a user's click raises it.
+    Private Shared Sub Clic(ByVal b As Object)
+        b.GetType().GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {GetType(EventArgs)}, Nothing).Invoke(b, {EventArgs.Empty})
+    End Sub
+
+    ' A click that opens another dialog is posted, so that the answers' timer goes on ticking under it.
+    Private Shared Sub Posta(ByVal b As IButtonControl)
+        Dim c As Control = b
+        c.BeginInvoke(New Action(AddressOf b.PerformClick))
+    End Sub
+
+    ' Answers the topmost dialog (an InputBox or message over the Password dialog): writes the text, if any, and
+    ' presses its button.
+    Private Shared Function Scrive(ByVal testo As String, Optional ByVal bottone As String = Nothing) As Action(Of Form)
+        Return Sub(x)
+                   Dim d = Application.OpenForms.Cast(Of Form)().Last(Function(f) f.Modal AndAlso f.Visible)
+                   If testo IsNot Nothing Then d.Controls.OfType(Of TextBox)().Single().Text = testo
+                   Posta(If(bottone Is Nothing, d.AcceptButton, d.Controls.OfType(Of Button)().Single(Function(b) b.Text = bottone)))
+               End Sub
+    End Function
+
+    ' Mono doesn't run Me.Validate(), which the program calls to carry the new password into its row.
+    Private Shared Function ConValidate(ByVal p As Password) As Password
+        AddHandler p.PwdTextBox.TextChanged, Sub() p.PwdTextBox.DataBindings(0).WriteValue()
+        Return p
+    End Function
+
+    ' Password di accesso: set (asked at once while none is set), changed (the old one asked first, a wrong one
+    ' refused), removed; while one is set, the start asks for it and refuses a wrong one.
+    <Fact>
+    Public Sub PasswordImpostataCambiataTolta()
+        NuovoArchivio()
+        Dim m = Principale()
+        ConValidate(WindowApplication1.My.MyProject.Forms.Password)
+        Dim accedi = Function(t As String) New Action(Of Form)(Sub(d)
+                                                                     CType(d, Password).TxtPwd.Text = t
+                                                                     Posta(CType(d, Password).Button1)
+                                                                 End Sub)
+        Using New Risposte(Scrive("segreta"), accedi("segreta"))
+            Clic(m.PasswordDiAccessoToolStripMenuItem)
+        End Using
+        Assert.Equal("segreta", Valore("select pwd from [password]"))
+        ' The start (MDIParent1_Load, and File > Associazione after the choice) shows it when GetPwd finds one.
+        Dim avvio As New Password
+        Assert.Equal("segreta", avvio.GetPwd())
+        Using r As New Risposte(accedi("sbagliata"), Scrive(Nothing, "OK"), accedi("segreta"))
+            avvio.ShowDialog()
+            Assert.Equal(3, r.Visti.Count) ' the wrong one kept the dialog open, behind its message
+        End Using
+        Dim f = ConValidate(New Password)
+        f.Show()
+        Using r As New Risposte(Scrive("sbagliata"), Scrive(Nothing, "OK"))
+            f.Button2.PerformClick()
+            Assert.EndsWith("Password errata", r.Visti(1))
+        End Using
+        Using New Risposte(Scrive("segreta"), Scrive("nuova"))
+            f.Button2.PerformClick()
+        End Using
+        Assert.Equal("nuova", Valore("select pwd from [password]"))
+        Using New Risposte(Scrive("nuova"), Scrive(""))
+            f.Button2.PerformClick()
+        End Using
+        Assert.Equal("", Valore("select pwd from [password]"))
+        Assert.True(f.IsDisposed)
     End Sub
 
     ' Every screen of every tab opens through MDIParent1's own handlers: radio buttons open the screen inside the
