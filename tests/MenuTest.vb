@@ -1,11 +1,20 @@
 Imports System.IO
 
 Public Class MenuTest
-    ' The main window as the program makes it (My.Forms), never shown: showing it runs MDIParent1_Load and its licence check.
+    ' A new main window as the program makes it (My.Forms), never shown: showing it runs MDIParent1_Load and its licence check.
     Private Shared Function Principale() As MDIParent1
+        WindowApplication1.My.MyProject.Forms.MDIParent1 = Nothing
         Dim m As MDIParent1 = WindowApplication1.My.MyProject.Forms.MDIParent1
         Dim h = m.Handle
         Return m
+    End Function
+
+    ' The screen open in the main window. As the main window was never shown, Mono hasn't shown (nor loaded) it yet:
+    ' its Load runs here, as showing it would run it.
+    Private Shared Function Schermata(ByVal m As MDIParent1) As Form
+        Dim f = m.MdiChildren.Single()
+        GetType(Form).GetMethod("OnLoad", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {EventArgs.Empty})
+        Return f
     End Function
 
     ' Mono gives no ActiveMdiChild while the main window has never been visible, so the handlers' own
@@ -21,10 +30,41 @@ Public Class MenuTest
         b.GetType().GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {GetType(EventArgs)}, Nothing).Invoke(b, {EventArgs.Empty})
     End Sub
 
+    Private Shared ReadOnly Messaggi As New List(Of String)
+
+    ' The program's folder (Application.StartupPath) is the test runner's: the files that a job finds there are put
+    ' there for the action and taken away after it.
+    Private Shared Sub NellaCartella(ByVal nomi() As String, ByVal azione As Action)
+        Dim messi = nomi.Select(Function(n) Path.Combine(Application.StartupPath, n)).Where(Function(n) Not File.Exists(n)).ToList()
+        Try
+            For Each n In messi
+                File.Copy(Path.Combine(If(n.EndsWith(".mdb"), Common.PathArchivio, Cartella), If(n.EndsWith(".mdb"), "Base.mdb", Path.GetFileName(n))), n)
+            Next
+            azione()
+        Finally
+            For Each n In messi
+                File.Delete(n)
+            Next
+        End Try
+    End Sub
+
     ' A click that opens another dialog is posted, so that the answers' timer goes on ticking under it.
     Private Shared Sub Posta(ByVal b As IButtonControl)
         Dim c As Control = b
         c.BeginInvoke(New Action(AddressOf b.PerformClick))
+    End Sub
+
+    ' Mono closes a modal dialog as soon as a button hands it its DialogResult, before the button's Click handler
+    ' runs; .NET closes it after, so a handler that sets DialogResult = None keeps it open. The click is made as .NET makes it.
+    Private Shared Sub ClicNet(ByVal b As Button)
+        Dim f = b.FindForm()
+        Dim campo = GetType(Form).GetField("dialog_result", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Dim esito = b.DialogResult
+        b.DialogResult = DialogResult.None
+        campo.SetValue(f, esito)
+        b.PerformClick()
+        b.DialogResult = esito
+        If CType(campo.GetValue(f), DialogResult) <> DialogResult.None Then f.DialogResult = esito
     End Sub
 
     ' Answers the topmost dialog (an InputBox or message over the Password dialog): writes the text, if any, and
@@ -32,6 +72,8 @@ Public Class MenuTest
     Private Shared Function Scrive(ByVal testo As String, Optional ByVal bottone As String = Nothing) As Action(Of Form)
         Return Sub(x)
                    Dim d = Application.OpenForms.Cast(Of Form)().Last(Function(f) f.Modal AndAlso f.Visible)
+                   Dim campo = d.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                   If campo IsNot Nothing Then Messaggi.Add(CStr(campo.GetValue(d)))
                    If testo IsNot Nothing Then d.Controls.OfType(Of TextBox)().Single().Text = testo
                    Posta(If(bottone Is Nothing, d.AcceptButton, d.Controls.OfType(Of Button)().Single(Function(b) b.Text = bottone)))
                End Sub
@@ -97,7 +139,7 @@ Public Class MenuTest
                 Try
                 If TypeOf c Is RadioButton Then
                     CType(c, RadioButton).Checked = True
-                    Assert.True(m.MdiChildren.Length = 1, c.Text)
+                    Schermata(m)
                 ElseIf TypeOf c Is Button Then
                     Using r As New Risposte(Enumerable.Repeat(Of Object)(chiudi, 5).ToArray())
                         Clic(c)
@@ -112,5 +154,38 @@ Public Class MenuTest
         Next
         ChiudiSchermate(m)
         Assert.True(errori.Count = 0, String.Join(vbLf, errori))
+    End Sub
+
+    ' Gestione archivi > Usa archivio esterno: an invalid file is refused and the dialog stays; a valid one becomes the
+    ' archive in use and Soci opens on it; a second click goes back to Base.mdb in the program's folder.
+    <Fact>
+    Public Sub ArchivioEsterno()
+        Dim dir = NuovoArchivio()
+        Dim esterno = Path.Combine(dir, "Esterno.fin")
+        File.Copy(Path.Combine(dir, "Base.mdb"), esterno)
+        Valore("insert into soci (cognome) values ('Rossi')", esterno)
+        File.WriteAllText(Path.Combine(dir, "nota.txt"), "non un archivio")
+        Dim m = Principale()
+        ChiudiSchermate(m)
+        Dim scegli = Function(p As String) New Action(Of Form)(Sub(d)
+                                                                    CType(d, SelezionaArchivio).TextBox1.Text = p
+                                                                    Dim b = CType(d, SelezionaArchivio).Button1
+                                                                    b.BeginInvoke(New Action(Sub() ClicNet(b)))
+                                                                End Sub)
+        Messaggi.Clear()
+        Using r As New Risposte(scegli(Path.Combine(dir, "nota.txt")), Scrive(Nothing, "OK"), scegli(esterno))
+            Clic(m.SelezionaArchivioEsternoToolStripMenuItem)
+        End Using
+        Assert.Equal({"Archivio non valido"}, Messaggi)
+        Assert.Equal(dir & "\Esterno.fin", PathArchivio & DBName)
+        Assert.True(m.SelezionaArchivioEsternoToolStripMenuItem.Checked)
+        Assert.Equal("Rossi", CType(Schermata(m), Soci).SociBindingSource.Current("Cognome"))
+        NellaCartella({"Base.mdb"}, Sub()
+                                        ChiudiSchermate(m)
+                                        Clic(m.SelezionaArchivioEsternoToolStripMenuItem)
+                                        Assert.Equal(Application.StartupPath & "\Base.mdb", PathArchivio & DBName)
+                                        ChiudiSchermate(m)
+                                    End Sub)
+        Assert.False(m.SelezionaArchivioEsternoToolStripMenuItem.Checked)
     End Sub
 End Class
