@@ -79,6 +79,14 @@ Public Class MenuTest
                End Sub
     End Function
 
+    ' Answers the Password dialog with a password and Accedi.
+    Private Shared Function Accedi(ByVal pwd As String) As Action(Of Form)
+        Return Sub(d)
+                   CType(d, Password).TxtPwd.Text = pwd
+                   Posta(CType(d, Password).Button1)
+               End Sub
+    End Function
+
     ' Mono doesn't run Me.Validate(), which the program calls to carry the new password into its row.
     Private Shared Function ConValidate(ByVal p As Password) As Password
         AddHandler p.PwdTextBox.TextChanged, Sub() p.PwdTextBox.DataBindings(0).WriteValue()
@@ -92,18 +100,14 @@ Public Class MenuTest
         NuovoArchivio()
         Dim m = Principale()
         ConValidate(WindowApplication1.My.MyProject.Forms.Password)
-        Dim accedi = Function(t As String) New Action(Of Form)(Sub(d)
-                                                                     CType(d, Password).TxtPwd.Text = t
-                                                                     Posta(CType(d, Password).Button1)
-                                                                 End Sub)
-        Using New Risposte(Scrive("segreta"), accedi("segreta"))
+        Using New Risposte(Scrive("segreta"), Accedi("segreta"))
             Clic(m.PasswordDiAccessoToolStripMenuItem)
         End Using
         Assert.Equal("segreta", Valore("select pwd from [password]"))
         ' The start (MDIParent1_Load, and File > Associazione after the choice) shows it when GetPwd finds one.
         Dim avvio As New Password
         Assert.Equal("segreta", avvio.GetPwd())
-        Using r As New Risposte(accedi("sbagliata"), Scrive(Nothing, "OK"), accedi("segreta"))
+        Using r As New Risposte(Accedi("sbagliata"), Scrive(Nothing, "OK"), Accedi("segreta"))
             avvio.ShowDialog()
             Assert.Equal(3, r.Visti.Count) ' the wrong one kept the dialog open, behind its message
         End Using
@@ -187,5 +191,40 @@ Public Class MenuTest
                                         ChiudiSchermate(m)
                                     End Sub)
         Assert.False(m.SelezionaArchivioEsternoToolStripMenuItem.Checked)
+    End Sub
+
+    ' Two or more archives in the program's folder: at the start SceltaArchivio asks which one (Annulla leaves none, and
+    ' MDIParent1_Load stops); File > Associazione... changes archive, then asks its password; it is refused while a
+    ' screen has unsaved data.
+    <Fact>
+    Public Sub SceltaDellAssociazione()
+        NuovoArchivio()
+        Dim m = Principale()
+        Dim scegli = New Action(Of Form)(Sub(d)
+                                             CType(d, SceltaArchivio).ListBox1.SelectedItem = "ProvaB.mdb"
+                                             CType(d, SceltaArchivio).Button1.PerformClick()
+                                         End Sub)
+        NellaCartella({"ProvaA.mdb", "ProvaB.mdb"},
+                      Sub()
+                          Valore("update [password] set pwd='club'", Path.Combine(Application.StartupPath, "ProvaB.mdb"))
+                          Using New Risposte("Annulla")
+                              Call New SceltaArchivio().ShowDialog()
+                          End Using
+                          Assert.Null(DBName)
+                          Using r As New Risposte(scegli, Accedi("club"))
+                              Clic(m.AssociazioneToolStripMenuItem)
+                              Assert.Contains("Scelta associazione", r.Visti(0))
+                          End Using
+                          Assert.Equal(Application.StartupPath & "\ProvaB.mdb", PathArchivio & DBName)
+                          Dim f As New Listini
+                          f.Show()
+                          f.BtnNuovo.PerformClick()
+                          Using r As New Risposte("OK")
+                              Clic(m.AssociazioneToolStripMenuItem)
+                              Assert.EndsWith("Salvare i dati prima di cambiare associazione.", r.Visti.Single())
+                          End Using
+                          f.BtnAnnulla.PerformClick()
+                          f.Close()
+                      End Sub)
     End Sub
 End Class
