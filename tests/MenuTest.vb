@@ -227,4 +227,38 @@ Public Class MenuTest
                           f.Close()
                       End Sub)
     End Sub
+
+    ' Backup starts backup.exe from the program's folder; Guida-About calls the About DLL; Esci asks, No keeps the
+    ' program open, Yes closes it and keeps the window state for the next start.
+    <Fact>
+    Public Sub BackupAboutEsci()
+        NuovoArchivio()
+        Dim m = Principale()
+        Dim log = Path.Combine(Application.StartupPath, "ProgrammaEsterno.log")
+        NellaCartella({"backup.exe"}, Sub()
+                                          Try
+                                              Clic(m.OptionsToolStripMenuItem)
+                                              Dim fine = Date.Now.AddSeconds(20)
+                                              While Not File.Exists(log) AndAlso Date.Now < fine
+                                                  Threading.Thread.Sleep(100)
+                                              End While
+                                              Assert.Equal("backup.exe" & vbLf, File.ReadAllText(log))
+                                          Finally
+                                              File.Delete(log)
+                                          End Try
+                                      End Sub)
+        Clic(m.AboutToolStripMenuItem)
+        Using New Risposte("No")
+            Clic(m.ExitToolStripMenuItem)
+        End Using
+        Assert.False(m.IsDisposed)
+        m.WindowState = FormWindowState.Maximized
+        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Solvibex\NAbbigliamento6", "WState", "0")
+        Using r As New Risposte("Yes")
+            Clic(m.ExitToolStripMenuItem)
+            Assert.Contains("Chiudere", r.Visti.Single())
+        End Using
+        Assert.True(m.IsDisposed)
+        Assert.Equal("1", My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Solvibex\NAbbigliamento6", "WState", "0"))
+    End Sub
 End Class
