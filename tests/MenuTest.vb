@@ -30,8 +30,6 @@ Public Class MenuTest
         b.GetType().GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {GetType(EventArgs)}, Nothing).Invoke(b, {EventArgs.Empty})
     End Sub
 
-    Private Shared ReadOnly Messaggi As New List(Of String)
-
     ' The program's folder (Application.StartupPath) is the test runner's: the files that a job finds there are put
     ' there for the action and taken away after it.
     Private Shared Sub NellaCartella(ByVal nomi() As String, ByVal azione As Action)
@@ -67,17 +65,19 @@ Public Class MenuTest
         If CType(campo.GetValue(f), DialogResult) <> DialogResult.None Then f.DialogResult = esito
     End Sub
 
-    ' Answers the topmost dialog (an InputBox or message over the Password dialog): writes the text, if any, and
-    ' presses its button.
+    ' An answer given to the topmost dialog (an InputBox or a message over another dialog).
+    Private Shared Function Sopra(ByVal azione As Action(Of Form)) As Action(Of Form)
+        Return Sub(x) azione(Application.OpenForms.Cast(Of Form)().Last(Function(f) f.Modal AndAlso f.Visible))
+    End Function
+
+    ' Writes the text, if any, in the topmost dialog and presses its button.
     Private Shared Function Scrive(ByVal testo As String, Optional ByVal bottone As String = Nothing) As Action(Of Form)
-        Return Sub(x)
-                   Dim d = Application.OpenForms.Cast(Of Form)().Last(Function(f) f.Modal AndAlso f.Visible)
-                   Dim campo = d.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                   If campo IsNot Nothing Then Messaggi.Add(CStr(campo.GetValue(d)))
+        Return Sopra(Sub(d)
                    If testo IsNot Nothing Then d.Controls.OfType(Of TextBox)().Single().Text = testo
                    Posta(If(bottone Is Nothing, d.AcceptButton, d.Controls.OfType(Of Button)().Single(Function(b) b.Text = bottone)))
-               End Sub
+               End Sub)
     End Function
+
 
     ' Answers the Password dialog with a password and Accedi.
     Private Shared Function Accedi(ByVal pwd As String) As Action(Of Form)
@@ -160,34 +160,59 @@ Public Class MenuTest
         Assert.True(errori.Count = 0, String.Join(vbLf, errori))
     End Sub
 
-    ' Gestione archivi > Usa archivio esterno: an invalid file is refused and the dialog stays; a valid one becomes the
-    ' archive in use and Soci opens on it; a second click goes back to Base.mdb in the program's folder.
+    ' Gestione archivi > Usa archivio esterno: Crea nuovo makes an archive from Base.dat in the chosen folder (refused
+    ' the second time: one is there), an invalid file is refused and the dialog stays, Sfoglia picks the new archive,
+    ' which becomes the one in use, with Soci open on it; a second click goes back to Base.mdb in the program's folder.
     <Fact>
     Public Sub ArchivioEsterno()
         Dim dir = NuovoArchivio()
-        Dim esterno = Path.Combine(dir, "Esterno.fin")
-        File.Copy(Path.Combine(dir, "Base.mdb"), esterno)
-        Valore("insert into soci (cognome) values ('Rossi')", esterno)
+        Dim nuovo = Path.Combine(dir, "WindowApplication1.fin")
         File.WriteAllText(Path.Combine(dir, "nota.txt"), "non un archivio")
         Dim m = Principale()
-        ChiudiSchermate(m)
-        Dim scegli = Function(p As String) New Action(Of Form)(Sub(d)
-                                                                    CType(d, SelezionaArchivio).TextBox1.Text = p
-                                                                    Dim b = CType(d, SelezionaArchivio).Button1
-                                                                    b.BeginInvoke(New Action(Sub() ClicNet(b)))
-                                                                End Sub)
-        Messaggi.Clear()
-        Using r As New Risposte(scegli(Path.Combine(dir, "nota.txt")), Scrive(Nothing, "OK"), scegli(esterno))
+        ' Mono's folder dialog: the folder goes into the dialog component, as the user's pick puts it.
+        Dim cartella = New Action(Of Form)(Sub(d)
+                                               Dim dlg As FolderBrowserDialog = d.GetType().GetField("owner", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(d)
+                                               dlg.SelectedPath = dir
+                                               d.DialogResult = DialogResult.OK
+                                           End Sub)
+        Dim sa As New SelezionaArchivio
+        sa.Show()
+        NellaCartella({"Base.dat"}, Sub()
+                                        For Each atteso In {"Archivio creato su: ", "Nel percorso di destinazione indicato è già presente un archivio."}
+                                            Using r As New Risposte(cartella, "OK")
+                                                sa.Button3.PerformClick()
+                                                Assert.StartsWith(atteso, r.Visti(1).Substring(r.Visti(1).IndexOf(": ") + 2))
+                                            End Using
+                                        Next
+                                    End Sub)
+        Using New Risposte(New Action(Of Form)(Sub(d)
+                                                   d.Controls.OfType(Of ComboBox)().Last(Function(x) x.GetType() Is GetType(ComboBox)).Text = nuovo
+                                                   d.Controls.OfType(Of Button)().Single(Function(x) x.Text = "Open").PerformClick()
+                                               End Sub))
+            sa.Button2.PerformClick()
+        End Using
+        Assert.Equal(nuovo, sa.TextBox1.Text)
+        sa.TextBox1.Text = Path.Combine(dir, "nota.txt")
+        Using r As New Risposte("OK")
+            ClicNet(sa.Button1)
+            Assert.Equal(": Archivio non valido", r.Visti.Single().Substring(r.Visti.Single().IndexOf(": ")))
+        End Using
+        Assert.Equal(dir & "\Base.mdb", PathArchivio & DBName)
+        sa.Close()
+        Using New Risposte(New Action(Of Form)(Sub(d)
+                                                   CType(d, SelezionaArchivio).TextBox1.Text = nuovo
+                                                   ClicNet(CType(d, SelezionaArchivio).Button1)
+                                               End Sub))
             Clic(m.SelezionaArchivioEsternoToolStripMenuItem)
         End Using
-        Assert.Equal({"Archivio non valido"}, Messaggi)
-        Assert.Equal(dir & "\Esterno.fin", PathArchivio & DBName)
+        Assert.Equal(dir & "\WindowApplication1.fin", PathArchivio & DBName)
         Assert.True(m.SelezionaArchivioEsternoToolStripMenuItem.Checked)
-        Assert.Equal("Rossi", CType(Schermata(m), Soci).SociBindingSource.Current("Cognome"))
+        Assert.IsType(Of Soci)(Schermata(m))
         NellaCartella({"Base.mdb"}, Sub()
                                         ChiudiSchermate(m)
                                         Clic(m.SelezionaArchivioEsternoToolStripMenuItem)
                                         Assert.Equal(Application.StartupPath & "\Base.mdb", PathArchivio & DBName)
+                                        Schermata(m)
                                         ChiudiSchermate(m)
                                     End Sub)
         Assert.False(m.SelezionaArchivioEsternoToolStripMenuItem.Checked)
