@@ -1,0 +1,424 @@
+Public Class ArticoliTest
+    ' Clicks the first button of a modal dialog whose caption is one of the given ones.
+    Private Shared Function Premi(ByVal ParamArray testi() As String) As Action(Of Form)
+        Return Sub(d) Bottoni(d).First(Function(b) testi.Contains(b.Text.Replace("&", ""))).PerformClick()
+    End Function
+
+    Private Shared Function Fai(ByVal a As Action(Of Form)) As Action(Of Form)
+        Return a
+    End Function
+
+    ' Types a path into Mono's file dialog and opens it.
+    Private Shared Function Scegli(ByVal file As String) As Action(Of Form)
+        Return Sub(d)
+                   Tutti(d).OfType(Of ComboBox)().First(Function(c) c.Text = "").Text = file
+                   Premi("Open")(d)
+               End Sub
+    End Function
+
+    Private Shared Function Tutti(ByVal c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(Tutti(x)))
+    End Function
+
+    Private Shared Function Bottoni(ByVal c As Control) As IEnumerable(Of Button)
+        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) If(TypeOf x Is Button, {CType(x, Button)}, Bottoni(x)))
+    End Function
+
+    ' Mono's BindingSource.AddNew leaves Position on the old row; .NET moves it to the new one, as the screens expect.
+    Private Shared Sub AggiungiComeWindows(ByVal bs As BindingSource)
+        AddHandler bs.ListChanged, Sub(s, e) If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then bs.Position = e.NewIndex
+    End Sub
+
+    <Fact>
+    Public Sub ArticoloNuovoSiSalvaConFornitoriImmaginiEDati()
+        Dim dir = NuovoArchivio()
+        Valore("insert into fornitori (codice,[ragione sociale]) values ('FO00001','Carta Srl')")
+        Dim img = IO.Path.Combine(dir, "foto.png")
+        Using b As New Bitmap(4, 4)
+            b.Save(img)
+        End Using
+        Dim f As New AArticoli
+        f.Show()
+        AggiungiComeWindows(f.AArticoliBindingSource)
+        f.BtnNuovo.PerformClick()
+        Assert.Equal("AR00000", f.CodiceTextBox.Text)
+        f.DescrizioneTextBox.Text = "Penna"
+        f.TxtTipologia.Text = "Cancelleria"
+        f.TxtMarca.Text = "Bic"
+        f.TxtUM.Text = "pz"
+        f.TxtReparto.Text = "Ufficio"
+        Using New Risposte(Fai(Sub(d) CType(d, AFornitori).BtnSeleziona.PerformClick()),
+                           Fai(Sub(d)
+                               CType(d, ArticoliFornitori).TxtPrezzo.Text = "1,5"
+                               CType(d, ArticoliFornitori).Button1.PerformClick()
+                           End Sub))
+            f.Button3.PerformClick()
+        End Using
+        f.TabControl1.SelectedTab = f.TabPage3
+        Using New Risposte(Scegli(img))
+            f.Button8.PerformClick()
+        End Using
+        Scrivi(f)
+        Using New Risposte("No")
+            f.BtnSalva.PerformClick()
+        End Using
+        Assert.Equal("Penna", Valore("select descrizione from aarticoli where codice='AR00000'"))
+        Assert.Equal("1,50", Valore("select prezzo from [articoli-fornitori] where [codice articolo]='AR00000' and codice='FO00001'"))
+        Assert.Equal(4L, Valore("select count(*) from datiarticoli where tipologia='Cancelleria' or marca='Bic' or um='pz' or reparto='Ufficio'"))
+        Assert.Equal(img, Valore("select percorso from [articoli-immagini] where [codice articolo]='AR00000'"))
+        Assert.NotNull(f.PictureBox1.Image)
+        f.BtnNuovo.PerformClick()
+        Assert.Equal("AR00001", f.CodiceTextBox.Text)
+        f.DescrizioneTextBox.Text = "Matita"
+        Scrivi(f)
+        Using New Risposte("No")
+            f.BtnSalva.PerformClick()
+        End Using
+        Assert.Equal("AR00000 Penna,AR00001 Matita", Valore("select group_concat(codice || ' ' || descrizione) from (select * from aarticoli order by codice)"))
+    End Sub
+
+    ' An article as the archive holds it, with the rate text that LoadFields builds.
+    Private Shared Sub Articolo(ByVal codice As String, ByVal descrizione As String, Optional ByVal prezzo As String = "10,00")
+        Valore("insert into aarticoli (codice,descrizione,valore,[aliquota iva],[codice a barre]) values ('" & codice & "','" & descrizione.Replace("'", "''") & "','" & prezzo & "','(Cod. 22) Ordinaria','800" & codice & "')")
+    End Sub
+
+
+    <Fact>
+    Public Sub ArticoloModificatoAggiornaMovimentiFornitoriEImmagini()
+        Dim dir = NuovoArchivio()
+        Articolo("AR00000", "Penna")
+        Valore("insert into magazzino ([codice articolo],articolo,movimento) values ('AR00000','Penna','Carico')")
+        Dim img = IO.Path.Combine(dir, "foto.png")
+        Using b As New Bitmap(4, 4)
+            b.Save(img)
+        End Using
+        Valore("insert into [articoli-immagini] ([codice articolo],percorso) values ('AR00000','" & img & "')")
+        Valore("insert into fornitori (codice,[ragione sociale]) values ('FO00001','Carta Srl')")
+        Valore("insert into [articoli-fornitori] (codice,descrizione,prezzo,[codice articolo]) values ('FO00001','Carta Srl','4,00','AR00000')")
+        Valore("insert into [articoli-fornitori] (codice,descrizione,prezzo,[codice articolo]) values ('FO00002','Inchiostri','6,00','AR00000')")
+        Dim f As New AArticoli
+        f.Show()
+        f.TabControl1.SelectedTab = f.TabPage3
+        f.BtnModifica.PerformClick()
+        f.CodiceTextBox.Text = "AR00009"
+        f.DescrizioneTextBox.Text = "Penna rossa"
+        f.Button7.PerformClick()
+        f.TabControl1.SelectedTab = f.TabPage1
+        f.ListView2.Items(0).Selected = True
+        Using New Risposte(Fai(Sub(d)
+                                   CType(d, ArticoliFornitori).TxtPrezzo.Text = "4,5"
+                                   CType(d, ArticoliFornitori).Button1.PerformClick()
+                               End Sub))
+            f.Button5.PerformClick()
+        End Using
+        f.ListView2.Items(1).Selected = True
+        f.Button4.PerformClick()
+        ' The same supplier a second time is refused.
+        Using r As New Risposte(Fai(Sub(d) CType(d, AFornitori).BtnSeleziona.PerformClick()), "OK", "OK")
+            f.Button3.PerformClick()
+            Assert.Contains("Fornitore già inserito.", r.Visti.Last())
+        End Using
+        Scrivi(f)
+        Using New Risposte("Yes", "Yes")
+            f.BtnSalva.PerformClick()
+        End Using
+        Assert.Equal("Penna rossa", Valore("select articolo from magazzino where [codice articolo]='AR00009'"))
+        Assert.Equal(0L, Valore("select count(*) from [articoli-immagini] where [codice articolo]='AR00009'"))
+        Assert.Equal("FO00001 4,50", Valore("select group_concat(codice || ' ' || prezzo) from [articoli-fornitori] where [codice articolo]='AR00009'"))
+        Assert.Equal(1L, Valore("select count(*) from aarticoli where codice='AR00009'"))
+    End Sub
+
+    <Fact>
+    Public Sub ArticoloNuovoOffreIlPrimoMovimento()
+        NuovoArchivio()
+        Valore("insert into magazzini (nome) values ('Centrale')")
+        Dim f As New AArticoli
+        f.Show()
+        f.BtnNuovo.PerformClick()
+        f.DescrizioneTextBox.Text = "Quaderno"
+        Scrivi(f)
+        Using New Risposte("Yes")
+            f.BtnSalva.PerformClick()
+        End Using
+        Dim m = Application.OpenForms.OfType(Of Magazzino)().Single()
+        Assert.Equal("AR00000", m.Codice_articoloTextBox.Text)
+        Assert.Equal("Quaderno", m.ArticoloTextBox.Text)
+        m.QuantitaTextBox.Text = "5"
+        Scrivi(m)
+        Using New Risposte("OK")
+            m.BtnSalva.PerformClick()
+        End Using
+        Assert.Equal("5", Valore("select quantita from magazzino where [codice articolo]='AR00000'"))
+        m.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ArticoloEliminatoConISuoiFornitori()
+        NuovoArchivio()
+        Articolo("AR00000", "Penna")
+        Articolo("AR00001", "Matita")
+        Valore("insert into [articoli-fornitori] (codice,descrizione,prezzo,[codice articolo]) values ('FO00001','Carta Srl','4,00','AR00000')")
+        Valore("insert into [articoli-fornitori] (codice,descrizione,prezzo,[codice articolo]) values ('FO00001','Carta Srl','4,00','AR00001')")
+        Dim f As New AArticoli
+        f.Show()
+        Using New Risposte("Yes")
+            f.BtnElimina.PerformClick()
+        End Using
+        Assert.Equal("AR00001", Valore("select group_concat(codice) from aarticoli"))
+        Assert.Equal("AR00001", Valore("select group_concat([codice articolo]) from [articoli-fornitori]"))
+    End Sub
+
+    <Fact>
+    Public Sub CercaConFiltroArticoliEPoiTogliLoFiltro()
+        NuovoArchivio()
+        Articolo("AR00000", "Carta d'Italia")
+        Articolo("AR00001", "Carta da pacchi")
+        Articolo("AR00002", "Carta d'Egitto")
+        Dim f As New AArticoli
+        f.Show()
+        Using New Risposte(Fai(Sub(d)
+                                   CType(d, Filtro_articoli).TxtDescrizione.Text = "carta d'"
+                                   CType(d, Filtro_articoli).Button6.PerformClick()
+                               End Sub))
+            f.BtnCerca.PerformClick()
+        End Using
+        Assert.Equal(2, f.AArticoliBindingSource.Count)
+        f.BtnCerca.PerformClick()
+        Assert.Equal(3, f.AArticoliBindingSource.Count)
+    End Sub
+
+    <Fact>
+    Public Sub AliquoteIvaNuoveDannoIPrezziDeiListini()
+        NuovoArchivio()
+        Articolo("AR00000", "Penna")
+        Valore("insert into listini (nome,ricarico,sconto) values ('Dettaglio','30','10')")
+        Valore("insert into listini (nome,ricarico,sconto) values ('Ingrosso','0','0')")
+        Dim f As New AArticoli
+        f.Show()
+        f.BtnModifica.PerformClick()
+        Using New Risposte(Fai(Sub(d)
+                                   Dim t = CType(d, TabIva)
+                                   t.BtnNuovo.PerformClick()
+                                   t.CodiceTextBox.Text = "22"
+                                   t.AliquotaTextBox.Text = "22"
+                                   t.DescrizioneTextBox.Text = "Ordinaria"
+                                   Scrivi(t)
+                                   t.BtnSalva.PerformClick()
+                                   t.Close()
+                               End Sub))
+            f.Button1.PerformClick()
+        End Using
+        Assert.Equal("(Cod. 22) Ordinaria", f.Aliquota_IVAComboBox.Text)
+        Scrivi(f)
+        f.BtnSalva.PerformClick()
+        Dim righe = f.ListView1.Items.Cast(Of ListViewItem).Select(Function(i) String.Join(" ", i.SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(x) x.Text)))
+        Assert.Equal({"Dettaglio 11,70 14,27", "Ingrosso 10,00 12,20"}, righe)
+    End Sub
+
+    <Fact>
+    Public Sub AiutoPrezzoDaIlValore()
+        NuovoArchivio()
+        Articolo("AR00000", "Penna")
+        Valore("insert into [articoli-fornitori] (codice,descrizione,prezzo,[codice articolo]) values ('FO00001','Carta Srl','4,00','AR00000')")
+        Valore("insert into [articoli-fornitori] (codice,descrizione,prezzo,[codice articolo]) values ('FO00002','Inchiostri','6,00','AR00000')")
+        Dim f As New AArticoli
+        f.Show()
+        f.BtnModifica.PerformClick()
+        Dim medio As String = Nothing
+        Using New Risposte(Fai(Sub(d)
+                                   Dim a = CType(d, AiutoPrezzo)
+                                   medio = a.TxtPrezzo.Text
+                                   a.TxtCosto.Text = "4"
+                                   a.TxtSpese.Text = "1"
+                                   a.TxtPrezzo.Text = "5"
+                                   a.TxtRicarico.Text = "20"
+                                   a.Button1.PerformClick()
+                               End Sub))
+            f.Button2.PerformClick()
+        End Using
+        Assert.Equal("5,00", medio)
+        Assert.Equal("12,00", f.ValoreTextBox.Text)
+    End Sub
+
+    <Fact>
+    Public Sub StampeEPersonalizza()
+        NuovoArchivio()
+        Articolo("AR00000", "Penna")
+        Articolo("AR00001", "Matita")
+        Valore("insert into listini (nome,ricarico,sconto) values ('Dettaglio','0','0')")
+        Valore("insert into [articoli-fornitori] (codice,descrizione,prezzo,[codice articolo]) values ('FO00001','Carta Srl','4,00','AR00000')")
+        Valore("insert into [articoli-fornitori] (codice,descrizione,prezzo,[codice articolo]) values ('FO00002','Inchiostri','6,00','AR00000')")
+        Dim f As New AArticoli
+        f.Show()
+        f.ElencoToolStripMenuItem2.PerformClick()
+        Assert.Equal("AR00000,AR00001", Report("select group_concat(codice) from [anagrafica articoli-dettagli]"))
+        Assert.True(Lanciato("printprw.exe", "Anagrafica articoli|Anagrafica articoli"))
+        f.SchedaToolStripMenuItem1.PerformClick()
+        Assert.Equal("Penna", Report("select descrizione from [scheda anagrafica articoli-intestazione]"))
+        Assert.Equal("FO00001 Dettaglio,FO00002 ", Report("select group_concat([codice fornitore] || ' ' || listino) from [scheda anagrafica articoli-dettagli]"))
+        f.CodiciABarreToolStripMenuItem.PerformClick()
+        Assert.True(Lanciato("printprw.exe", "scheda anagrafica articoli|scheda anagrafica articoli"))
+        Assert.True(Lanciato("cbarre.exe", "!800AR00000!10,00", ""))
+        f.ElencoToolStripMenuItem.PerformClick()
+        f.SchedaToolStripMenuItem.PerformClick()
+        Assert.True(Lanciato("rptmanager.exe", "Anagrafica articoli|Anagrafica articoli"))
+        Assert.True(Lanciato("rptmanager.exe", "Scheda anagrafica articoli|Scheda anagrafica articoli"))
+    End Sub
+
+    <Fact>
+    Public Sub ScelteDaiDettagliDelDocumento()
+        NuovoArchivio()
+        Articolo("AR00000", "Penna")
+        Articolo("AR00001", "Matita", "2,50")
+        Dim d As New DettagliDocumenti
+        d.Owner = New Form With {.Text = "Fattura"}
+        Using New Risposte(Fai(Sub(a)
+                                   CType(a, AArticoli).AArticoliBindingSource.Position = 1
+                                   CType(a, AArticoli).BtnSeleziona.PerformClick()
+                               End Sub))
+            d.Show()
+        End Using
+        Assert.Equal("AR00001", d.TxtCodice.Text)
+        Assert.Equal("Matita", d.TxtDescrizione.Text)
+        Assert.Equal("2,50", d.TxtPrezzo.Text)
+        d.Close()
+    End Sub
+
+    <Fact>
+    Public Sub SalvaSenzaCodiceRifiuta()
+        NuovoArchivio()
+        Dim f As New AArticoli
+        f.Show()
+        f.BtnNuovo.PerformClick()
+        f.CodiceTextBox.Text = ""
+        f.DescrizioneTextBox.Text = "Penna"
+        Using r As New Risposte("OK")
+            f.BtnSalva.PerformClick()
+            Assert.Contains("Inserire un codice.", r.Visti.Single())
+        End Using
+        Assert.Equal(0L, Valore("select count(*) from aarticoli"))
+    End Sub
+
+    ' Servizi (APrestazioni).
+    Private Shared Sub Servizio(ByVal codice As String, ByVal descrizione As String, Optional ByVal costo As String = "100,00")
+        Valore("insert into aprestazioni (codice,descrizione,[costo orario],[aliquota iva]) values ('" & codice & "','" & descrizione & "','" & costo & "','(Cod. 22) Ordinaria')")
+    End Sub
+
+    <Fact>
+    Public Sub ServizioNuovoAnnullaModificaSalva()
+        NuovoArchivio()
+        Servizio("PR00000", "Consulenza")
+        Dim f As New APrestazioni
+        f.Show()
+        AggiungiComeWindows(f.APrestazioniBindingSource)
+        f.BtnNuovo.PerformClick()
+        Assert.Equal("PR00001", f.CodiceTextBox.Text)
+        f.DescrizioneTextBox.Text = "Corso"
+        f.Costo_orarioTextBox.Text = "50,00"
+        Scrivi(f)
+        f.BtnSalva.PerformClick()
+        f.BtnNuovo.PerformClick()
+        Assert.Equal("PR00002", f.CodiceTextBox.Text)
+        f.DescrizioneTextBox.Text = "Scartato"
+        f.BtnAnnulla.PerformClick()
+        f.APrestazioniBindingSource.Position = 0
+        f.BtnModifica.PerformClick()
+        f.DescrizioneTextBox.Text = "Consulenza legale"
+        Scrivi(f)
+        f.BtnSalva.PerformClick()
+        Assert.Equal("Consulenza legale,Corso", Valore("select group_concat(descrizione) from (select descrizione from aprestazioni order by codice)"))
+        Assert.Equal("50,00", Valore("select [costo orario] from aprestazioni where codice='PR00001'"))
+    End Sub
+
+    <Fact>
+    Public Sub ServizioEliminato()
+        NuovoArchivio()
+        Servizio("PR00000", "Consulenza")
+        Servizio("PR00001", "Corso")
+        Dim f As New APrestazioni
+        f.Show()
+        f.APrestazioniBindingSource.Position = 1
+        Using New Risposte("Yes")
+            f.BtnElimina.PerformClick()
+        End Using
+        Assert.Equal("PR00000", Valore("select group_concat(codice) from aprestazioni"))
+    End Sub
+
+    <Fact>
+    Public Sub CercaServiziEPoiTogliLoFiltro()
+        NuovoArchivio()
+        Servizio("PR00000", "Consulenza")
+        Servizio("PR00001", "Corso")
+        Servizio("PR00002", "Corso serale")
+        Dim f As New APrestazioni
+        f.Show()
+        Using New Risposte(Fai(Sub(d)
+                                   CType(d, FiltroPrestazioni).TxtDescrizione.Text = "cors"
+                                   CType(d, FiltroPrestazioni).Button6.PerformClick()
+                               End Sub))
+            f.BtnCerca.PerformClick()
+        End Using
+        Assert.Equal(2, f.APrestazioniBindingSource.Count)
+        f.BtnCerca.PerformClick()
+        Assert.Equal(3, f.APrestazioniBindingSource.Count)
+    End Sub
+
+    <Fact>
+    Public Sub AliquoteIvaNuoveDannoIPrezziDelleTariffe()
+        NuovoArchivio()
+        Servizio("PR00000", "Consulenza")
+        Valore("insert into tariffe (nome,ricarico,sconto) values ('Soci','20','10')")
+        Dim f As New APrestazioni
+        f.Show()
+        f.BtnModifica.PerformClick()
+        Using New Risposte(Fai(Sub(d)
+                                   Dim t = CType(d, TabIva)
+                                   t.BtnNuovo.PerformClick()
+                                   t.CodiceTextBox.Text = "22"
+                                   t.AliquotaTextBox.Text = "22"
+                                   t.DescrizioneTextBox.Text = "Ordinaria"
+                                   Scrivi(t)
+                                   t.BtnSalva.PerformClick()
+                                   t.Close()
+                               End Sub))
+            f.Button1.PerformClick()
+        End Using
+        f.Aliquota_IVAComboBox.SelectedIndex = 0
+        Scrivi(f)
+        f.BtnSalva.PerformClick()
+        Dim riga = f.ListView1.Items(0)
+        Assert.Equal("Soci 108,00 131,76", String.Join(" ", riga.SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(x) x.Text)))
+    End Sub
+
+    <Fact>
+    Public Sub ServizioSceltoDaiDettagliDelDocumento()
+        NuovoArchivio()
+        Servizio("PR00000", "Consulenza")
+        Servizio("PR00001", "Corso", "40,00")
+        Dim d As New DettPrestazioniDocumento
+        Using New Risposte(Fai(Sub(a)
+                                   CType(a, APrestazioni).APrestazioniBindingSource.Position = 1
+                                   CType(a, APrestazioni).BtnSeleziona.PerformClick()
+                               End Sub))
+            d.Show()
+        End Using
+        Assert.Equal("PR00001", d.TxtCodice.Text)
+        Assert.Equal("Corso", d.TxtDescrizione.Text)
+        Assert.Equal("40,00", d.TxtPrezzo.Text)
+        d.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ServizioSenzaCodiceRifiutato()
+        NuovoArchivio()
+        Dim f As New APrestazioni
+        f.Show()
+        f.BtnNuovo.PerformClick()
+        f.CodiceTextBox.Text = ""
+        Using r As New Risposte("OK")
+            f.BtnSalva.PerformClick()
+            Assert.Contains("Inserire un codice.", r.Visti.Single())
+        End Using
+        Assert.Equal(0L, Valore("select count(*) from aprestazioni"))
+    End Sub
+End Class
