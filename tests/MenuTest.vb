@@ -30,13 +30,13 @@ Public Class MenuTest
         b.GetType().GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {GetType(EventArgs)}, Nothing).Invoke(b, {EventArgs.Empty})
     End Sub
 
-    ' The program's folder (Application.StartupPath) is the test runner's: the files that a job finds there are put
-    ' there for the action and taken away after it.
+    ' Archives in the program's folder (Programma, the test runner's): copies of the test's Base.mdb, put there for
+    ' the action and taken away after it.
     Private Shared Sub NellaCartella(ByVal nomi() As String, ByVal azione As Action)
-        Dim messi = nomi.Select(Function(n) Path.Combine(Application.StartupPath, n)).Where(Function(n) Not File.Exists(n)).ToList()
+        Dim messi = nomi.Select(Function(n) Path.Combine(Programma, n)).Where(Function(n) Not File.Exists(n)).ToList()
         Try
             For Each n In messi
-                File.Copy(Path.Combine(If(n.EndsWith(".mdb"), Common.PathArchivio, Cartella), If(n.EndsWith(".mdb"), "Base.mdb", Path.GetFileName(n))), n)
+                File.Copy(Path.Combine(Common.PathArchivio, "Base.mdb"), n)
             Next
             azione()
         Finally
@@ -177,14 +177,12 @@ Public Class MenuTest
                                            End Sub)
         Dim sa As New SelezionaArchivio
         sa.Show()
-        NellaCartella({"Base.dat"}, Sub()
-                                        For Each atteso In {"Archivio creato su: ", "Nel percorso di destinazione indicato è già presente un archivio."}
-                                            Using r As New Risposte(cartella, "OK")
-                                                sa.Button3.PerformClick()
-                                                Assert.StartsWith(atteso, r.Visti(1).Substring(r.Visti(1).IndexOf(": ") + 2))
-                                            End Using
-                                        Next
-                                    End Sub)
+        For Each atteso In {"Archivio creato su: ", "Nel percorso di destinazione indicato è già presente un archivio."}
+            Using r As New Risposte(cartella, "OK")
+                sa.Button3.PerformClick()
+                Assert.StartsWith(atteso, r.Visti(1).Substring(r.Visti(1).IndexOf(": ") + 2))
+            End Using
+        Next
         Using New Risposte(New Action(Of Form)(Sub(d)
                                                    d.Controls.OfType(Of ComboBox)().Last(Function(x) x.GetType() Is GetType(ComboBox)).Text = nuovo
                                                    d.Controls.OfType(Of Button)().Single(Function(x) x.Text = "Open").PerformClick()
@@ -211,7 +209,7 @@ Public Class MenuTest
         NellaCartella({"Base.mdb"}, Sub()
                                         ChiudiSchermate(m)
                                         Clic(m.SelezionaArchivioEsternoToolStripMenuItem)
-                                        Assert.Equal(Application.StartupPath & "\Base.mdb", PathArchivio & DBName)
+                                        Assert.Equal(Programma & "\Base.mdb", PathArchivio & DBName)
                                         Schermata(m)
                                         ChiudiSchermate(m)
                                     End Sub)
@@ -231,7 +229,7 @@ Public Class MenuTest
                                          End Sub)
         NellaCartella({"ProvaA.mdb", "ProvaB.mdb"},
                       Sub()
-                          Valore("update [password] set pwd='club'", Path.Combine(Application.StartupPath, "ProvaB.mdb"))
+                          Valore("update [password] set pwd='club'", Path.Combine(Programma, "ProvaB.mdb"))
                           Using New Risposte("Annulla")
                               Call New SceltaArchivio().ShowDialog()
                           End Using
@@ -240,7 +238,7 @@ Public Class MenuTest
                               Clic(m.AssociazioneToolStripMenuItem)
                               Assert.Contains("Scelta associazione", r.Visti(0))
                           End Using
-                          Assert.Equal(Application.StartupPath & "\ProvaB.mdb", PathArchivio & DBName)
+                          Assert.Equal(Programma & "\ProvaB.mdb", PathArchivio & DBName)
                           Dim f As New Listini
                           f.Show()
                           f.BtnNuovo.PerformClick()
@@ -259,19 +257,13 @@ Public Class MenuTest
     Public Sub BackupAboutEsci()
         NuovoArchivio()
         Dim m = Principale()
-        Dim log = Path.Combine(Application.StartupPath, "ProgrammaEsterno.log")
-        NellaCartella({"backup.exe"}, Sub()
-                                          Try
-                                              Clic(m.OptionsToolStripMenuItem)
-                                              Dim fine = Date.Now.AddSeconds(20)
-                                              While Not File.Exists(log) AndAlso Date.Now < fine
-                                                  Threading.Thread.Sleep(100)
-                                              End While
-                                              Assert.Equal("backup.exe" & vbLf, File.ReadAllText(log))
-                                          Finally
-                                              File.Delete(log)
-                                          End Try
-                                      End Sub)
+        Dim log = Path.Combine(Programma, "ProgrammaEsterno.log")
+        Clic(m.OptionsToolStripMenuItem)
+        For i = 1 To 50
+            If File.Exists(log) Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        Assert.Equal("backup.exe" & vbLf, File.ReadAllText(log))
         Clic(m.AboutToolStripMenuItem)
         Using New Risposte("No")
             Clic(m.ExitToolStripMenuItem)
