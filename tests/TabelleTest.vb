@@ -40,6 +40,33 @@ Public Class TabelleTest
         Assert.Equal("22", Valore("select group_concat(codice) from tabellaiva"))
     End Sub
 
+    ' Articoli and Servizi open the VAT table too (while editing): a rate added there is offered at once in the screen's list.
+    <Fact>
+    Public Sub AliquotaIvaDaArticoliEServizi()
+        NuovoArchivio()
+        For Each f As Form In {New AArticoli, New APrestazioni}
+            f.Show()
+            Dim nuova = New Action(Of Form)(Sub(d)
+                                                Dim t = CType(d, TabIva)
+                                                t.BtnNuovo.PerformClick()
+                                                t.CodiceTextBox.Text = "10"
+                                                t.AliquotaTextBox.Text = "10"
+                                                t.DescrizioneTextBox.Text = "Ridotta"
+                                                Scrivi(t)
+                                                t.BtnSalva.PerformClick()
+                                                t.BtnAdatta.PerformClick()
+                                            End Sub)
+            C(f, "BtnNuovo").PerformClick()
+            Using New Risposte(nuova)
+                C(f, "Button1").PerformClick()
+            End Using
+            Assert.Contains("(Cod. 10) Ridotta", CType(C(f, "Aliquota_IVAComboBox"), ComboBox).Items.Cast(Of String)())
+            C(f, "BtnAnnulla").PerformClick()
+            f.Close()
+            Valore("delete from tabellaiva")
+        Next
+    End Sub
+
     ' Listini and Tariffe: two new rows, one changed, one removed, and Annulla drops an unsaved one.
     <Fact>
     Public Sub ListiniETariffeNuovoModificaElimina()
