@@ -40,7 +40,7 @@ Public Class MenuTest
             Next
             azione()
         Finally
-            For Each n In messi
+            For Each n In messi.SelectMany(Function(x) {x, x & "-wal", x & "-shm"})
                 File.Delete(n)
             Next
         End Try
@@ -73,11 +73,10 @@ Public Class MenuTest
     ' Writes the text, if any, in the topmost dialog and presses its button.
     Private Shared Function Scrive(ByVal testo As String, Optional ByVal bottone As String = Nothing) As Action(Of Form)
         Return Sopra(Sub(d)
-                   If testo IsNot Nothing Then d.Controls.OfType(Of TextBox)().Single().Text = testo
-                   Posta(If(bottone Is Nothing, d.AcceptButton, d.Controls.OfType(Of Button)().Single(Function(b) b.Text = bottone)))
-               End Sub)
+                         If testo IsNot Nothing Then d.Controls.OfType(Of TextBox)().Single().Text = testo
+                         Posta(If(bottone Is Nothing, d.AcceptButton, d.Controls.OfType(Of Button)().Single(Function(b) b.Text = bottone)))
+                     End Sub)
     End Function
-
 
     ' Answers the Password dialog with a password and Accedi.
     Private Shared Function Accedi(ByVal pwd As String) As Action(Of Form)
@@ -141,15 +140,15 @@ Public Class MenuTest
                 If c Is m.RadioButton18 Then Continue For ' hidden in the designer
                 ChiudiSchermate(m)
                 Try
-                If TypeOf c Is RadioButton Then
-                    CType(c, RadioButton).Checked = True
-                    Schermata(m)
-                ElseIf TypeOf c Is Button Then
-                    Using r As New Risposte(Enumerable.Repeat(Of Object)(chiudi, 5).ToArray())
-                        Clic(c)
-                        Assert.True(r.Visti.Count > 0, c.Text)
-                    End Using
-                End If
+                    If TypeOf c Is RadioButton Then
+                        CType(c, RadioButton).Checked = True
+                        Schermata(m)
+                    ElseIf TypeOf c Is Button Then
+                        Using r As New Risposte(Enumerable.Repeat(Of Object)(chiudi, 5).ToArray())
+                            Clic(c)
+                            Assert.True(r.Visti.Count > 0, c.Text)
+                        End Using
+                    End If
                 Catch e As Exception
                     Dim ex = If(TypeOf e Is Reflection.TargetInvocationException, e.InnerException, e)
                     errori.Add(c.Text & ": " & ex.GetType().Name & " " & ex.Message & " " & ex.StackTrace.Split(CChar(vbLf)).FirstOrDefault(Function(l) l.Contains("WindowApplication1.") AndAlso Not l.Contains("Tests")))
