@@ -191,11 +191,11 @@ Public Class ContabilitaTest
         Assert.Equal(3, f.ClientiDataGridView.Rows.Count)
         Assert.Equal({"1.300,50", "400,00", "900,50"}, {f.TextBox1.Text, f.TextBox2.Text, f.TextBox4.Text})
         f.BtnStampa.PerformClick()
+        Assert.True(Lanciato("printprw.exe", "Libro cassa"))
         f.BtnPersonalizza.PerformClick()
         f.Close()
         Assert.Equal("900,50", Report("select [totale a pareggio] from [libro cassa-intestazione]"))
         Assert.Equal("Quota marzo 1.250,00,Quota Bianchi 50,50,Affitto 400,00", Report("select group_concat(descrizione||' '||importo) from [libro cassa-dettagli]"))
-        Assert.True(Lanciato("printprw.exe", "Libro cassa"))
         Assert.True(Lanciato("rptmanager.exe", "Libro cassa"))
     End Sub
 
@@ -213,11 +213,11 @@ Public Class ContabilitaTest
         f.DateTimePicker2.Value = New Date(2026, 4, 30)
         Assert.Equal({"1.300,50", "480,00", "820,50"}, {f.TextBox1.Text, f.TextBox2.Text, f.TextBox4.Text})
         f.BtnStampa.PerformClick()
+        Assert.True(Lanciato("printprw.exe", "Bilancio"))
         f.BtnPersonalizza.PerformClick()
         f.Close()
         Assert.Equal("Quote 1.300,50 Affitto 400,00,  Utenze 80,00", Report("select group_concat([descrizione (entrate)]||' '||[importo (entrate)]||' '||[descrizione (uscite)]||' '||[importo (uscite)]) from [bilancio-dettagli]"))
         Assert.Equal("820,50", Report("select [totale a pareggio] from [bilancio-intestazione]"))
-        Assert.True(Lanciato("printprw.exe", "Bilancio"))
         Assert.True(Lanciato("rptmanager.exe", "Bilancio"))
     End Sub
 End Class

@@ -43,24 +43,6 @@ Public Class RegistriTest
         Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(Tutti(x)))
     End Function
 
-    ' The print code writes beside the running program (Application.StartupPath), which under the test host is
-    ' not Cartella: the report rows and the stand-ins' log are read where the program puts them.
-    Private Shared ReadOnly Stampe As String = Path.Combine(Application.StartupPath, "ComponenteStampa")
-
-    Private Shared Function Stampato(ByVal sql As String) As Object
-        Return Valore(sql, Path.Combine(Stampe, "Rptdata.mdb"))
-    End Function
-
-    ' Waits for the stand-in's log line of a program started with arguments ending as given.
-    Private Shared Function Lanciato(ByVal programma As String, ByVal fine As String, Optional ByVal cartella As String = Nothing) As Boolean
-        Dim log As String = Path.Combine(If(cartella, Stampe), "ProgrammaEsterno.log")
-        For i = 1 To 50
-            If File.Exists(log) AndAlso File.ReadAllLines(log).Any(Function(l) l.StartsWith(programma & " ") AndAlso l.EndsWith(fine)) Then Return True
-            Threading.Thread.Sleep(100)
-        Next
-        Return False
-    End Function
-
     <Fact>
     Public Sub SociNuovoSalvaRicordaIValori()
         NuovoArchivio()
@@ -194,16 +176,15 @@ Public Class RegistriTest
         Soci("'SO00000', 'Mario', 'Rossi'", "'SO00001', 'Anna', 'Bianchi'")
         Valore("update aazienda set [ragione sociale]='Circolo', logo='logo.png'")
         For Each t In {"[anagrafica soci-dettagli]", "[scheda anagrafica soci-intestazione]", "[tessera-intestazione]"}
-            Stampato("delete from " & t)
+            Report("delete from " & t)
         Next
-        File.Delete(Path.Combine(Stampe, "ProgrammaEsterno.log"))
         Dim f As New Soci
         f.Show()
         f.ElencoToolStripMenuItem2.PerformClick()
-        Assert.Equal("Rossi,Bianchi", Stampato("select group_concat(cognome) from [anagrafica soci-dettagli]"))
+        Assert.Equal("Rossi,Bianchi", Report("select group_concat(cognome) from [anagrafica soci-dettagli]"))
         Assert.True(Lanciato("printprw.exe", "Anagrafica soci|Anagrafica soci"))
         f.SchedaToolStripMenuItem1.PerformClick()
-        Assert.Equal("Rossi", Stampato("select cognome from [scheda anagrafica soci-intestazione]"))
+        Assert.Equal("Rossi", Report("select cognome from [scheda anagrafica soci-intestazione]"))
         Assert.True(Lanciato("printprw.exe", "Scheda anagrafica soci|Scheda anagrafica soci"))
         f.ElencoToolStripMenuItem.PerformClick()
         Assert.True(Lanciato("rptmanager.exe", "Anagrafica soci|Anagrafica soci"))
@@ -220,13 +201,13 @@ Public Class RegistriTest
         NuovoArchivio()
         Soci("'SO00000', 'Mario', 'Rossi'")
         Valore("update aazienda set [ragione sociale]='Circolo', logo='logo.png'")
-        Stampato("delete from [tessera-intestazione]")
+        Report("delete from [tessera-intestazione]")
         Dim f As New Soci
         f.Show()
         f.TesseraToolStripMenuItem.PerformClick()
         f.Close()
-        Assert.True(Lanciato("CBarre.exe", "!X1!CB!" & CStr(Stampato("select [codice a barre] from [tessera-intestazione]")), Application.StartupPath))
-        Assert.Equal("Circolo", Stampato("select associazione from [tessera-intestazione] where codice='SO00000'"))
+        Assert.True(Lanciato("CBarre.exe", "!X1!CB!" & CStr(Report("select [codice a barre] from [tessera-intestazione]")), ""))
+        Assert.Equal("Circolo", Report("select associazione from [tessera-intestazione] where codice='SO00000'"))
         Assert.True(Lanciato("printprw.exe", "Tessera|Tessera"))
     End Sub
     <Fact>
@@ -264,8 +245,8 @@ Public Class RegistriTest
     Public Sub ClientiModificaAnnullaEStampe()
         NuovoArchivio()
         Valore("insert into clienti (codice, [ragione sociale], [condizioni di pagamento], autdatipers) values ('CL00000', 'Alfa srl', 'Rimessa diretta', 0), ('CL00001', 'Beta spa', '', 0)")
-        Stampato("delete from [anagrafica clienti-dettagli]")
-        Stampato("delete from [scheda anagrafica clienti-intestazione]")
+        Report("delete from [anagrafica clienti-dettagli]")
+        Report("delete from [scheda anagrafica clienti-intestazione]")
         Dim f As New AClienti
         f.Show()
         f.BtnModifica.PerformClick()
@@ -279,10 +260,10 @@ Public Class RegistriTest
         f.BtnSalva.PerformClick()
         Assert.Equal("Roma", Valore("select citta from clienti where codice='CL00000'"))
         f.ElencoToolStripMenuItem2.PerformClick()
-        Assert.Equal("Alfa srl,Beta spa", Stampato("select group_concat([ragione sociale]) from [anagrafica clienti-dettagli]"))
+        Assert.Equal("Alfa srl,Beta spa", Report("select group_concat([ragione sociale]) from [anagrafica clienti-dettagli]"))
         Assert.True(Lanciato("printprw.exe", "Anagrafica clienti|Anagrafica clienti"))
         f.SchedaToolStripMenuItem1.PerformClick()
-        Assert.Equal("Roma Rimessa diretta", Stampato("select città||' '||[condizioni di pagamento] from [scheda anagrafica clienti-intestazione]"))
+        Assert.Equal("Roma Rimessa diretta", Report("select città||' '||[condizioni di pagamento] from [scheda anagrafica clienti-intestazione]"))
         Assert.True(Lanciato("printprw.exe", "Scheda anagrafica clienti|Scheda anagrafica clienti"))
         f.ElencoToolStripMenuItem.PerformClick()
         Assert.True(Lanciato("rptmanager.exe", "Anagrafica clienti|Anagrafica clienti"))
@@ -293,7 +274,7 @@ Public Class RegistriTest
     <Fact>
     Public Sub FornitoriNuovoSalvaStampaCerca()
         NuovoArchivio()
-        Stampato("delete from [scheda anagrafica fornitori-intestazione]")
+        Report("delete from [scheda anagrafica fornitori-intestazione]")
         Dim f As New AFornitori
         f.Show()
         Assert.Equal("FO00000", Nuovo(f.BtnNuovo, f.FornitoriBindingSource, f.CodiceTextBox))
@@ -308,7 +289,7 @@ Public Class RegistriTest
         f.BtnSalva.PerformClick()
         Assert.Equal("FO00000 Alfa srl,FO00001 Beta spa", Valore("select group_concat(codice||' '||[ragione sociale]) from fornitori"))
         f.SchedaToolStripMenuItem1.PerformClick()
-        Assert.Equal("FO00001 Beta spa", Stampato("select codice||' '||[ragione sociale] from [scheda anagrafica fornitori-intestazione]"))
+        Assert.Equal("FO00001 Beta spa", Report("select codice||' '||[ragione sociale] from [scheda anagrafica fornitori-intestazione]"))
         Assert.True(Lanciato("printprw.exe", "Scheda anagrafica fornitori|Scheda anagrafica fornitori"))
         Using New Risposte(New Action(Of Form)(Sub(d)
                                                    CType(d, FiltroNC).Cognome.Text = "045"
