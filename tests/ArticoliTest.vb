@@ -1,34 +1,4 @@
 Public Class ArticoliTest
-    ' Clicks the first button of a modal dialog whose caption is one of the given ones.
-    Private Shared Function Premi(ByVal ParamArray testi() As String) As Action(Of Form)
-        Return Sub(d) Bottoni(d).First(Function(b) testi.Contains(b.Text.Replace("&", ""))).PerformClick()
-    End Function
-
-    Private Shared Function Fai(ByVal a As Action(Of Form)) As Action(Of Form)
-        Return a
-    End Function
-
-    ' Types a path into Mono's file dialog and opens it.
-    Private Shared Function Scegli(ByVal file As String) As Action(Of Form)
-        Return Sub(d)
-                   Tutti(d).OfType(Of ComboBox)().First(Function(c) c.Text = "").Text = file
-                   Premi("Open")(d)
-               End Sub
-    End Function
-
-    Private Shared Function Tutti(ByVal c As Control) As IEnumerable(Of Control)
-        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(Tutti(x)))
-    End Function
-
-    Private Shared Function Bottoni(ByVal c As Control) As IEnumerable(Of Button)
-        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) If(TypeOf x Is Button, {CType(x, Button)}, Bottoni(x)))
-    End Function
-
-    ' Mono's BindingSource.AddNew leaves Position on the old row; .NET moves it to the new one, as the screens expect.
-    Private Shared Sub AggiungiComeWindows(ByVal bs As BindingSource)
-        AddHandler bs.ListChanged, Sub(s, e) If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then bs.Position = e.NewIndex
-    End Sub
-
     <Fact>
     Public Sub ArticoloNuovoSiSalvaConFornitoriImmaginiEDati()
         Dim dir = NuovoArchivio()
@@ -39,7 +9,7 @@ Public Class ArticoliTest
         End Using
         Dim f As New AArticoli
         f.Show()
-        AggiungiComeWindows(f.AArticoliBindingSource)
+        SulNuovo(f.AArticoliBindingSource)
         f.BtnNuovo.PerformClick()
         Assert.Equal("AR00000", f.CodiceTextBox.Text)
         f.DescrizioneTextBox.Text = "Penna"
@@ -47,11 +17,11 @@ Public Class ArticoliTest
         f.TxtMarca.Text = "Bic"
         f.TxtUM.Text = "pz"
         f.TxtReparto.Text = "Ufficio"
-        Using New Risposte(Fai(Sub(d) CType(d, AFornitori).BtnSeleziona.PerformClick()),
-                           Fai(Sub(d)
-                               CType(d, ArticoliFornitori).TxtPrezzo.Text = "1,5"
-                               CType(d, ArticoliFornitori).Button1.PerformClick()
-                           End Sub))
+        Using New Risposte(Su(Of AFornitori)(Sub(d) d.BtnSeleziona.PerformClick()),
+                           Su(Of ArticoliFornitori)(Sub(d)
+                                                    d.TxtPrezzo.Text = "1,5"
+                                                    d.Button1.PerformClick()
+                                                End Sub))
             f.Button3.PerformClick()
         End Using
         f.TabControl1.SelectedTab = f.TabPage3
@@ -105,16 +75,16 @@ Public Class ArticoliTest
         f.Button7.PerformClick()
         f.TabControl1.SelectedTab = f.TabPage1
         f.ListView2.Items(0).Selected = True
-        Using New Risposte(Fai(Sub(d)
-                                   CType(d, ArticoliFornitori).TxtPrezzo.Text = "4,5"
-                                   CType(d, ArticoliFornitori).Button1.PerformClick()
-                               End Sub))
+        Using New Risposte(Su(Of ArticoliFornitori)(Sub(d)
+                                                        d.TxtPrezzo.Text = "4,5"
+                                                        d.Button1.PerformClick()
+                                                    End Sub))
             f.Button5.PerformClick()
         End Using
         f.ListView2.Items(1).Selected = True
         f.Button4.PerformClick()
         ' The same supplier a second time is refused.
-        Using r As New Risposte(Fai(Sub(d) CType(d, AFornitori).BtnSeleziona.PerformClick()), "OK", "OK")
+        Using r As New Risposte(Su(Of AFornitori)(Sub(d) d.BtnSeleziona.PerformClick()), "OK", "OK")
             f.Button3.PerformClick()
             Assert.Contains("Fornitore già inserito.", r.Visti.Last())
         End Using
@@ -176,16 +146,29 @@ Public Class ArticoliTest
         Articolo("AR00002", "Carta d'Egitto")
         Dim f As New AArticoli
         f.Show()
-        Using New Risposte(Fai(Sub(d)
-                                   CType(d, Filtro_articoli).TxtDescrizione.Text = "carta d'"
-                                   CType(d, Filtro_articoli).Button6.PerformClick()
-                               End Sub))
+        Using New Risposte(Su(Of Filtro_articoli)(Sub(d)
+                                                      d.TxtDescrizione.Text = "carta d'"
+                                                      d.Button6.PerformClick()
+                                                  End Sub))
             f.BtnCerca.PerformClick()
         End Using
         Assert.Equal(2, f.AArticoliBindingSource.Count)
         f.BtnCerca.PerformClick()
         Assert.Equal(3, f.AArticoliBindingSource.Count)
     End Sub
+
+    ' Answers the VAT table that Button1 opens while editing: a new 22% rate, saved, and the table closed.
+    Private Shared Function Iva22() As Action(Of Form)
+        Return Su(Of TabIva)(Sub(t)
+                                 t.BtnNuovo.PerformClick()
+                                 t.CodiceTextBox.Text = "22"
+                                 t.AliquotaTextBox.Text = "22"
+                                 t.DescrizioneTextBox.Text = "Ordinaria"
+                                 Scrivi(t)
+                                 t.BtnSalva.PerformClick()
+                                 t.Close()
+                             End Sub)
+    End Function
 
     <Fact>
     Public Sub AliquoteIvaNuoveDannoIPrezziDeiListini()
@@ -196,16 +179,7 @@ Public Class ArticoliTest
         Dim f As New AArticoli
         f.Show()
         f.BtnModifica.PerformClick()
-        Using New Risposte(Fai(Sub(d)
-                                   Dim t = CType(d, TabIva)
-                                   t.BtnNuovo.PerformClick()
-                                   t.CodiceTextBox.Text = "22"
-                                   t.AliquotaTextBox.Text = "22"
-                                   t.DescrizioneTextBox.Text = "Ordinaria"
-                                   Scrivi(t)
-                                   t.BtnSalva.PerformClick()
-                                   t.Close()
-                               End Sub))
+        Using New Risposte(Iva22())
             f.Button1.PerformClick()
         End Using
         Assert.Equal("(Cod. 22) Ordinaria", f.Aliquota_IVAComboBox.Text)
@@ -225,15 +199,14 @@ Public Class ArticoliTest
         f.Show()
         f.BtnModifica.PerformClick()
         Dim medio As String = Nothing
-        Using New Risposte(Fai(Sub(d)
-                                   Dim a = CType(d, AiutoPrezzo)
-                                   medio = a.TxtPrezzo.Text
-                                   a.TxtCosto.Text = "4"
-                                   a.TxtSpese.Text = "1"
-                                   a.TxtPrezzo.Text = "5"
-                                   a.TxtRicarico.Text = "20"
-                                   a.Button1.PerformClick()
-                               End Sub))
+        Using New Risposte(Su(Of AiutoPrezzo)(Sub(a)
+                                                  medio = a.TxtPrezzo.Text
+                                                  a.TxtCosto.Text = "4"
+                                                  a.TxtSpese.Text = "1"
+                                                  a.TxtPrezzo.Text = "5"
+                                                  a.TxtRicarico.Text = "20"
+                                                  a.Button1.PerformClick()
+                                              End Sub))
             f.Button2.PerformClick()
         End Using
         Assert.Equal("5,00", medio)
@@ -272,10 +245,10 @@ Public Class ArticoliTest
         Articolo("AR00001", "Matita", "2,50")
         Dim d As New DettagliDocumenti
         d.Owner = New Form With {.Text = "Fattura"}
-        Using New Risposte(Fai(Sub(a)
-                                   CType(a, AArticoli).AArticoliBindingSource.Position = 1
-                                   CType(a, AArticoli).BtnSeleziona.PerformClick()
-                               End Sub))
+        Using New Risposte(Su(Of AArticoli)(Sub(a)
+                                                a.AArticoliBindingSource.Position = 1
+                                                a.BtnSeleziona.PerformClick()
+                                            End Sub))
             d.Show()
         End Using
         Assert.Equal("AR00001", d.TxtCodice.Text)
@@ -310,7 +283,7 @@ Public Class ArticoliTest
         Servizio("PR00000", "Consulenza")
         Dim f As New APrestazioni
         f.Show()
-        AggiungiComeWindows(f.APrestazioniBindingSource)
+        SulNuovo(f.APrestazioniBindingSource)
         f.BtnNuovo.PerformClick()
         Assert.Equal("PR00001", f.CodiceTextBox.Text)
         f.DescrizioneTextBox.Text = "Corso"
@@ -352,10 +325,10 @@ Public Class ArticoliTest
         Servizio("PR00002", "Corso serale")
         Dim f As New APrestazioni
         f.Show()
-        Using New Risposte(Fai(Sub(d)
-                                   CType(d, FiltroPrestazioni).TxtDescrizione.Text = "cors"
-                                   CType(d, FiltroPrestazioni).Button6.PerformClick()
-                               End Sub))
+        Using New Risposte(Su(Of FiltroPrestazioni)(Sub(d)
+                                                        d.TxtDescrizione.Text = "cors"
+                                                        d.Button6.PerformClick()
+                                                    End Sub))
             f.BtnCerca.PerformClick()
         End Using
         Assert.Equal(2, f.APrestazioniBindingSource.Count)
@@ -371,16 +344,7 @@ Public Class ArticoliTest
         Dim f As New APrestazioni
         f.Show()
         f.BtnModifica.PerformClick()
-        Using New Risposte(Fai(Sub(d)
-                                   Dim t = CType(d, TabIva)
-                                   t.BtnNuovo.PerformClick()
-                                   t.CodiceTextBox.Text = "22"
-                                   t.AliquotaTextBox.Text = "22"
-                                   t.DescrizioneTextBox.Text = "Ordinaria"
-                                   Scrivi(t)
-                                   t.BtnSalva.PerformClick()
-                                   t.Close()
-                               End Sub))
+        Using New Risposte(Iva22())
             f.Button1.PerformClick()
         End Using
         f.Aliquota_IVAComboBox.SelectedIndex = 0
@@ -396,10 +360,10 @@ Public Class ArticoliTest
         Servizio("PR00000", "Consulenza")
         Servizio("PR00001", "Corso", "40,00")
         Dim d As New DettPrestazioniDocumento
-        Using New Risposte(Fai(Sub(a)
-                                   CType(a, APrestazioni).APrestazioniBindingSource.Position = 1
-                                   CType(a, APrestazioni).BtnSeleziona.PerformClick()
-                               End Sub))
+        Using New Risposte(Su(Of APrestazioni)(Sub(a)
+                                                   a.APrestazioniBindingSource.Position = 1
+                                                   a.BtnSeleziona.PerformClick()
+                                               End Sub))
             d.Show()
         End Using
         Assert.Equal("PR00001", d.TxtCodice.Text)

@@ -4,16 +4,6 @@ Public Class ContabilitaTest
         Valore("insert into operazionicassa (data,descrizione,operazione,vocebilancio,cb1,cb2,contropartita) values ('" & data & "','" & descrizione & "','" & operazione & "','" & voce & "','" & importo & "','Cassa','(Cod. SO001) Anna Neri')")
     End Sub
 
-
-    ' Clicks Nuovo as .NET runs it: Mono's BindingSource.AddNew leaves Position on the old row, where the fields that
-    ' Nuovo fills would then be written; .NET moves to the new row, as this does.
-    Private Shared Sub Nuovo(ByVal b As ToolStripButton, ByVal bs As BindingSource)
-        Dim h As ComponentModel.ListChangedEventHandler = Sub(s, e) If e.ListChangedType = ComponentModel.ListChangedType.ItemAdded Then bs.Position = e.NewIndex
-        AddHandler bs.ListChanged, h
-        b.PerformClick()
-        RemoveHandler bs.ListChanged, h
-    End Sub
-
     <Fact>
     Public Sub OperazioneCassaNuovaEModificataConContropartita()
         NuovoArchivio()
@@ -39,7 +29,7 @@ Public Class ContabilitaTest
         f.BancaRadioButton.Checked = True
         f.Conto_movimentatoComboBox.SelectedIndex = 0
         f.Cb1TextBox.Text = "400,00"
-        Using New Risposte(New Action(Of Form)(Sub(d) CType(d, AFornitori).BtnSeleziona.PerformClick()))
+        Using New Risposte(Su(Of AFornitori)(Sub(d) d.BtnSeleziona.PerformClick()))
             f.Button2.PerformClick()
         End Using
         Scrivi(f)
@@ -47,14 +37,11 @@ Public Class ContabilitaTest
         Assert.Equal("Uscita|Affitto|(Cod. BA00) Banca Uno|Banca|(Cod. FO00001) Immobiliare Srl|400,00|05/03/2026",
                      Valore("select operazione||'|'||vocebilancio||'|'||[conto movimentato]||'|'||cb2||'|'||contropartita||'|'||cb1||'|'||strftime('%d/%m/%Y',data) from operazionicassa where banca=-1 and cassa1=-1"))
         f.BtnModifica.PerformClick()
-        ' Mono stops filling Soci's fields at its yes/no box bound to CheckState (.NET converts it): the picked row's fields are read here.
-        Using New Risposte(New Action(Of Form)(Sub(d)
-                                                   Dim so = CType(d, Soci)
-                                                   For Each t In {so.CodiceTextBox, so.NomeTextBox, so.CognomeTextBox}
-                                                       t.DataBindings(0).ReadValue()
-                                                   Next
-                                                   so.BtnSeleziona.PerformClick()
-                                               End Sub))
+        Using New Risposte(Su(Of Soci)(Sub(d)
+                                           SiNo(d)
+                                           Mostra(d)
+                                           d.BtnSeleziona.PerformClick()
+                                       End Sub))
             f.Button4.PerformClick()
         End Using
         Scrivi(f)
@@ -71,12 +58,11 @@ Public Class ContabilitaTest
         Operazione("06/03/2026", "Affitto", "Uscita", "Affitto", "400,00")
         Dim f As New OperazioniCassa
         f.Show()
-        Using New Risposte(New Action(Of Form)(Sub(d)
-                                                   Dim c = CType(d, FiltroCassa)
-                                                   c.RadioButton2.Checked = True
-                                                   c.DateTimePicker1.Value = New Date(2026, 3, 6)
-                                                   c.Button1.PerformClick()
-                                               End Sub))
+        Using New Risposte(Su(Of FiltroCassa)(Sub(c)
+                                                  c.RadioButton2.Checked = True
+                                                  c.DateTimePicker1.Value = New Date(2026, 3, 6)
+                                                  c.Button1.PerformClick()
+                                              End Sub))
             f.BtnCerca.PerformClick()
         End Using
         Assert.Equal(1, f.OperazioniCassaBindingSource.Count)
@@ -107,8 +93,7 @@ Public Class ContabilitaTest
         f.Show()
         f.BtnNuovo.PerformClick()
         f.OperazioneComboBox.SelectedIndex = 1
-        Using New Risposte(New Action(Of Form)(Sub(d)
-                                                   Dim v = CType(d, VociBilancio)
+        Using New Risposte(Su(Of VociBilancio)(Sub(v)
                                                    v.BtnNuovo.PerformClick()
                                                    v.DenominazioneTextBox.Text = "Cancelleria"
                                                    v.UscitaRadioButton.Checked = True
@@ -155,13 +140,14 @@ Public Class ContabilitaTest
         NuovoArchivio()
         Dim f As New Banche
         f.Show()
+        SulNuovo(f.BancheBindingSource)
         For Each nome In {"Banca Uno", "Banca Due"}
-            Nuovo(f.BtnNuovo, f.BancheBindingSource)
+            f.BtnNuovo.PerformClick()
             f.BancaTextBox.Text = nome
             Scrivi(f)
             f.BtnSalva.PerformClick()
         Next
-        Nuovo(f.BtnNuovo, f.BancheBindingSource)
+        f.BtnNuovo.PerformClick()
         Assert.Equal("BA02", f.CodiceTextBox.Text)
         f.BtnAnnulla.PerformClick()
         f.BancheBindingSource.Position = f.BancheBindingSource.Find("Codice", "BA00")

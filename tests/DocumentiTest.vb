@@ -12,12 +12,8 @@ Public Class DocumentiTest
                                           If r IsNot Nothing AndAlso r(b.BindingMemberInfo.BindingField).ToString <> l.Text Then b.WriteValue()
                                       End Sub
         Next
-        ' .NET shows a yes/no column in a CheckState; Mono's binding cannot convert it and stops.
-        For Each c As CheckBox In {f.MagazzinoCheckBox, f.ChkRitenuta}
-            AddHandler c.DataBindings(0).Format, Sub(o, e) If TypeOf e.Value Is Boolean Then e.Value = If(CBool(e.Value), CheckState.Checked, CheckState.Unchecked)
-        Next
-        ' .NET's AddNew makes the new row the current one; Mono's leaves the position where it was.
-        AddHandler f.DocumentiBindingSource.ListChanged, Sub(o, e) If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then f.DocumentiBindingSource.Position = e.NewIndex
+        SiNo(f)
+        SulNuovo(f.DocumentiBindingSource)
         ' Modifica copies the transport date and time from text boxes into pickers: .NET parses any date text,
         ' Mono's picker only its own format, which the text boxes are made to show.
         AddHandler f.Data_inizio_trasportoTextBox.DataBindings(0).Format, Sub(o, e) If TypeOf e.Value Is Date Then e.Value = CDate(e.Value).ToShortDateString
@@ -33,18 +29,6 @@ Public Class DocumentiTest
         Return f
     End Function
 
-    Private Shared Sub Mostra(ByVal c As Control)
-        For Each b As Binding In c.DataBindings
-            Try
-                b.ReadValue()
-            Catch ex As InvalidCastException
-            End Try
-        Next
-        For Each figlio As Control In c.Controls
-            Mostra(figlio)
-        Next
-    End Sub
-
     ' What a user types in the header reaches the row as .NET's EndEdit would carry it.
     Private Shared Sub Intestazione(ByVal f As Documenti)
         For Each c As Control In {f.GroupBox2, f.NumeroTextBox, f.DataDateTimePicker, f.Data_inizio_trasportoDateTimePicker, f.Ora_inizio_trasportoDateTimePicker, f.Condizioni_di_pagamentoComboBox, f.BancaLabelTextBox, f.Codice_IBANTextBox, f.Codice_BICTextBox, f.Spese_bancarieTextBox, f.Spese_di_trasportoTextBox, f.MagazzinoCheckBox, f.ChkRitenuta}
@@ -58,11 +42,6 @@ Public Class DocumentiTest
         Valore("insert into aarticoli (codice,descrizione,[aliquota iva],[unita di misura],valore,[giacenza minima]) values ('AR00001','Vite','(Cod. 22) Ordinaria','pz','10,00','0')")
         Valore("insert into clienti (codice,[ragione sociale],citta) values ('CL001','Rossi srl','Roma')")
     End Sub
-
-    ' An answer for the open dialog of type T (a picker opens over the dialog that called it).
-    Private Shared Function Su(Of T As Form)(ByVal azione As Action(Of T)) As Action(Of Form)
-        Return Sub(d) azione(Application.OpenForms.OfType(Of T)().Last())
-    End Function
 
     ' The article picker, then the line dialog with the quantity.
     Private Shared Function Articolo(ByVal quantita As String) As Object()
@@ -367,9 +346,8 @@ Public Class DocumentiTest
         Archivio()
         Documento("DDT", "Bianchi")
         Dim f = Apri("DDT")
-        Dim clic = GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         Using r As New Risposte()
-            clic.Invoke(f.ClientiDataGridView, {New DataGridViewCellEventArgs(4, 0)})
+            ClicCella(f.ClientiDataGridView, 4, 0)
             Assert.Empty(r.Visti)
         End Using
         f.Close()

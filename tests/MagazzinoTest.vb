@@ -8,7 +8,7 @@ Public Class MagazzinoTest
         Valore("insert into [articoli-fornitori] (codice,descrizione,[codice articolo]) values ('F1','Carta Srl','A1')")
         Dim f As New Magazzino
         f.Show()
-        SuNuovo(f.MagazzinoBindingSource)
+        SulNuovo(f.MagazzinoBindingSource)
         f.BtnNuovo.PerformClick()
         Using r As New Risposte("OK")
             f.BtnSalva.PerformClick()
@@ -23,7 +23,7 @@ Public Class MagazzinoTest
         Assert.Equal(3, f.MagazzinoBindingSource.Count)
         f.BtnNuovo.PerformClick()
         Assert.Contains("Acquisto", f.CausaleComboBox.Items.Cast(Of Object).Select(Function(x) x.ToString))
-        Using New Risposte(New Action(Of Form)(Sub(d) CType(d, AArticoli).BtnSeleziona.PerformClick()))
+        Using New Risposte(Su(Of AArticoli)(Sub(d) d.BtnSeleziona.PerformClick()))
             f.Button1.PerformClick()
         End Using
         Assert.Equal("(Cod. F1) Carta Srl", f.FornitoreComboBox.Items(0))
@@ -37,23 +37,22 @@ Public Class MagazzinoTest
         Valore("insert into magazzino (data,movimento,quantita,magazzino,articolo,[codice articolo]) values (#03/10/2026#,'Carico','2','Centrale','Matita','B2')")
         Dim f As New Magazzino
         f.Show()
-        Using New Risposte(New Action(Of Form)(Sub(d)
-                                                   CType(d, FiltroInventario).TxtNumero.Text = "A"
-                                                   CType(d, FiltroInventario).Button6.PerformClick()
-                                               End Sub))
+        Using New Risposte(Su(Of FiltroInventario)(Sub(d)
+                                                       d.TxtNumero.Text = "A"
+                                                       d.Button6.PerformClick()
+                                                   End Sub))
             f.BtnCerca.PerformClick()
         End Using
         Assert.Equal("Penna", CType(f.MagazzinoBindingSource.Current, DataRowView)("articolo"))
         Assert.Equal(1, f.MagazzinoBindingSource.Count)
         f.BtnCerca.PerformClick()
         Assert.Equal(2, f.MagazzinoBindingSource.Count)
-        Using New Risposte(New Action(Of Form)(Sub(d)
-                                                   Dim fi = CType(d, FiltroInventario)
-                                                   fi.RadioButton2.Checked = True
-                                                   fi.TxtDal.Value = New Date(2026, 3, 9)
-                                                   fi.TxtAl.Value = New Date(2026, 3, 11)
-                                                   fi.Button6.PerformClick()
-                                               End Sub))
+        Using New Risposte(Su(Of FiltroInventario)(Sub(fi)
+                                                        fi.RadioButton2.Checked = True
+                                                        fi.TxtDal.Value = New Date(2026, 3, 9)
+                                                        fi.TxtAl.Value = New Date(2026, 3, 11)
+                                                        fi.Button6.PerformClick()
+                                                    End Sub))
             f.BtnCerca.PerformClick()
         End Using
         Assert.Equal("Matita", CType(f.MagazzinoBindingSource.Current, DataRowView)("articolo"))
@@ -68,17 +67,16 @@ Public Class MagazzinoTest
         Valore("insert into magazzino (data,movimento,quantita,magazzino,articolo,[codice articolo]) values (#03/01/2026#,'Carico','5','Centrale','Penna','A1')")
         Dim f As New Magazzino
         f.Show()
-        SuNuovo(f.MagazzinoBindingSource)
+        SulNuovo(f.MagazzinoBindingSource)
         f.BtnModifica.PerformClick()
-        Using New Risposte(New Action(Of Form)(Sub(d)
-                                                   Dim m = CType(d, Magazzini)
-                                                   SuNuovo(m.MagazziniBindingSource)
-                                                   m.BtnNuovo.PerformClick()
-                                                   m.NomeTextBox.Text = "Retro"
-                                                   Scrivi(m)
-                                                   m.BtnSalva.PerformClick()
-                                                   m.BtnAdatta.PerformClick()
-                                               End Sub))
+        Using New Risposte(Su(Of Magazzini)(Sub(m)
+                                                SulNuovo(m.MagazziniBindingSource)
+                                                m.BtnNuovo.PerformClick()
+                                                m.NomeTextBox.Text = "Retro"
+                                                Scrivi(m)
+                                                m.BtnSalva.PerformClick()
+                                                m.BtnAdatta.PerformClick()
+                                            End Sub))
             f.Button2.PerformClick()
         End Using
         Assert.Equal({"Centrale", "Retro"}, f.MagazzinoComboBox.Items.Cast(Of Object).Select(Function(x) x.ToString))
@@ -127,7 +125,7 @@ Public Class MagazzinoTest
         Valore("insert into magazzino (movimento,quantita,magazzino,[codice articolo]) values ('Carico','5','Centrale','A1')")
         Dim m As New Magazzini
         m.Show()
-        SuNuovo(m.MagazziniBindingSource)
+        SulNuovo(m.MagazziniBindingSource)
         For Each nome In {"Centrale", "Retro"}
             m.BtnNuovo.PerformClick()
             m.NomeTextBox.Text = nome
@@ -158,12 +156,11 @@ Public Class MagazzinoTest
         Dim f As New Inventario
         f.Show()
         Assert.Equal({"Centrale|A1|Penna|3|1", "Retro|A1|Penna|4|0"}, Righe(f.MagazzinoDataGridView))
-        Using New Risposte(New Action(Of Form)(Sub(d)
-                                                   Dim fi = CType(d, FiltroInventario)
-                                                   fi.RadioButton1.Checked = True
-                                                   fi.TxtData.Value = New Date(2026, 3, 5)
-                                                   fi.Button6.PerformClick()
-                                               End Sub))
+        Using New Risposte(Su(Of FiltroInventario)(Sub(fi)
+                                                        fi.RadioButton1.Checked = True
+                                                        fi.TxtData.Value = New Date(2026, 3, 5)
+                                                        fi.Button6.PerformClick()
+                                                    End Sub))
             f.BtnCerca.PerformClick()
         End Using
         Assert.Equal({"Centrale|A1|Penna|9|1"}, Righe(f.MagazzinoDataGridView))
@@ -210,7 +207,7 @@ Public Class MagazzinoTest
         NuovoArchivio()
         Dim f As New TabCausaliMagazzino
         f.Show()
-        SuNuovo(f.TabCausaliMagazzinoBindingSource)
+        SulNuovo(f.TabCausaliMagazzinoBindingSource)
         For Each c In {"Acquisto", "Reso"}
             f.BtnNuovo.PerformClick()
             f.DescrizioneTextBox.Text = c
@@ -266,7 +263,7 @@ Public Class MagazzinoTest
     ' Chooses the article (the only one) in the AArticoli picker, then the movement, and saves.
     Private Shared Sub Movimento(ByVal f As Magazzino, ByVal tipo As Integer, ByVal mag As String, ByVal q As String, ByVal causale As String)
         f.BtnNuovo.PerformClick()
-        Using New Risposte(New Action(Of Form)(Sub(d) CType(d, AArticoli).BtnSeleziona.PerformClick()))
+        Using New Risposte(Su(Of AArticoli)(Sub(d) d.BtnSeleziona.PerformClick()))
             f.Button1.PerformClick()
         End Using
         f.MovimentoComboBox.SelectedIndex = tipo
@@ -275,14 +272,5 @@ Public Class MagazzinoTest
         f.CausaleComboBox.Text = causale
         Scrivi(f)
         f.BtnSalva.PerformClick()
-    End Sub
-
-    ' Mono's BindingSource.AddNew leaves the position where it was; .NET moves it to the new row.
-    Private Shared Sub SuNuovo(ByVal bs As BindingSource)
-        Dim nuovo As Boolean
-        AddHandler bs.AddingNew, Sub() nuovo = True
-        AddHandler bs.ListChanged, Sub(s, e)
-                                       If nuovo AndAlso e.ListChangedType = ComponentModel.ListChangedType.ItemAdded Then nuovo = False : bs.Position = e.NewIndex
-                                   End Sub
     End Sub
 End Class

@@ -182,10 +182,7 @@ Public Class MenuTest
                 Assert.StartsWith(atteso, r.Visti(1).Substring(r.Visti(1).IndexOf(": ") + 2))
             End Using
         Next
-        Using New Risposte(New Action(Of Form)(Sub(d)
-                                                   d.Controls.OfType(Of ComboBox)().Last(Function(x) x.GetType() Is GetType(ComboBox)).Text = nuovo
-                                                   d.Controls.OfType(Of Button)().Single(Function(x) x.Text = "Open").PerformClick()
-                                               End Sub))
+        Using New Risposte(Scegli(nuovo))
             sa.Button2.PerformClick()
         End Using
         Assert.Equal(nuovo, sa.TextBox1.Text)
@@ -196,10 +193,10 @@ Public Class MenuTest
         End Using
         Assert.Equal(dir & "\Base.mdb", PathArchivio & DBName)
         sa.Close()
-        Using New Risposte(New Action(Of Form)(Sub(d)
-                                                   CType(d, SelezionaArchivio).TextBox1.Text = nuovo
-                                                   ClicNet(CType(d, SelezionaArchivio).Button1)
-                                               End Sub))
+        Using New Risposte(Su(Of SelezionaArchivio)(Sub(d)
+                                                        d.TextBox1.Text = nuovo
+                                                        ClicNet(d.Button1)
+                                                    End Sub))
             Clic(m.SelezionaArchivioEsternoToolStripMenuItem)
         End Using
         Assert.Equal(dir & "\WindowApplication1.fin", PathArchivio & DBName)
@@ -222,10 +219,10 @@ Public Class MenuTest
     Public Sub SceltaDellAssociazione()
         NuovoArchivio()
         Dim m = Principale()
-        Dim scegli = New Action(Of Form)(Sub(d)
-                                             CType(d, SceltaArchivio).ListBox1.SelectedItem = "ProvaB.mdb"
-                                             CType(d, SceltaArchivio).Button1.PerformClick()
-                                         End Sub)
+        Dim scegli = Su(Of SceltaArchivio)(Sub(d)
+                                               d.ListBox1.SelectedItem = "ProvaB.mdb"
+                                               d.Button1.PerformClick()
+                                           End Sub)
         NellaCartella({"ProvaA.mdb", "ProvaB.mdb"},
                       Sub()
                           Valore("update [password] set pwd='club'", Path.Combine(Programma, "ProvaB.mdb"))

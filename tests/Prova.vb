@@ -90,26 +90,18 @@ Public Class Risposte
             If Not f.Modal OrElse Not f.Visible Then Continue For
             ' Mono's message box draws its text itself, in the field msgbox_text.
             Dim campo = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-            Visti.Add(f.Text & ": " & If(campo IsNot Nothing, CStr(campo.GetValue(f)), String.Join(" ", Testi(f))))
+            Visti.Add(f.Text & ": " & If(campo IsNot Nothing, CStr(campo.GetValue(f)), String.Join(" ", Tutti(f).Select(Function(x) x.Text))))
             Dim r As Object = If(answers.Count > 0, answers.Dequeue(), "OK")
             If TypeOf r Is Action(Of Form) Then
                 CType(r, Action(Of Form))(f)
             Else
-                Dim b As Button = Bottoni(f).FirstOrDefault(Function(x) String.Equals(x.Text.Replace("&", ""), CStr(r), StringComparison.OrdinalIgnoreCase))
+                Dim b As Button = Tutti(f).OfType(Of Button)().FirstOrDefault(Function(x) String.Equals(x.Text.Replace("&", ""), CStr(r), StringComparison.OrdinalIgnoreCase))
                 If b Is Nothing Then Throw New InvalidOperationException("Nessun bottone " & CStr(r) & " in " & Visti.Last)
                 b.PerformClick()
             End If
             Exit For
         Next
     End Sub
-
-    Private Shared Function Bottoni(ByVal c As Control) As IEnumerable(Of Button)
-        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) If(TypeOf x Is Button, {CType(x, Button)}, Bottoni(x)))
-    End Function
-
-    Private Shared Function Testi(ByVal c As Control) As IEnumerable(Of String)
-        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x.Text}.Concat(Testi(x)))
-    End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
         timer.Stop()
@@ -119,13 +111,69 @@ End Class
 
 Module Moduli
     ' Mono does not carry a text set in code into its bound row until the control is validated, as a user's
-    ' move to the next field does: this writes every bound control's value into its row.
-    Public Sub Scrivi(ByVal c As Control)
+    ' move to the next field does: this writes every bound control's value into its row (with visibili, only those
+    ' a user can tab to, for a screen where a hidden box shares its column with the visible one).
+    Public Sub Scrivi(ByVal c As Control, Optional ByVal visibili As Boolean = False)
+        If visibili AndAlso Not c.Visible Then Return
         For Each b As Binding In c.DataBindings
             b.WriteValue()
         Next
         For Each figlio As Control In c.Controls
-            Scrivi(figlio)
+            Scrivi(figlio, visibili)
         Next
+    End Sub
+
+    ' Every control inside c, at any depth.
+    Public Function Tutti(ByVal c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(Tutti(x)))
+    End Function
+
+    ' The bindings of c and of every control inside it.
+    Public Function Legami(ByVal c As Control) As IEnumerable(Of Binding)
+        Return {c}.Concat(Tutti(c)).SelectMany(Function(x) x.DataBindings.Cast(Of Binding)())
+    End Function
+
+    ' Mono's BindingSource.AddNew leaves Position on the old row, where the fields that the screen's Nuovo fills would
+    ' then be written; .NET moves it to the new row, as this does.
+    Public Sub SulNuovo(ByVal bs As BindingSource)
+        Dim nuovo As Boolean
+        AddHandler bs.AddingNew, Sub() nuovo = True
+        AddHandler bs.ListChanged, Sub(s, e)
+                                       If nuovo AndAlso e.ListChangedType = ComponentModel.ListChangedType.ItemAdded Then nuovo = False : bs.Position = e.NewIndex
+                                   End Sub
+    End Sub
+
+    ' .NET's Binding turns a yes/no value (DBNull as no) into a CheckBox's CheckState and back; Mono's throws, and stops
+    ' before the form's other controls get their values. This converts them as .NET does.
+    Public Sub SiNo(ByVal c As Control)
+        For Each b In Legami(c).Where(Function(x) x.PropertyName = "CheckState")
+            AddHandler b.Format, Sub(o, e) e.Value = If(e.Value Is DBNull.Value OrElse Not CBool(e.Value), CheckState.Unchecked, CheckState.Checked)
+            AddHandler b.Parse, Sub(o, e) e.Value = (CType(e.Value, CheckState) = CheckState.Checked)
+        Next
+    End Sub
+
+    ' Shows the current row again in every bound control (after SiNo, on a form that Mono's binding left half filled).
+    Public Sub Mostra(ByVal c As Control)
+        For Each b In Legami(c)
+            b.ReadValue()
+        Next
+    End Sub
+
+    ' An answer for the open dialog of type T, the last one (a picker opens over the dialog that called it).
+    Public Function Su(Of T As Form)(ByVal azione As Action(Of T)) As Action(Of Form)
+        Return Sub(d) azione(Application.OpenForms.OfType(Of T)().Last())
+    End Function
+
+    ' Types a path into Mono's file dialog and opens it.
+    Public Function Scegli(ByVal file As String) As Action(Of Form)
+        Return Sub(d)
+                   Tutti(d).OfType(Of ComboBox)().Single(Function(x) x.DropDownStyle = ComboBoxStyle.DropDown).Text = file
+                   Tutti(d).OfType(Of Button)().Single(Function(x) x.Text = "Open").PerformClick()
+               End Sub
+    End Function
+
+    ' A user's click on a grid cell's content.
+    Public Sub ClicCella(ByVal g As DataGridView, ByVal col As Integer, ByVal riga As Integer)
+        GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {New DataGridViewCellEventArgs(col, riga)})
     End Sub
 End Module

@@ -1,24 +1,6 @@
 Imports System.IO
 
 Public Class RegistriTest
-    ' Clicks Nuovo. Mono's BindingSource.AddNew leaves Position on the old row (.NET moves to the new one):
-    ' this puts the old row back as it was, moves to the new one with the code and the cleared yes/no
-    ' boxes that Nuovo wrote, and gives that code back.
-    Private Shared Function Nuovo(ByVal b As ToolStripButton, ByVal bs As BindingSource, ByVal codice As TextBox) As String
-        b.PerformClick()
-        Dim c As String = codice.Text
-        If bs.Position < bs.Count - 1 Then
-            CType(bs.Current, DataRowView).CancelEdit()
-            CType(bs.Current, DataRowView).Row.RejectChanges()
-            Dim r As DataRowView = bs(bs.Count - 1)
-            For Each col As DataColumn In r.Row.Table.Columns
-                If col.DataType Is GetType(Boolean) Then r(col.ColumnName) = False
-            Next
-            bs.Position = bs.Count - 1
-            codice.Text = c
-        End If
-        Return c
-    End Function
 
     ' Mono's EndEdit does not take a text set in code into its row (.NET does): for the boxes that Salva fills
     ' itself, the first text set from now on is written into the row, as .NET's EndEdit would.
@@ -39,16 +21,14 @@ Public Class RegistriTest
         Next
     End Sub
 
-    Private Shared Function Tutti(ByVal c As Control) As IEnumerable(Of Control)
-        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(Tutti(x)))
-    End Function
-
     <Fact>
     Public Sub SociNuovoSalvaRicordaIValori()
         NuovoArchivio()
         Dim f As New Soci
         f.Show()
-        Assert.Equal("SO00000", Nuovo(f.BtnNuovo, f.SociBindingSource, f.CodiceTextBox))
+        SulNuovo(f.SociBindingSource)
+        f.BtnNuovo.PerformClick()
+        Assert.Equal("SO00000", f.CodiceTextBox.Text)
         Assert.Equal(Date.Today, f.Fino_alDateTimePicker.Value.Date)
         f.CognomeTextBox.Text = "Rossi"
         ' The hidden text box shares the combo's column: both carry the value, as .NET's binding keeps them alike.
@@ -56,7 +36,8 @@ Public Class RegistriTest
         f.Tipo_socioTextBox.Text = "Ordinario"
         Scrivi(f)
         f.BtnSalva.PerformClick()
-        Assert.Equal("SO00001", Nuovo(f.BtnNuovo, f.SociBindingSource, f.CodiceTextBox))
+        f.BtnNuovo.PerformClick()
+        Assert.Equal("SO00001", f.CodiceTextBox.Text)
         f.CognomeTextBox.Text = "Bianchi"
         Scrivi(f)
         PrendiAlSalva(f.Fino_alTextBox, f.Iscritto_dalTextBox)
@@ -73,7 +54,8 @@ Public Class RegistriTest
         Soci("'SO00000', 'Mario', 'Rossi'")
         Dim f As New Soci
         f.Show()
-        Nuovo(f.BtnNuovo, f.SociBindingSource, f.CodiceTextBox)
+        SulNuovo(f.SociBindingSource)
+        f.BtnNuovo.PerformClick()
         f.CodiceTextBox.Text = ""
         f.CognomeTextBox.Text = "Bianchi"
         Scrivi(f)
@@ -123,20 +105,20 @@ Public Class RegistriTest
         Valore("update soci set [fino al]='" & Date.Today.AddDays(5).ToString("yyyy-MM-dd") & " 00:00:00' where codice<>'SO00001'")
         Dim f As New Soci
         f.Show()
-        Using New Risposte(New Action(Of Form)(Sub(d)
-                                                   CType(d, FiltroSoci).Cognome.Text = "ross"
-                                                   CType(d, FiltroSoci).Button1.PerformClick()
-                                               End Sub))
+        Using New Risposte(Su(Of FiltroSoci)(Sub(d)
+                                                 d.Cognome.Text = "ross"
+                                                 d.Button1.PerformClick()
+                                             End Sub))
             f.BtnCerca.PerformClick()
         End Using
         Assert.Equal(2, f.SociBindingSource.Count)
         f.BtnCerca.PerformClick()
         Assert.Equal(3, f.SociBindingSource.Count)
-        Using New Risposte(New Action(Of Form)(Sub(d)
-                                                   CType(d, FiltroSoci).CheckBox1.Checked = True
-                                                   CType(d, FiltroSoci).NumericUpDown1.Value = 7
-                                                   CType(d, FiltroSoci).Button1.PerformClick()
-                                               End Sub))
+        Using New Risposte(Su(Of FiltroSoci)(Sub(d)
+                                                 d.CheckBox1.Checked = True
+                                                 d.NumericUpDown1.Value = 7
+                                                 d.Button1.PerformClick()
+                                             End Sub))
             f.BtnCerca.PerformClick()
         End Using
         Assert.Equal("Rossi Bianchi", String.Join(" ", f.SociBindingSource.Cast(Of DataRowView)().Select(Function(r) r("cognome"))))
@@ -154,12 +136,7 @@ Public Class RegistriTest
         Dim f As New Soci
         f.Show()
         f.BtnModifica.PerformClick()
-        Using New Risposte(New Action(Of Form)(Sub(d)
-                                                   ' Mono's file dialog: the name goes in its editable combo, then Open.
-                                                   Dim c = Tutti(d).OfType(Of ComboBox)().Single(Function(x) x.DropDownStyle = ComboBoxStyle.DropDown)
-                                                   c.Text = foto
-                                                   Tutti(d).OfType(Of Button)().Single(Function(x) x.Text = "Open").PerformClick()
-                                               End Sub))
+        Using New Risposte(Scegli(foto))
             f.Button1.PerformClick()
         End Using
         Assert.Equal(foto, f.PictureBox1.ImageLocation)
@@ -215,20 +192,23 @@ Public Class RegistriTest
         NuovoArchivio()
         Dim f As New AClienti
         f.Show()
-        Assert.Equal("CL00000", Nuovo(f.BtnNuovo, f.ClientiBindingSource, f.CodiceTextBox))
+        SulNuovo(f.ClientiBindingSource)
+        f.BtnNuovo.PerformClick()
+        Assert.Equal("CL00000", f.CodiceTextBox.Text)
         Assert.False(f.Ragione_socialeTextBox.ReadOnly)
         f.Ragione_socialeTextBox.Text = "Alfa srl"
         Scrivi(f)
         f.BtnSalva.PerformClick()
-        Assert.Equal("CL00001", Nuovo(f.BtnNuovo, f.ClientiBindingSource, f.CodiceTextBox))
+        f.BtnNuovo.PerformClick()
+        Assert.Equal("CL00001", f.CodiceTextBox.Text)
         f.Ragione_socialeTextBox.Text = "D'Amico spa"
         Scrivi(f)
         f.BtnSalva.PerformClick()
         Assert.Equal("CL00000 Alfa srl,CL00001 D'Amico spa", Valore("select group_concat(codice||' '||[ragione sociale]) from clienti"))
-        Using New Risposte(New Action(Of Form)(Sub(d)
-                                                   CType(d, FiltroNC).Nome.Text = "d'am"
-                                                   CType(d, FiltroNC).Button1.PerformClick()
-                                               End Sub))
+        Using New Risposte(Su(Of FiltroNC)(Sub(d)
+                                               d.Nome.Text = "d'am"
+                                               d.Button1.PerformClick()
+                                           End Sub))
             f.BtnCerca.PerformClick()
         End Using
         Assert.Equal(1, f.ClientiBindingSource.Count)
@@ -277,12 +257,15 @@ Public Class RegistriTest
         Report("delete from [scheda anagrafica fornitori-intestazione]")
         Dim f As New AFornitori
         f.Show()
-        Assert.Equal("FO00000", Nuovo(f.BtnNuovo, f.FornitoriBindingSource, f.CodiceTextBox))
+        SulNuovo(f.FornitoriBindingSource)
+        f.BtnNuovo.PerformClick()
+        Assert.Equal("FO00000", f.CodiceTextBox.Text)
         f.Ragione_socialeTextBox.Text = "Alfa srl"
         f.Partita_IVATextBox.Text = "0123"
         Scrivi(f)
         f.BtnSalva.PerformClick()
-        Assert.Equal("FO00001", Nuovo(f.BtnNuovo, f.FornitoriBindingSource, f.CodiceTextBox))
+        f.BtnNuovo.PerformClick()
+        Assert.Equal("FO00001", f.CodiceTextBox.Text)
         f.Ragione_socialeTextBox.Text = "Beta spa"
         f.Partita_IVATextBox.Text = "0456"
         Scrivi(f)
@@ -291,10 +274,10 @@ Public Class RegistriTest
         f.SchedaToolStripMenuItem1.PerformClick()
         Assert.Equal("FO00001 Beta spa", Report("select codice||' '||[ragione sociale] from [scheda anagrafica fornitori-intestazione]"))
         Assert.True(Lanciato("printprw.exe", "Scheda anagrafica fornitori|Scheda anagrafica fornitori"))
-        Using New Risposte(New Action(Of Form)(Sub(d)
-                                                   CType(d, FiltroNC).Cognome.Text = "045"
-                                                   CType(d, FiltroNC).Button1.PerformClick()
-                                               End Sub))
+        Using New Risposte(Su(Of FiltroNC)(Sub(d)
+                                               d.Cognome.Text = "045"
+                                               d.Button1.PerformClick()
+                                           End Sub))
             f.BtnCerca.PerformClick()
         End Using
         Assert.Equal("Beta spa", String.Join(" ", f.FornitoriBindingSource.Cast(Of DataRowView)().Select(Function(r) r("ragione sociale"))))
@@ -308,10 +291,10 @@ Public Class RegistriTest
         Dim f As New OperazioniCassa
         f.Show()
         f.BtnNuovo.PerformClick()
-        Using New Risposte(New Action(Of Form)(Sub(d)
-                                                   CType(d, AClienti).ClientiBindingSource.Position = 1
-                                                   CType(d, AClienti).BtnSeleziona.PerformClick()
-                                               End Sub))
+        Using New Risposte(Su(Of AClienti)(Sub(d)
+                                               d.ClientiBindingSource.Position = 1
+                                               d.BtnSeleziona.PerformClick()
+                                           End Sub))
             f.Button1.PerformClick()
         End Using
         Assert.Equal("(Cod. CL00001) Beta spa", f.ContropartitaTextBox.Text)
@@ -345,21 +328,17 @@ Public Class RegistriTest
         File.WriteAllBytes(logo, {})
         Dim f As New AAzienda
         f.Show()
-        Using New Risposte(New Action(Of Form)(Sub(d)
-                                                   Tutti(d).OfType(Of ComboBox)().Single(Function(x) x.DropDownStyle = ComboBoxStyle.DropDown).Text = logo
-                                                   Tutti(d).OfType(Of Button)().Single(Function(x) x.Text = "Open").PerformClick()
-                                               End Sub))
+        Using New Risposte(Scegli(logo))
             f.Button1.PerformClick()
         End Using
         Assert.Equal(logo, f.LogoTextBox.Text)
-        Using New Risposte(New Action(Of Form)(Sub(d)
-                                                   Dim b = CType(d, Banche)
-                                                   b.BtnNuovo.PerformClick()
-                                                   b.BancaTextBox.Text = "Banca Uno"
-                                                   Scrivi(b)
-                                                   b.BtnSalva.PerformClick()
-                                                   b.Close()
-                                               End Sub))
+        Using New Risposte(Su(Of Banche)(Sub(b)
+                                             b.BtnNuovo.PerformClick()
+                                             b.BancaTextBox.Text = "Banca Uno"
+                                             Scrivi(b)
+                                             b.BtnSalva.PerformClick()
+                                             b.Close()
+                                         End Sub))
             f.Button2.PerformClick()
         End Using
         Assert.Contains("(Cod. BA00) Banca Uno", f.BancaComboBox.Items.Cast(Of String)())
@@ -376,18 +355,21 @@ Public Class RegistriTest
         Soci("'SO00000', 'Mario', 'Rossi'", "'SO00001', 'Anna', 'Bianchi'")
         Dim f As New ABeni
         f.Show()
-        Assert.Equal("BE00000", Nuovo(f.BtnNuovo, f.BeniBindingSource, f.CodiceTextBox))
+        SulNuovo(f.BeniBindingSource)
+        f.BtnNuovo.PerformClick()
+        Assert.Equal("BE00000", f.CodiceTextBox.Text)
         f.DescrizioneTextBox.Text = "Canoa"
-        Using New Risposte(New Action(Of Form)(Sub(d)
-                                                   CType(d, Soci).SociBindingSource.Position = 1
-                                                   CType(d, Soci).BtnSeleziona.PerformClick()
-                                               End Sub))
+        Using New Risposte(Su(Of Soci)(Sub(d)
+                                           d.SociBindingSource.Position = 1
+                                           d.BtnSeleziona.PerformClick()
+                                       End Sub))
             f.Button1.PerformClick()
         End Using
         Assert.Equal("(Cod. SO00001) Anna Bianchi", f.Conferito_aTextBox.Text)
         Scrivi(f)
         f.BtnSalva.PerformClick()
-        Assert.Equal("BE00001", Nuovo(f.BtnNuovo, f.BeniBindingSource, f.CodiceTextBox))
+        f.BtnNuovo.PerformClick()
+        Assert.Equal("BE00001", f.CodiceTextBox.Text)
         f.DescrizioneTextBox.Text = "Remo"
         Scrivi(f)
         f.BtnSalva.PerformClick()
@@ -401,10 +383,10 @@ Public Class RegistriTest
         Valore("insert into beni (codice, descrizione, categoria) values ('BE00000', 'Canoa rossa', 'Nautica'), ('BE00001', 'Tenda', 'Campeggio'), ('BE00002', 'Canoa blu', 'Nautica')")
         Dim f As New ABeni
         f.Show()
-        Using New Risposte(New Action(Of Form)(Sub(d)
-                                                   CType(d, FiltroBeni).TxtDescrizione.Text = "noa"
-                                                   CType(d, FiltroBeni).Button1.PerformClick()
-                                               End Sub))
+        Using New Risposte(Su(Of FiltroBeni)(Sub(d)
+                                                 d.TxtDescrizione.Text = "noa"
+                                                 d.Button1.PerformClick()
+                                             End Sub))
             f.BtnCerca.PerformClick()
         End Using
         Assert.Equal(2, f.BeniBindingSource.Count)

@@ -10,7 +10,7 @@ Public Class ScadenzeTest
         Dim f As New ScadenzarioClienti
         f.Text = "Scadenze clienti"
         f.Show()
-        NuovoInFondo(f.ScadenzarioBindingSource)
+        SulNuovo(f.ScadenzarioBindingSource)
         Assert.Equal(0, f.ScadenzarioBindingSource.Count)
         For Each n In {"1", "2"}
             f.BtnNuovo.PerformClick()
@@ -18,7 +18,7 @@ Public Class ScadenzeTest
             f.DocumentoTextBox.Text = "Fattura"
             f.ImportoTextBox.Text = n & "00,00"
             f.ScadenzaDateTimePicker.Value = New Date(2026, 3, CInt(n))
-            Using New Risposte(New Action(Of Form)(Sub(c) CType(c, AClienti).BtnSeleziona.PerformClick()))
+            Using New Risposte(Su(Of AClienti)(Sub(c) c.BtnSeleziona.PerformClick()))
                 f.Button1.PerformClick()
             End Using
             Scrivi(f)
@@ -44,16 +44,16 @@ Public Class ScadenzeTest
         f.BtnSalva.PerformClick()
         Assert.Equal("150,00", Valore("select importo from scadenzario where numero='1'"))
 
-        Using New Risposte(New Action(Of Form)(Sub(c)
-                                                   CType(c, FiltroScadenzario).Numero.Text = "2"
-                                                   CType(c, FiltroScadenzario).Button1.PerformClick()
-                                               End Sub))
+        Using New Risposte(Su(Of FiltroScadenzario)(Sub(c)
+                                                        c.Numero.Text = "2"
+                                                        c.Button1.PerformClick()
+                                                    End Sub))
             f.BtnCerca.PerformClick()
         End Using
         Assert.Equal(1, f.ScadenzarioBindingSource.Count)
         ' The tick as the grid commits it on validation (which Mono skips), then the click that saves it.
         CType(f.ScadenzarioBindingSource.Current, DataRowView)("Pagato") = True
-        Clic(f.ClientiDataGridView, 6, 0)
+        ClicCella(f.ClientiDataGridView, 6, 0)
         Assert.Equal(True, Valore("select pagato from scadenzario where numero='2'"))
         f.BtnCerca.PerformClick()
         Assert.Equal(2, f.ScadenzarioBindingSource.Count)
@@ -76,23 +76,23 @@ Public Class ScadenzeTest
         Dim f As New ScadenzarioClienti
         f.Text = "Scadenze fornitori"
         f.Show()
-        NuovoInFondo(f.ScadenzarioBindingSource)
+        SulNuovo(f.ScadenzarioBindingSource)
         Assert.Equal("Fornitore", f.ClientiDataGridView.Columns(4).HeaderText)
         f.BtnNuovo.PerformClick()
         f.NumeroTextBox.Text = "7"
         f.ScadenzaDateTimePicker.Value = New Date(2026, 3, 5)
-        Using New Risposte(New Action(Of Form)(Sub(c) CType(c, AFornitori).BtnSeleziona.PerformClick()))
+        Using New Risposte(Su(Of AFornitori)(Sub(c) c.BtnSeleziona.PerformClick()))
             f.Button1.PerformClick()
         End Using
         Scrivi(f)
         f.BtnSalva.PerformClick()
         Assert.Equal("(Cod. F1) Bianchi", Valore("select destinatario from scadenzario where numero='7' and clientefornitore='fornitore'"))
         Assert.Equal(2, f.ScadenzarioBindingSource.Count)
-        Using New Risposte(New Action(Of Form)(Sub(c)
-                                                   CType(c, FiltroScadenzario).RadioButton2.Checked = True
-                                                   CType(c, FiltroScadenzario).DateTimePicker1.Value = New Date(2026, 3, 5)
-                                                   CType(c, FiltroScadenzario).Button1.PerformClick()
-                                               End Sub))
+        Using New Risposte(Su(Of FiltroScadenzario)(Sub(c)
+                                                        c.RadioButton2.Checked = True
+                                                        c.DateTimePicker1.Value = New Date(2026, 3, 5)
+                                                        c.Button1.PerformClick()
+                                                    End Sub))
             f.BtnCerca.PerformClick()
         End Using
         Assert.Equal("7", f.ScadenzarioBindingSource(0)("Numero"))
@@ -185,7 +185,7 @@ Public Class ScadenzeTest
         Dim f As New AgendaGrafica
         Formati(f)
         f.Show()
-        NuovoInFondo(f.AppuntamentiBindingSource)
+        SulNuovo(f.AppuntamentiBindingSource)
         f.DateTimePicker1.Value = New Date(2026, 3, 2)
         Assert.Equal("martedì 3", f.DataGridView1.Columns(1).HeaderText)
         Assert.Equal("Bianchi", f.DataGridView1.Rows(4).Cells(1).Value)
@@ -201,20 +201,21 @@ Public Class ScadenzeTest
         Assert.Equal({"8:45", "9:00"}, f.FinoComboBox.Items.Cast(Of String))
         Dim r As New Risposte()
         Using r
-            ScriviVisibili(f)
+            Scrivi(f, True)
             f.BtnSalva.PerformClick()
         End Using
         Assert.Contains("Selezionare un socio o un cliente.", r.Visti(0))
         f.FinoComboBox.SelectedIndex = 1
-        Using New Risposte(New Action(Of Form)(Sub(c) CType(c, AClienti).BtnSeleziona.PerformClick()),
-                           New Action(Of Form)(Sub(c)
-                                                                    SiNo(c)
-                                                                    CType(c, Soci).BtnSeleziona.PerformClick()
-                                                                End Sub))
+        Using New Risposte(Su(Of AClienti)(Sub(c) c.BtnSeleziona.PerformClick()),
+                           Su(Of Soci)(Sub(c)
+                                           SiNo(c)
+                                           Mostra(c)
+                                           c.BtnSeleziona.PerformClick()
+                                       End Sub))
             f.Button1.PerformClick()
             f.Button2.PerformClick()
         End Using
-        ScriviVisibili(f)
+        Scrivi(f, True)
         f.BtnSalva.PerformClick()
         Assert.Equal("(Cod. C1) Rossi|(Cod. S1) Mario Verdi|09:00", Valore("select cliente || '|' || collaboratore || '|' || strftime('%H:%M', fino) from appuntamenti where strftime('%H:%M', ora) = '08:30'"))
         Assert.Equal("(Cod. C1) Rossi", f.DataGridView1.Rows(2).Cells(1).Value)
@@ -222,13 +223,13 @@ Public Class ScadenzeTest
         Entra(f, 1, 4)
         f.BtnModifica.PerformClick()
         f.AnnotazioniTextBox.Text = "Prima visita"
-        ScriviVisibili(f)
+        Scrivi(f, True)
         f.BtnSalva.PerformClick()
         Dim bianchi = "select annotazioni || strftime(' %H:%M', ora) || strftime(' %H:%M', fino) from appuntamenti where cliente = 'Bianchi'"
         Assert.Equal("Prima visita 09:00 10:00", Valore(bianchi))
         f.BtnModifica.PerformClick()
         f.AnnotazioniTextBox.Text = "Annullata"
-        ScriviVisibili(f)
+        Scrivi(f, True)
         f.BtnAnnulla.PerformClick()
         Assert.Equal("Prima visita 09:00 10:00", Valore(bianchi))
         Using New Risposte("Yes")
@@ -253,34 +254,8 @@ Public Class ScadenzeTest
 
     ' Mono's Binding constructor that takes a format string drops its formattingEnabled argument: this gives it back.
     Private Shared Sub Formati(ByVal c As Control)
-        For Each b As Binding In c.DataBindings
-            If b.FormatString <> "" Then b.FormattingEnabled = True
-        Next
-        For Each figlio As Control In c.Controls
-            Formati(figlio)
-        Next
-    End Sub
-
-    ' Scrivi for a screen where a hidden box shares its column with the visible one: only what a user can tab to.
-    Private Shared Sub ScriviVisibili(ByVal c As Control)
-        If Not c.Visible Then Return
-        For Each b As Binding In c.DataBindings
-            b.WriteValue()
-        Next
-        For Each figlio As Control In c.Controls
-            ScriviVisibili(figlio)
-        Next
-    End Sub
-
-    ' .NET's Binding turns a yes/no value into a CheckBox's CheckState; Mono's throws, and stops before the form's other
-    ' controls get their values. This converts it as .NET does and reads every binding again.
-    Private Shared Sub SiNo(ByVal c As Control)
-        For Each b As Binding In c.DataBindings
-            If b.PropertyName = "CheckState" Then AddHandler b.Format, Sub(o, e) If TypeOf e.Value Is Boolean Then e.Value = If(CBool(e.Value), CheckState.Checked, CheckState.Unchecked)
-            b.ReadValue()
-        Next
-        For Each figlio As Control In c.Controls
-            SiNo(figlio)
+        For Each b In Legami(c).Where(Function(x) x.FormatString <> "")
+            b.FormattingEnabled = True
         Next
     End Sub
 
@@ -296,13 +271,4 @@ Public Class ScadenzeTest
         Return String.Join("|", g.Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join(" ", r.Cells.Cast(Of DataGridViewCell).Select(Function(c) c.Value))))
     End Function
 
-    ' .NET's BindingSource.AddNew moves to the new row; Mono's stays where it was: this moves it as .NET does.
-    Private Shared Sub NuovoInFondo(ByVal bs As BindingSource)
-        AddHandler bs.ListChanged, Sub(o, e) If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then bs.Position = e.NewIndex
-    End Sub
-
-    ' A user's click on a grid cell's content.
-    Private Shared Sub Clic(ByVal g As DataGridView, ByVal col As Integer, ByVal riga As Integer)
-        GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {New DataGridViewCellEventArgs(col, riga)})
-    End Sub
 End Class

@@ -46,16 +46,15 @@ Public Class TabelleTest
         NuovoArchivio()
         For Each f As Form In {New AArticoli, New APrestazioni}
             f.Show()
-            Dim nuova = New Action(Of Form)(Sub(d)
-                                                Dim t = CType(d, TabIva)
-                                                t.BtnNuovo.PerformClick()
-                                                t.CodiceTextBox.Text = "10"
-                                                t.AliquotaTextBox.Text = "10"
-                                                t.DescrizioneTextBox.Text = "Ridotta"
-                                                Scrivi(t)
-                                                t.BtnSalva.PerformClick()
-                                                t.BtnAdatta.PerformClick()
-                                            End Sub)
+            Dim nuova = Su(Of TabIva)(Sub(t)
+                                          t.BtnNuovo.PerformClick()
+                                          t.CodiceTextBox.Text = "10"
+                                          t.AliquotaTextBox.Text = "10"
+                                          t.DescrizioneTextBox.Text = "Ridotta"
+                                          Scrivi(t)
+                                          t.BtnSalva.PerformClick()
+                                          t.BtnAdatta.PerformClick()
+                                      End Sub)
             C(f, "BtnNuovo").PerformClick()
             Using New Risposte(nuova)
                 C(f, "Button1").PerformClick()
@@ -104,19 +103,18 @@ Public Class TabelleTest
     Public Sub CondizioniPagamentoRateEAVista()
         NuovoArchivio()
         Dim f As New TapCondizioniPagamento
-        ' Mono's Binding can't turn a yes/no value into a CheckState nor show a DBNull as unchecked (.NET does both).
-        MettiChecked(f.Rimessa_immediataCheckBox)
+        SiNo(f)
         For Each col In {"DecorrenzaFattura", "DecorrenzaMese", "Rimessa immediata"}
             f.BaseDataSet.CondizioniPagamento.Columns(col).DefaultValue = False
         Next
         f.Show()
+        SulNuovo(f.CondizioniPagamentoBindingSource)
         f.BtnNuovo.PerformClick()
         f.DescrizioneTextBox.Text = "Rimessa diretta"
         f.Rimessa_immediataCheckBox.Checked = True
         Scrivi(f)
         f.BtnSalva.PerformClick()
         f.BtnNuovo.PerformClick()
-        f.CondizioniPagamentoBindingSource.Position = 1 ' as .NET's AddNew does
         f.DescrizioneTextBox.Text = "RB 30-60-90 fm"
         f.NumericUpDown1.Value = 3
         f.DistanzaComboBox.SelectedItem = "30"
@@ -182,17 +180,6 @@ Public Class TabelleTest
             Assert.Equal("Secondo", Valore("select group_concat(" & t(2) & ") from datiarticoli"))
             Valore("delete from datiarticoli")
         Next
-    End Sub
-
-    ' Mono's BindingSource.AddNew leaves the position where it was; .NET moves it to the new row, as the screens expect.
-    Private Shared Sub SulNuovo(ByVal bs As BindingSource)
-        AddHandler bs.ListChanged, Sub(s, e) If e.ListChangedType = ComponentModel.ListChangedType.ItemAdded Then bs.Position = e.NewIndex
-    End Sub
-
-    Private Shared Sub MettiChecked(ByVal c As CheckBox)
-        Dim b As Binding = c.DataBindings(0)
-        AddHandler b.Format, Sub(s, e) e.Value = If(e.Value Is DBNull.Value OrElse Not CBool(e.Value), CheckState.Unchecked, CheckState.Checked)
-        AddHandler b.Parse, Sub(s, e) e.Value = (CType(e.Value, CheckState) = CheckState.Checked)
     End Sub
 
     ' The screens' controls are Friend: reached by name when one test drives several screens.
