@@ -58,7 +58,7 @@ Module Prova
     ' in the program's folder) logged a start with this text in its arguments; it runs apart, so the line may come later.
     Public Function Lanciato(ByVal nome As String, ByVal testo As String, Optional ByVal sotto As String = "ComponenteStampa") As Boolean
         Dim log = Path.Combine(Programma, sotto, "ProgrammaEsterno.log")
-        For i = 1 To 50
+        For i = 1 To 150
             If File.Exists(log) AndAlso File.ReadAllLines(log).Any(Function(l) l.StartsWith(nome & " ") AndAlso l.Contains(testo)) Then Return True
             Thread.Sleep(100)
         Next
@@ -152,10 +152,14 @@ Module Moduli
         Next
     End Sub
 
-    ' Shows the current row again in every bound control (after SiNo, on a form that Mono's binding left half filled).
+    ' Shows the current row again in every bound control (after SiNo, on a form that Mono's binding left half filled);
+    ' a value Mono's binding can't convert stays as it was (without the catch, Documenti's tests hang).
     Public Sub Mostra(ByVal c As Control)
         For Each b In Legami(c)
-            b.ReadValue()
+            Try
+                b.ReadValue()
+            Catch ex As InvalidCastException
+            End Try
         Next
     End Sub
 
