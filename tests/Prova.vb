@@ -20,6 +20,9 @@ Module Prova
         Directory.CreateDirectory(dir)
         File.Copy(Path.Combine(Cartella, "Base.mdb"), Path.Combine(dir, "Base.mdb"))
         If vuoto Is Nothing Then
+            ' Mono's file dialog falls back to the Desktop when the folder it last showed is gone, and stops on a
+            ' message when that is missing too (a new account has none).
+            Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory))
             vuoto = Path.Combine(dir, "Rptdata.vuoto")
             File.Copy(Path.Combine(Cartella, "ComponenteStampa", "Rptdata.mdb"), vuoto)
             If Path.GetFullPath(Cartella).TrimEnd("/"c) <> Programma.TrimEnd("/"c) Then

@@ -14,8 +14,18 @@ Module Program
         For i As Integer = 1 To argomenti.Length - 1
             riga &= " " & argomenti(i)
         Next
-        IO.File.AppendAllText(IO.Path.Combine(IO.Path.GetDirectoryName(percorso), "ProgrammaEsterno.log"), riga & vbLf)
+        ' One write through the system's append mode: Mono's own append seeks to the end first, so the programs
+        ' that are started together overwrote each other's lines.
+        Dim dati As Byte() = Text.Encoding.UTF8.GetBytes(riga & vbLf)
+        Dim fd As Integer = apri(IO.Path.Combine(IO.Path.GetDirectoryName(percorso), "ProgrammaEsterno.log"), &H441, &O644)
+        scrivi(fd, dati, New IntPtr(dati.Length))
+        chiudi(fd)
         Return 0
     End Function
+
+    ' open(2) with O_WRONLY | O_CREAT | O_APPEND, write(2) and close(2).
+    Private Declare Function apri Lib "libc" Alias "open" (ByVal percorso As String, ByVal modo As Integer, ByVal permessi As Integer) As Integer
+    Private Declare Function scrivi Lib "libc" Alias "write" (ByVal fd As Integer, ByVal dati As Byte(), ByVal quanti As IntPtr) As IntPtr
+    Private Declare Function chiudi Lib "libc" Alias "close" (ByVal fd As Integer) As Integer
 
 End Module
