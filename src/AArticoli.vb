@@ -68,6 +68,7 @@ Public Class AArticoli
         ' AddNew must come before the code is written, so the generated code goes into the new row
         ' through the binding.
         Me.AArticoliBindingSource.AddNew()
+        Me.AArticoliBindingSource.Position = Me.AArticoliBindingSource.Count - 1
         If TrovatoC <> Nothing Then
             ' Ind still points at the row where the loop exited, so this rebuilds the same next
             ' number that produced TrovatoC.
@@ -241,6 +242,7 @@ Public Class AArticoli
             Dim CodArt As String = CodiceTextBox.Text
             Aliquota_IVAComboBox.Visible = False
             Me.Validate()
+            Convalida(Me, Me.AArticoliBindingSource)
             Me.AArticoliBindingSource.EndEdit()
             ' The item row is committed before the child tables are rewritten, so a failure here
             ' leaves the supplier and image rows untouched.

@@ -37,6 +37,7 @@ Public Class AAzienda
 
     Private Sub BtnSalva_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSalva.Click
         Me.Validate()
+        Convalida(Me, Me.AAziendaBindingSource)
         Me.AAziendaBindingSource.EndEdit()
         ' Only the AAzienda adapter is set on the manager, so only the company record is written.
         Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)

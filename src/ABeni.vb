@@ -49,6 +49,7 @@ Prosegui:
         ' The new row must exist before the code is written, so that the bound text box fills the
         ' new row and not the current one.
         BeniBindingSource.AddNew()
+        BeniBindingSource.Position = BeniBindingSource.Count - 1
         ' The variable i still holds the index where the loop stopped. With no usable code,
         ' numbering starts at BE00000.
         If Suffisso <> Nothing Then CodiceTextBox.Text = "BE" & Suffisso & CStr(CDbl(Mid(dvw(dvw.Count - i).Item("codice"), 3)) + 1) _
@@ -74,6 +75,7 @@ Prosegui:
         Dim pos As Integer = BeniBindingSource.Position
         Try
             Me.Validate()
+            Convalida(Me, Me.BeniBindingSource)
             Me.BeniBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
             Me.BeniTableAdapter.Fill(Me.BaseDataSet.Beni)

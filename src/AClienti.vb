@@ -32,6 +32,7 @@ Public Class AClienti
             End If
         Next
         ClientiBindingSource.AddNew()
+        ClientiBindingSource.Position = ClientiBindingSource.Count - 1
 
         If PRfinale <> Nothing Then
             CodiceTextBox.Text = "CL" & PRfinale & Mid(dvw(dvw.Count - PRcount)("codice"), 3) + 1
@@ -92,6 +93,7 @@ Public Class AClienti
         tmpPOS = ClientiBindingSource.Position
         Try
             Me.Validate()
+            Convalida(Me, Me.ClientiBindingSource)
             Me.ClientiBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
             ClientiTableAdapter.Fill(Me.BaseDataSet.Clienti)

@@ -1,6 +1,7 @@
 Public Class ACollaboratori
     Private Sub CollaboratoriBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Me.Validate()
+        Convalida(Me, Me.CollaboratoriBindingSource)
         Me.CollaboratoriBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
 
@@ -46,6 +47,7 @@ Public Class ACollaboratori
         ' The new row has no code yet, so it does not match the filter and the index used below
         ' still points at the row found above.
         CollaboratoriBindingSource.AddNew()
+        CollaboratoriBindingSource.Position = CollaboratoriBindingSource.Count - 1
 
         If PRfinale <> Nothing Then
             ' Worked example: last code "TE00041" gives Mid "00041" + 1 = 42, two digits, so the
@@ -121,6 +123,7 @@ Public Class ACollaboratori
         tmpPOS = CollaboratoriBindingSource.Position
         Try
             Me.Validate()
+            Convalida(Me, Me.CollaboratoriBindingSource)
             Me.CollaboratoriBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
             CollaboratoriTableAdapter.Fill(Me.BaseDataSet.Collaboratori)

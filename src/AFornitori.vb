@@ -32,6 +32,7 @@ Public Class AFornitori
             End If
         Next
         FornitoriBindingSource.AddNew()
+        FornitoriBindingSource.Position = FornitoriBindingSource.Count - 1
 
         If PRfinale <> Nothing Then
             CodiceTextBox.Text = "FO" & PRfinale & Mid(dvw(dvw.Count - PRcount)("codice"), 3) + 1
@@ -92,6 +93,7 @@ Public Class AFornitori
         tmpPOS = FornitoriBindingSource.Position
         Try
             Me.Validate()
+            Convalida(Me, Me.FornitoriBindingSource)
             Me.FornitoriBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
             FornitoriTableAdapter.Fill(Me.BaseDataSet.Fornitori)

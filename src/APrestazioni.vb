@@ -4,6 +4,7 @@ Public Class APrestazioni
 
     Private Sub APrestazioniBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Me.Validate()
+        Convalida(Me, Me.APrestazioniBindingSource)
         Me.APrestazioniBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
     End Sub
@@ -48,6 +49,7 @@ Public Class APrestazioni
 
         ' The new row must exist before the code is written, so the bound text box fills that row.
         APrestazioniBindingSource.AddNew()
+        APrestazioniBindingSource.Position = APrestazioniBindingSource.Count - 1
 
         If NOCLI <> Nothing Then
             ' Reuses i as Exit For left it, so this reads the same row the padding came from.
@@ -244,6 +246,7 @@ Public Class APrestazioni
         'COME PER LA RITRASMISSIONE DATI ALTRO COMPUTER SE SI PERDE LA MEMSH
         Try
             Me.Validate()
+            Convalida(Me, Me.APrestazioniBindingSource)
             Me.APrestazioniBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
             Me.APrestazioniTableAdapter.Fill(Me.BaseDataSet.APrestazioni)

@@ -33,6 +33,7 @@ Public Class AgendaAppuntamenti
 
     Private Sub BtnNuovo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnNuovo.Click
         AppuntamentiBindingSource.AddNew()
+        AppuntamentiBindingSource.Position = AppuntamentiBindingSource.Count - 1
         SetEditMode(True)
         DataDateTimePicker.Text = Nothing
     End Sub
@@ -86,6 +87,7 @@ Public Class AgendaAppuntamenti
             ' including a row from AddNew. Without both, UpdateAll would not send that row.
             Me.Validate()
 
+            Convalida(Me, AppuntamentiBindingSource)
             AppuntamentiBindingSource.EndEdit()
             TableAdapterManager.UpdateAll(Me.BaseDataSet)
 

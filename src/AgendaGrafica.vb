@@ -10,6 +10,7 @@ Public Class AgendaGrafica
 
     Private Sub AppuntamentiBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Me.Validate()
+        Convalida(Me, Me.AppuntamentiBindingSource)
         Me.AppuntamentiBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
 
@@ -268,6 +269,7 @@ Public Class AgendaGrafica
 
         'RIPRISTINA DataDateTimePicker al punto di partenza
         Me.AppuntamentiBindingSource.AddNew()
+        Me.AppuntamentiBindingSource.Position = Me.AppuntamentiBindingSource.Count - 1
         Me.DataDateTimePicker.Text = Nothing
         DataDateTimePicker.Value = Me.DateTimePicker1.Value.AddDays(Me.DataGridView1.SelectedCells(0).ColumnIndex)
         Me.SetEditMode(True)
@@ -516,6 +518,7 @@ Public Class AgendaGrafica
 
 
             Me.Validate()
+            Convalida(Me, Me.AppuntamentiBindingSource)
             Me.AppuntamentiBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
 

@@ -38,6 +38,7 @@ Public Class Banche
         Next i
 
         BancheBindingSource.AddNew()
+        BancheBindingSource.Position = BancheBindingSource.Count - 1
         If LastID IsNot Nothing Then
             ' i still indexes the row found before Exit For.
             CodiceTextBox.Text = "BA" & LastID & Mid$(DataView1(DataView1.Count - i)("codice"), 3) + 1
@@ -82,6 +83,7 @@ Public Class Banche
 
         Try
             Me.Validate()
+            Convalida(Me, Me.BancheBindingSource)
             Me.BancheBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
             Me.BancheTableAdapter.Fill(Me.BaseDataSet.Banche)

@@ -112,6 +112,7 @@ Partial Public Class BaseDataSet
             MyBase.Columns.Add(Me.columnWeb)
             Me.columnAutDatiPers = New Global.System.Data.DataColumn("AutDatiPers", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAutDatiPers)
+            Me.columnAutDatiPers.DefaultValue = CType(False, Boolean)
             Me.columnCodice_fiscale = New Global.System.Data.DataColumn("Codice fiscale", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCodice_fiscale)
             Me.columnPartita_IVA = New Global.System.Data.DataColumn("Partita IVA", GetType(String), Nothing, Global.System.Data.MappingType.Element)

@@ -648,8 +648,10 @@ Partial Public Class BaseDataSet
             MyBase.Columns.Add(Me.columnDenominazione)
             Me.columnEntrata = New Global.System.Data.DataColumn("Entrata", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnEntrata)
+            Me.columnEntrata.DefaultValue = CType(False, Boolean)
             Me.columnUscita = New Global.System.Data.DataColumn("Uscita", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUscita)
+            Me.columnUscita.DefaultValue = CType(False, Boolean)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnID}, true))
             Me.columnID.AutoIncrement = true
             Me.columnID.AutoIncrementSeed = -1

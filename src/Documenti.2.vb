@@ -7,6 +7,7 @@ Partial Public Class Documenti
     Private Sub DocumentiBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' Validate and EndEdit push pending edits into the dataset before UpdateAll writes it.
         Me.Validate()
+        Convalida(Me, Me.DocumentiBindingSource)
         Me.DocumentiBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
 
@@ -20,6 +21,7 @@ Partial Public Class Documenti
 
         CmbCompila.Enabled = False
         BtnCompila.Enabled = False
+        AddHandler Ora_inizio_trasportoDateTimePicker.DataBindings(0).Format, AddressOf OraSenzaValore
 
         Me.DocumentiTableAdapter.Fill(Me.BaseDataSet.Documenti)
 
@@ -30,6 +32,8 @@ Partial Public Class Documenti
         i = TabControl1.SelectedIndex
         TabControl1.SelectedIndex = 1
         TabControl1.SelectedIndex = i
+        ' Mono's picker gives an empty Text until its handle exists, and this one stays hidden while browsing.
+        DataDateTimePicker.Handle.ToString()
 
         Me.DocumentiBindingSource.MoveLast()
 
@@ -118,6 +122,11 @@ Partial Public Class Documenti
             DocumentiBindingSource_PositionChanged(sender, e)
         End If
 
+    End Sub
+
+    ' A row without a transport time leaves the picker as it was, as .NET's binding does (Mono's throws).
+    Private Sub OraSenzaValore(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        If e.Value Is DBNull.Value Then e.Value = Ora_inizio_trasportoDateTimePicker.Value
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -322,6 +331,7 @@ Partial Public Class Documenti
 
         ' The new row is added before the fields are filled, so the values that follow go into it.
         Me.DocumentiBindingSource.AddNew()
+        Me.DocumentiBindingSource.Position = Me.DocumentiBindingSource.Count - 1
         MagazzinoCheckBox.Checked = False
 
         If DV.Count = 0 Then

@@ -49,6 +49,7 @@ Partial Public Class Documenti
             End Try
             cmd.Connection.Close()
             cmd.Dispose()
+            Convalida(Me, Me.DocumentiBindingSource)
             Me.DocumentiBindingSource.EndEdit()
             ' The header rows are written only after the detail lines, and through the table
             ' adapters rather than this command.

@@ -154,6 +154,7 @@ Partial Public Class Documenti
                     ' save.
                     Stato_documentoLabel1.Text = "Chiuso"
                     Me.Validate()
+                    Convalida(Me, Me.DocumentiBindingSource)
                     Me.DocumentiBindingSource.EndEdit()
                     Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
                     BtnModifica.Enabled = False
@@ -303,6 +304,7 @@ Partial Public Class Documenti
         ' The grid is writable only for this single change and saved right away.
         sender.readonly = False
         Me.ClientiDataGridView(e.ColumnIndex, e.RowIndex).Value = True
+        Convalida(Me, Me.DocumentiBindingSource)
         Me.DocumentiBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
         sender.readonly = True

@@ -7,6 +7,8 @@ Partial Public Class Documenti
         If Me.NumeroTextBox.ReadOnly = False Then Exit Sub
         ' Mono raises this while InitializeComponent ends, before Load has set the connection.
         If Me.DocumentiTableAdapter.Connection.ConnectionString = "" Then Exit Sub
+        ' Mono raises this before its bindings show the new row, .NET after: the row is shown first.
+        Mostra(Me.DocumentiBindingSource)
         ' OPEN SORGENTE DATI
         Dim OleDbCommand1 As New System.Data.OleDb.OleDbCommand
         Dim OleDbConnection1 As New System.Data.OleDb.OleDbConnection

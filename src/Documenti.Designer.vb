@@ -781,7 +781,7 @@ Partial Class Documenti
         'ChkRitenuta
         '
         Me.ChkRitenuta.AutoSize = True
-        Me.ChkRitenuta.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DocumentiBindingSource, "ChkRitenuta", True))
+        Me.ChkRitenuta.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.DocumentiBindingSource, "ChkRitenuta", True))
         Me.ChkRitenuta.Location = New System.Drawing.Point(16, 689)
         Me.ChkRitenuta.Name = "ChkRitenuta"
         Me.ChkRitenuta.Size = New System.Drawing.Size(83, 17)
@@ -792,7 +792,7 @@ Partial Class Documenti
         'MagazzinoCheckBox
         '
         Me.MagazzinoCheckBox.AutoSize = True
-        Me.MagazzinoCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DocumentiBindingSource, "Magazzino", True))
+        Me.MagazzinoCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.DocumentiBindingSource, "Magazzino", True))
         Me.MagazzinoCheckBox.Location = New System.Drawing.Point(384, 18)
         Me.MagazzinoCheckBox.Name = "MagazzinoCheckBox"
         Me.MagazzinoCheckBox.Size = New System.Drawing.Size(144, 17)

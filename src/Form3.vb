@@ -4,6 +4,7 @@ Public Class Form3
     Private Sub DocumentiBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles DocumentiBindingNavigatorSaveItem.Click
         Me.Validate()
         ' Commits the row still being edited so UpdateAll includes it.
+        Convalida(Me, Me.DocumentiBindingSource)
         Me.DocumentiBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
 

@@ -12,6 +12,7 @@ Public Class Inventario
 
     Private Sub MagazzinoBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Me.Validate()
+        Convalida(Me, Me.MagazzinoBindingSource)
         Me.MagazzinoBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
 

@@ -2,6 +2,7 @@ Public Class LibroCassa
 
     Private Sub OperazioniCassaBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Me.Validate()
+        Convalida(Me, Me.OperazioniCassaBindingSource)
         Me.OperazioniCassaBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
 

@@ -4,6 +4,7 @@ Public Class Listini
 
     Private Sub ListiniBindingNavigatorSaveItem_Click(sender As System.Object, e As System.EventArgs)
         Me.Validate()
+        Convalida(Me, Me.ListiniBindingSource)
         Me.ListiniBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
     End Sub
@@ -18,6 +19,7 @@ Public Class Listini
 
     Private Sub BtnNuovo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnNuovo.Click
         Me.ListiniBindingSource.AddNew()
+        Me.ListiniBindingSource.Position = Me.ListiniBindingSource.Count - 1
         Me.SetEditMode(True)
         ' A new row starts with both percentages at 0.
         Me.RicaricoTextBox.Text = "0"
@@ -37,6 +39,7 @@ Public Class Listini
                 Exit Sub
             End If
             Me.Validate()
+            Convalida(Me, Me.ListiniBindingSource)
             Me.ListiniBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
             Me.ListiniTableAdapter.Fill(Me.BaseDataSet.Listini)

@@ -1,6 +1,7 @@
 Public Class Magazzini
     Private Sub MagazziniBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Me.Validate()
+        Convalida(Me, Me.MagazziniBindingSource)
         Me.MagazziniBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
 
@@ -24,6 +25,7 @@ Public Class Magazzini
     Dim Nuovo As String
     Private Sub BtnNuovo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnNuovo.Click
         MagazziniBindingSource.AddNew()
+        MagazziniBindingSource.Position = MagazziniBindingSource.Count - 1
         SetEditMode(True)
         NomeTextBox.Focus()
         ' An empty value marks a new warehouse, which has no movements to rename.
@@ -50,6 +52,7 @@ Public Class Magazzini
                 Exit Sub
             End If
             Me.Validate()
+            Convalida(Me, Me.MagazziniBindingSource)
             Me.MagazziniBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
             Me.MagazziniTableAdapter.Fill(Me.BaseDataSet.Magazzini)

@@ -6,6 +6,7 @@ Public Class Magazzino
 
     Private Sub MagazzinoBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Me.Validate()
+        Convalida(Me, Me.MagazzinoBindingSource)
         Me.MagazzinoBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
 
@@ -116,6 +117,7 @@ Public Class Magazzino
 
     Private Sub BtnNuovo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnNuovo.Click
         MagazzinoBindingSource.AddNew()
+        MagazzinoBindingSource.Position = MagazzinoBindingSource.Count - 1
         SetEditMode(True)
         DataDateTimePicker.Text = Nothing
         DataDateTimePicker.Focus()
@@ -235,6 +237,7 @@ Public Class Magazzino
         Dim pos As Integer = MagazzinoBindingSource.Position
         Try
             Validate()
+            Convalida(Me, MagazzinoBindingSource)
             MagazzinoBindingSource.EndEdit()
             TableAdapterManager.UpdateAll(Me.BaseDataSet)
             'aggiorno la giacenza di magazzino

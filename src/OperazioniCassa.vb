@@ -17,6 +17,7 @@ Public Class OperazioniCassa
 
     Private Sub BtnNuovo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnNuovo.Click
         OperazioniCassaBindingSource.AddNew()
+        OperazioniCassaBindingSource.Position = OperazioniCassaBindingSource.Count - 1
         SetEditMode(True)
         ' Checking both Cassa buttons raises their CheckedChanged handlers, which disable the
         ' account combos and set Cb2TextBox.
@@ -117,6 +118,7 @@ Public Class OperazioniCassa
             ' Validate runs Cb1TextBox_Validating so the amount is formatted before EndEdit
             ' commits the row.
             Me.Validate()
+            Convalida(Me, Me.OperazioniCassaBindingSource)
             Me.OperazioniCassaBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
             Me.OperazioniCassaTableAdapter.Fill(Me.BaseDataSet.OperazioniCassa)

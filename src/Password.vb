@@ -4,6 +4,7 @@ Public Class Password
 
     Private Sub PasswordBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Me.Validate()
+        Convalida(Me, Me.PasswordBindingSource)
         Me.PasswordBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
 
@@ -181,6 +182,7 @@ Public Class Password
 
             PwdTextBox.Text = ToSql(nuovapwd)
             Me.Validate()
+            Convalida(Me, Me.PasswordBindingSource)
             Me.PasswordBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
 

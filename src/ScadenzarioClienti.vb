@@ -10,6 +10,7 @@ Public Class ScadenzarioClienti
 
     Private Sub ScadenzarioBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Me.Validate()
+        Convalida(Me, Me.ScadenzarioBindingSource)
         Me.ScadenzarioBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
 
@@ -53,6 +54,7 @@ Public Class ScadenzarioClienti
 
     Private Sub BtnNuovo_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnNuovo.Click
         ScadenzarioBindingSource.AddNew()
+        ScadenzarioBindingSource.Position = ScadenzarioBindingSource.Count - 1
         SetEditMode(True)
         If Me.Text = "Scadenze clienti" Then
             Me.ClienteFornitoreTextBox.Text = "cliente"
@@ -103,6 +105,7 @@ Public Class ScadenzarioClienti
                 Exit Sub
             End If
             Me.Validate()
+            Convalida(Me, Me.ScadenzarioBindingSource)
             Me.ScadenzarioBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
             Me.ScadenzarioTableAdapter.Fill(Me.BaseDataSet.Scadenzario)
@@ -159,6 +162,7 @@ Public Class ScadenzarioClienti
             'Esegue la sincronizzazione avanti e indietro dei dati se è stata apportata una 
             'modifica alla cella in modifica.
             Me.Validate()
+            Convalida(Me, Me.ScadenzarioBindingSource)
             Me.ScadenzarioBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
         Catch ex As System.Data.DBConcurrencyException

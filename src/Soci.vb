@@ -224,6 +224,7 @@ Public Class Soci
         Next
 
         SociBindingSource.AddNew()
+        SociBindingSource.Position = SociBindingSource.Count - 1
         If s <> vbNullString Then
             ' i still indexes the row found above, because Exit For left it unchanged.
             CodiceTextBox.Text = "SO" & s & CStr(CDbl(Mid(DV.Item(DV.Count - i)("codice"), 3)) + 1)
@@ -287,6 +288,7 @@ Public Class Soci
         Iscritto_dalTextBox.Text = Iscritto_dalDateTimePicker.Text
         Try
             Me.Validate()
+            Convalida(Me, SociBindingSource)
             SociBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
             Dim O As New OleDb.OleDbCommand

@@ -30,6 +30,9 @@ Public Class Sottoscorta
         MagazzinoDataGridView.Columns(3).DataPropertyName = "impegnato"
         MagazzinoDataGridView.Columns.Add("Scorta minima", "Scorta minima")
         MagazzinoDataGridView.Columns(4).DataPropertyName = "giacenza minima"
+        ' The grid is bound again now that its columns stand (Mono fills only the columns present at binding).
+        MagazzinoDataGridView.DataSource = Nothing
+        MagazzinoDataGridView.DataSource = MagazzinoBindingSource
 
     End Sub
 

@@ -20,6 +20,7 @@ Public Class TabCausaliMagazzino
 
     Private Sub BtnNuovo_Click(sender As System.Object, e As System.EventArgs) Handles BtnNuovo.Click
         TabCausaliMagazzinoBindingSource.AddNew()
+        TabCausaliMagazzinoBindingSource.Position = TabCausaliMagazzinoBindingSource.Count - 1
         SetEditMode(True)
         MovimentoComboBox.Focus()
         MovimentoComboBox.Text = Nothing
@@ -70,6 +71,7 @@ Public Class TabCausaliMagazzino
             If DescrizioneTextBox.Text = "" Then MsgBox("Inserire una descrizione.", MsgBoxStyle.Critical) : Exit Sub
 
             Me.Validate()
+            Convalida(Me, Me.TabCausaliMagazzinoBindingSource)
             Me.TabCausaliMagazzinoBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
             Me.TabCausaliMagazzinoTableAdapter.Fill(Me.BaseDataSet.TabCausaliMagazzino)

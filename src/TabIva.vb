@@ -4,6 +4,7 @@ Partial Public Class TabIva
 
     Private Sub TabellaIVABindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Me.Validate()
+        Convalida(Me, Me.TabellaIVABindingSource)
         Me.TabellaIVABindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
 
@@ -19,6 +20,7 @@ Partial Public Class TabIva
 
     Private Sub BtnNuovo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnNuovo.Click
         TabellaIVABindingSource.AddNew()
+        TabellaIVABindingSource.Position = TabellaIVABindingSource.Count - 1
         SetEditMode(True)
         CodiceTextBox.Text = "00"
         AliquotaTextBox.Text = "0"
@@ -67,6 +69,7 @@ Partial Public Class TabIva
                 Exit Sub
             End If
             Me.Validate()
+            Convalida(Me, Me.TabellaIVABindingSource)
             Me.TabellaIVABindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
             TabellaIVATableAdapter.Fill(BaseDataSet.TabellaIVA)

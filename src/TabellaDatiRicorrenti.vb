@@ -6,6 +6,7 @@ Imports System.Data.OleDb
 Public Class TabellaDatiRicorrenti
     Private Sub DatiArticoliBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Me.Validate()
+        Convalida(Me, Me.DatiArticoliBindingSource)
         Me.DatiArticoliBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
 
@@ -29,6 +30,7 @@ Public Class TabellaDatiRicorrenti
 
     Private Sub DatiArticoliBindingNavigatorSaveItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Me.Validate()
+        Convalida(Me, Me.DatiArticoliBindingSource)
         Me.DatiArticoliBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
 

@@ -326,7 +326,7 @@ Partial Class TapCondizioniPagamento
         'Rimessa_immediataCheckBox
         '
         Me.Rimessa_immediataCheckBox.AutoSize = True
-        Me.Rimessa_immediataCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.CondizioniPagamentoBindingSource, "Rimessa immediata", True))
+        Me.Rimessa_immediataCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.CondizioniPagamentoBindingSource, "Rimessa immediata", True))
         Me.Rimessa_immediataCheckBox.Location = New System.Drawing.Point(344, 55)
         Me.Rimessa_immediataCheckBox.Name = "Rimessa_immediataCheckBox"
         Me.Rimessa_immediataCheckBox.Size = New System.Drawing.Size(58, 17)

@@ -2,12 +2,14 @@ Public Class TapCondizioniPagamento
 
     Private Sub CondizioniPagamentoBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Me.Validate()
+        Convalida(Me, Me.CondizioniPagamentoBindingSource)
         Me.CondizioniPagamentoBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
     End Sub
 
     Private Sub CondizioniPagamentoBindingNavigatorSaveItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Me.Validate()
+        Convalida(Me, Me.CondizioniPagamentoBindingSource)
         Me.CondizioniPagamentoBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
 
@@ -90,6 +92,7 @@ Public Class TapCondizioniPagamento
 
     Private Sub BtnNuovo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnNuovo.Click
         CondizioniPagamentoBindingSource.AddNew()
+        CondizioniPagamentoBindingSource.Position = CondizioniPagamentoBindingSource.Count - 1
         SetEditMode(True)
         NumericUpDown1.Value = 1 'imposto il numero delle rate a 1.
         DecorrenzaFatturaRadioButton.Checked = True
@@ -124,6 +127,7 @@ Public Class TapCondizioniPagamento
             DistanzaTextBox.Text = DistanzaComboBox.SelectedItem.ToString
 
             Me.Validate()
+            Convalida(Me, Me.CondizioniPagamentoBindingSource)
             Me.CondizioniPagamentoBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
             Me.CondizioniPagamentoTableAdapter.Fill(Me.BaseDataSet.CondizioniPagamento)

@@ -12,6 +12,7 @@ Public Class Tariffe
 
     Private Sub BtnNuovo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnNuovo.Click
         Me.TariffeBindingSource.AddNew()
+        Me.TariffeBindingSource.Position = Me.TariffeBindingSource.Count - 1
         SetEditMode(True)
         ' The new row starts at zero rather than empty for both percentages.
         RicaricoTextBox.Text = "0"
@@ -57,6 +58,7 @@ Public Class Tariffe
                 Exit Sub
             End If
             Me.Validate()
+            Convalida(Me, Me.TariffeBindingSource)
             Me.TariffeBindingSource.EndEdit()
 
             Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)

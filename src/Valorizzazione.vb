@@ -38,6 +38,11 @@ Public Class Valorizzazione
         DataGridView1.Columns(0).DataPropertyName = "magazzino"
         DataGridView1.Columns.Add("Valore medio", "Valore medio")
         DataGridView1.Columns(1).DataPropertyName = "valore"
+        ' The grids are bound again now that their columns stand (Mono fills only the columns present at binding).
+        MagazzinoDataGridView.DataSource = Nothing
+        MagazzinoDataGridView.DataSource = MagazzinoBindingSource
+        DataGridView1.DataSource = Nothing
+        DataGridView1.DataSource = BindingSource1
     End Sub
 
     Private Sub BtnStampa_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnStampa.Click

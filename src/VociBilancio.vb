@@ -9,6 +9,7 @@ Public Class VociBilancio
 
     Private Sub BtnNuovo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnNuovo.Click
         Me.VociBilancioBindingSource.AddNew()
+        Me.VociBilancioBindingSource.Position = Me.VociBilancioBindingSource.Count - 1
         SetEditMode(True)
         ' A new entry starts as income so one of the two bound types is always set.
         EntrataRadioButton.Checked = True
@@ -27,6 +28,7 @@ Public Class VociBilancio
             End If
             Me.Validate()
             'Obbligatorio quando si utilizza un datagrid, fa terminare le modifiche
+            Convalida(Me, Me.VociBilancioBindingSource)
             Me.VociBilancioBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
             Me.VociBilancioTableAdapter.Fill(Me.BaseDataSet.VociBilancio)

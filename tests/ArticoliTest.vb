@@ -9,7 +9,6 @@ Public Class ArticoliTest
         End Using
         Dim f As New AArticoli
         f.Show()
-        SulNuovo(f.AArticoliBindingSource)
         f.BtnNuovo.PerformClick()
         Assert.Equal("AR00000", f.CodiceTextBox.Text)
         f.DescrizioneTextBox.Text = "Penna"
@@ -28,7 +27,6 @@ Public Class ArticoliTest
         Using New Risposte(Scegli(img))
             f.Button8.PerformClick()
         End Using
-        Scrivi(f)
         Using New Risposte("No")
             f.BtnSalva.PerformClick()
         End Using
@@ -40,7 +38,6 @@ Public Class ArticoliTest
         f.BtnNuovo.PerformClick()
         Assert.Equal("AR00001", f.CodiceTextBox.Text)
         f.DescrizioneTextBox.Text = "Matita"
-        Scrivi(f)
         Using New Risposte("No")
             f.BtnSalva.PerformClick()
         End Using
@@ -88,7 +85,6 @@ Public Class ArticoliTest
             f.Button3.PerformClick()
             Assert.Contains("Fornitore già inserito.", r.Visti.Last())
         End Using
-        Scrivi(f)
         Using New Risposte("Yes", "Yes")
             f.BtnSalva.PerformClick()
         End Using
@@ -106,7 +102,6 @@ Public Class ArticoliTest
         f.Show()
         f.BtnNuovo.PerformClick()
         f.DescrizioneTextBox.Text = "Quaderno"
-        Scrivi(f)
         Using New Risposte("Yes")
             f.BtnSalva.PerformClick()
         End Using
@@ -114,7 +109,6 @@ Public Class ArticoliTest
         Assert.Equal("AR00000", m.Codice_articoloTextBox.Text)
         Assert.Equal("Quaderno", m.ArticoloTextBox.Text)
         m.QuantitaTextBox.Text = "5"
-        Scrivi(m)
         Using New Risposte("OK")
             m.BtnSalva.PerformClick()
         End Using
@@ -164,7 +158,6 @@ Public Class ArticoliTest
                                  t.CodiceTextBox.Text = "22"
                                  t.AliquotaTextBox.Text = "22"
                                  t.DescrizioneTextBox.Text = "Ordinaria"
-                                 Scrivi(t)
                                  t.BtnSalva.PerformClick()
                                  t.Close()
                              End Sub)
@@ -183,7 +176,6 @@ Public Class ArticoliTest
             f.Button1.PerformClick()
         End Using
         Assert.Equal("(Cod. 22) Ordinaria", f.Aliquota_IVAComboBox.Text)
-        Scrivi(f)
         f.BtnSalva.PerformClick()
         Dim righe = f.ListView1.Items.Cast(Of ListViewItem).Select(Function(i) String.Join(" ", i.SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(x) x.Text)))
         Assert.Equal({"Dettaglio 11,70 14,27", "Ingrosso 10,00 12,20"}, righe)
@@ -283,12 +275,10 @@ Public Class ArticoliTest
         Servizio("PR00000", "Consulenza")
         Dim f As New APrestazioni
         f.Show()
-        SulNuovo(f.APrestazioniBindingSource)
         f.BtnNuovo.PerformClick()
         Assert.Equal("PR00001", f.CodiceTextBox.Text)
         f.DescrizioneTextBox.Text = "Corso"
         f.Costo_orarioTextBox.Text = "50,00"
-        Scrivi(f)
         f.BtnSalva.PerformClick()
         f.BtnNuovo.PerformClick()
         Assert.Equal("PR00002", f.CodiceTextBox.Text)
@@ -297,7 +287,6 @@ Public Class ArticoliTest
         f.APrestazioniBindingSource.Position = 0
         f.BtnModifica.PerformClick()
         f.DescrizioneTextBox.Text = "Consulenza legale"
-        Scrivi(f)
         f.BtnSalva.PerformClick()
         Assert.Equal("Consulenza legale,Corso", Valore("select group_concat(descrizione) from (select descrizione from aprestazioni order by codice)"))
         Assert.Equal("50,00", Valore("select [costo orario] from aprestazioni where codice='PR00001'"))
@@ -348,7 +337,6 @@ Public Class ArticoliTest
             f.Button1.PerformClick()
         End Using
         f.Aliquota_IVAComboBox.SelectedIndex = 0
-        Scrivi(f)
         f.BtnSalva.PerformClick()
         Dim riga = f.ListView1.Items(0)
         Assert.Equal("Soci 108,00 131,76", String.Join(" ", riga.SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(x) x.Text)))

@@ -32,19 +32,15 @@ Public Class ContabilitaTest
         Using New Risposte(Su(Of AFornitori)(Sub(d) d.BtnSeleziona.PerformClick()))
             f.Button2.PerformClick()
         End Using
-        Scrivi(f)
         f.BtnSalva.PerformClick()
         Assert.Equal("Uscita|Affitto|(Cod. BA00) Banca Uno|Banca|(Cod. FO00001) Immobiliare Srl|400,00|05/03/2026",
                      Valore("select operazione||'|'||vocebilancio||'|'||[conto movimentato]||'|'||cb2||'|'||contropartita||'|'||cb1||'|'||strftime('%d/%m/%Y',data) from operazionicassa where banca=-1 and cassa1=-1"))
         f.BtnModifica.PerformClick()
         Using New Risposte(Su(Of Soci)(Sub(d)
-                                           SiNo(d)
-                                           Mostra(d)
                                            d.BtnSeleziona.PerformClick()
                                        End Sub))
             f.Button4.PerformClick()
         End Using
-        Scrivi(f)
         f.BtnSalva.PerformClick()
         f.Close()
         Assert.Equal("(Cod. SO001) Anna Neri", Valore("select contropartita from operazionicassa"))
@@ -71,7 +67,6 @@ Public Class ContabilitaTest
         Assert.Equal(2, f.OperazioniCassaBindingSource.Count)
         f.BtnModifica.PerformClick()
         f.DescrizioneTextBox.Text = "Affitto aprile"
-        Scrivi(f)
         f.BtnAnnulla.PerformClick()
         Assert.Equal(2, f.OperazioniCassaBindingSource.Count)
         f.OperazioniCassaBindingSource.Position = f.OperazioniCassaBindingSource.Find("Descrizione", "Affitto")
@@ -97,7 +92,6 @@ Public Class ContabilitaTest
                                                    v.BtnNuovo.PerformClick()
                                                    v.DenominazioneTextBox.Text = "Cancelleria"
                                                    v.UscitaRadioButton.Checked = True
-                                                   Scrivi(v)
                                                    v.BtnSalva.PerformClick()
                                                    v.BtnAdatta.PerformClick()
                                                End Sub))
@@ -119,13 +113,11 @@ Public Class ContabilitaTest
         f.VociBilancioBindingSource.Position = f.VociBilancioBindingSource.Find("Denominazione", "Quote")
         f.BtnModifica.PerformClick()
         f.DenominazioneTextBox.Text = ""
-        Scrivi(f)
         Using r As New Risposte("OK")
             f.BtnSalva.PerformClick()
             Assert.Contains("Inserire una denominazione.", r.Visti.Single())
         End Using
         f.DenominazioneTextBox.Text = "Quote sociali"
-        Scrivi(f)
         f.BtnSalva.PerformClick()
         f.VociBilancioBindingSource.Position = f.VociBilancioBindingSource.Find("Denominazione", "Affitto")
         Using New Risposte("Yes")
@@ -140,11 +132,9 @@ Public Class ContabilitaTest
         NuovoArchivio()
         Dim f As New Banche
         f.Show()
-        SulNuovo(f.BancheBindingSource)
         For Each nome In {"Banca Uno", "Banca Due"}
             f.BtnNuovo.PerformClick()
             f.BancaTextBox.Text = nome
-            Scrivi(f)
             f.BtnSalva.PerformClick()
         Next
         f.BtnNuovo.PerformClick()
@@ -153,7 +143,6 @@ Public Class ContabilitaTest
         f.BancheBindingSource.Position = f.BancheBindingSource.Find("Codice", "BA00")
         f.BtnModifica.PerformClick()
         f.AgenziaTextBox.Text = "Centro"
-        Scrivi(f)
         f.BtnSalva.PerformClick()
         f.BancheBindingSource.Position = f.BancheBindingSource.Find("Codice", "BA01")
         Using New Risposte("Yes")

@@ -4,37 +4,9 @@ Public Class DocumentiTest
         Dim f As New Documenti
         f.DocumentiBindingSource.Filter = "tipo='" & tipo & "'"
         f.Text = tipo
-        ' Under .NET, EndEdit carries into the row the labels that the screen sets in code; Mono does not.
-        For Each l As Label In {f.TipoLabel1, f.AnnoLbl, f.Stato_documentoLabel1, f.TotaleLabel1, f.TxtRitenuta}
-            Dim b = l.DataBindings(0)
-            AddHandler l.TextChanged, Sub()
-                                          Dim r = TryCast(b.BindingManagerBase.Current, DataRowView)
-                                          If r IsNot Nothing AndAlso r(b.BindingMemberInfo.BindingField).ToString <> l.Text Then b.WriteValue()
-                                      End Sub
-        Next
-        SiNo(f)
-        SulNuovo(f.DocumentiBindingSource)
-        ' Modifica copies the transport date and time from text boxes into pickers: .NET parses any date text,
-        ' Mono's picker only its own format, which the text boxes are made to show.
-        AddHandler f.Data_inizio_trasportoTextBox.DataBindings(0).Format, Sub(o, e) If TypeOf e.Value Is Date Then e.Value = CDate(e.Value).ToShortDateString
-        AddHandler f.Ora_inizio_trasportoTextBox.DataBindings(0).Format, Sub(o, e) If TypeOf e.Value Is Date Then e.Value = CDate(e.Value).ToString("H:mm")
-        ' Mono raises PositionChanged before it shows the new row in the controls that the screen's handler reads:
-        ' the row is shown and the handler runs again, as under .NET.
-        Dim gestore = GetType(Documenti).GetMethod("DocumentiBindingSource_PositionChanged", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        AddHandler f.DocumentiBindingSource.PositionChanged, Sub()
-                                                                 Mostra(f)
-                                                                 gestore.Invoke(f, {f, EventArgs.Empty})
-                                                             End Sub
         f.Show()
         Return f
     End Function
-
-    ' What a user types in the header reaches the row as .NET's EndEdit would carry it.
-    Private Shared Sub Intestazione(ByVal f As Documenti)
-        For Each c As Control In {f.GroupBox2, f.NumeroTextBox, f.DataDateTimePicker, f.Data_inizio_trasportoDateTimePicker, f.Ora_inizio_trasportoDateTimePicker, f.Condizioni_di_pagamentoComboBox, f.BancaLabelTextBox, f.Codice_IBANTextBox, f.Codice_BICTextBox, f.Spese_bancarieTextBox, f.Spese_di_trasportoTextBox, f.MagazzinoCheckBox, f.ChkRitenuta}
-            Scrivi(c)
-        Next
-    End Sub
 
     Private Shared Sub Archivio()
         NuovoArchivio()
@@ -65,7 +37,6 @@ Public Class DocumentiTest
         Using New Risposte(Articolo("3"))
             f.Button2.PerformClick()
         End Using
-        Intestazione(f)
         Using New Risposte()
             f.BtnSalva.PerformClick()
         End Using
@@ -87,7 +58,6 @@ Public Class DocumentiTest
         Using New Risposte(Articolo("3"))
             f.Button2.PerformClick()
         End Using
-        Intestazione(f)
         f.BtnSalva.PerformClick()
         f.Close()
     End Sub
@@ -231,7 +201,6 @@ Public Class DocumentiTest
         ' 100,00 at 22% + 36,00 at 10% + 5,00 of costs: 141,00 taxable, 25,60 tax; withholding 4% of 141,00.
         Assert.Equal("166,60", f.TotaleLabel1.Text)
         Assert.Equal("5,64", f.TxtRitenuta.Text)
-        Intestazione(f)
         f.BtnSalva.PerformClick()
         f.Close()
         Assert.Equal("5,64", Valore("select ritenuta from documenti"))
@@ -250,7 +219,6 @@ Public Class DocumentiTest
         Assert.Equal("Bianchi", f.Ragione_socialeTextBox.Text)
         f.BtnModifica.PerformClick()
         f.Ragione_socialeTextBox.Text = "Neri"
-        Intestazione(f)
         f.BtnSalva.PerformClick()
         f.Close()
         Assert.Equal("Neri", Valore("select [ragione sociale] from documenti"))
@@ -266,7 +234,6 @@ Public Class DocumentiTest
         f.BtnNuovo.PerformClick()
         f.NumeroTextBox.Text = "0000001"
         f.Ragione_socialeTextBox.Text = "Verdi"
-        Intestazione(f)
         Using r As New Risposte("OK")
             f.BtnSalva.PerformClick()
             Assert.Contains("'0000001' è già presente", r.Visti.Single())
@@ -287,7 +254,6 @@ Public Class DocumentiTest
                                                              d.BtnNuovo.PerformClick()
                                                              d.DescrizioneTextBox.Text = "Bonifico 60 gg"
                                                              d.DistanzaComboBox.SelectedIndex = 1
-                                                             Scrivi(d)
                                                              d.BtnSalva.PerformClick()
                                                              d.Close()
                                                          End Sub))
@@ -324,7 +290,6 @@ Public Class DocumentiTest
         End Using
         Assert.StartsWith("Avviso di giacenza minima raggiunta", avviso)
         f.Condizioni_di_pagamentoComboBox.Text = "60 gg fm"
-        Intestazione(f)
         f.BtnSalva.PerformClick()
         f.Close()
         f = Apri("Ordine a fornitore")

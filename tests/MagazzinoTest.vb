@@ -8,7 +8,6 @@ Public Class MagazzinoTest
         Valore("insert into [articoli-fornitori] (codice,descrizione,[codice articolo]) values ('F1','Carta Srl','A1')")
         Dim f As New Magazzino
         f.Show()
-        SulNuovo(f.MagazzinoBindingSource)
         f.BtnNuovo.PerformClick()
         Using r As New Risposte("OK")
             f.BtnSalva.PerformClick()
@@ -67,13 +66,10 @@ Public Class MagazzinoTest
         Valore("insert into magazzino (data,movimento,quantita,magazzino,articolo,[codice articolo]) values (#03/01/2026#,'Carico','5','Centrale','Penna','A1')")
         Dim f As New Magazzino
         f.Show()
-        SulNuovo(f.MagazzinoBindingSource)
         f.BtnModifica.PerformClick()
         Using New Risposte(Su(Of Magazzini)(Sub(m)
-                                                SulNuovo(m.MagazziniBindingSource)
                                                 m.BtnNuovo.PerformClick()
                                                 m.NomeTextBox.Text = "Retro"
-                                                Scrivi(m)
                                                 m.BtnSalva.PerformClick()
                                                 m.BtnAdatta.PerformClick()
                                             End Sub))
@@ -82,8 +78,6 @@ Public Class MagazzinoTest
         Assert.Equal({"Centrale", "Retro"}, f.MagazzinoComboBox.Items.Cast(Of Object).Select(Function(x) x.ToString))
         f.MagazzinoComboBox.Text = "Retro"
         f.QuantitaTextBox.Text = "7"
-        Scrivi(f.MagazzinoComboBox)
-        Scrivi(f.QuantitaTextBox)
         f.BtnSalva.PerformClick()
         Assert.Equal("7", Valore("select quantita from magazzino where magazzino='Retro'"))
         f.BtnNuovo.PerformClick()
@@ -104,14 +98,12 @@ Public Class MagazzinoTest
         a.Show()
         a.BtnNuovo.PerformClick()
         a.DescrizioneTextBox.Text = "Gomma"
-        Scrivi(a)
         Using New Risposte("Yes")
             a.BtnSalva.PerformClick()
         End Using
         Dim f As Magazzino = Application.OpenForms.OfType(Of Magazzino).Single()
         Assert.Equal("Gomma", f.ArticoloTextBox.Text)
         f.QuantitaTextBox.Text = "4"
-        Scrivi(f)
         f.BtnSalva.PerformClick()
         Assert.True(f.IsDisposed)
         Assert.Equal("4", Valore("select [giacenza magazzino] from aarticoli where codice='AR00000'"))
@@ -125,17 +117,14 @@ Public Class MagazzinoTest
         Valore("insert into magazzino (movimento,quantita,magazzino,[codice articolo]) values ('Carico','5','Centrale','A1')")
         Dim m As New Magazzini
         m.Show()
-        SulNuovo(m.MagazziniBindingSource)
         For Each nome In {"Centrale", "Retro"}
             m.BtnNuovo.PerformClick()
             m.NomeTextBox.Text = nome
-            Scrivi(m.NomeTextBox)
             m.BtnSalva.PerformClick()
         Next
         m.MagazziniBindingSource.Position = m.MagazziniBindingSource.Find("Nome", "Centrale")
         m.BtnModifica.PerformClick()
         m.NomeTextBox.Text = "Sede"
-        Scrivi(m.NomeTextBox)
         m.BtnSalva.PerformClick()
         Assert.Equal("Sede", Valore("select magazzino from magazzino"))
         Using New Risposte("Yes", "Yes")
@@ -179,7 +168,6 @@ Public Class MagazzinoTest
         Movimenti()
         Dim f As New Sottoscorta
         f.Show()
-        Rilega(f.MagazzinoDataGridView)
         Assert.Equal({"Centrale|Penna|3|1|3"}, Righe(f.MagazzinoDataGridView))
         f.BtnStampa.PerformClick()
         Assert.Equal("Centrale/Penna/3/1/3", Report("select group_concat(magazzino||'/'||articolo||'/'||giacenza||'/'||impegnato||'/'||[scorta minima]) from [sottoscorta-dettagli]"))
@@ -192,8 +180,6 @@ Public Class MagazzinoTest
         Movimenti()
         Dim f As New Valorizzazione
         f.Show()
-        Rilega(f.MagazzinoDataGridView)
-        Rilega(f.DataGridView1)
         Assert.Equal({"Centrale|A1|Penna|3|7,5", "Retro|A1|Penna|4|10"}, Righe(f.MagazzinoDataGridView))
         Assert.Equal({"Centrale|7,5", "Retro|10"}, Righe(f.DataGridView1))
         f.BtnStampa.PerformClick()
@@ -207,20 +193,15 @@ Public Class MagazzinoTest
         NuovoArchivio()
         Dim f As New TabCausaliMagazzino
         f.Show()
-        SulNuovo(f.TabCausaliMagazzinoBindingSource)
         For Each c In {"Acquisto", "Reso"}
             f.BtnNuovo.PerformClick()
             f.DescrizioneTextBox.Text = c
-            Scrivi(f.DescrizioneTextBox)
-            Scrivi(f.MovimentoComboBox)
             f.BtnSalva.PerformClick()
         Next
         f.TabCausaliMagazzinoBindingSource.Position = f.TabCausaliMagazzinoBindingSource.Find("Descrizione", "Reso")
         f.BtnModifica.PerformClick()
         f.MovimentoComboBox.SelectedIndex = 1
         f.DescrizioneTextBox.Text = "Vendita"
-        Scrivi(f.DescrizioneTextBox)
-        Scrivi(f.MovimentoComboBox)
         f.BtnSalva.PerformClick()
         Assert.Equal("Scarico", Valore("select movimento from tabcausalimagazzino where descrizione='Vendita'"))
         f.BtnModifica.PerformClick()
@@ -252,12 +233,6 @@ Public Class MagazzinoTest
         Return g.Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join("|", r.Cells.Cast(Of DataGridViewCell).Select(Function(c) Convert.ToString(c.FormattedValue)))).ToArray()
     End Function
 
-    ' Mono binds a grid's columns only when its DataSource is set, not the columns added afterwards.
-    Private Shared Sub Rilega(ByVal g As DataGridView)
-        Dim ds = g.DataSource
-        g.DataSource = Nothing
-        g.DataSource = ds
-    End Sub
 
 
     ' Chooses the article (the only one) in the AArticoli picker, then the movement, and saves.
@@ -270,7 +245,6 @@ Public Class MagazzinoTest
         f.MagazzinoComboBox.Text = mag
         f.QuantitaTextBox.Text = q
         f.CausaleComboBox.Text = causale
-        Scrivi(f)
         f.BtnSalva.PerformClick()
     End Sub
 End Class

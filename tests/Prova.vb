@@ -113,19 +113,6 @@ Public Class Risposte
 End Class
 
 Module Moduli
-    ' Mono does not carry a text set in code into its bound row until the control is validated, as a user's
-    ' move to the next field does: this writes every bound control's value into its row (with visibili, only those
-    ' a user can tab to, for a screen where a hidden box shares its column with the visible one).
-    Public Sub Scrivi(ByVal c As Control, Optional ByVal visibili As Boolean = False)
-        If visibili AndAlso Not c.Visible Then Return
-        For Each b As Binding In c.DataBindings
-            b.WriteValue()
-        Next
-        For Each figlio As Control In c.Controls
-            Scrivi(figlio, visibili)
-        Next
-    End Sub
-
     ' Every control inside c, at any depth.
     Public Function Tutti(ByVal c As Control) As IEnumerable(Of Control)
         Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(Tutti(x)))
@@ -135,36 +122,6 @@ Module Moduli
     Public Function Legami(ByVal c As Control) As IEnumerable(Of Binding)
         Return {c}.Concat(Tutti(c)).SelectMany(Function(x) x.DataBindings.Cast(Of Binding)())
     End Function
-
-    ' Mono's BindingSource.AddNew leaves Position on the old row, where the fields that the screen's Nuovo fills would
-    ' then be written; .NET moves it to the new row, as this does.
-    Public Sub SulNuovo(ByVal bs As BindingSource)
-        Dim nuovo As Boolean
-        AddHandler bs.AddingNew, Sub() nuovo = True
-        AddHandler bs.ListChanged, Sub(s, e)
-                                       If nuovo AndAlso e.ListChangedType = ComponentModel.ListChangedType.ItemAdded Then nuovo = False : bs.Position = e.NewIndex
-                                   End Sub
-    End Sub
-
-    ' .NET's Binding turns a yes/no value (DBNull as no) into a CheckBox's CheckState and back; Mono's throws, and stops
-    ' before the form's other controls get their values. This converts them as .NET does.
-    Public Sub SiNo(ByVal c As Control)
-        For Each b In Legami(c).Where(Function(x) x.PropertyName = "CheckState")
-            AddHandler b.Format, Sub(o, e) e.Value = If(e.Value Is DBNull.Value OrElse Not CBool(e.Value), CheckState.Unchecked, CheckState.Checked)
-            AddHandler b.Parse, Sub(o, e) e.Value = (CType(e.Value, CheckState) = CheckState.Checked)
-        Next
-    End Sub
-
-    ' Shows the current row again in every bound control (after SiNo, on a form that Mono's binding left half filled);
-    ' a value Mono's binding can't convert stays as it was (without the catch, Documenti's tests hang).
-    Public Sub Mostra(ByVal c As Control)
-        For Each b In Legami(c)
-            Try
-                b.ReadValue()
-            Catch ex As InvalidCastException
-            End Try
-        Next
-    End Sub
 
     ' An answer for the open dialog of type T, the last one (a picker opens over the dialog that called it).
     Public Function Su(Of T As Form)(ByVal azione As Action(Of T)) As Action(Of Form)

@@ -26,7 +26,6 @@ Public Class RegistriTest
         NuovoArchivio()
         Dim f As New Soci
         f.Show()
-        SulNuovo(f.SociBindingSource)
         f.BtnNuovo.PerformClick()
         Assert.Equal("SO00000", f.CodiceTextBox.Text)
         Assert.Equal(Date.Today, f.Fino_alDateTimePicker.Value.Date)
@@ -34,12 +33,10 @@ Public Class RegistriTest
         ' The hidden text box shares the combo's column: both carry the value, as .NET's binding keeps them alike.
         f.Tipo_socioComboBox.Text = "Ordinario"
         f.Tipo_socioTextBox.Text = "Ordinario"
-        Scrivi(f)
         f.BtnSalva.PerformClick()
         f.BtnNuovo.PerformClick()
         Assert.Equal("SO00001", f.CodiceTextBox.Text)
         f.CognomeTextBox.Text = "Bianchi"
-        Scrivi(f)
         PrendiAlSalva(f.Fino_alTextBox, f.Iscritto_dalTextBox)
         f.BtnSalva.PerformClick()
         f.Close()
@@ -54,17 +51,14 @@ Public Class RegistriTest
         Soci("'SO00000', 'Mario', 'Rossi'")
         Dim f As New Soci
         f.Show()
-        SulNuovo(f.SociBindingSource)
         f.BtnNuovo.PerformClick()
         f.CodiceTextBox.Text = ""
         f.CognomeTextBox.Text = "Bianchi"
-        Scrivi(f)
         Using r As New Risposte("OK")
             f.BtnSalva.PerformClick()
             Assert.Contains("Inserire un codice.", r.Visti.Single())
         End Using
         f.CodiceTextBox.Text = "SO00000"
-        Scrivi(f)
         Using r As New Risposte("OK")
             f.BtnSalva.PerformClick()
             Assert.Contains("Il codice inserito 'SO00000' è già presente.", r.Visti.Single())
@@ -82,12 +76,10 @@ Public Class RegistriTest
         f.SociBindingSource.Position = 1
         f.BtnModifica.PerformClick()
         f.CognomeTextBox.Text = "Verdi"
-        Scrivi(f)
         f.BtnSalva.PerformClick()
         Assert.Equal("Verdi", Valore("select cognome from soci where codice='SO00001'"))
         f.BtnModifica.PerformClick()
         f.CognomeTextBox.Text = "Neri"
-        Scrivi(f)
         f.BtnAnnulla.PerformClick()
         Assert.Equal("Verdi", Valore("select cognome from soci where codice='SO00001'"))
         f.SociBindingSource.Position = 0
@@ -141,7 +133,6 @@ Public Class RegistriTest
         End Using
         Assert.Equal(foto, f.PictureBox1.ImageLocation)
         Assert.True(f.PictureBox1.Visible)
-        Scrivi(f)
         f.BtnSalva.PerformClick()
         f.Close()
         Assert.Equal(foto, Valore("select foto from soci"))
@@ -192,17 +183,14 @@ Public Class RegistriTest
         NuovoArchivio()
         Dim f As New AClienti
         f.Show()
-        SulNuovo(f.ClientiBindingSource)
         f.BtnNuovo.PerformClick()
         Assert.Equal("CL00000", f.CodiceTextBox.Text)
         Assert.False(f.Ragione_socialeTextBox.ReadOnly)
         f.Ragione_socialeTextBox.Text = "Alfa srl"
-        Scrivi(f)
         f.BtnSalva.PerformClick()
         f.BtnNuovo.PerformClick()
         Assert.Equal("CL00001", f.CodiceTextBox.Text)
         f.Ragione_socialeTextBox.Text = "D'Amico spa"
-        Scrivi(f)
         f.BtnSalva.PerformClick()
         Assert.Equal("CL00000 Alfa srl,CL00001 D'Amico spa", Valore("select group_concat(codice||' '||[ragione sociale]) from clienti"))
         Using New Risposte(Su(Of FiltroNC)(Sub(d)
@@ -231,12 +219,10 @@ Public Class RegistriTest
         f.Show()
         f.BtnModifica.PerformClick()
         f.Ragione_socialeTextBox.Text = "Gamma snc"
-        Scrivi(f)
         f.BtnAnnulla.PerformClick()
         Assert.Equal("Alfa srl", f.Ragione_socialeTextBox.Text)
         f.BtnModifica.PerformClick()
         f.CittaTextBox.Text = "Roma"
-        Scrivi(f)
         f.BtnSalva.PerformClick()
         Assert.Equal("Roma", Valore("select citta from clienti where codice='CL00000'"))
         f.ElencoToolStripMenuItem2.PerformClick()
@@ -257,18 +243,15 @@ Public Class RegistriTest
         Report("delete from [scheda anagrafica fornitori-intestazione]")
         Dim f As New AFornitori
         f.Show()
-        SulNuovo(f.FornitoriBindingSource)
         f.BtnNuovo.PerformClick()
         Assert.Equal("FO00000", f.CodiceTextBox.Text)
         f.Ragione_socialeTextBox.Text = "Alfa srl"
         f.Partita_IVATextBox.Text = "0123"
-        Scrivi(f)
         f.BtnSalva.PerformClick()
         f.BtnNuovo.PerformClick()
         Assert.Equal("FO00001", f.CodiceTextBox.Text)
         f.Ragione_socialeTextBox.Text = "Beta spa"
         f.Partita_IVATextBox.Text = "0456"
-        Scrivi(f)
         f.BtnSalva.PerformClick()
         Assert.Equal("FO00000 Alfa srl,FO00001 Beta spa", Valore("select group_concat(codice||' '||[ragione sociale]) from fornitori"))
         f.SchedaToolStripMenuItem1.PerformClick()
@@ -307,14 +290,12 @@ Public Class RegistriTest
         Dim f As New AAzienda
         f.Show()
         f.Ragione_socialeTextBox.Text = "Circolo"
-        Scrivi(f)
         f.BtnSalva.PerformClick()
         Assert.True(f.IsDisposed)
         f = New AAzienda
         f.Show()
         Assert.Equal("Circolo", f.Ragione_socialeTextBox.Text)
         f.Ragione_socialeTextBox.Text = "Altro"
-        Scrivi(f)
         f.BtnAnnulla.PerformClick()
         Assert.True(f.IsDisposed)
         Assert.Equal("Circolo", Valore("select group_concat([ragione sociale]) from aazienda"))
@@ -335,7 +316,6 @@ Public Class RegistriTest
         Using New Risposte(Su(Of Banche)(Sub(b)
                                              b.BtnNuovo.PerformClick()
                                              b.BancaTextBox.Text = "Banca Uno"
-                                             Scrivi(b)
                                              b.BtnSalva.PerformClick()
                                              b.Close()
                                          End Sub))
@@ -344,7 +324,6 @@ Public Class RegistriTest
         Assert.Contains("(Cod. BA00) Banca Uno", f.BancaComboBox.Items.Cast(Of String)())
         f.BancaComboBox.Text = "(Cod. BA00) Banca Uno"
         f.BancaTextBox.Text = f.BancaComboBox.Text
-        Scrivi(f)
         f.BtnSalva.PerformClick()
         Assert.Equal("(Cod. BA00) Banca Uno " & logo, Valore("select banca||' '||logo from aazienda"))
     End Sub
@@ -355,7 +334,6 @@ Public Class RegistriTest
         Soci("'SO00000', 'Mario', 'Rossi'", "'SO00001', 'Anna', 'Bianchi'")
         Dim f As New ABeni
         f.Show()
-        SulNuovo(f.BeniBindingSource)
         f.BtnNuovo.PerformClick()
         Assert.Equal("BE00000", f.CodiceTextBox.Text)
         f.DescrizioneTextBox.Text = "Canoa"
@@ -366,12 +344,10 @@ Public Class RegistriTest
             f.Button1.PerformClick()
         End Using
         Assert.Equal("(Cod. SO00001) Anna Bianchi", f.Conferito_aTextBox.Text)
-        Scrivi(f)
         f.BtnSalva.PerformClick()
         f.BtnNuovo.PerformClick()
         Assert.Equal("BE00001", f.CodiceTextBox.Text)
         f.DescrizioneTextBox.Text = "Remo"
-        Scrivi(f)
         f.BtnSalva.PerformClick()
         f.Close()
         Assert.Equal("BE00000 Canoa (Cod. SO00001) Anna Bianchi,BE00001 Remo ", Valore("select group_concat(codice||' '||descrizione||' '||coalesce([conferito a],'')) from beni"))
@@ -395,11 +371,9 @@ Public Class RegistriTest
         f.BeniBindingSource.Position = 1
         f.BtnModifica.PerformClick()
         f.ValoreTextBox.Text = "120"
-        Scrivi(f)
         f.BtnSalva.PerformClick()
         f.BtnModifica.PerformClick()
         f.ValoreTextBox.Text = "5"
-        Scrivi(f)
         f.BtnAnnulla.PerformClick()
         Assert.Equal("120", Valore("select valore from beni where codice='BE00001'"))
         f.BeniBindingSource.Position = 0

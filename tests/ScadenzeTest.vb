@@ -10,7 +10,6 @@ Public Class ScadenzeTest
         Dim f As New ScadenzarioClienti
         f.Text = "Scadenze clienti"
         f.Show()
-        SulNuovo(f.ScadenzarioBindingSource)
         Assert.Equal(0, f.ScadenzarioBindingSource.Count)
         For Each n In {"1", "2"}
             f.BtnNuovo.PerformClick()
@@ -21,7 +20,6 @@ Public Class ScadenzeTest
             Using New Risposte(Su(Of AClienti)(Sub(c) c.BtnSeleziona.PerformClick()))
                 f.Button1.PerformClick()
             End Using
-            Scrivi(f)
             f.BtnSalva.PerformClick()
         Next
         Assert.Equal("(Cod. C1) Rossi", Valore("select destinatario from scadenzario where numero='2' and clientefornitore='cliente'"))
@@ -30,7 +28,6 @@ Public Class ScadenzeTest
         f.BtnNuovo.PerformClick()
         Dim r As New Risposte()
         Using r
-            Scrivi(f)
             f.BtnSalva.PerformClick()
         End Using
         Assert.Contains("Inserire un numero di documento.", r.Visti(0))
@@ -40,7 +37,6 @@ Public Class ScadenzeTest
         f.ScadenzarioBindingSource.Position = 0
         f.BtnModifica.PerformClick()
         f.ImportoTextBox.Text = "150,00"
-        Scrivi(f)
         f.BtnSalva.PerformClick()
         Assert.Equal("150,00", Valore("select importo from scadenzario where numero='1'"))
 
@@ -76,7 +72,6 @@ Public Class ScadenzeTest
         Dim f As New ScadenzarioClienti
         f.Text = "Scadenze fornitori"
         f.Show()
-        SulNuovo(f.ScadenzarioBindingSource)
         Assert.Equal("Fornitore", f.ClientiDataGridView.Columns(4).HeaderText)
         f.BtnNuovo.PerformClick()
         f.NumeroTextBox.Text = "7"
@@ -84,7 +79,6 @@ Public Class ScadenzeTest
         Using New Risposte(Su(Of AFornitori)(Sub(c) c.BtnSeleziona.PerformClick()))
             f.Button1.PerformClick()
         End Using
-        Scrivi(f)
         f.BtnSalva.PerformClick()
         Assert.Equal("(Cod. F1) Bianchi", Valore("select destinatario from scadenzario where numero='7' and clientefornitore='fornitore'"))
         Assert.Equal(2, f.ScadenzarioBindingSource.Count)
@@ -185,7 +179,6 @@ Public Class ScadenzeTest
         Dim f As New AgendaGrafica
         Formati(f)
         f.Show()
-        SulNuovo(f.AppuntamentiBindingSource)
         f.DateTimePicker1.Value = New Date(2026, 3, 2)
         Assert.Equal("martedì 3", f.DataGridView1.Columns(1).HeaderText)
         Assert.Equal("Bianchi", f.DataGridView1.Rows(4).Cells(1).Value)
@@ -201,21 +194,17 @@ Public Class ScadenzeTest
         Assert.Equal({"8:45", "9:00"}, f.FinoComboBox.Items.Cast(Of String))
         Dim r As New Risposte()
         Using r
-            Scrivi(f, True)
             f.BtnSalva.PerformClick()
         End Using
         Assert.Contains("Selezionare un socio o un cliente.", r.Visti(0))
         f.FinoComboBox.SelectedIndex = 1
         Using New Risposte(Su(Of AClienti)(Sub(c) c.BtnSeleziona.PerformClick()),
                            Su(Of Soci)(Sub(c)
-                                           SiNo(c)
-                                           Mostra(c)
                                            c.BtnSeleziona.PerformClick()
                                        End Sub))
             f.Button1.PerformClick()
             f.Button2.PerformClick()
         End Using
-        Scrivi(f, True)
         f.BtnSalva.PerformClick()
         Assert.Equal("(Cod. C1) Rossi|(Cod. S1) Mario Verdi|09:00", Valore("select cliente || '|' || collaboratore || '|' || strftime('%H:%M', fino) from appuntamenti where strftime('%H:%M', ora) = '08:30'"))
         Assert.Equal("(Cod. C1) Rossi", f.DataGridView1.Rows(2).Cells(1).Value)
@@ -223,13 +212,11 @@ Public Class ScadenzeTest
         Entra(f, 1, 4)
         f.BtnModifica.PerformClick()
         f.AnnotazioniTextBox.Text = "Prima visita"
-        Scrivi(f, True)
         f.BtnSalva.PerformClick()
         Dim bianchi = "select annotazioni || strftime(' %H:%M', ora) || strftime(' %H:%M', fino) from appuntamenti where cliente = 'Bianchi'"
         Assert.Equal("Prima visita 09:00 10:00", Valore(bianchi))
         f.BtnModifica.PerformClick()
         f.AnnotazioniTextBox.Text = "Annullata"
-        Scrivi(f, True)
         f.BtnAnnulla.PerformClick()
         Assert.Equal("Prima visita 09:00 10:00", Valore(bianchi))
         Using New Risposte("Yes")

@@ -8,7 +8,6 @@ Public Class TabelleTest
         f.CodiceTextBox.Text = "22"
         f.AliquotaTextBox.Text = "22"
         f.DescrizioneTextBox.Text = "Ordinaria"
-        Scrivi(f)
         f.BtnSalva.PerformClick()
         f.Close()
         Assert.Equal("Ordinaria", Valore("select descrizione from tabellaiva where codice='22'"))
@@ -26,7 +25,6 @@ Public Class TabelleTest
         f.TabellaIVABindingSource.Position = f.TabellaIVABindingSource.Find("Codice", "22")
         f.BtnModifica.PerformClick()
         f.DescrizioneTextBox.Text = "Ordinaria nuova"
-        Scrivi(f)
         Using r As New Risposte("Yes")
             f.BtnSalva.PerformClick()
             Assert.Contains("codice IVA 22?", r.Visti.Single())
@@ -51,7 +49,6 @@ Public Class TabelleTest
                                           t.CodiceTextBox.Text = "10"
                                           t.AliquotaTextBox.Text = "10"
                                           t.DescrizioneTextBox.Text = "Ridotta"
-                                          Scrivi(t)
                                           t.BtnSalva.PerformClick()
                                           t.BtnAdatta.PerformClick()
                                       End Sub)
@@ -74,17 +71,14 @@ Public Class TabelleTest
             Dim f As Object = If(nome = "Listini", CType(New Listini, Form), New Tariffe)
             f.Show()
             Dim bs As BindingSource = C(f, nome & "BindingSource")
-            SulNuovo(bs)
             For Each n In {"Base", "Soci"}
                 C(f, "BtnNuovo").PerformClick()
                 C(f, "NomeTextBox").Text = n
                 C(f, "RicaricoTextBox").Text = "10"
-                Scrivi(f)
                 C(f, "BtnSalva").PerformClick()
             Next
             C(f, "BtnModifica").PerformClick()
             C(f, "ScontoTextBox").Text = "5"
-            Scrivi(f)
             C(f, "BtnSalva").PerformClick()
             C(f, "BtnNuovo").PerformClick()
             C(f, "NomeTextBox").Text = "Annullato"
@@ -103,23 +97,19 @@ Public Class TabelleTest
     Public Sub CondizioniPagamentoRateEAVista()
         NuovoArchivio()
         Dim f As New TapCondizioniPagamento
-        SiNo(f)
         For Each col In {"DecorrenzaFattura", "DecorrenzaMese", "Rimessa immediata"}
             f.BaseDataSet.CondizioniPagamento.Columns(col).DefaultValue = False
         Next
         f.Show()
-        SulNuovo(f.CondizioniPagamentoBindingSource)
         f.BtnNuovo.PerformClick()
         f.DescrizioneTextBox.Text = "Rimessa diretta"
         f.Rimessa_immediataCheckBox.Checked = True
-        Scrivi(f)
         f.BtnSalva.PerformClick()
         f.BtnNuovo.PerformClick()
         f.DescrizioneTextBox.Text = "RB 30-60-90 fm"
         f.NumericUpDown1.Value = 3
         f.DistanzaComboBox.SelectedItem = "30"
         f.DecorrenzaMeseRadioButton.Checked = True
-        Scrivi(f)
         f.BtnSalva.PerformClick()
         Assert.Equal("Rimessa diretta 1 30 0 0 -1|RB 30-60-90 fm 3 30 0 -1 0", Valore("select group_concat(descrizione || ' ' || [numero rate] || ' ' || distanza || ' ' || decorrenzafattura || ' ' || decorrenzamese || ' ' || [rimessa immediata], '|') from (select * from condizionipagamento order by id)"))
         f.CondizioniPagamentoBindingSource.Position = 0
