@@ -31,6 +31,7 @@ Module Common
 
     ' Shows the current row of bs in its bound controls.
     Public Sub Mostra(ByVal bs As BindingSource)
+        If bs.Position < 0 OrElse bs.Position >= bs.Count Then Return
         For Each b As Binding In bs.CurrencyManager.Bindings
             b.ReadValue()
         Next

@@ -22,6 +22,8 @@ Partial Public Class Documenti
         CmbCompila.Enabled = False
         BtnCompila.Enabled = False
         AddHandler Ora_inizio_trasportoDateTimePicker.DataBindings(0).Format, AddressOf OraSenzaValore
+        ' Mono's Binding constructor drops its formattingEnabled argument, and with it the format string.
+        Ora_inizio_trasportoTextBox.DataBindings(0).FormattingEnabled = True
 
         Me.DocumentiTableAdapter.Fill(Me.BaseDataSet.Documenti)
 

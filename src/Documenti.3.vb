@@ -176,9 +176,9 @@ Partial Public Class Documenti
         SetEditMode(True)
         LoadFields(False)
         ' The pickers take the values of the bound text boxes, so editing starts from the stored
-        ' transport date and time.
-        Data_inizio_trasportoDateTimePicker.Text = Data_inizio_trasportoTextBox.Text
-        Ora_inizio_trasportoDateTimePicker.Text = Ora_inizio_trasportoTextBox.Text
+        ' transport date and time (read as .NET's picker reads any date text; Mono's reads only its own format).
+        Data_inizio_trasportoDateTimePicker.Value = If(Data_inizio_trasportoTextBox.Text = "", Now, Date.Parse(Data_inizio_trasportoTextBox.Text))
+        Ora_inizio_trasportoDateTimePicker.Value = If(Ora_inizio_trasportoTextBox.Text = "", Now, Date.Parse(Ora_inizio_trasportoTextBox.Text))
         NumeroTextBox.Focus()
     End Sub
 
