@@ -20,6 +20,10 @@ Public Class AgendaGrafica
 
         AppuntamentiTableAdapter.Connection.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source='" & PathArchivio & DBName & "'"
 
+        ' Mono's Binding constructor drops its formattingEnabled argument, and with it the times' format.
+        For Each c As Control In {OraTextBox, FinoTextBox, FinoComboBox}
+            c.DataBindings(0).FormattingEnabled = True
+        Next
         Me.AppuntamentiTableAdapter.Fill(Me.BaseDataSet.Appuntamenti)
 
         SetEditMode(False)

@@ -177,7 +177,6 @@ Public Class ScadenzeTest
         Valore("insert into soci (codice, nome, cognome) values ('S1', 'Mario', 'Verdi')")
         Valore("insert into appuntamenti (data, ora, fino, cliente) values (#03/03/2026#, #03/03/2026 09:00:00#, #03/03/2026 10:00:00#, 'Bianchi')")
         Dim f As New AgendaGrafica
-        Formati(f)
         f.Show()
         f.DateTimePicker1.Value = New Date(2026, 3, 2)
         Assert.Equal("martedì 3", f.DataGridView1.Columns(1).HeaderText)
@@ -237,13 +236,6 @@ Public Class ScadenzeTest
         f.DataGridView2.ClearSelection()
         g.Rows(riga).Cells(col).Selected = True
         g.CurrentCell = g.Rows(riga).Cells(col)
-    End Sub
-
-    ' Mono's Binding constructor that takes a format string drops its formattingEnabled argument: this gives it back.
-    Private Shared Sub Formati(ByVal c As Control)
-        For Each b In Legami(c).Where(Function(x) x.FormatString <> "")
-            b.FormattingEnabled = True
-        Next
     End Sub
 
     ' A document of the archive with one line, as Documenti leaves it.
