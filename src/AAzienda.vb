@@ -41,10 +41,12 @@ Public Class AAzienda
         Me.AAziendaBindingSource.EndEdit()
         ' Only the AAzienda adapter is set on the manager, so only the company record is written.
         Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
+        Me.Close()
         Me.Dispose()
     End Sub
 
     Private Sub BtnAnnulla_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnAnnulla.Click
+        Me.Close()
         Me.Dispose()
     End Sub
 

@@ -236,7 +236,8 @@ Public Class AgendaGrafica
         ora = ora.AddMinutes(15 * rowid)
 
         ' Mirrors the selection into the hidden grid to read the id under the chosen cell.
-        DataGridView2.Rows(DataGridView1.SelectedCells(0).RowIndex).Cells(DataGridView1.SelectedCells(0).ColumnIndex).Selected = True
+        DataGridView2.ClearSelection()
+        DataGridView2.Rows(e.RowIndex).Cells(e.ColumnIndex).Selected = True
 
         If DataGridView2.SelectedCells(0).Value = Nothing Then
             Panel1.Visible = True
@@ -716,7 +717,8 @@ Public Class AgendaGrafica
     End Sub
 
     Private Sub BtnAdatta_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnAdatta.Click
-        ' Disposing closes the form.
+        ' Closing first gives the main window back (Mono enables it again only on Close); disposing frees the form.
+        Me.Close()
         Me.Dispose()
     End Sub
 End Class

@@ -200,6 +200,7 @@ Public Class Password
             End If
         Finally
             If nuovapwd = "" Then
+                Me.Close()
                 Me.Dispose()
             End If
         End Try
@@ -208,6 +209,7 @@ Public Class Password
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
         If TxtPwd.Text = PwdTextBox.Text Then
+            Me.Close()
             Me.Dispose()
         Else
             MsgBox("Password errata.", MsgBoxStyle.Critical, Application.ProductName)

@@ -86,19 +86,12 @@ Public Class MenuTest
                End Sub
     End Function
 
-    ' Mono doesn't run Me.Validate(), which the program calls to carry the new password into its row.
-    Private Shared Function ConValidate(ByVal p As Password) As Password
-        AddHandler p.PwdTextBox.TextChanged, Sub() p.PwdTextBox.DataBindings(0).WriteValue()
-        Return p
-    End Function
-
     ' Password di accesso: set (asked at once while none is set), changed (the old one asked first, a wrong one
     ' refused), removed; while one is set, the start asks for it and refuses a wrong one.
     <Fact>
     Public Sub PasswordImpostataCambiataTolta()
         NuovoArchivio()
         Dim m = Principale()
-        ConValidate(WindowApplication1.My.MyProject.Forms.Password)
         Using New Risposte(Scrive("segreta"), Accedi("segreta"))
             Clic(m.PasswordDiAccessoToolStripMenuItem)
         End Using
@@ -110,7 +103,7 @@ Public Class MenuTest
             avvio.ShowDialog()
             Assert.Equal(3, r.Visti.Count) ' the wrong one kept the dialog open, behind its message
         End Using
-        Dim f = ConValidate(New Password)
+        Dim f As New Password
         f.Show()
         Using r As New Risposte(Scrive("sbagliata"), Scrive(Nothing, "OK"))
             f.Button2.PerformClick()

@@ -136,8 +136,12 @@ Module Moduli
                End Sub
     End Function
 
-    ' A user's click on a grid cell's content.
+    ' A user's click on a grid cell's content: the mouse pressed and released at its centre.
     Public Sub ClicCella(ByVal g As DataGridView, ByVal col As Integer, ByVal riga As Integer)
-        GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {New DataGridViewCellEventArgs(col, riga)})
+        Dim r = g.GetCellDisplayRectangle(col, riga, False)
+        Dim m As New MouseEventArgs(MouseButtons.Left, 1, r.X + r.Width \ 2, r.Y + r.Height \ 2, 0)
+        For Each nome In {"OnMouseDown", "OnMouseUp", "OnMouseClick"}
+            GetType(DataGridView).GetMethod(nome, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {m})
+        Next
     End Sub
 End Module

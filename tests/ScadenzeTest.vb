@@ -47,8 +47,6 @@ Public Class ScadenzeTest
             f.BtnCerca.PerformClick()
         End Using
         Assert.Equal(1, f.ScadenzarioBindingSource.Count)
-        ' The tick as the grid commits it on validation (which Mono skips), then the click that saves it.
-        CType(f.ScadenzarioBindingSource.Current, DataRowView)("Pagato") = True
         ClicCella(f.ClientiDataGridView, 6, 0)
         Assert.Equal(True, Valore("select pagato from scadenzario where numero='2'"))
         f.BtnCerca.PerformClick()
@@ -181,11 +179,11 @@ Public Class ScadenzeTest
         f.DateTimePicker1.Value = New Date(2026, 3, 2)
         Assert.Equal("martedì 3", f.DataGridView1.Columns(1).HeaderText)
         Assert.Equal("Bianchi", f.DataGridView1.Rows(4).Cells(1).Value)
-        Entra(f, 1, 4)
+        ClicCella(f.DataGridView1, 1, 4)
         Assert.False(f.Panel1.Visible)
         Assert.Equal("Bianchi", f.ClienteTextBox.Text)
 
-        Entra(f, 1, 2)
+        ClicCella(f.DataGridView1, 1, 2)
         Assert.True(f.Panel1.Visible)
         f.BtnNuovo.PerformClick()
         Assert.Equal("8:30", f.OraComboBox.Text)
@@ -208,7 +206,7 @@ Public Class ScadenzeTest
         Assert.Equal("(Cod. C1) Rossi|(Cod. S1) Mario Verdi|09:00", Valore("select cliente || '|' || collaboratore || '|' || strftime('%H:%M', fino) from appuntamenti where strftime('%H:%M', ora) = '08:30'"))
         Assert.Equal("(Cod. C1) Rossi", f.DataGridView1.Rows(2).Cells(1).Value)
 
-        Entra(f, 1, 4)
+        ClicCella(f.DataGridView1, 1, 4)
         f.BtnModifica.PerformClick()
         f.AnnotazioniTextBox.Text = "Prima visita"
         f.BtnSalva.PerformClick()
@@ -225,17 +223,6 @@ Public Class ScadenzeTest
         Assert.Null(f.DataGridView1.Rows(4).Cells(1).Value)
         f.BtnAdatta.PerformClick()
         Assert.True(f.IsDisposed)
-    End Sub
-
-    ' A user's click on a cell of the week. .NET selects the cell before it raises CellEnter, Mono after: this selects
-    ' it first. And a cell selected in code leaves the others of a MultiSelect=False grid selected under Mono, not
-    ' under .NET: this clears both grids (CellEnter selects the same cell in the hidden one).
-    Private Shared Sub Entra(ByVal f As AgendaGrafica, ByVal col As Integer, ByVal riga As Integer)
-        Dim g As DataGridView = f.DataGridView1
-        g.ClearSelection()
-        f.DataGridView2.ClearSelection()
-        g.Rows(riga).Cells(col).Selected = True
-        g.CurrentCell = g.Rows(riga).Cells(col)
     End Sub
 
     ' A document of the archive with one line, as Documenti leaves it.
