@@ -48,7 +48,7 @@ Partial Class SceltaArchivio
         '
         'Button1
         '
-        Me.Button1.DialogResult = System.Windows.Forms.DialogResult.OK
+        Me.Button1.DialogResult = System.Windows.Forms.DialogResult.None
         Me.Button1.Location = New System.Drawing.Point(146, 186)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(75, 23)

@@ -20,5 +20,7 @@ Public Class SceltaArchivio
         ' For Soci.mdb, PathArchivio gets the program's folder and DBName gets \Soci.mdb.
         PathArchivio = Application.StartupPath
         DBName = "\" & ListBox1.SelectedItem
+        ' Button1 closes with OK only here: Mono closes a dialog as soon as a button hands it its result.
+        Me.DialogResult = Windows.Forms.DialogResult.OK
     End Sub
 End Class

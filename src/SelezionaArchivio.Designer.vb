@@ -91,7 +91,7 @@ Partial Class SelezionaArchivio
         '
         'Button1
         '
-        Me.Button1.DialogResult = System.Windows.Forms.DialogResult.OK
+        Me.Button1.DialogResult = System.Windows.Forms.DialogResult.None
         Me.Button1.Location = New System.Drawing.Point(226, 97)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(75, 23)

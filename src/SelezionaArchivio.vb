@@ -3,8 +3,8 @@ Imports System.ComponentModel
 Public Class SelezionaArchivio
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        ' Button1 has DialogResult OK, so the dialog would close even when the archive fails the
-        ' check.
+        ' Button1 closes the dialog with OK only when the archive passes the check (Mono closes a dialog as soon as
+        ' a button hands it its result, before the button's Click handler runs).
         If Not CheckDB() Then
             'mostra di nuovo la finestra
             Me.DialogResult = Windows.Forms.DialogResult.None
@@ -14,6 +14,7 @@ Public Class SelezionaArchivio
         PathArchivio = IO.Path.GetDirectoryName(TextBox1.Text)
         DBName = "\" & IO.Path.GetFileName(TextBox1.Text)
         MDIParent1.SelezionaArchivioEsternoToolStripMenuItem.Checked = True
+        Me.DialogResult = Windows.Forms.DialogResult.OK
     End Sub
 
     ''' <summary>

@@ -52,19 +52,6 @@ Public Class MenuTest
         c.BeginInvoke(New Action(AddressOf b.PerformClick))
     End Sub
 
-    ' Mono closes a modal dialog as soon as a button hands it its DialogResult, before the button's Click handler
-    ' runs; .NET closes it after, so a handler that sets DialogResult = None keeps it open. The click is made as .NET makes it.
-    Private Shared Sub ClicNet(ByVal b As Button)
-        Dim f = b.FindForm()
-        Dim campo = GetType(Form).GetField("dialog_result", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        Dim esito = b.DialogResult
-        b.DialogResult = DialogResult.None
-        campo.SetValue(f, esito)
-        b.PerformClick()
-        b.DialogResult = esito
-        If CType(campo.GetValue(f), DialogResult) <> DialogResult.None Then f.DialogResult = esito
-    End Sub
-
     ' An answer given to the topmost dialog (an InputBox or a message over another dialog).
     Private Shared Function Sopra(ByVal azione As Action(Of Form)) As Action(Of Form)
         Return Sub(x) azione(Application.OpenForms.Cast(Of Form)().Last(Function(f) f.Modal AndAlso f.Visible))
@@ -179,18 +166,15 @@ Public Class MenuTest
             sa.Button2.PerformClick()
         End Using
         Assert.Equal(nuovo, sa.TextBox1.Text)
-        sa.TextBox1.Text = Path.Combine(dir, "nota.txt")
-        Using r As New Risposte("OK")
-            ClicNet(sa.Button1)
-            Assert.Equal(": Archivio non valido", r.Visti.Single().Substring(r.Visti.Single().IndexOf(": ")))
-        End Using
-        Assert.Equal(dir & "\Base.mdb", PathArchivio & DBName)
         sa.Close()
-        Using New Risposte(Su(Of SelezionaArchivio)(Sub(d)
-                                                        d.TextBox1.Text = nuovo
-                                                        ClicNet(d.Button1)
-                                                    End Sub))
+        ' An invalid file is refused and the dialog stays for another choice.
+        Dim scelta = Function(file As String) Su(Of SelezionaArchivio)(Sub(d)
+                                                                          d.TextBox1.Text = file
+                                                                          Posta(d.Button1)
+                                                                      End Sub)
+        Using r As New Risposte(scelta(Path.Combine(dir, "nota.txt")), Scrive(Nothing, "OK"), scelta(nuovo))
             Clic(m.SelezionaArchivioEsternoToolStripMenuItem)
+            Assert.Equal(3, r.Visti.Count)
         End Using
         Assert.Equal(dir & "\WindowApplication1.fin", PathArchivio & DBName)
         Assert.True(m.SelezionaArchivioEsternoToolStripMenuItem.Checked)
