@@ -107,6 +107,31 @@ Public Class MenuTest
         Assert.True(f.IsDisposed)
     End Sub
 
+    ' Dialogs that close themselves (Dati associazione's Salva e chiudi and Annulla e chiudi, the agenda's Chiudi, the
+    ' password's Accedi) give back the windows that they disabled (here a screen open beside them: the main window is
+    ' never shown in the tests).
+    <Fact>
+    Public Sub DialoghiRidannoLaFinestra()
+        NuovoArchivio()
+        Dim m = Principale()
+        Dim aperta As New Soci
+        aperta.Show()
+        For Each prova In {Tuple.Create(Of Object, Action(Of Form))(m.BtnAAzienda, Su(Of AAzienda)(Sub(d) d.BtnSalva.PerformClick())),
+                           Tuple.Create(Of Object, Action(Of Form))(m.BtnAAzienda, Su(Of AAzienda)(Sub(d) d.BtnAnnulla.PerformClick())),
+                           Tuple.Create(Of Object, Action(Of Form))(m.Button15, Su(Of AgendaGrafica)(Sub(d) d.BtnAdatta.PerformClick()))}
+            Using New Risposte(prova.Item2)
+                Clic(prova.Item1)
+            End Using
+            Assert.True(aperta.Enabled)
+        Next
+        Valore("update [password] set pwd='club'")
+        Using New Risposte(Accedi("club"))
+            Call New Password().ShowDialog()
+        End Using
+        Assert.True(aperta.Enabled)
+        aperta.Close()
+    End Sub
+
     ' Every screen of every tab opens through MDIParent1's own handlers: radio buttons open the screen inside the
     ' main window, buttons open a dialog (closed here as a user would).
     <Fact>
