@@ -249,9 +249,11 @@ Public Class ArticoliTest
         d.Close()
     End Sub
 
+    ' Salva refuses an article without a code, and one whose code another article has.
     <Fact>
-    Public Sub SalvaSenzaCodiceRifiuta()
+    Public Sub SalvaSenzaCodiceOGiaPresenteRifiuta()
         NuovoArchivio()
+        Articolo("AR00000", "Matita")
         Dim f As New AArticoli
         f.Show()
         f.BtnNuovo.PerformClick()
@@ -261,7 +263,12 @@ Public Class ArticoliTest
             f.BtnSalva.PerformClick()
             Assert.Contains("Inserire un codice.", r.Visti.Single())
         End Using
-        Assert.Equal(0L, Valore("select count(*) from aarticoli"))
+        f.CodiceTextBox.Text = "AR00000"
+        Using r As New Risposte("OK", "No")
+            f.BtnSalva.PerformClick()
+            Assert.Contains("'AR00000' è già presente.", r.Visti(0))
+        End Using
+        Assert.Equal("AR00000 Matita", Valore("select group_concat(codice || ' ' || descrizione) from aarticoli"))
     End Sub
 
     ' Servizi (APrestazioni).
@@ -360,9 +367,11 @@ Public Class ArticoliTest
         d.Close()
     End Sub
 
+    ' Salva refuses a service without a code, and one whose code another service has.
     <Fact>
-    Public Sub ServizioSenzaCodiceRifiutato()
+    Public Sub ServizioSenzaCodiceOGiaPresenteRifiutato()
         NuovoArchivio()
+        Servizio("PR00000", "Consulenza")
         Dim f As New APrestazioni
         f.Show()
         f.BtnNuovo.PerformClick()
@@ -371,6 +380,11 @@ Public Class ArticoliTest
             f.BtnSalva.PerformClick()
             Assert.Contains("Inserire un codice.", r.Visti.Single())
         End Using
-        Assert.Equal(0L, Valore("select count(*) from aprestazioni"))
+        f.CodiceTextBox.Text = "PR00000"
+        Using r As New Risposte("OK")
+            f.BtnSalva.PerformClick()
+            Assert.Contains("'PR00000' è già presente.", r.Visti.Single())
+        End Using
+        Assert.Equal("PR00000 Consulenza", Valore("select group_concat(codice || ' ' || descrizione) from aprestazioni"))
     End Sub
 End Class
