@@ -2,19 +2,6 @@ Imports System.IO
 
 Public Class RegistriTest
 
-    ' Mono's EndEdit does not take a text set in code into its row (.NET does): for the boxes that Salva fills
-    ' itself, the first text set from now on is written into the row, as .NET's EndEdit would.
-    Private Shared Sub PrendiAlSalva(ByVal ParamArray caselle() As TextBox)
-        For Each c In caselle
-            Dim h As EventHandler = Nothing
-            h = Sub(s, e)
-                    RemoveHandler c.TextChanged, h
-                    c.DataBindings(0).WriteValue()
-                End Sub
-            AddHandler c.TextChanged, h
-        Next
-    End Sub
-
     Private Shared Sub Soci(ByVal ParamArray righe() As String)
         For Each r In righe
             Valore("insert into soci (codice, nome, cognome, [fino al], [ultimo rinnovo], cbarre, autdatipers) values (" & r & ", '2099-12-31 00:00:00', '2026-01-01 00:00:00', 'X1', 0)")
@@ -30,18 +17,18 @@ Public Class RegistriTest
         Assert.Equal("SO00000", f.CodiceTextBox.Text)
         Assert.Equal(Date.Today, f.Fino_alDateTimePicker.Value.Date)
         f.CognomeTextBox.Text = "Rossi"
-        ' The hidden text box shares the combo's column: both carry the value, as .NET's binding keeps them alike.
         f.Tipo_socioComboBox.Text = "Ordinario"
-        f.Tipo_socioTextBox.Text = "Ordinario"
         f.BtnSalva.PerformClick()
         f.BtnNuovo.PerformClick()
         Assert.Equal("SO00001", f.CodiceTextBox.Text)
         f.CognomeTextBox.Text = "Bianchi"
-        PrendiAlSalva(f.Fino_alTextBox, f.Iscritto_dalTextBox)
+        f.Iscritto_dalDateTimePicker.Value = New Date(2025, 9, 1)
         f.BtnSalva.PerformClick()
         f.Close()
         Assert.Equal("Rossi,Bianchi", Valore("select group_concat(cognome) from soci"))
         Assert.Equal(Date.Today, CDate(Valore("select [fino al] from soci where codice='SO00001'")))
+        Assert.Equal(New Date(2025, 9, 1), CDate(Valore("select [iscritto dal] from soci where codice='SO00001'")))
+        Assert.Equal("Ordinario", Valore("select [tipo socio] from soci where codice='SO00000'"))
         Assert.Equal("Ordinario", Valore("select [tipo socio] from datiarticoli where [tipo socio]<>''"))
     End Sub
 
