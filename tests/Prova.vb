@@ -118,11 +118,6 @@ Module Moduli
         Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(Tutti(x)))
     End Function
 
-    ' The bindings of c and of every control inside it.
-    Public Function Legami(ByVal c As Control) As IEnumerable(Of Binding)
-        Return {c}.Concat(Tutti(c)).SelectMany(Function(x) x.DataBindings.Cast(Of Binding)())
-    End Function
-
     ' An answer for the open dialog of type T, the last one (a picker opens over the dialog that called it).
     Public Function Su(Of T As Form)(ByVal azione As Action(Of T)) As Action(Of Form)
         Return Sub(d) azione(Application.OpenForms.OfType(Of T)().Last())
