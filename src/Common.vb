@@ -10,24 +10,21 @@ Module Common
         Return s.Replace("'", "''")
     End Function
 
-    ' Writes into the current row of bs the bound controls that no longer show the row's value, after ending the cell
-    ' edit of a grid of f that shows bs, as .NET's Validate and EndEdit do before the row is ended (Mono's do neither).
-    ' Hidden boxes come first, so that where one shares its column with a visible control, what the user sees is saved.
+    ' Mono keeps here the value that a binding last showed in its control or wrote into the row; .NET has no such field.
+    Private ReadOnly Mostrato As Reflection.FieldInfo = GetType(Binding).GetField("data", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+
+    ' Writes into the current row of bs the bound controls changed since their binding last showed or wrote the row,
+    ' after ending the cell edit of a grid of f that shows bs, as .NET's Validate and EndEdit do before the row is ended
+    ' (Mono's do neither). Hidden boxes come first, so that where one shares its column with a visible control, what the
+    ' user sees is saved.
     Public Sub Convalida(ByVal f As Control, ByVal bs As BindingSource)
         FineModifica(f, bs)
-        If bs.Current Is Nothing Then Return
-        Dim legami = bs.CurrencyManager.Bindings.Cast(Of Binding)()
-        Dim cambiati = legami.Where(Function(b) Convert.ToString(CallByName(b.Control, b.PropertyName, CallType.Get)) <> Mostrato(b, CType(bs.Current, DataRowView)(b.BindingMemberInfo.BindingField))).ToList()
+        If Mostrato Is Nothing Then Return
+        Dim cambiati = bs.CurrencyManager.Bindings.Cast(Of Binding)().Where(Function(b) Not Object.Equals(Mostrato.GetValue(b), CallByName(b.Control, b.PropertyName, CallType.Get))).ToList()
         For Each b In cambiati.Where(Function(x) Not x.Control.Visible).Concat(cambiati.Where(Function(x) x.Control.Visible))
             b.WriteValue()
         Next
     End Sub
-
-    ' The text of a row's value as a binding shows it.
-    Private Function Mostrato(ByVal b As Binding, ByVal v As Object) As String
-        If TypeOf v Is IFormattable Then Return CType(v, IFormattable).ToString(If(b.FormatString = "", Nothing, b.FormatString), b.FormatInfo)
-        Return Convert.ToString(v)
-    End Function
 
     ' Shows the current row of bs in its bound controls.
     Public Sub Mostra(ByVal bs As BindingSource)

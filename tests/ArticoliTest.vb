@@ -2,6 +2,7 @@ Public Class ArticoliTest
     <Fact>
     Public Sub ArticoloNuovoSiSalvaConFornitoriImmaginiEDati()
         Dim dir = NuovoArchivio()
+        Valore("insert into tabellaiva (codice,aliquota,descrizione) values ('22','22','Ordinaria')")
         Valore("insert into fornitori (codice,[ragione sociale]) values ('FO00001','Carta Srl')")
         Dim img = IO.Path.Combine(dir, "foto.png")
         Using b As New Bitmap(4, 4)
@@ -38,10 +39,17 @@ Public Class ArticoliTest
         f.BtnNuovo.PerformClick()
         Assert.Equal("AR00001", f.CodiceTextBox.Text)
         f.DescrizioneTextBox.Text = "Matita"
+        ' The rate chosen, then the user moves on to the minimum stock (the combo writes its row when left) and types it.
+        f.TabControl1.SelectedIndex = 0
+        f.Aliquota_IVAComboBox.Focus()
+        f.Aliquota_IVAComboBox.SelectedIndex = 0
+        f.Giacenza_minimaTextBox.Focus()
+        f.Giacenza_minimaTextBox.Text = "4"
         Using New Risposte("No")
             f.BtnSalva.PerformClick()
         End Using
         Assert.Equal("AR00000 Penna,AR00001 Matita", Valore("select group_concat(codice || ' ' || descrizione) from (select * from aarticoli order by codice)"))
+        Assert.Equal("(Cod. 22) Ordinaria 4", Valore("select [aliquota iva] || ' ' || [giacenza minima] from aarticoli where codice='AR00001'"))
     End Sub
 
     ' An article as the archive holds it, with the rate text that LoadFields builds.
