@@ -13,13 +13,22 @@ Module Common
     ' Mono keeps here the value that a binding last showed in its control or wrote into the row; .NET has no such field.
     Private ReadOnly Mostrato As Reflection.FieldInfo = GetType(Binding).GetField("data", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
 
-    ' Writes into the current row of bs the bound controls changed since their binding last showed or wrote the row,
-    ' after ending the cell edit of a grid of f that shows bs, as .NET's Validate and EndEdit do before the row is ended
-    ' (Mono's do neither). Hidden boxes come first, so that where one shares its column with a visible control, what the
-    ' user sees is saved.
-    Public Sub Convalida(ByVal f As Control, ByVal bs As BindingSource)
-        FineModifica(f, bs)
+    ' Validates the control being edited, ends the cell edit of a grid of f that shows bs, and writes into the current row
+    ' of bs the bound controls changed since their binding last showed or wrote the row, as .NET's Validate and EndEdit
+    ' do before the row is ended (Mono's do neither; on .NET this does nothing). Hidden boxes come first, so that where one
+    ' shares its column with a visible control, what the user sees is saved.
+    Public Sub Convalida(ByVal f As ContainerControl, ByVal bs As BindingSource)
         If Mostrato Is Nothing Then Return
+        Dim attivo As Control = f.ActiveControl
+        Do While TypeOf attivo Is ContainerControl AndAlso CType(attivo, ContainerControl).ActiveControl IsNot Nothing
+            attivo = CType(attivo, ContainerControl).ActiveControl
+        Loop
+        If attivo IsNot Nothing Then
+            Dim e As New ComponentModel.CancelEventArgs
+            GetType(Control).GetMethod("OnValidating", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(attivo, {e})
+            If Not e.Cancel Then GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(attivo, {EventArgs.Empty})
+        End If
+        FineModifica(f, bs)
         Dim cambiati = bs.CurrencyManager.Bindings.Cast(Of Binding)().Where(Function(b) Not Object.Equals(Mostrato.GetValue(b), CallByName(b.Control, b.PropertyName, CallType.Get))).ToList()
         For Each b In cambiati.Where(Function(x) Not x.Control.Visible).Concat(cambiati.Where(Function(x) x.Control.Visible))
             b.WriteValue()

@@ -41,9 +41,12 @@ Public Class ContabilitaTest
                                        End Sub))
             f.Button4.PerformClick()
         End Using
+        ' The amount typed last is formatted when Salva validates it.
+        f.Cb1TextBox.Focus()
+        f.Cb1TextBox.Text = "450"
         f.BtnSalva.PerformClick()
         f.Close()
-        Assert.Equal("(Cod. SO001) Anna Neri", Valore("select contropartita from operazionicassa"))
+        Assert.Equal("(Cod. SO001) Anna Neri 450,00", Valore("select contropartita || ' ' || cb1 from operazionicassa"))
         Assert.Equal(1L, Valore("select count(*) from operazionicassa"))
     End Sub
 
