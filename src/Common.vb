@@ -12,6 +12,9 @@ Module Common
 
     ' Mono keeps here the value that a binding last showed in its control or wrote into the row; .NET has no such field.
     Private ReadOnly Mostrato As Reflection.FieldInfo = GetType(Binding).GetField("data", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+    ' A control's own Validating and Validated, which .NET's Validate raises for the control being edited.
+    Private ReadOnly Validazione As Reflection.MethodInfo = GetType(Control).GetMethod("OnValidating", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+    Private ReadOnly Validato As Reflection.MethodInfo = GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
 
     ' Validates the control being edited, ends the cell edit of a grid of f that shows bs, and writes into the current row
     ' of bs the bound controls changed since their binding last showed or wrote the row, as .NET's Validate and EndEdit
@@ -25,8 +28,8 @@ Module Common
         Loop
         If attivo IsNot Nothing Then
             Dim e As New ComponentModel.CancelEventArgs
-            GetType(Control).GetMethod("OnValidating", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(attivo, {e})
-            If Not e.Cancel Then GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(attivo, {EventArgs.Empty})
+            Validazione.Invoke(attivo, {e})
+            If Not e.Cancel Then Validato.Invoke(attivo, {EventArgs.Empty})
         End If
         FineModifica(f, bs)
         Dim cambiati = bs.CurrencyManager.Bindings.Cast(Of Binding)().Where(Function(b) Not Object.Equals(Mostrato.GetValue(b), CallByName(b.Control, b.PropertyName, CallType.Get))).ToList()
