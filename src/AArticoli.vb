@@ -69,7 +69,7 @@ Public Class AArticoli
         ' through the binding.
         Me.AArticoliBindingSource.AddNew()
         Me.AArticoliBindingSource.Position = Me.AArticoliBindingSource.Count - 1
-        If TrovatoC <> Nothing Then
+        If TrovatoC IsNot Nothing Then
             ' Ind still points at the row where the loop exited, so this rebuilds the same next
             ' number that produced TrovatoC.
             Me.CodiceTextBox.Text = "AR" & TrovatoC & (CDbl(Mid((dv(dv.Count - Ind)("codice")), 3))) + 1
@@ -312,6 +312,7 @@ Public Class AArticoli
         Catch ex As System.Data.DBConcurrencyException
             Dim result As DialogResult = MessageBox.Show("Il record che si vuole aggiornare è stato nel frattempo modificato o eliminato da un altro utente.", "Accesso simultaneo", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Me.AArticoliTableAdapter.Fill(Me.BaseDataSet.AArticoli)
+            Exit Sub
         Catch ex As Exception
             ' Error number 5 is reported as a duplicate item code.
             If Err.Number = 5 Then
@@ -319,6 +320,7 @@ Public Class AArticoli
             Else
                 MsgBox(ex.Message, MsgBoxStyle.Critical, System.Windows.Forms.Application.ProductName)
             End If
+            Exit Sub
         Finally
         End Try
         If NuovoArticolo Then
@@ -542,6 +544,9 @@ Public Class AArticoli
                 ListView3.Items.Add(dbReader("percorso"))
             Loop
             dbReader.Close()
+            Conn.Close()
+            Cmd.Dispose()
+            Conn.Dispose()
             Dim dvView As DataRowView = AArticoliBindingSource.Current
             LblPromo1.Text = ""
             GroupBox2.Visible = False
@@ -657,8 +662,10 @@ Public Class AArticoli
     ''' </summary>
     Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim bis As New TabIva
+        Dim AliquotaCorrente As String = Aliquota_IVAComboBox.Text
         bis.ShowDialog()
         LoadFields()
+        Aliquota_IVAComboBox.Text = AliquotaCorrente
     End Sub
     ''' <summary>
     ''' The suggested purchase price is the average of the supplier prices. For example, 4.00 and
@@ -779,7 +786,7 @@ Public Class AArticoli
                 RagioneSociale = ""
                 Prezzo = ""
             End If
-            If ListView1.Items.Count > Ind Then
+            If ListView1.Items.Count > Ind AndAlso ListView1.Items(Ind).SubItems.Count > 2 Then
                 Listino = ListView1.Items(Ind).SubItems(0).Text
                 Prezzo1 = ListView1.Items(Ind).SubItems(1).Text
                 Prezzo2 = ListView1.Items(Ind).SubItems(2).Text
@@ -871,7 +878,7 @@ Public Class AArticoli
     ''' After a removal, the first remaining image is selected so the picture box shows it.
     ''' </summary>
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
-        If ListView3.Items.Count = 0 Then Exit Sub
+        If ListView3.SelectedItems.Count = 0 Then Exit Sub
         ListView3.SelectedItems(0).Remove()
         PictureBox1.Image = Nothing
         If ListView3.Items.Count <> 0 Then ListView3.Items.Item(0).Selected = True
