@@ -62,6 +62,9 @@ Public Class AAzienda
         'Apro la finestra
         Form.ShowDialog()
         ' Reload so banks changed in the dialog appear.
+        Dim BancaCorrente As String = BancaComboBox.Text
         LoadFields()
+        'Riseleziono la banca corrente
+        BancaComboBox.Text = BancaCorrente
     End Sub
 End Class
