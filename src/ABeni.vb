@@ -52,7 +52,7 @@ Prosegui:
         BeniBindingSource.Position = BeniBindingSource.Count - 1
         ' The variable i still holds the index where the loop stopped. With no usable code,
         ' numbering starts at BE00000.
-        If Suffisso <> Nothing Then CodiceTextBox.Text = "BE" & Suffisso & CStr(CDbl(Mid(dvw(dvw.Count - i).Item("codice"), 3)) + 1) _
+        If Suffisso IsNot Nothing Then CodiceTextBox.Text = "BE" & Suffisso & CStr(CDbl(Mid(dvw(dvw.Count - i).Item("codice"), 3)) + 1) _
         Else CodiceTextBox.Text = "BE00000"
         TabPage1.Focus()
         SetEditMode(True)
@@ -90,8 +90,8 @@ Prosegui:
             ' database.
             Me.BeniTableAdapter.Fill(Me.BaseDataSet.Beni)
         Catch exc As Exception
-            ' Error number 5 is reported to the user as a duplicate code.
-            If Err.Number = 5 Then
+            ' Error number 5 is reported to the user as a duplicate code when another asset has it.
+            If Err.Number = 5 AndAlso GiaPresente(BaseDataSet.Beni, "codice", CodiceTextBox.Text) Then
                 MsgBox("Il codice inserito '" & CodiceTextBox.Text & "' è già presente.", MsgBoxStyle.Critical, Application.ProductName)
             Else
                 MsgBox(exc.Message, MsgBoxStyle.Critical)
@@ -120,8 +120,13 @@ Prosegui:
     Private Sub BtnElimina_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnElimina.Click
         If MsgBox("Eliminare il record selezionato?", vbQuestion + vbYesNo, Application.ProductName) = vbNo Then Exit Sub
         ' A deletion is written to the database at once, without going through Salva.
-        BeniBindingSource.RemoveCurrent()
-        TableAdapterManager.UpdateAll(BaseDataSet)
+        Try
+            BeniBindingSource.RemoveCurrent()
+            TableAdapterManager.UpdateAll(BaseDataSet)
+        Catch exc As Exception
+            MsgBox(exc.Message, MsgBoxStyle.Critical)
+            BeniTableAdapter.Fill(BaseDataSet.Beni)
+        End Try
         SetbuttonState()
     End Sub
 
@@ -132,6 +137,7 @@ Prosegui:
         A.ShowDialog()
         ' The field stores text rather than a key, e.g. "(Cod. 12) Mario Rossi".
         If A.DialogResult = Windows.Forms.DialogResult.OK Then Conferito_aTextBox.Text = "(Cod. " & A.CodiceTextBox.Text & ") " & A.NomeTextBox.Text & " " & A.CognomeTextBox.Text
+        A.Dispose()
     End Sub
 
     ''' <summary>
@@ -211,25 +217,25 @@ Prosegui:
             Dim filtro As String
             filtro = Nothing
             If sel.TxtCodice.Text <> "" Then
-                ' Code matches by prefix and the other fields by substring. Quotes are doubled to
-                ' keep the filter expression valid.
-                filtro = "codice like '" & Replace(sel.TxtCodice.Text, "'", "''") & "%'"
+                ' Code matches by prefix and the other fields by substring. Quotes, wildcards and
+                ' brackets are escaped to keep the filter expression valid.
+                filtro = "codice like '" & EscapeLike(sel.TxtCodice.Text) & "%'"
             End If
             If sel.TxtDescrizione.Text <> "" Then
                 If filtro <> Nothing Then filtro = filtro & " and "
-                filtro = filtro & "[descrizione] like '%" & Replace(sel.TxtDescrizione.Text, "'", "''") & "%'"
+                filtro = filtro & "[descrizione] like '%" & EscapeLike(sel.TxtDescrizione.Text) & "%'"
             End If
             If sel.TxtConferitoA.Text <> "" Then
                 If filtro <> Nothing Then filtro = filtro & " and "
-                filtro = filtro & "[Conferito a] like '%" & Replace(sel.TxtConferitoA.Text, "'", "''") & "%'"
+                filtro = filtro & "[Conferito a] like '%" & EscapeLike(sel.TxtConferitoA.Text) & "%'"
             End If
             If sel.TxtValore.Text <> "" Then
                 If filtro <> Nothing Then filtro = filtro & " and "
-                filtro = filtro & "valore like '%" & Replace(sel.TxtValore.Text, "'", "''") & "%'"
+                filtro = filtro & "valore like '%" & EscapeLike(sel.TxtValore.Text) & "%'"
             End If
             If sel.TxtCategoria.Text <> "" Then
                 If filtro <> Nothing Then filtro = filtro & " and "
-                filtro = filtro & "[categoria] like '%" & Replace(sel.TxtCategoria.Text, "'", "''") & "%'"
+                filtro = filtro & "[categoria] like '%" & EscapeLike(sel.TxtCategoria.Text) & "%'"
             End If
             BeniBindingSource.Filter = filtro
             SetbuttonState()
@@ -237,5 +243,6 @@ Prosegui:
             BtnCerca.Checked = True
 
         End If
+        sel.Dispose()
     End Sub
 End Class

@@ -10,6 +10,18 @@ Module Common
         Return s.Replace("'", "''")
     End Function
 
+    ' As ToSql, and each wildcard or bracket of a value matched with LIKE in a filter is put in brackets, so
+    ' that it stands for itself.
+    Public Function EscapeLike(ByVal s As String) As String
+        Return System.Text.RegularExpressions.Regex.Replace(ToSql(s), "[*%\[\]]", "[$0]")
+    End Function
+
+    ' True when another row of the table holds the same value in the column, as when a save was refused
+    ' for a duplicate.
+    Public Function GiaPresente(ByVal t As DataTable, ByVal colonna As String, ByVal valore As String) As Boolean
+        Return t.Select("[" & colonna & "]='" & ToSql(valore) & "'").Length > 1
+    End Function
+
     ' Mono keeps here the value that a binding last showed in its control or wrote into the row; .NET has no such field.
     Private ReadOnly Mostrato As Reflection.FieldInfo = GetType(Binding).GetField("data", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
     ' A control's own Validating and Validated, which .NET's Validate raises for the control being edited.
