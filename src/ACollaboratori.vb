@@ -49,7 +49,7 @@ Public Class ACollaboratori
         CollaboratoriBindingSource.AddNew()
         CollaboratoriBindingSource.Position = CollaboratoriBindingSource.Count - 1
 
-        If PRfinale <> Nothing Then
+        If PRfinale IsNot Nothing Then
             ' Worked example: last code "TE00041" gives Mid "00041" + 1 = 42, two digits, so the
             ' padding is "000" and the new code is "TE00042". PRcount still holds the row where
             ' the loop exited.
@@ -261,6 +261,7 @@ Public Class ACollaboratori
         ' Each record is read from the bound text boxes, so the position is moved through every
         ' row. It is restored after the loop.
         CollaboratoriBindingSource.MoveFirst()
+        Try
         For PRcount As Integer = 0 To CollaboratoriBindingSource.Count - 1
 
             MyCmd.CommandText = "insert into [anagrafica tecnici-dettagli] (codice,[ragione sociale],[codice fiscale],[partita iva],indirizzo,telefono,cellulare,fax,[e-mail],web,cciaa,[registro iva]) values('" & _
@@ -281,8 +282,9 @@ Public Class ACollaboratori
             CollaboratoriBindingSource.MoveNext()
 
         Next
-
-        MyCnn.Close()
+        Finally
+            MyCnn.Close()
+        End Try
         CollaboratoriBindingSource.Position = primaRiga
         Dim newProc As New Process()
         newProc.StartInfo.FileName = Application.StartupPath & "\ComponenteStampa\printprw.exe"
@@ -328,9 +330,11 @@ Public Class ACollaboratori
         C_I_A_A_TextBox.Text.Replace("'", "''") & "','" & _
         Registro_IVATextBox.Text.Replace("'", "''") & "','" & _
         NoteTextBox.Text.Replace("'", "''") & "')"
-        MyCmd.ExecuteNonQuery()
-
-        MyCnn.Close()
+        Try
+            MyCmd.ExecuteNonQuery()
+        Finally
+            MyCnn.Close()
+        End Try
         Dim newProc As New Process()
         newProc.StartInfo.FileName = Application.StartupPath & "\ComponenteStampa\printprw.exe"
         newProc.StartInfo.Arguments = "|" & CStr(Me.Handle) & " |" & Application.StartupPath & "\ComponenteStampa\Report\Scheda anagrafica tecnici\|Scheda anagrafica tecnici"
