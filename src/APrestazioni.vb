@@ -51,7 +51,7 @@ Public Class APrestazioni
         APrestazioniBindingSource.AddNew()
         APrestazioniBindingSource.Position = APrestazioniBindingSource.Count - 1
 
-        If NOCLI <> Nothing Then
+        If NOCLI IsNot Nothing Then
             ' Reuses i as Exit For left it, so this reads the same row the padding came from.
             CodiceTextBox.Text = "PR" & NOCLI & CDbl(Mid(dv.Item(dv.Count - i).Item("codice"), 3)) + 1
         Else
@@ -184,13 +184,14 @@ Public Class APrestazioni
 
         Dim cmd As New OleDbCommand
         Dim con As New OleDbConnection
-        Dim rs As OleDbDataReader
+        Dim rs As OleDbDataReader = Nothing
         Dim rw As DataRowView = APrestazioniBindingSource.Current
         Dim ric As Integer
         ' Uses its own connection, so the adapter's connection state is left as it was.
         con.ConnectionString = APrestazioniTableAdapter.Connection.ConnectionString
         cmd.Connection = con
         cmd.Connection.Open()
+        Try
 
         ' With no rate stored, prices with VAT equal prices without.
         If Not IsDBNull(rw("aliquota iva")) Then
@@ -224,9 +225,12 @@ Public Class APrestazioni
             ListView1.Items(ListView1.Items.Count - 1).SubItems.Add(Format(CDbl(ListView1.Items(ListView1.Items.Count - 1).SubItems(1).Text) * (ric + 100) / 100, "#,0.00"))
         End While
 
-        cmd.Connection.Close()
-        cmd.Dispose()
-        con.Dispose()
+        Finally
+            If rs IsNot Nothing Then rs.Close()
+            cmd.Connection.Close()
+            cmd.Dispose()
+            con.Dispose()
+        End Try
         If ListView1.Items.Count = 0 Then
             ListView1.Items.Add("Nessuna tariffa presente")
         End If
@@ -266,7 +270,7 @@ Public Class APrestazioni
             Me.APrestazioniTableAdapter.Fill(Me.BaseDataSet.APrestazioni)
         Catch exc As Exception
             'Gestione Errore
-            If Err.Number = 5 Then
+            If Err.Number = 5 AndAlso GiaPresente(BaseDataSet.APrestazioni, "codice", CodiceTextBox.Text) Then
                 MsgBox("Il codice inserito '" & CodiceTextBox.Text & "' è già presente.", MsgBoxStyle.Critical)
             Else
                 MsgBox(exc.Message, MsgBoxStyle.Critical)
