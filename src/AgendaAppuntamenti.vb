@@ -125,13 +125,20 @@ Public Class AgendaAppuntamenti
         If MsgBox("Eliminare il record selezionato?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, Application.ProductName) = vbNo Then Exit Sub
         AppuntamentiBindingSource.RemoveCurrent()
         ' A deletion is written to the database at once, not on Salva.
-        TableAdapterManager.UpdateAll(Me.BaseDataSet)
+        Try
+            TableAdapterManager.UpdateAll(Me.BaseDataSet)
+        Catch ex As System.Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, Nothing)
+            ' Reloading brings the local table back in step with the database.
+            Me.AppuntamentiTableAdapter.Fill(Me.BaseDataSet.Appuntamenti)
+        End Try
         SetbuttonState()
     End Sub
 
     Private Sub DateTimePicker1_ValueChanged(sender As System.Object, e As System.EventArgs) Handles DateTimePicker1.ValueChanged
 
         AppuntamentiBindingSource.Filter = "data=#" & Format(DateTimePicker1.Value, "MM/dd/yyyy") & "#"
+        If BtnNuovo.Enabled Then SetbuttonState()
 
     End Sub
 
