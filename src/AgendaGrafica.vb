@@ -396,7 +396,7 @@ Public Class AgendaGrafica
 
                     SlotLibero(j) = True
 
-                    If Nv = False AndAlso j <= SelFinIdx Then SlotLibero(j) = False
+                    If Nv = False AndAlso IdxApp = SelIniIdx Then SlotLibero(j) = False
 
                 Next
 
@@ -416,9 +416,13 @@ Public Class AgendaGrafica
 
         Next
 
-        ' Raises SelectedIndexChanged and so fills the end list; needs at least one free slot, or
-        ' the index is out of range.
-        OraComboBox.SelectedIndex = 0
+        ' Raises SelectedIndexChanged and so fills the end list; with no free slot nothing is
+        ' selected and the end list is emptied.
+        If OraComboBox.Items.Count > 0 Then
+            OraComboBox.SelectedIndex = 0
+        Else
+            FinoComboBox.Items.Clear()
+        End If
 
     End Sub
 
@@ -472,8 +476,8 @@ Public Class AgendaGrafica
 
             If IdxApp < 0 Then Exit For
 
-            ' When editing, the appointment's own start is pushed to the sentinel 100 so it does
-            ' not cap its own end list.
+            ' When editing, the appointment's own start is pushed to the nearest start found so far
+            ' (the sentinel 100 at first) so it does not cap its own end list.
             If Nv = False AndAlso IdxApp = SelIniIdx Then
                 IdxApp = minappuntamento
 
@@ -485,8 +489,8 @@ Public Class AgendaGrafica
             If IdxApp > inizio Then
                 If IdxApp < minappuntamento Then
                     min = IdxApp - 1
+                    minappuntamento = IdxApp
                 End If
-                minappuntamento = IdxApp
             End If
 
         Next
