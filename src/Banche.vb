@@ -26,11 +26,11 @@ Public Class Banche
             If Len(Trim(DataView1(DataView1.Count - i)("codice"))) = 4 Then
                 Try
                     ' Pads the incremented suffix to two digits, e.g. "BA07" gives 8 and one "0",
-                    ' so "BA08". A non-numeric suffix or a result over 99 throws, and the loop
-                    ' tries the next lower code.
+                    ' so "BA08". A non-numeric suffix throws, and the loop tries the next lower
+                    ' code; a result over 99 throws and stops the search, so no code is proposed.
                     LastID = New String("0"c, 2 - Len(CStr(Mid(CStr(DataView1(DataView1.Count - i)("codice")), 3) + 1)))
                 Catch
-
+                    If IsNumeric(Mid(CStr(DataView1(DataView1.Count - i)("codice")), 3)) Then Exit For
                     Continue For
                 End Try
                 Exit For
@@ -42,6 +42,8 @@ Public Class Banche
         If LastID IsNot Nothing Then
             ' i still indexes the row found before Exit For.
             CodiceTextBox.Text = "BA" & LastID & Mid$(DataView1(DataView1.Count - i)("codice"), 3) + 1
+        ElseIf i <= DataView1.Count Then
+            CodiceTextBox.Text = ""
         Else
             CodiceTextBox.Text = "BA00"
         End If
