@@ -159,6 +159,11 @@ Public Class Bilancio
 
         cm.Connection = cn
 
+        cm.CommandText = "delete from [bilancio-intestazione]"
+        cm.ExecuteNonQuery()
+        cm.CommandText = "delete from [bilancio-dettagli]"
+        cm.ExecuteNonQuery()
+
         ' The header values are sent as the displayed text of the pickers and textboxes, not as
         ' dates or numbers.
         cm.CommandText = "insert into [bilancio-intestazione] ([movimenti dal], [al], [totale entrate],[totale uscite],[totale a pareggio]) " & _
