@@ -97,6 +97,8 @@ Public Class DettagliDocumenti
                     TxtListino.Items.Add("(Cod. " & myReader3.Item("codice") & ")" & " " & myReader3.Item("descrizione"))
                     Listini.Ricarico.Add(myReader3.Item("prezzo"))
                 End While
+                myReader3.Close()
+                myConnection3.Close()
                 If TxtListino.Items.Count <> 0 Then
                     TxtListino.SelectedIndex = 0
                     TxtListino.Enabled = True
@@ -271,7 +273,7 @@ Public Class DettagliDocumenti
     Private Sub TxtQuantita_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles TxtQuantita.Validating
         If Not IsNumeric(sender.text) Then sender.text = "0"
         ' The quantity keeps up to two decimals and uses no thousands grouping.
-        sender.text = Format(CDbl(sender.text), "#.##")
+        sender.text = Format(CDbl(sender.text), "0.##")
     End Sub
 
     Private Sub CheckNote_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
