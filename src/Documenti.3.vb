@@ -21,6 +21,7 @@ Partial Public Class Documenti
             Dim cmd As New OleDbCommand
             cmd.Connection = DocumentiTableAdapter.Connection
             cmd.Connection.Open()
+            cmd.Transaction = cmd.Connection.BeginTransaction()
             ' Saving replaces every detail line: all lines under this key are deleted first, then
             ' the current list is inserted again.
             cmd.CommandText = "delete * from [dettagli-documenti] where iddocumento=?"
@@ -47,6 +48,7 @@ Partial Public Class Documenti
                 cmd.ExecuteNonQuery()
             Catch
             End Try
+            cmd.Transaction.Commit()
             cmd.Connection.Close()
             cmd.Dispose()
             Convalida(Me, Me.DocumentiBindingSource)
@@ -71,7 +73,7 @@ Partial Public Class Documenti
                 MsgBox(ex.Message, MsgBoxStyle.Critical)
             End If
         Finally
-
+            If DocumentiTableAdapter.Connection.State = System.Data.ConnectionState.Open Then DocumentiTableAdapter.Connection.Close()
         End Try
         ' A form opened for compiling is disposed after any save attempt, including one that
         ' failed.

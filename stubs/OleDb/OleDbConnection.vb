@@ -84,8 +84,9 @@ Namespace Global.System.Data.OleDb
             Throw New NotSupportedException()
         End Sub
 
+        ' Like Jet: closing the connection before Commit undoes what the transaction wrote.
         Protected Overrides Function BeginDbTransaction(ByVal isolationLevel As IsolationLevel) As DbTransaction
-            Throw New NotSupportedException()
+            Return Sqlite.BeginTransaction(isolationLevel)
         End Function
 
         Public Shadows Function CreateCommand() As OleDbCommand
