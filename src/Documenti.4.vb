@@ -8,7 +8,7 @@ Partial Public Class Documenti
         Dim AziendaConnection As OleDbConnection = New OleDbConnection()
         Dim Azienda As String
         Dim Intestazione As String = Nothing
-        Dim Dettaglio As String = Nothing
+        Dim Dettaglio As String = ""
         Dim cmd As OleDbCommand
         Dim Imponibile As String
         Dim Logo As String
@@ -20,8 +20,8 @@ Partial Public Class Documenti
         TabControl1.SelectTab(tmp)
         CalcTotale()
         Imponibile = Format(ImposteList.TotaleImponibile, "#,0.00")
-        ' At least one tax row is needed: with none, Dettaglio stays Nothing and Dettaglio.Replace
-        ' in the insert throws.
+        ' Dettaglio starts empty, so a document with no tax rows still gets an empty detail in the
+        ' insert.
         For i = 0 To ImposteList.Count - 1
             Dettaglio = Dettaglio + (ImposteList.CodAliquota.Items.Item(i) & "   " & Format(ImposteList.ValAliquota.Items.Item(i), "#,0.00") & "   " & ImposteList.DescAliquota.Items.Item(i) & vbNewLine)
             Intestazione = Intestazione + Format(ImposteList.Imposta.Items.Item(i), "#,0.00") + vbNewLine
@@ -81,6 +81,7 @@ Partial Public Class Documenti
         ' it, so the inserts below go to Rptdata.mdb, not to the application data.
         AziendaConnection.ConnectionString = percorso
         AziendaConnection.Open()
+        Try
 
         cmd.CommandText = "insert into [documenti-intestazione] (logo,[dati azienda],[tipo di documento],[numero documento],[data documento],[condizioni di pagamento]," _
         & "destinatario,destinazione,[codice fiscale],[partita iva],[spese bancarie],[spese di trasporto],[totale spese], imponibile,[iva %],[imposta],[totale imposta],totale,[note],[aspetto esteriore dei beni], [peso lordo],colli,porto," _
@@ -106,7 +107,9 @@ Partial Public Class Documenti
            & ListView1.Items.Item(i).SubItems(0).Text.Replace("'", "''") & "','" & ListView1.Items.Item(i).SubItems(1).Text.Replace("'", "''") & "','" & ListView1.Items.Item(i).SubItems(2).Text.Replace("'", "''") & "','" & ListView1.Items.Item(i).SubItems(3).Text.Replace("'", "''") & "','" & ListView1.Items.Item(i).SubItems(4).Text.Replace("'", "''") & "','" & ListView1.Items.Item(i).SubItems(5).Text.Replace("'", "''") & "','" & ListView1.Items.Item(i).SubItems(6).Text.Replace("'", "''") & "','" & ListView1.Items.Item(i).SubItems(7).Text.Replace("'", "''") & "')"
             cmd.ExecuteNonQuery()
         Next
-        AziendaConnection.Close()
+        Finally
+            AziendaConnection.Close()
+        End Try
         Dim stampa As New System.Diagnostics.Process
         stampa.StartInfo.FileName = Application.StartupPath & "\ComponenteStampa\printprw.exe"
         ' Arguments are pipe-separated, ending with the report folder and report name.
