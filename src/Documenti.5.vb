@@ -35,6 +35,7 @@ Partial Public Class Documenti
         cmd.Connection = Me.DocumentiTableAdapter.Connection
 
         cmd.Connection.Open()
+        Try
 
         ' One dialog is reused for every article and for both prompts, so its list is cleared
         ' before each fill.
@@ -148,7 +149,9 @@ Partial Public Class Documenti
             End If
 
         Next
-        cmd.Connection.Close()
+        Finally
+            cmd.Connection.Close()
+        End Try
         cmd.Dispose()
 
 
@@ -160,19 +163,20 @@ Partial Public Class Documenti
         Dim CmdCalcola As New OleDbCommand
         CmdCalcola.Connection = Me.DocumentiTableAdapter.Connection
         CmdCalcola.Connection.Open()
+        Try
         Dim numero As String
 
         ' The next number comes from rows already loaded in BaseDataSet.Documenti, filtered by
-        ' target type and the current calendar year rather than the document date.
+        ' target type and the year of the document date.
         Dim dv As New DataView(Me.BaseDataSet.Documenti)
         numero = Nothing
         Me.MagazzinoCheckBox.Checked = False
         dv.Table = BaseDataSet.Tables("documenti")
-        dv.RowFilter = "tipo = '" & Text & "' and anno='" & CStr(Year(Now)) & "'"
+        dv.RowFilter = "tipo = '" & Text & "' and anno='" & CStr(Year(CDate(Me.DataDateTimePicker.Text))) & "'"
         If InStr(Me.Text, "Compilazione") = 1 Then
             ' "Compilazione " is 13 characters, so Mid from 14 keeps only the type. For example,
             ' "Compilazione Fattura" filters on "Fattura".
-            dv.RowFilter = "tipo = '" & Mid(Me.Text, 14) & "' and anno='" & CStr(Year(Now)) & "'"
+            dv.RowFilter = "tipo = '" & Mid(Me.Text, 14) & "' and anno='" & CStr(Year(CDate(Me.DataDateTimePicker.Text))) & "'"
         End If
         dv.Sort = "numero"
 
@@ -215,7 +219,9 @@ Partial Public Class Documenti
             CmdCalcola.ExecuteNonQuery()
         Next
 
-        CmdCalcola.Connection.Close()
+        Finally
+            CmdCalcola.Connection.Close()
+        End Try
         CmdCalcola.Dispose()
         ' Only these three types switch the parent window's radio button; other types leave it as
         ' it is.
@@ -317,7 +323,7 @@ Partial Public Class Documenti
                     dr0.Close()
                     For jj = 1 To ultimapar
                         ii = ultimapar - jj + 1
-                        dataScadenza = dataScadenza.AddMonths(distanza)
+                        dataScadenza = Me.DataDateTimePicker.Value.AddMonths(distanza * jj)
 
                         ' Subtracting the day of the month lands on the last day of the previous
                         ' month, so 15 April becomes 31 March.
