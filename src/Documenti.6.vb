@@ -14,12 +14,14 @@ Partial Public Class Documenti
         Dim OleDbConnection1 As New System.Data.OleDb.OleDbConnection
         OleDbConnection1.ConnectionString = Me.DocumentiTableAdapter.Connection.ConnectionString
         OleDbCommand1.Connection = OleDbConnection1
+        Dim reader As System.Data.OleDb.OleDbDataReader = Nothing
+        Try
         OleDbCommand1.Connection.Open()
         OleDbCommand1.CommandText = "select * from [dettagli-documenti] where iddocumento=?"
         ' The detail key is number, type text and date year joined with no separator, so any
         ' change to those displayed texts changes which lines are found.
         OleDbCommand1.Parameters.AddWithValue("iddocumento", Me.NumeroTextBox.Text & Me.TipoLabel1.Text & Year(Me.DataDateTimePicker.Text))
-        Dim reader As System.Data.OleDb.OleDbDataReader = OleDbCommand1.ExecuteReader
+        reader = OleDbCommand1.ExecuteReader
         ' All three lists are cleared and filled together so that row i of ListView1 matches item
         ' i of ListBox1 and ListBox2.
         Me.ListView1.Items.Clear()
@@ -37,9 +39,12 @@ Partial Public Class Documenti
             Me.ListBox1.Items.Add(reader.Item("iva"))
             Me.ListBox2.Items.Add(reader.Item("descrizioneiva"))
         End While
-        OleDbCommand1.Connection.Close()
-        OleDbCommand1.Dispose()
-        OleDbConnection1.Dispose()
+        Finally
+            If reader IsNot Nothing Then reader.Close()
+            OleDbCommand1.Connection.Close()
+            OleDbCommand1.Dispose()
+            OleDbConnection1.Dispose()
+        End Try
         '***
         ' CONTROLLO STATO DEL DOCUMENTO
         If Me.Stato_documentoLabel1.Text = "Chiuso" Then
