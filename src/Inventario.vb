@@ -83,7 +83,7 @@ Public Class Inventario
                 Dim filtro As String = Nothing
 
                 If FInventario.TxtNumero.Text <> "" Then
-                    filtro = "[codice articolo] like '" & FInventario.TxtNumero.Text & "%'"
+                    filtro = "[codice articolo] like '" & ToSql(FInventario.TxtNumero.Text) & "%'"
                 End If
 
                 If FInventario.TxtDestinatario.Text <> "" Then
