@@ -75,12 +75,17 @@ Public Class LibroCassa
         Dim connessione As New System.Data.OleDb.OleDbConnection()
         connessione.ConnectionString = str
         connessione.Open()
+        Try
 
         Dim nm As Integer = OperazioniCassaBindingSource.Position
         command = New System.Data.OleDb.OleDbCommand
         command.Connection = connessione
 
-        ' This method only inserts. It deletes nothing from either report table.
+        ' This method clears both report tables before inserting.
+        command.CommandText = "delete from [libro cassa-intestazione]"
+        command.ExecuteNonQuery()
+        command.CommandText = "delete from [libro cassa-dettagli]"
+        command.ExecuteNonQuery()
         command.CommandText = "insert into [libro cassa-intestazione] ([movimenti dal], [al], [totale entrate],[totale uscite],[totale a pareggio]) values ('" & DateTimePicker1.Text & "','" & DateTimePicker2.Text & "','" & TextBox1.Text & "','" & TextBox2.Text & "','" & TextBox4.Text & "')"
         command.ExecuteNonQuery()
 
@@ -91,11 +96,13 @@ Public Class LibroCassa
             ' Cells are indexed by column Index, not by display order, so user column reordering
             ' does not shift these fields. Nominativo uses ToString because Contropartita can be
             ' null.
-            command.CommandText = "insert into [libro cassa-dettagli] ([data],[descrizione],[operazione],[partita],nominativo,importo) values('" & data.ToShortDateString & "','" & ClientiDataGridView.Rows(r).Cells(1).Value.Replace("'", "''") & "','" & ClientiDataGridView.Rows(r).Cells(2).Value.Replace("'", "''") & "','" & ClientiDataGridView.Rows(r).Cells(3).Value.Replace("'", "''") & "','" & Common.ToSql(ClientiDataGridView.Rows(r).Cells(4).Value.ToString) & "','" & ClientiDataGridView.Rows(r).Cells(5).Value.Replace("'", "''") & "')"
+            command.CommandText = "insert into [libro cassa-dettagli] ([data],[descrizione],[operazione],[partita],nominativo,importo) values('" & data.ToShortDateString & "','" & Convert.ToString(ClientiDataGridView.Rows(r).Cells(1).Value).Replace("'", "''") & "','" & Convert.ToString(ClientiDataGridView.Rows(r).Cells(2).Value).Replace("'", "''") & "','" & Convert.ToString(ClientiDataGridView.Rows(r).Cells(3).Value).Replace("'", "''") & "','" & Common.ToSql(ClientiDataGridView.Rows(r).Cells(4).Value.ToString) & "','" & Convert.ToString(ClientiDataGridView.Rows(r).Cells(5).Value).Replace("'", "''") & "')"
             command.ExecuteNonQuery()
         Next
 
-        connessione.Close()
+        Finally
+            connessione.Close()
+        End Try
         Dim myProcess As New Process
         myProcess.StartInfo.FileName = Application.StartupPath & "\ComponenteStampa\printprw.exe"
         ' The arguments are separated by "|". The form's window handle is passed as an integer.
