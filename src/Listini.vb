@@ -53,7 +53,7 @@ Public Class Listini
             ' database.
             Me.ListiniTableAdapter.Fill(Me.BaseDataSet.Listini)
         Catch ex As Exception
-            If Err.Number = 5 Then
+            If Err.Number = 5 AndAlso GiaPresente(BaseDataSet.Listini, "nome", NomeTextBox.Text) Then
                 MsgBox("Il nome inserito è già presente.", MsgBoxStyle.Critical)
             Else
                 MsgBox(ex.Message, MsgBoxStyle.Critical)
@@ -126,9 +126,14 @@ Public Class Listini
     Private Sub BtnElimina_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnElimina.Click
         If MsgBox("Eliminare il record selezionato?", vbQuestion + vbYesNo, Application.ProductName) = vbNo Then Exit Sub
 
-        Me.ListiniBindingSource.RemoveCurrent()
-        ' The deletion is written to the database at once, not at the next save.
-        Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
+        Try
+            Me.ListiniBindingSource.RemoveCurrent()
+            ' The deletion is written to the database at once, not at the next save.
+            Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+            Me.ListiniTableAdapter.Fill(Me.BaseDataSet.Listini)
+        End Try
         Me.SetbuttonState()
     End Sub
 
