@@ -131,9 +131,9 @@ Public Class MDIParent1
         ' Every .mdb file in the startup folder counts as a candidate archive.
         Dim fso As New DirectoryInfo(Application.StartupPath)
         Dim fi() As FileInfo = fso.GetFiles("*.mdb")
-        ' With more than one archive the user has to choose. If the choice leaves DBName as
-        ' Nothing, the window is disposed and loading stops.
-        If fi.Length > 1 Then
+        ' With more than one archive, or none, the user has to choose. If the choice leaves DBName
+        ' as Nothing, the window is disposed and loading stops.
+        If fi.Length <> 1 Then
             Dim scelta As New SceltaArchivio
             scelta.ShowDialog()
             If DBName = Nothing Then 'se non è stato scelto un argomento aprendo la form, non puoi continuare....( sotto :esco...
