@@ -66,11 +66,14 @@ Public Class Magazzini
                 Dim C As New OleDb.OleDbCommand()
                 C.Connection = Me.MagazziniTableAdapter.Connection
                 C.Connection.Open()
-                C.CommandText = "update magazzino set magazzino=? where magazzino=?"
-                C.Parameters.AddWithValue("@NuovoNome", NomeTextBox.Text)
-                C.Parameters.AddWithValue("@VecchioNome", Nuovo)
-                C.ExecuteNonQuery()
-                C.Connection.Close()
+                Try
+                    C.CommandText = "update magazzino set magazzino=? where magazzino=?"
+                    C.Parameters.AddWithValue("@NuovoNome", NomeTextBox.Text)
+                    C.Parameters.AddWithValue("@VecchioNome", Nuovo)
+                    C.ExecuteNonQuery()
+                Finally
+                    C.Connection.Close()
+                End Try
             End If
             SetEditMode(False)
         Catch ex As System.Data.DBConcurrencyException
@@ -101,10 +104,13 @@ Public Class Magazzini
         Dim C As New OleDb.OleDbCommand()
         C.Connection = Me.MagazziniTableAdapter.Connection
         C.Connection.Open()
-        C.CommandText = "delete * from magazzino where magazzino=?"
-        C.Parameters.AddWithValue("@Nome", NomeTextBox.Text)
-        C.ExecuteNonQuery()
-        C.Connection.Close()
+        Try
+            C.CommandText = "delete * from magazzino where magazzino=?"
+            C.Parameters.AddWithValue("@Nome", NomeTextBox.Text)
+            C.ExecuteNonQuery()
+        Finally
+            C.Connection.Close()
+        End Try
 
         MagazziniBindingSource.RemoveCurrent()
 
