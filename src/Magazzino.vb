@@ -280,6 +280,11 @@ Public Class Magazzino
             MDIParent1.TabControl1.Enabled = True
             SetEditMode(False)
 
+            If ControlBox Then
+                MDIParent1.Enabled = True
+                Me.Dispose()
+            End If
+
         Catch exDBC As DBConcurrencyException
             Dim resDialog As DialogResult = MessageBox.Show( _
                 "Il record che si vuole aggiornare è stato nel frattempo modificato o eliminato da un altro utente.", _
@@ -293,11 +298,6 @@ Public Class Magazzino
             If Err.Number <> 5 Then MsgBox(ex.Message, MsgBoxStyle.Critical)
         Finally
         End Try
-
-        If ControlBox Then
-            MDIParent1.Enabled = True
-            Me.Dispose()
-        End If
     End Sub
 
     Private Sub QuantitaTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -383,7 +383,7 @@ Public Class Magazzino
                 f1 = Nothing
 
                 If F.TxtNumero.Text <> "" Then
-                    f1 = "[codice articolo] like '" & F.TxtNumero.Text & "%'"
+                    f1 = "[codice articolo] like '" & ToSql(F.TxtNumero.Text) & "%'"
                 End If
 
                 If F.TxtDestinatario.Text <> "" Then
