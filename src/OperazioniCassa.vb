@@ -167,6 +167,7 @@ Public Class OperazioniCassa
         Dim cm_Fornitori As New OleDb.OleDbCommand
         cm_Fornitori.Connection = OperazioniCassaTableAdapter.Connection
         cm_Fornitori.Connection.Open()
+        Try
         cm_Fornitori.CommandText = "select codice,banca from banche group by codice,banca"
         Dim R_Fornitori As OleDb.OleDbDataReader = cm_Fornitori.ExecuteReader
         Conto_movimentatoComboBox.Items.Clear()
@@ -178,8 +179,10 @@ Public Class OperazioniCassa
             Conto_movimentato_2ComboBox.Items.Add("(Cod. " & R_Fornitori.Item("codice") & ") " & R_Fornitori.Item("banca"))
         End While
         R_Fornitori.Close()
-        cm_Fornitori.Connection.Close()
-        cm_Fornitori.Dispose()
+        Finally
+            cm_Fornitori.Connection.Close()
+            cm_Fornitori.Dispose()
+        End Try
 
     End Sub
     Private Sub LoadVBilancio()
