@@ -31,6 +31,7 @@ Public Class Password
         sqlcmd = New OleDbCommand
         sqlcmd.Connection = PasswordTableAdapter.Connection
         sqlcmd.Connection.Open()
+        Try
 
         'AGGIUNTA NUOVE COLONNE
         Dim datareader As OleDbDataReader
@@ -117,20 +118,27 @@ Public Class Password
         End Try
 
 
-        sqlcmd.Connection.Close()
-        sqlcmd.Dispose()
+        Finally
+            sqlcmd.Connection.Close()
+            sqlcmd.Dispose()
+        End Try
 
         sqlcmd1.Connection = PasswordTableAdapter.Connection
         sqlcmd1.Connection.Open()
+        Try
 
 
         sqlcmd1.CommandText = "select * from [password]"
 
-        Dim datareader1 As OleDbDataReader = sqlcmd1.ExecuteReader
+        Using datareader1 As OleDbDataReader = sqlcmd1.ExecuteReader
         datareader1.Read()
 
         pwd = datareader1("pwd")
-        sqlcmd1.Connection.Close()
+        End Using
+        Finally
+            sqlcmd1.Connection.Close()
+            sqlcmd1.Dispose()
+        End Try
 
         Return pwd
 
