@@ -183,8 +183,20 @@ Public Class ScadenzarioClienti
             Exit Sub
         End If
         ' The removal is persisted at once, with no Salva step.
-        ScadenzarioBindingSource.RemoveCurrent()
-        TableAdapterManager.UpdateAll(Me.BaseDataSet)
+        Try
+            ScadenzarioBindingSource.RemoveCurrent()
+            TableAdapterManager.UpdateAll(Me.BaseDataSet)
+        Catch ex As System.Data.DBConcurrencyException
+            System.Windows.Forms.MessageBox.Show _
+                    ("Il record che si vuole aggiornare è stato nel frattempo modificato o eliminato da un altro utente.", _
+                    "Accesso simultaneo", System.Windows.Forms.MessageBoxButtons.OK, _
+                    System.Windows.Forms.MessageBoxIcon.Error)
+            Me.BaseDataSet.Scadenzario.RejectChanges()
+            Me.ScadenzarioTableAdapter.Fill(Me.BaseDataSet.Scadenzario)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+            Me.BaseDataSet.Scadenzario.RejectChanges()
+        End Try
         SetbuttonState()
     End Sub
 
