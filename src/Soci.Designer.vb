@@ -1155,7 +1155,7 @@ Partial Class Soci
         '
         'OpenFileDialog1
         '
-        Me.OpenFileDialog1.DefaultExt = "File immagine|*.jpg*.bmp|*.png"
+        Me.OpenFileDialog1.Filter = "File immagine|*.jpg;*.bmp;*.png"
         '
         'ToolStrip2
         '
