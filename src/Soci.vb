@@ -225,7 +225,7 @@ Public Class Soci
 
         SociBindingSource.AddNew()
         SociBindingSource.Position = SociBindingSource.Count - 1
-        If s <> vbNullString Then
+        If s IsNot Nothing Then
             ' i still indexes the row found above, because Exit For left it unchanged.
             CodiceTextBox.Text = "SO" & s & CStr(CDbl(Mid(DV.Item(DV.Count - i)("codice"), 3)) + 1)
 
@@ -500,7 +500,11 @@ Public Class Soci
             If FotoTextBox.Text <> "" Then
                 PictureBox1.Visible = True
                 PictureBox1.ImageLocation = FotoTextBox.Text
-                PictureBox1.Load()
+                Try
+                    PictureBox1.Load()
+                Catch
+                    PictureBox1.Visible = False
+                End Try
             Else
                 PictureBox1.Visible = False
 
@@ -562,6 +566,7 @@ Public Class Soci
         Dim oldposition As Integer = SociBindingSource.Position
         Dim oc As New OleDbCommand
         oc.Connection = c
+        Try
         SociBindingSource.MoveFirst()
         For i = 0 To SociBindingSource.Count - 1
 
@@ -576,9 +581,11 @@ Public Class Soci
 
             SociBindingSource.MoveNext()
         Next
+        Finally
         c.Close()
         ' Restores the row that was current before the walk.
         SociBindingSource.Position = oldposition
+        End Try
 
         p = New Process
         p.StartInfo.FileName = Application.StartupPath & "\ComponenteStampa\printprw.exe"
