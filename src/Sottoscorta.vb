@@ -43,9 +43,12 @@ Public Class Sottoscorta
         Cn = New OleDbConnection
         Cn.ConnectionString = CnString
         Cn.Open()
+        Try
 
         Cmd = New OleDbCommand
         Cmd.Connection = Cn
+        Cmd.CommandText = "delete from [sottoscorta-dettagli]"
+        Cmd.ExecuteNonQuery()
 
 
         ' The grid disallows user-added rows, so the binding source count matches the grid rows
@@ -61,7 +64,9 @@ Public Class Sottoscorta
             Cmd.ExecuteNonQuery()
         Next r
         ' The rows are written and the connection closed before the print tool starts.
+        Finally
         Cn.Close()
+        End Try
 
 
         Dim ExtProcess As New Process
