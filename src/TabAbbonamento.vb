@@ -34,15 +34,18 @@ Public Class TabAbbonamento
         r = Mid(InputBox(TabControl1.SelectedTab.Text, "Descrizione"), 1, 50)
         If r = "" Then Exit Sub
         cmd.Connection = DatiArticoliTableAdapter.Connection
-        cmd.Connection.Open()
-        ' The tab caption doubles as the column name, so renaming a tab breaks the SQL. The
-        ' brackets are needed because "Tipo abbonamento" contains a space.
-        cmd.CommandText = "insert into DatiArticoli ([" & v & "]) values (?)"
-        ' OleDb binds "?" placeholders by position, so the parameter name is ignored.
-        cmd.Parameters.AddWithValue("?", r)
-        cmd.ExecuteNonQuery()
-        cmd.Connection.Close()
-        cmd.Dispose()
+        Try
+            cmd.Connection.Open()
+            ' The tab caption doubles as the column name, so renaming a tab breaks the SQL. The
+            ' brackets are needed because "Tipo abbonamento" contains a space.
+            cmd.CommandText = "insert into DatiArticoli ([" & v & "]) values (?)"
+            ' OleDb binds "?" placeholders by position, so the parameter name is ignored.
+            cmd.Parameters.AddWithValue("?", r)
+            cmd.ExecuteNonQuery()
+        Finally
+            cmd.Connection.Close()
+            cmd.Dispose()
+        End Try
 
         ' Index 0 is Categoria, 1 is Tipo abbonamento.
         Select Case TabControl1.SelectedIndex
@@ -60,13 +63,16 @@ Public Class TabAbbonamento
         Dim v As String
         v = TabControl1.SelectedTab.Text
         cmd.Connection = DatiArticoliTableAdapter.Connection
-        cmd.Connection.Open()
-        ' Deletes every row holding this description, not only the selected one.
-        cmd.CommandText = "delete * from DatiArticoli where [" & v & "]=?"
-        cmd.Parameters.AddWithValue("?", ClientiDataGridView.CurrentCell.Value.ToString)
-        cmd.ExecuteNonQuery()
-        cmd.Connection.Close()
-        cmd.Dispose()
+        Try
+            cmd.Connection.Open()
+            ' Deletes every row holding this description, not only the selected one.
+            cmd.CommandText = "delete * from DatiArticoli where [" & v & "]=?"
+            cmd.Parameters.AddWithValue("?", ClientiDataGridView.CurrentCell.Value.ToString)
+            cmd.ExecuteNonQuery()
+        Finally
+            cmd.Connection.Close()
+            cmd.Dispose()
+        End Try
 
         Select Case TabControl1.SelectedIndex
             Case 0
