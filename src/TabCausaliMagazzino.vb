@@ -85,8 +85,9 @@ Public Class TabCausaliMagazzino
             ' Edit mode stays on after the reload.
             Me.TabCausaliMagazzinoTableAdapter.Fill(Me.BaseDataSet.TabCausaliMagazzino)
         Catch ex As Exception
-            ' Any exception whose Err.Number is 5 is reported as a duplicate description.
-            If Err.Number = 5 Then
+            ' An exception whose Err.Number is 5 is reported as a duplicate description only when
+            ' another row already holds the same description.
+            If Err.Number = 5 AndAlso GiaPresente(BaseDataSet.TabCausaliMagazzino, "descrizione", DescrizioneTextBox.Text) Then
                 MsgBox("La descrizione inserita è già presente.", MsgBoxStyle.Critical)
             Else
                 MsgBox(ex.Message, MsgBoxStyle.Critical)
@@ -99,9 +100,14 @@ Public Class TabCausaliMagazzino
     Private Sub BtnElimina_Click(sender As System.Object, e As System.EventArgs) Handles BtnElimina.Click
         If MsgBox("Eliminare il record selezionato?", vbQuestion + vbYesNo, Application.ProductName) = vbNo Then Exit Sub
 
-        Me.TabCausaliMagazzinoBindingSource.RemoveCurrent()
-        ' Deletion is written to the database at once, without edit mode.
-        Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
+        Try
+            Me.TabCausaliMagazzinoBindingSource.RemoveCurrent()
+            ' Deletion is written to the database at once, without edit mode.
+            Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+            Me.BaseDataSet.TabCausaliMagazzino.RejectChanges()
+        End Try
         SetbuttonState()
     End Sub
 
