@@ -83,13 +83,16 @@ Partial Public Class TabIva
                     Dim cmd As OleDb.OleDbCommand = New OleDb.OleDbCommand
                     cmd.Connection = TabellaIVATableAdapter.Connection
                     cmd.Connection.Open()
+                    Try
                     ' OleDb binds the ? placeholders by position and ignores parameter names, so
                     ' the new value must be added before the old one.
                     cmd.CommandText = "update aarticoli set [aliquota iva]=? where [aliquota iva]=?"
                     cmd.Parameters.AddWithValue("@nuova", "(Cod. " & CodiceTextBox.Text & ") " & DescrizioneTextBox.Text)
                     cmd.Parameters.AddWithValue("@vecchia", OldIva)
                     cmd.ExecuteNonQuery()
+                    Finally
                     cmd.Connection.Close()
+                    End Try
                 End If
             End If
             SetEditMode(False)
