@@ -24,14 +24,17 @@ Public Class TabTipoCarica
         ValoreInput = Mid(InputBox(TabControl1.SelectedTab.Text, "Descrizione"), 1, 50)
         If ValoreInput = "" Then Exit Sub
         db.Connection = DatiArticoliTableAdapter.Connection
+        Try
         db.Connection.Open()
         ' The column is named by the tab caption, so each tab's Text must equal a DatiArticoli
         ' column; brackets are needed because "Tipo socio" has a space.
         db.CommandText = "insert into DatiArticoli ([" & Campo & "]) values (?)"
         db.Parameters.AddWithValue("@Valore", ValoreInput)
         db.ExecuteNonQuery()
+        Finally
         db.Connection.Close()
         db.Dispose()
+        End Try
         ' Both grids share one DataTable, so it is refilled with the active tab's query.
         Select Case TabControl1.SelectedIndex
             Case 0
@@ -55,13 +58,16 @@ Public Class TabTipoCarica
         Dim db As New OleDb.OleDbCommand
         Campo = TabControl1.SelectedTab.Text
         db.Connection = DatiArticoliTableAdapter.Connection
+        Try
         db.Connection.Open()
         ' Matches by value, so every row with that description in the column is deleted.
         db.CommandText = "delete * from DatiArticoli where [" & Campo & "]=?"
         db.Parameters.AddWithValue("@Valore", ClientiDataGridView.CurrentCell.Value.ToString)
         db.ExecuteNonQuery()
+        Finally
         db.Connection.Close()
         db.Dispose()
+        End Try
 
         Select Case TabControl1.SelectedIndex
             Case 0
