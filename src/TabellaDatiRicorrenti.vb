@@ -54,11 +54,14 @@ Public Class TabellaDatiRicorrenti
         With MyCmd
             .Connection = Me.DatiArticoliTableAdapter.Connection
             .Connection.Open()
-            .CommandText = "insert into DatiArticoli ([" & NomeCampo & "]) values (?)"
-            .Parameters.AddWithValue("?", Temp)
-            .ExecuteNonQuery()
-            .Connection.Close()
-            .Dispose()
+            Try
+                .CommandText = "insert into DatiArticoli ([" & NomeCampo & "]) values (?)"
+                .Parameters.AddWithValue("?", Temp)
+                .ExecuteNonQuery()
+            Finally
+                .Connection.Close()
+                .Dispose()
+            End Try
         End With
 
         ' Refill the table with the current tab's list so the new entry appears.
@@ -114,13 +117,16 @@ Public Class TabellaDatiRicorrenti
         With MyCmd
             .Connection = Me.DatiArticoliTableAdapter.Connection
             .Connection.Open()
-            ' Every row whose column equals the value is removed, so duplicate descriptions are
-            ' deleted together.
-            .CommandText = "delete * from DatiArticoli where " & NomeCampo & "=?"
-            .Parameters.AddWithValue("?", Me.ClientiDataGridView.CurrentCell.Value.ToString)
-            .ExecuteNonQuery()
-            .Connection.Close()
-            .Dispose()
+            Try
+                ' Every row whose column equals the value is removed, so duplicate descriptions are
+                ' deleted together.
+                .CommandText = "delete * from DatiArticoli where " & NomeCampo & "=?"
+                .Parameters.AddWithValue("?", Me.ClientiDataGridView.CurrentCell.Value.ToString)
+                .ExecuteNonQuery()
+            Finally
+                .Connection.Close()
+                .Dispose()
+            End Try
         End With
 
         Select Case TabControl1.SelectedIndex
