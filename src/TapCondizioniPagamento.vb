@@ -173,8 +173,14 @@ Public Class TapCondizioniPagamento
             Exit Sub
         End If
         ' The deletion is written to the database at once, without entering edit mode.
-        CondizioniPagamentoBindingSource.RemoveCurrent()
-        Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
+        Try
+            CondizioniPagamentoBindingSource.RemoveCurrent()
+            Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
+        Catch ex As Exception
+            ' The row is put back locally, since the database still holds it.
+            Me.BaseDataSet.CondizioniPagamento.RejectChanges()
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+        End Try
         SetbuttonState()
     End Sub
 
