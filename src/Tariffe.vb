@@ -125,9 +125,19 @@ Public Class Tariffe
 
     Private Sub BtnElimina_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnElimina.Click
         If (MsgBox("Eliminare il record selezionato?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, Application.ProductName) = MsgBoxResult.No) Then Exit Sub
-        Me.TariffeBindingSource.RemoveCurrent()
-        ' The delete is written to the database at once, not on Salva.
-        Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
+        Try
+            Me.TariffeBindingSource.RemoveCurrent()
+            ' The delete is written to the database at once, not on Salva.
+            Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
+        Catch ex As System.Data.DBConcurrencyException
+            MessageBox.Show("Il record che si vuole aggiornare è stato nel frattempo modificato o eliminato da un altro utente.", "Accesso simultaneo", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            'Ripristino alla situazione precedente'
+            Me.TariffeTableAdapter.Fill(Me.BaseDataSet.Tariffe)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+            'Ripristino alla situazione precedente'
+            Me.TariffeTableAdapter.Fill(Me.BaseDataSet.Tariffe)
+        End Try
         SetbuttonState()
     End Sub
 
