@@ -111,7 +111,13 @@ Public Class VociBilancio
         End If
         Me.VociBilancioBindingSource.RemoveCurrent()
         ' The deletion is written to the database at once, with no separate save.
-        Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
+        Try
+            Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+            ' Reloading shows the rows as they are in the database.
+            Me.VociBilancioTableAdapter.Fill(Me.BaseDataSet.VociBilancio)
+        End Try
         SetbuttonState()
 
     End Sub
