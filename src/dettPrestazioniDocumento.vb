@@ -34,6 +34,7 @@ Public Class DettPrestazioniDocumento
             CalcPrezzo()
 
         End If
+        appo.Dispose()
         ' An empty code counts as Nothing here, so cancelling the search before any service is
         ' picked closes the dialog.
         If TxtCodice.Text = Nothing Then
@@ -124,7 +125,7 @@ Public Class DettPrestazioniDocumento
         If Not IsNumeric(sender.text) Then
             sender.text = "0"
         End If
-        sender.text = Format(CDbl(sender.text), "#.##")
+        sender.text = Format(CDbl(sender.text), "0.##")
     End Sub
 
 End Class
