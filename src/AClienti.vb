@@ -34,7 +34,7 @@ Public Class AClienti
         ClientiBindingSource.AddNew()
         ClientiBindingSource.Position = ClientiBindingSource.Count - 1
 
-        If PRfinale <> Nothing Then
+        If PRfinale IsNot Nothing Then
             CodiceTextBox.Text = "CL" & PRfinale & Mid(dvw(dvw.Count - PRcount)("codice"), 3) + 1
         Else
             CodiceTextBox.Text = "CL" & "00000"

@@ -34,7 +34,7 @@ Public Class AFornitori
         FornitoriBindingSource.AddNew()
         FornitoriBindingSource.Position = FornitoriBindingSource.Count - 1
 
-        If PRfinale <> Nothing Then
+        If PRfinale IsNot Nothing Then
             CodiceTextBox.Text = "FO" & PRfinale & Mid(dvw(dvw.Count - PRcount)("codice"), 3) + 1
         Else
             CodiceTextBox.Text = "FO" & "00000"
