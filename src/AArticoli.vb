@@ -364,30 +364,30 @@ Public Class AArticoli
                 Dim filtro As String = Nothing
                 ' Each non-empty field adds a prefix match joined with AND, and quotes are
                 ' doubled. If every field is empty, the filter is Nothing and all rows are shown.
-                If fFiltro.TxtCodice.Text <> "" Then filtro = "codice like '" & fFiltro.TxtCodice.Text.Replace("'", "''") & "%'"
+                If fFiltro.TxtCodice.Text <> "" Then filtro = "codice like '" & EscapeLike(fFiltro.TxtCodice.Text) & "%'"
                 If fFiltro.TxtCodiceABarre.Text <> "" Then
                     If filtro <> Nothing Then filtro = filtro & " and "
-                    filtro = filtro & "[codice a barre] like '" & fFiltro.TxtCodiceABarre.Text.Replace("'", "''") & "%'"
+                    filtro = filtro & "[codice a barre] like '" & EscapeLike(fFiltro.TxtCodiceABarre.Text) & "%'"
                 End If
                 If fFiltro.TxtDescrizione.Text <> "" Then
                     If filtro <> Nothing Then filtro = filtro & " and "
-                    filtro = filtro & "[descrizione] like '" & fFiltro.TxtDescrizione.Text.Replace("'", "''") & "%'"
+                    filtro = filtro & "[descrizione] like '" & EscapeLike(fFiltro.TxtDescrizione.Text) & "%'"
                 End If
                 If fFiltro.TxtTipologia.Text <> "" Then
                     If filtro <> Nothing Then filtro = filtro & " and "
-                    filtro = filtro & "[tipologia] like '" & fFiltro.TxtTipologia.Text.Replace("'", "''") & "%'"
+                    filtro = filtro & "[tipologia] like '" & EscapeLike(fFiltro.TxtTipologia.Text) & "%'"
                 End If
                 If fFiltro.TxtMarca.Text <> "" Then
                     If filtro <> Nothing Then filtro = filtro & " and "
-                    filtro = filtro & "marca like '" & fFiltro.TxtMarca.Text.Replace("'", "''") & "%'"
+                    filtro = filtro & "marca like '" & EscapeLike(fFiltro.TxtMarca.Text) & "%'"
                 End If
                 If fFiltro.TxtFornitorePrincipale.Text <> "" Then
                     If filtro <> Nothing Then filtro = filtro & " and "
-                    filtro = filtro & "[fornitore] like '" & fFiltro.TxtFornitorePrincipale.Text.Replace("'", "''") & "%'"
+                    filtro = filtro & "[fornitore] like '" & EscapeLike(fFiltro.TxtFornitorePrincipale.Text) & "%'"
                 End If
                 If fFiltro.TxtMagazzinoPrincipale.Text <> "" Then
                     If filtro <> Nothing Then filtro = filtro & " and "
-                    filtro = filtro & "[magazzino] like '" & fFiltro.TxtMagazzinoPrincipale.Text.Replace("'", "''") & "%'"
+                    filtro = filtro & "[magazzino] like '" & EscapeLike(fFiltro.TxtMagazzinoPrincipale.Text) & "%'"
                 End If
                 Me.AArticoliBindingSource.Filter = filtro
                 SetbuttonState()

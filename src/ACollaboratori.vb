@@ -189,49 +189,49 @@ Public Class ACollaboratori
                 If g.Codice.Text <> "" Then
                     ' Single quotes are doubled for the filter expression, and each field is a
                     ' prefix match. Filled fields are joined with " and ".
-                    PRcriterio = "codice like '" & g.Codice.Text.Replace("'", "''") & "%'"
+                    PRcriterio = "codice like '" & EscapeLike(g.Codice.Text) & "%'"
                 End If
 
                 If g.Nome.Text <> "" Then
                     If PRcriterio <> Nothing Then
                         PRcriterio = PRcriterio & " and "
                     End If
-                    PRcriterio = PRcriterio & "[ragione sociale] like '" & g.Nome.Text.Replace("'", "''") & "%'"
+                    PRcriterio = PRcriterio & "[ragione sociale] like '" & EscapeLike(g.Nome.Text) & "%'"
                 End If
 
                 If g.CodiceFiscale.Text <> "" Then
                     If PRcriterio <> Nothing Then
                         PRcriterio = PRcriterio & " and "
                     End If
-                    PRcriterio = PRcriterio & "[codice fiscale] like '" & g.CodiceFiscale.Text.Replace("'", "''") & "%'"
+                    PRcriterio = PRcriterio & "[codice fiscale] like '" & EscapeLike(g.CodiceFiscale.Text) & "%'"
                 End If
 
                 If g.Cognome.Text <> "" Then
                     If PRcriterio <> Nothing Then
                         PRcriterio = PRcriterio & " and "
                     End If
-                    PRcriterio = PRcriterio & "[partita iva] like '" & g.Cognome.Text.Replace("'", "''") & "%'"
+                    PRcriterio = PRcriterio & "[partita iva] like '" & EscapeLike(g.Cognome.Text) & "%'"
                 End If
 
                 If g.Telefono.Text <> "" Then
                     If PRcriterio <> Nothing Then
                         PRcriterio = PRcriterio & " and "
                     End If
-                    PRcriterio = PRcriterio & "telefono like '" & g.Telefono.Text.Replace("'", "''") & "%'"
+                    PRcriterio = PRcriterio & "telefono like '" & EscapeLike(g.Telefono.Text) & "%'"
                 End If
 
                 If g.Cellulare.Text <> "" Then
                     If PRcriterio <> Nothing Then
                         PRcriterio = PRcriterio & " and "
                     End If
-                    PRcriterio = PRcriterio & "cellulare like '" & g.Cellulare.Text.Replace("'", "''") & "%'"
+                    PRcriterio = PRcriterio & "cellulare like '" & EscapeLike(g.Cellulare.Text) & "%'"
                 End If
 
                 If g.EMail.Text <> "" Then
                     If PRcriterio <> Nothing Then
                         PRcriterio = PRcriterio & " and "
                     End If
-                    PRcriterio = PRcriterio & "email like '" & g.EMail.Text.Replace("'", "''") & "%'"
+                    PRcriterio = PRcriterio & "email like '" & EscapeLike(g.EMail.Text) & "%'"
                 End If
 
                 ' If every field is empty, the criterion is Nothing and no filter applies, but the

@@ -304,12 +304,12 @@ Public Class APrestazioni
                 If fltr.TxtCodice.Text <> "" Then
                     ' Doubling quotes keeps user text inside the filter literal; the match is by
                     ' prefix.
-                    filtro = "codice like '" & Replace(CStr(fltr.TxtCodice.Text), "'", "''") & "%'"
+                    filtro = "codice like '" & EscapeLike(fltr.TxtCodice.Text) & "%'"
                 End If
 
                 If fltr.TxtDescrizione.Text <> "" Then
                     If filtro <> Nothing Then filtro &= " and "
-                    filtro &= "[descrizione] like '" & Replace(CStr(fltr.TxtDescrizione.Text), "'", "''") & "%'"
+                    filtro &= "[descrizione] like '" & EscapeLike(fltr.TxtDescrizione.Text) & "%'"
                 End If
 
                 APrestazioniBindingSource.Filter = filtro

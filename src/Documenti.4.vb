@@ -334,7 +334,7 @@ Partial Public Class Documenti
                 End If
                 If Not (filtro.TxtDestinatario.Text = "") Then
                     If Not (Stringafiltro = Nothing) Then Stringafiltro = Stringafiltro & " and "
-                    Stringafiltro = Stringafiltro & "[ragione sociale] like '%" & Common.ToSql(filtro.TxtDestinatario.Text) & "%'"
+                    Stringafiltro = Stringafiltro & "[ragione sociale] like '%" & EscapeLike(filtro.TxtDestinatario.Text) & "%'"
                 End If
                 If filtro.RadioButton1.Checked = True Then
                     If Not (Stringafiltro = Nothing) Then Stringafiltro = Stringafiltro & " and "

@@ -83,7 +83,7 @@ Public Class Inventario
                 Dim filtro As String = Nothing
 
                 If FInventario.TxtNumero.Text <> "" Then
-                    filtro = "[codice articolo] like '" & ToSql(FInventario.TxtNumero.Text) & "%'"
+                    filtro = "[codice articolo] like '" & EscapeLike(FInventario.TxtNumero.Text) & "%'"
                 End If
 
                 If FInventario.TxtDestinatario.Text <> "" Then
@@ -92,7 +92,7 @@ Public Class Inventario
                     If filtro <> Nothing Then
                         filtro = filtro & " and "
                     End If
-                    filtro = filtro + "articolo like '" + ToSql(FInventario.TxtDestinatario.Text) + "%'"
+                    filtro = filtro + "articolo like '" + EscapeLike(FInventario.TxtDestinatario.Text) + "%'"
                 End If
                 If FInventario.RadioButton1.Checked = True Then
                     ' The same date goes in twice because the query takes two date parameters.

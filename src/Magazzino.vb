@@ -383,14 +383,14 @@ Public Class Magazzino
                 f1 = Nothing
 
                 If F.TxtNumero.Text <> "" Then
-                    f1 = "[codice articolo] like '" & ToSql(F.TxtNumero.Text) & "%'"
+                    f1 = "[codice articolo] like '" & EscapeLike(F.TxtNumero.Text) & "%'"
                 End If
 
                 If F.TxtDestinatario.Text <> "" Then
                     ' A String compared with Nothing matches "", so " and " goes in only after an
                     ' earlier clause.
                     If f1 <> Nothing Then f1 = f1 & " and "
-                    f1 = f1 & "articolo like '" & ToSql(F.TxtDestinatario.Text) & "%'"
+                    f1 = f1 & "articolo like '" & EscapeLike(F.TxtDestinatario.Text) & "%'"
                 End If
 
                 If F.RadioButton1.Checked = True Then

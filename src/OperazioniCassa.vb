@@ -306,25 +306,25 @@ Public Class OperazioniCassa
             n.Owner = Me
             If n.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 Dim f As String = Nothing
-                If n.Descriione.Text <> "" Then f = "descrizione like '%" & ToSql(n.Descriione.Text) & "%'"
+                If n.Descriione.Text <> "" Then f = "descrizione like '%" & EscapeLike(n.Descriione.Text) & "%'"
                 If n.Operazione.Text <> "" Then
                     ' A Nothing string compares equal to "", so " and " is added only after a
                     ' first condition.
                     If f <> Nothing Then f &= " and "
                     ' Operazione matches on its start only; the other text fields match anywhere.
-                    f &= "[operazione] like '" & ToSql(n.Operazione.Text) & "%'"
+                    f &= "[operazione] like '" & EscapeLike(n.Operazione.Text) & "%'"
                 End If
                 If n.Conto1.Text <> "" Then
                     If f <> Nothing Then f &= " and "
-                    f &= "[conto movimentato] like '%" & ToSql(n.Conto1.Text) & "%'"
+                    f &= "[conto movimentato] like '%" & EscapeLike(n.Conto1.Text) & "%'"
                 End If
                 If n.Conto2.Text <> "" Then
                     If f <> Nothing Then f &= " and "
-                    f &= "[conto movimentato 2] like '%" & ToSql(n.Conto2.Text) & "%'"
+                    f &= "[conto movimentato 2] like '%" & EscapeLike(n.Conto2.Text) & "%'"
                 End If
                 If n.Contropartita.Text <> "" Then
                     If f <> Nothing Then f &= " and "
-                    f &= "[contropartita] like '%" & ToSql(n.Contropartita.Text) & "%'"
+                    f &= "[contropartita] like '%" & EscapeLike(n.Contropartita.Text) & "%'"
                 End If
                 If n.RadioButton2.Checked Then
                     If f <> Nothing Then f &= " and "

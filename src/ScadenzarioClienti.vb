@@ -267,20 +267,20 @@ Public Class ScadenzarioClienti
                 ' Documento has no wildcard and so matches whole text unless the user types %.
                 ' Numero matches a prefix, and Destinatario matches a substring.
                 If Cerca.Documento.Text <> "" Then
-                    Campofiltro = Campofiltro & " and documento like '" & ToSql(Cerca.Documento.Text) & "'"
+                    Campofiltro = Campofiltro & " and documento like '" & EscapeLike(Cerca.Documento.Text) & "'"
                 End If
 
                 If Cerca.Numero.Text <> "" Then
                     ' Campofiltro always starts with the base filter, so this test is always true
                     ' and " and " is always added.
                     If Campofiltro <> Nothing Then Campofiltro = Campofiltro + " and "
-                    Campofiltro = Campofiltro + "[numero] like '" & ToSql(Cerca.Numero.Text) & "%'"
+                    Campofiltro = Campofiltro + "[numero] like '" & EscapeLike(Cerca.Numero.Text) & "%'"
                 End If
 
                 If Cerca.Destinatario.Text <> "" Then
                     If Campofiltro <> Nothing Then Campofiltro += " and "
 
-                    Campofiltro += "[destinatario] like '%" & ToSql(Cerca.Destinatario.Text) & "%'"
+                    Campofiltro += "[destinatario] like '%" & EscapeLike(Cerca.Destinatario.Text) & "%'"
                 End If
 
                 If Cerca.RadioButton2.Checked Then

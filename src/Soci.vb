@@ -418,31 +418,31 @@ Public Class Soci
                 S = Nothing
                 If D.Codice.Text <> "" Then
                     ' Single quotes are doubled so the text stays inside the quoted literal.
-                    S = "codice like '" & Replace(D.Codice.Text, "'", "''") & "%'"
+                    S = "codice like '" & EscapeLike(D.Codice.Text) & "%'"
                 End If
                 If D.Nome.Text <> "" Then
                     If S <> vbNullString Then S &= " and "
-                    S &= "[nome] like '" & Replace(D.Nome.Text, "'", "''") & "%'"
+                    S &= "[nome] like '" & EscapeLike(D.Nome.Text) & "%'"
                 End If
                 If D.CodiceFiscale.Text <> "" Then
                     If S <> vbNullString Then S &= " and "
-                    S &= "[codice fiscale] like '" & Replace(D.CodiceFiscale.Text, "'", "''") & "%'"
+                    S &= "[codice fiscale] like '" & EscapeLike(D.CodiceFiscale.Text) & "%'"
                 End If
                 If D.Cognome.Text <> "" Then
                     If S <> vbNullString Then S &= " and "
-                    S &= "[cognome] like '" & Replace(D.Cognome.Text, "'", "''") & "%'"
+                    S &= "[cognome] like '" & EscapeLike(D.Cognome.Text) & "%'"
                 End If
                 If D.Telefono.Text <> "" Then
                     If S <> vbNullString Then S &= " and "
-                    S &= "telefono like '" & Replace(D.Telefono.Text, "'", "''") & "%'"
+                    S &= "telefono like '" & EscapeLike(D.Telefono.Text) & "%'"
                 End If
                 If D.Cellulare.Text <> "" Then
                     If S <> vbNullString Then S &= " and "
-                    S &= "cellulare like '" & Replace(D.Cellulare.Text, "'", "''") & "%'"
+                    S &= "cellulare like '" & EscapeLike(D.Cellulare.Text) & "%'"
                 End If
                 If D.EMail.Text <> "" Then
                     If S <> vbNullString Then S &= " and "
-                    S &= "email like '" & Replace(D.EMail.Text, "'", "''") & "%'"
+                    S &= "email like '" & EscapeLike(D.EMail.Text) & "%'"
                 End If
                 If D.CheckBox1.Checked = True Then
                     If S <> vbNullString Then S &= " and "
