@@ -314,8 +314,8 @@ Public Class AArticoli
             Me.AArticoliTableAdapter.Fill(Me.BaseDataSet.AArticoli)
             Exit Sub
         Catch ex As Exception
-            ' Error number 5 is reported as a duplicate item code.
-            If Err.Number = 5 Then
+            ' Error number 5 is reported as a duplicate item code when another item has it.
+            If Err.Number = 5 AndAlso GiaPresente(BaseDataSet.AArticoli, "codice", CodiceTextBox.Text) Then
                 MsgBox("Il codice inserito '" & CodiceTextBox.Text & "' è già presente.", MsgBoxStyle.Critical)
             Else
                 MsgBox(ex.Message, MsgBoxStyle.Critical, System.Windows.Forms.Application.ProductName)

@@ -105,7 +105,7 @@ Public Class AClienti
             Dim rebuildResult As DialogResult = MessageBox.Show("Il record che si vuole aggiornare è stato nel frattempo modificato o eliminato da un altro utente.", "Accesso simultaneo", MessageBoxButtons.OK, MessageBoxIcon.Stop)
             Me.ClientiTableAdapter.Fill(Me.BaseDataSet.Clienti)
         Catch ex As Exception
-            If Err.Number = 5 Then
+            If Err.Number = 5 AndAlso GiaPresente(BaseDataSet.Clienti, "codice", CodiceTextBox.Text) Then
                 MsgBox("Il codice inserito '" & CodiceTextBox.Text & "' è già presente.", MsgBoxStyle.Critical)
             Else
                 MsgBox(ex.Message, MsgBoxStyle.Critical)

@@ -136,7 +136,7 @@ Public Class ACollaboratori
             ' Reloading discards the local edits in favour of the stored data. Edit mode stays on.
             Me.CollaboratoriTableAdapter.Fill(Me.BaseDataSet.Collaboratori)
         Catch ex As Exception
-            If Err.Number = 5 Then
+            If Err.Number = 5 AndAlso GiaPresente(BaseDataSet.Collaboratori, "codice", CodiceTextBox.Text) Then
                 MsgBox("Il codice inserito '" & CodiceTextBox.Text & "' è già presente.", MsgBoxStyle.Critical)
             Else
                 MsgBox(ex.Message, MsgBoxStyle.Critical)

@@ -105,7 +105,7 @@ Public Class AFornitori
             Dim rebuildResult As DialogResult = MessageBox.Show("Il record che si vuole aggiornare è stato nel frattempo modificato o eliminato da un altro utente.", "Accesso simultaneo", MessageBoxButtons.OK, MessageBoxIcon.Stop)
             Me.FornitoriTableAdapter.Fill(Me.BaseDataSet.Fornitori)
         Catch ex As Exception
-            If Err.Number = 5 Then
+            If Err.Number = 5 AndAlso GiaPresente(BaseDataSet.Fornitori, "codice", CodiceTextBox.Text) Then
                 MsgBox("Il codice inserito '" & CodiceTextBox.Text & "' è già presente.", MsgBoxStyle.Critical)
             Else
                 MsgBox(ex.Message, MsgBoxStyle.Critical)

@@ -98,7 +98,7 @@ Public Class Banche
             ' Reloads the database rows over local edits; edit mode stays on.
             Me.BancheTableAdapter.Fill(Me.BaseDataSet.Banche)
         Catch ex As Exception
-            If Err.Number = 5 Then
+            If Err.Number = 5 AndAlso GiaPresente(BaseDataSet.Banche, "codice", CodiceTextBox.Text) Then
                 MsgBox("Il codice inserito '" & CodiceTextBox.Text & "' è già presente.", MsgBoxStyle.Critical)
             Else
                 MsgBox(ex.Message, MsgBoxStyle.Critical)

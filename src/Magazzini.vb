@@ -80,7 +80,7 @@ Public Class Magazzini
             Dim Msg As DialogResult = MessageBox.Show("Il record che si vuole aggiornare è stato nel frattempo modificato o eliminato da un altro utente.", "Accesso simultaneo", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Me.MagazziniTableAdapter.Fill(Me.BaseDataSet.Magazzini)
         Catch ex As Exception
-            If Err.Number = 5 Then
+            If Err.Number = 5 AndAlso GiaPresente(BaseDataSet.Magazzini, "nome", NomeTextBox.Text) Then
                 MsgBox("Il codice inserito è già presente.", MsgBoxStyle.Critical)
             Else
                 MsgBox(ex.Message, MsgBoxStyle.Critical)

@@ -360,8 +360,8 @@ Public Class Soci
 
         Catch ex As Exception
 
-            ' Err.Number 5 is reported to the user as a duplicate member code.
-            If Err.Number = 5 Then
+            ' Err.Number 5 is reported to the user as a duplicate member code when another member has it.
+            If Err.Number = 5 AndAlso GiaPresente(BaseDataSet.Soci, "codice", CodiceTextBox.Text) Then
 
                 MsgBox("Il codice inserito '" & CodiceTextBox.Text & "' è già presente.", MsgBoxStyle.Critical)
 

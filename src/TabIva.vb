@@ -104,7 +104,7 @@ Partial Public Class TabIva
                             MessageBoxButtons.OK, MessageBoxIcon.Error)
             TabellaIVATableAdapter.Fill(BaseDataSet.TabellaIVA)
         Catch eErrore As Exception
-            If Err.Number = 5 Then
+            If Err.Number = 5 AndAlso GiaPresente(BaseDataSet.TabellaIVA, "codice", CodiceTextBox.Text) Then
                 MsgBox("Il codice inserito è già presente.", MsgBoxStyle.Critical)
             Else
                 MsgBox(eErrore.Message, MsgBoxStyle.Critical)

@@ -149,7 +149,7 @@ Public Class TapCondizioniPagamento
             Me.CondizioniPagamentoTableAdapter.Fill(Me.BaseDataSet.CondizioniPagamento)
         Catch ex As Exception
 
-            If Err.Number = 5 Then
+            If Err.Number = 5 AndAlso GiaPresente(BaseDataSet.CondizioniPagamento, "descrizione", DescrizioneTextBox.Text) Then
                 MsgBox("La descrizione inserita è già presente.", MsgBoxStyle.Critical)
             Else
                 MsgBox(ex.Message, MsgBoxStyle.Critical)

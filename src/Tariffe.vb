@@ -78,7 +78,7 @@ Public Class Tariffe
             Exit Sub
         Catch ex As Exception
             'Gestione eccezioni generiche'
-            If Err.Number = 5 Then
+            If Err.Number = 5 AndAlso GiaPresente(BaseDataSet.Tariffe, "nome", NomeTextBox.Text) Then
                 MsgBox("Il nome inserito è già presente.", MsgBoxStyle.Critical)
             Else
                 MsgBox(ex.Message, MsgBoxStyle.Critical)

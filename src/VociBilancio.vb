@@ -44,7 +44,7 @@ Public Class VociBilancio
             ' stays on.
             Me.VociBilancioTableAdapter.Fill(Me.BaseDataSet.VociBilancio)
         Catch ex As Exception
-            If Err.Number = 5 Then MsgBox("Il codice inserito è già presente.", MsgBoxStyle.Critical) Else MsgBox(ex.Message, MsgBoxStyle.Critical)
+            If Err.Number = 5 AndAlso GiaPresente(BaseDataSet.VociBilancio, "denominazione", DenominazioneTextBox.Text) Then MsgBox("Il codice inserito è già presente.", MsgBoxStyle.Critical) Else MsgBox(ex.Message, MsgBoxStyle.Critical)
         Finally
 
         End Try
