@@ -724,6 +724,8 @@ Public Class AArticoli
 
         Dim Cmd As New OleDbCommand
         Cmd.Connection = dbConnection
+        Cmd.CommandText = "delete from [anagrafica articoli-dettagli]"
+        Cmd.ExecuteNonQuery()
         ' The loop moves through the binding source and reads the bound text boxes, so each row
         ' carries the values displayed for that item.
         AArticoliBindingSource.MoveFirst()
@@ -766,6 +768,10 @@ Public Class AArticoli
         dbConnection.Open()
         Cmd = New OleDbCommand
         Cmd.Connection = dbConnection
+        Cmd.CommandText = "delete from [scheda anagrafica articoli-intestazione]"
+        Cmd.ExecuteNonQuery()
+        Cmd.CommandText = "delete from [scheda anagrafica articoli-dettagli]"
+        Cmd.ExecuteNonQuery()
         Cmd.CommandText = "insert into [scheda anagrafica articoli-intestazione] (codice,[codice a barre],[descrizione],[tipologia],[marca],[unità di misura],[prezzo base di vendita],[aliquota iva],[note]) values('" & CodiceTextBox.Text.Replace("'", "''") & "','" & Codice_a_barreTextBox.Text.Replace("'", "''") & "','" & DescrizioneTextBox.Text.Replace("'", "''") & "','" & TipologiaTextBox.Text.Replace("'", "''") & "','" & MarcaTextBox.Text.Replace("'", "''") & "','" & Unita_di_misuraTextBox.Text.Replace("'", "''") & "','" & ValoreTextBox.Text.Replace("'", "''") & "','" & Aliquota_IVATextBox.Text.Replace("'", "''") & "','" & NoteTextBox.Text.Replace("'", "''") & "')"
         Cmd.ExecuteNonQuery()
 

@@ -216,6 +216,8 @@ Public Class AClienti
         Dim primaRiga As Integer = ClientiBindingSource.Position
         MyCmd = New OleDb.OleDbCommand
         MyCmd.Connection = MyCnn
+        MyCmd.CommandText = "delete from [anagrafica clienti-dettagli]"
+        MyCmd.ExecuteNonQuery()
 
         ClientiBindingSource.MoveFirst()
         For PRcount As Integer = 0 To ClientiBindingSource.Count - 1
@@ -261,6 +263,8 @@ Public Class AClienti
         Dim MyCmd As OleDb.OleDbCommand
         MyCmd = New OleDb.OleDbCommand
         MyCmd.Connection = MyCnn
+        MyCmd.CommandText = "delete from [scheda anagrafica clienti-intestazione]"
+        MyCmd.ExecuteNonQuery()
 
         MyCmd.CommandText = "insert into [scheda anagrafica clienti-intestazione] (codice,[ragione sociale],[codice fiscale],[partita iva],indirizzo,cap,città,provincia,nazione,telefono,cellulare,fax,[e-mail],web,banca,[codice iban],[codice bic],cciaa,[registro iva],[condizioni di pagamento],[note]) values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)"
         MyCmd.Parameters.AddWithValue("@codice", CodiceTextBox.Text)

@@ -257,6 +257,8 @@ Public Class ACollaboratori
         Dim primaRiga As Integer = CollaboratoriBindingSource.Position
         MyCmd = New OleDb.OleDbCommand
         MyCmd.Connection = MyCnn
+        MyCmd.CommandText = "delete from [anagrafica tecnici-dettagli]"
+        MyCmd.ExecuteNonQuery()
 
         ' Each record is read from the bound text boxes, so the position is moved through every
         ' row. It is restored after the loop.
@@ -307,6 +309,8 @@ Public Class ACollaboratori
         Dim MyCmd As OleDb.OleDbCommand
         MyCmd = New OleDb.OleDbCommand
         MyCmd.Connection = MyCnn
+        MyCmd.CommandText = "delete from [scheda anagrafica tecnici-intestazione]"
+        MyCmd.ExecuteNonQuery()
 
         ' Prints only the current record, taken from the bound text boxes.
         MyCmd.CommandText = "insert into [scheda anagrafica tecnici-intestazione] (codice,[ragione sociale],[codice fiscale],[partita iva],indirizzo,cap,città,provincia,nazione,telefono,cellulare,fax,[e-mail],web,banca,[codice iban],[codice bic],cciaa,[registro iva],[note]) values('" & _

@@ -216,6 +216,8 @@ Public Class AFornitori
         Dim primaRiga As Integer = FornitoriBindingSource.Position
         MyCmd = New OleDb.OleDbCommand
         MyCmd.Connection = MyCnn
+        MyCmd.CommandText = "delete from [anagrafica fornitori-dettagli]"
+        MyCmd.ExecuteNonQuery()
 
         FornitoriBindingSource.MoveFirst()
         For PRcount As Integer = 0 To FornitoriBindingSource.Count - 1
@@ -261,6 +263,8 @@ Public Class AFornitori
         Dim MyCmd As OleDb.OleDbCommand
         MyCmd = New OleDb.OleDbCommand
         MyCmd.Connection = MyCnn
+        MyCmd.CommandText = "delete from [scheda anagrafica fornitori-intestazione]"
+        MyCmd.ExecuteNonQuery()
 
         MyCmd.CommandText = "insert into [scheda anagrafica fornitori-intestazione] (codice,[ragione sociale],[codice fiscale],[partita iva],indirizzo,cap,città,provincia,nazione,telefono,cellulare,fax,[e-mail],web,banca,[codice iban],[codice bic],cciaa,[registro iva],[note]) values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)"
         MyCmd.Parameters.AddWithValue("@codice", CodiceTextBox.Text)

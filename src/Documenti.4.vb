@@ -82,6 +82,10 @@ Partial Public Class Documenti
         AziendaConnection.ConnectionString = percorso
         AziendaConnection.Open()
         Try
+        cmd.CommandText = "delete from [documenti-intestazione]"
+        cmd.ExecuteNonQuery()
+        cmd.CommandText = "delete from [documenti-dettagli]"
+        cmd.ExecuteNonQuery()
 
         cmd.CommandText = "insert into [documenti-intestazione] (logo,[dati azienda],[tipo di documento],[numero documento],[data documento],[condizioni di pagamento]," _
         & "destinatario,destinazione,[codice fiscale],[partita iva],[spese bancarie],[spese di trasporto],[totale spese], imponibile,[iva %],[imposta],[totale imposta],totale,[note],[aspetto esteriore dei beni], [peso lordo],colli,porto," _

@@ -33,6 +33,8 @@ Public Class Inventario
 
         OleDbCommand1 = New OleDbCommand
         OleDbCommand1.Connection = Con1
+        OleDbCommand1.CommandText = "delete from [inventario-dettagli]"
+        OleDbCommand1.ExecuteNonQuery()
         ' Cells are read by column index in the order Magazzino, Codice, Articolo, Giacenza,
         ' Impegnato, so the column order must stay in step with the insert.
         For s = 0 To MagazzinoBindingSource.Count - 1

@@ -566,6 +566,8 @@ Public Class Soci
         Dim oldposition As Integer = SociBindingSource.Position
         Dim oc As New OleDbCommand
         oc.Connection = c
+        oc.CommandText = "delete from [anagrafica soci-dettagli]"
+        oc.ExecuteNonQuery()
         Try
         SociBindingSource.MoveFirst()
         For i = 0 To SociBindingSource.Count - 1
@@ -618,6 +620,8 @@ Public Class Soci
         c.Open()
         Dim oc As New OleDbCommand
         oc.Connection = c
+        oc.CommandText = "delete from [scheda anagrafica soci-intestazione]"
+        oc.ExecuteNonQuery()
 
 
         oc.CommandText = "insert into [scheda anagrafica soci-intestazione] (codice,[nome],[cognome],[codice fiscale],[luogo di nascita],indirizzo,cap,città,provincia,nazione,telefono,cellulare,fax,[e-mail],web,[data di nascita],[tipo socio],[carica],foto,[note]) values('" & Replace(CodiceTextBox.Text, "'", "''") & "','" & _
@@ -691,6 +695,8 @@ Public Class Soci
         ' The same connection object is then pointed at the report tool's database.
         c.ConnectionString = cs
         c.Open()
+        oc.CommandText = "delete from [tessera-intestazione]"
+        oc.ExecuteNonQuery()
 
         oc.CommandText = "insert into [tessera-intestazione] (associazione,logo,codice,[nome],[cognome],[codice fiscale],[tipo abbonamento],indirizzo,cap,città,provincia,nazione,categoria,[fino al],[iscritto dal],[ultimo rinnovo],[data di nascita],[tipo socio],[carica],foto,[luogo di nascita],[note],[Codice a barre]) values('" & _
         ToSql(ra) & "','" & _
