@@ -454,8 +454,13 @@ Public Class AArticoli
         Cmd.CommandText = "delete * from [articoli-fornitori] where [codice articolo]='" & CodiceTextBox.Text.Replace("'", "''") & "'"
         Cmd.ExecuteNonQuery()
         Cmd.Connection.Close()
-        Me.AArticoliBindingSource.RemoveCurrent()
-        Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
+        Try
+            Me.AArticoliBindingSource.RemoveCurrent()
+            Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+            Me.AArticoliTableAdapter.Fill(Me.BaseDataSet.AArticoli)
+        End Try
         SetbuttonState()
         CodiceTextBox_TextChanged(CodiceTextBox, e)
     End Sub

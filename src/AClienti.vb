@@ -130,8 +130,13 @@ Public Class AClienti
         If MsgBox("Eliminare il record selezionato?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, Application.ProductName) = MsgBoxResult.No Then
             Exit Sub
         Else
-            ClientiBindingSource.RemoveCurrent()
-            Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
+            Try
+                ClientiBindingSource.RemoveCurrent()
+                Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
+            Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Critical)
+                ClientiTableAdapter.Fill(BaseDataSet.Clienti)
+            End Try
             SetbuttonState()
         End If
 

@@ -162,9 +162,14 @@ Public Class ACollaboratori
         If MsgBox("Eliminare il record selezionato?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, Application.ProductName) = MsgBoxResult.No Then
             Exit Sub
         Else
-            CollaboratoriBindingSource.RemoveCurrent()
-            ' The delete is written to the database at once, with no way to undo it.
-            Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
+            Try
+                CollaboratoriBindingSource.RemoveCurrent()
+                ' The delete is written to the database at once, with no way to undo it.
+                Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
+            Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Critical)
+                CollaboratoriTableAdapter.Fill(BaseDataSet.Collaboratori)
+            End Try
             SetbuttonState()
         End If
 

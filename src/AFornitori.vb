@@ -130,8 +130,13 @@ Public Class AFornitori
         If MsgBox("Eliminare il record selezionato?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, Application.ProductName) = MsgBoxResult.No Then
             Exit Sub
         Else
-            FornitoriBindingSource.RemoveCurrent()
-            Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
+            Try
+                FornitoriBindingSource.RemoveCurrent()
+                Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
+            Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Critical)
+                FornitoriTableAdapter.Fill(BaseDataSet.Fornitori)
+            End Try
             SetbuttonState()
         End If
 

@@ -356,9 +356,14 @@ Public Class APrestazioni
 
     Private Sub BtnElimina_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnElimina.Click
         If MsgBox("Eliminare il record selezionato?", MsgBoxStyle.Question Or MsgBoxStyle.YesNo, Application.ProductName) = MsgBoxResult.No Then Exit Sub
-        APrestazioniBindingSource.RemoveCurrent()
-        ' A deletion is saved immediately, with no separate Save step.
-        TableAdapterManager.UpdateAll(Me.BaseDataSet)
+        Try
+            APrestazioniBindingSource.RemoveCurrent()
+            ' A deletion is saved immediately, with no separate Save step.
+            TableAdapterManager.UpdateAll(Me.BaseDataSet)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+            APrestazioniTableAdapter.Fill(BaseDataSet.APrestazioni)
+        End Try
         SetbuttonState()
     End Sub
 

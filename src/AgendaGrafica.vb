@@ -568,9 +568,14 @@ Public Class AgendaGrafica
     Private Sub BtnElimina_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnElimina.Click
         If (MsgBox("Eliminare il record selezionato?", MsgBoxStyle.Question Or MsgBoxStyle.YesNo, Application.ProductName) = MsgBoxResult.No) Then Exit Sub
 
-        Me.AppuntamentiBindingSource.RemoveCurrent()
-        ' The deletion is written to the database at once.
-        Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
+        Try
+            Me.AppuntamentiBindingSource.RemoveCurrent()
+            ' The deletion is written to the database at once.
+            Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+            Me.AppuntamentiTableAdapter.Fill(Me.BaseDataSet.Appuntamenti)
+        End Try
         UpdateGrid()
 
         BtnModifica.Enabled = False

@@ -130,8 +130,13 @@ Public Class Banche
     Private Sub BtnElimina_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnElimina.Click
         ' Any answer other than No deletes, and the deletion is written to the database at once.
         If MsgBox("Eliminare il record selezionato?", MsgBoxStyle.Question + vbYesNo, Application.ProductName) <> MsgBoxResult.No Then
-            Me.BancheBindingSource.RemoveCurrent()
-            Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
+            Try
+                Me.BancheBindingSource.RemoveCurrent()
+                Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
+            Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Critical)
+                Me.BancheTableAdapter.Fill(Me.BaseDataSet.Banche)
+            End Try
             SetbuttonState()
         Else
             Exit Sub

@@ -97,8 +97,13 @@ Partial Public Class Documenti
         cmd.Connection.Close()
         ' The lines are deleted before the header row is removed, and both use the key read from
         ' the current fields.
-        DocumentiBindingSource.RemoveCurrent()
-        Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
+        Try
+            DocumentiBindingSource.RemoveCurrent()
+            Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+            DocumentiTableAdapter.Fill(BaseDataSet.Documenti)
+        End Try
         SetbuttonState()
         ' With one record left, its grid row is selected and the position handler is called by
         ' hand.

@@ -112,9 +112,14 @@ Public Class Magazzini
             C.Connection.Close()
         End Try
 
-        MagazziniBindingSource.RemoveCurrent()
+        Try
+            MagazziniBindingSource.RemoveCurrent()
 
-        Me.TableAdapterManager.UpdateAll(BaseDataSet)
+            Me.TableAdapterManager.UpdateAll(BaseDataSet)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+            MagazziniTableAdapter.Fill(BaseDataSet.Magazzini)
+        End Try
         SetbuttonState()
     End Sub
 

@@ -309,9 +309,14 @@ Public Class Magazzino
     End Sub
     Private Sub BtnElimina_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnElimina.Click
         If MsgBox("Eliminare il record selezionato?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, Application.ProductName) = MsgBoxResult.No Then Return
-        MagazzinoBindingSource.RemoveCurrent()
-        ' A deletion is written to the database at once and cannot be cancelled.
-        TableAdapterManager.UpdateAll(BaseDataSet)
+        Try
+            MagazzinoBindingSource.RemoveCurrent()
+            ' A deletion is written to the database at once and cannot be cancelled.
+            TableAdapterManager.UpdateAll(BaseDataSet)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+            MagazzinoTableAdapter.Fill(BaseDataSet.Magazzino)
+        End Try
         SetbuttonState()
     End Sub
     Private Sub BtnAdatta_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

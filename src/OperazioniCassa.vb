@@ -285,8 +285,13 @@ Public Class OperazioniCassa
     Private Sub BtnElimina_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnElimina.Click
         If MsgBox("Eliminare il record selezionato?", MsgBoxStyle.Question Or MsgBoxStyle.YesNo, Application.ProductName) = MsgBoxResult.No Then Exit Sub
         ' The deletion is written to the database at once, with no separate Salva.
-        OperazioniCassaBindingSource.RemoveCurrent()
-        TableAdapterManager.UpdateAll(Me.BaseDataSet)
+        Try
+            OperazioniCassaBindingSource.RemoveCurrent()
+            TableAdapterManager.UpdateAll(Me.BaseDataSet)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+            OperazioniCassaTableAdapter.Fill(BaseDataSet.OperazioniCassa)
+        End Try
         SetbuttonState()
     End Sub
 

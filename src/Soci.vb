@@ -392,9 +392,14 @@ Public Class Soci
 
         If MsgBox("Eliminare il record selezionato?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, Application.ProductName) = MsgBoxResult.No Then Return
         ' The row is removed from the table, and UpdateAll deletes it from the database at once.
-        SociBindingSource.RemoveCurrent()
+        Try
+            SociBindingSource.RemoveCurrent()
 
-        TableAdapterManager.UpdateAll(Me.BaseDataSet)
+            TableAdapterManager.UpdateAll(Me.BaseDataSet)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+            SociTableAdapter.Fill(BaseDataSet.Soci)
+        End Try
         SetbuttonState()
 
     End Sub

@@ -132,8 +132,13 @@ Partial Public Class TabIva
             Exit Sub
         End If
         ' The deletion is written to the database at once, without Salva.
-        TabellaIVABindingSource.RemoveCurrent()
-        Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
+        Try
+            TabellaIVABindingSource.RemoveCurrent()
+            Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+            TabellaIVATableAdapter.Fill(BaseDataSet.TabellaIVA)
+        End Try
         SetbuttonState()
     End Sub
 
