@@ -257,14 +257,17 @@ Public Class ArticoliTest
         d.Close()
     End Sub
 
-    ' Salva refuses an article without a code, and one whose code another article has.
+    ' Nuovo proposes the code after AR09999; Salva refuses an article without a code, and one whose code
+    ' another article has, without offering to put it in stock.
     <Fact>
     Public Sub SalvaSenzaCodiceOGiaPresenteRifiuta()
         NuovoArchivio()
         Articolo("AR00000", "Matita")
+        Articolo("AR09999", "Gomma")
         Dim f As New AArticoli
         f.Show()
         f.BtnNuovo.PerformClick()
+        Assert.Equal("AR10000", f.CodiceTextBox.Text)
         f.CodiceTextBox.Text = ""
         f.DescrizioneTextBox.Text = "Penna"
         Using r As New Risposte("OK")
@@ -272,11 +275,11 @@ Public Class ArticoliTest
             Assert.Contains("Inserire un codice.", r.Visti.Single())
         End Using
         f.CodiceTextBox.Text = "AR00000"
-        Using r As New Risposte("OK", "No")
+        Using r As New Risposte("OK")
             f.BtnSalva.PerformClick()
-            Assert.Contains("'AR00000' è già presente.", r.Visti(0))
+            Assert.Contains("'AR00000' è già presente.", r.Visti.Single())
         End Using
-        Assert.Equal("AR00000 Matita", Valore("select group_concat(codice || ' ' || descrizione) from aarticoli"))
+        Assert.Equal("AR00000 Matita,AR09999 Gomma", Valore("select group_concat(codice || ' ' || descrizione) from aarticoli"))
     End Sub
 
     ' Servizi (APrestazioni).

@@ -168,6 +168,10 @@ Public Class ContabilitaTest
         f.DateTimePicker2.Value = New Date(2026, 3, 31)
         Assert.Equal(3, f.ClientiDataGridView.Rows.Count)
         Assert.Equal({"1.300,50", "400,00", "900,50"}, {f.TextBox1.Text, f.TextBox2.Text, f.TextBox4.Text})
+        ' Printed first up to April, then again for March: the report holds only the second print.
+        f.DateTimePicker2.Value = New Date(2026, 4, 30)
+        f.BtnStampa.PerformClick()
+        f.DateTimePicker2.Value = New Date(2026, 3, 31)
         f.BtnStampa.PerformClick()
         Assert.True(Lanciato("printprw.exe", "Libro cassa"))
         f.BtnPersonalizza.PerformClick()

@@ -265,7 +265,7 @@ Public Class DocumentiTest
     End Sub
 
     ' An order to a supplier: the supplier and its bank from the picker, the article at the supplier's price with the
-    ' low-stock warning; printed and closed, the stock is loaded and the due date falls at the end of the month.
+    ' low-stock warning; printed and closed, the stock is loaded and the two due dates fall at the ends of months two months apart.
     <Fact>
     Public Sub OrdineAFornitoreCaricaIlMagazzino()
         Archivio()
@@ -273,7 +273,7 @@ Public Class DocumentiTest
         Valore("insert into magazzino (movimento,quantita,magazzino,articolo,[codice articolo]) values ('Carico','10','Centrale','Vite','AR00001')")
         Valore("insert into fornitori (codice,[ragione sociale],banca,[codice iban],[codice bic]) values ('F01','Ferramenta Spa','Banca Due','IT02L1234512345123456789012','BDUEITMM')")
         Valore("insert into [articoli-fornitori] (codice,descrizione,prezzo,[codice articolo]) values ('F01','Ferramenta Spa','7,50','AR00001')")
-        Valore("insert into condizionipagamento (descrizione,[numero rate],distanza,[rimessa immediata],decorrenzafattura) values ('60 gg fm','1','60',0,-1)")
+        Valore("insert into condizionipagamento (descrizione,[numero rate],distanza,[rimessa immediata],decorrenzafattura) values ('60 gg fm','2','60',0,-1)")
         Dim f = Apri("Ordine a fornitore")
         f.BtnNuovo.PerformClick()
         Using New Risposte(Su(Of AFornitori)(Sub(d) d.BtnSeleziona.PerformClick()))
@@ -302,7 +302,8 @@ Public Class DocumentiTest
         Assert.Equal("7,50", Report("select [prezzo unitario] from [documenti-dettagli]"))
         Assert.Equal("(Cod. F01) Ferramenta Spa", Valore("select fornitore from magazzino where movimento='Carico' and quantita='4' and magazzino='Centrale'"))
         Dim fineMese = New Date(Today.Year, Today.Month, 1).AddMonths(2).AddDays(-1)
-        Assert.Equal(fineMese, CDate(Valore("select scadenza from scadenzario where clientefornitore='fornitore' and importo='37' and destinatario='Ferramenta Spa'")))
+        Assert.Equal(fineMese, CDate(Valore("select scadenza from scadenzario where clientefornitore='fornitore' and importo='18' and nrata='1' and destinatario='Ferramenta Spa'")))
+        Assert.Equal(fineMese.AddDays(1).AddMonths(2).AddDays(-1), CDate(Valore("select scadenza from scadenzario where nrata='2'")))
     End Sub
 
     ' The list's column 4 is the document's state, not a yes/no: a click on it asks nothing.
