@@ -22,14 +22,14 @@ Public Class Magazzini
     Private Sub CommentiLabel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
     End Sub
-    Dim Nuovo As String
+    Dim NomePrecedente As String
     Private Sub BtnNuovo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnNuovo.Click
         MagazziniBindingSource.AddNew()
         MagazziniBindingSource.Position = MagazziniBindingSource.Count - 1
         SetEditMode(True)
         NomeTextBox.Focus()
         ' An empty value marks a new warehouse, which has no movements to rename.
-        Nuovo = ""
+        NomePrecedente = ""
     End Sub
 
     Private Sub BtnModifica_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnModifica.Click
@@ -38,7 +38,7 @@ Public Class Magazzini
         NomeTextBox.Focus()
         ' This is read before any edit, so it is the old name that Salva uses to find the
         ' movements to rename.
-        Nuovo = NomeTextBox.Text
+        NomePrecedente = NomeTextBox.Text
     End Sub
 
     Private Sub BtnSalva_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSalva.Click
@@ -59,17 +59,17 @@ Public Class Magazzini
 
             MDIParent1.TabControl1.Enabled = True
             MagazziniBindingSource.Position = I
-            ' Nuovo holds the name from before the edit, or "" for a new warehouse. Only a rename
+            ' NomePrecedente holds the name from before the edit, or "" for a new warehouse. Only a rename
             ' is carried over to the stock movements in magazzino, which are matched by the old
             ' name.
-            If Nuovo <> "" Then
+            If NomePrecedente <> "" Then
                 Dim C As New OleDb.OleDbCommand()
                 C.Connection = Me.MagazziniTableAdapter.Connection
                 C.Connection.Open()
                 Try
                     C.CommandText = "update magazzino set magazzino=? where magazzino=?"
                     C.Parameters.AddWithValue("@NuovoNome", NomeTextBox.Text)
-                    C.Parameters.AddWithValue("@VecchioNome", Nuovo)
+                    C.Parameters.AddWithValue("@VecchioNome", NomePrecedente)
                     C.ExecuteNonQuery()
                 Finally
                     C.Connection.Close()
