@@ -164,33 +164,33 @@ Public Class OperazioniCassa
         End If
     End Sub
     Private Sub LoadFields()
-        Dim cm_Fornitori As New OleDb.OleDbCommand
-        cm_Fornitori.Connection = OperazioniCassaTableAdapter.Connection
-        cm_Fornitori.Connection.Open()
+        Dim cm_Banche As New OleDb.OleDbCommand
+        cm_Banche.Connection = OperazioniCassaTableAdapter.Connection
+        cm_Banche.Connection.Open()
         Try
-        cm_Fornitori.CommandText = "select codice,banca from banche group by codice,banca"
-        Dim R_Fornitori As OleDb.OleDbDataReader = cm_Fornitori.ExecuteReader
+        cm_Banche.CommandText = "select codice,banca from banche group by codice,banca"
+        Dim R_Banche As OleDb.OleDbDataReader = cm_Banche.ExecuteReader
         Conto_movimentatoComboBox.Items.Clear()
         Conto_movimentato_2ComboBox.Items.Clear()
-        While R_Fornitori.Read
+        While R_Banche.Read
             ' Items read like "(Cod. 3) Name". With DropDownList, a stored account is shown only
             ' if its text matches one of these items exactly.
-            Conto_movimentatoComboBox.Items.Add("(Cod. " & R_Fornitori.Item("codice") & ") " & R_Fornitori.Item("banca"))
-            Conto_movimentato_2ComboBox.Items.Add("(Cod. " & R_Fornitori.Item("codice") & ") " & R_Fornitori.Item("banca"))
+            Conto_movimentatoComboBox.Items.Add("(Cod. " & R_Banche.Item("codice") & ") " & R_Banche.Item("banca"))
+            Conto_movimentato_2ComboBox.Items.Add("(Cod. " & R_Banche.Item("codice") & ") " & R_Banche.Item("banca"))
         End While
-        R_Fornitori.Close()
+        R_Banche.Close()
         Finally
-            cm_Fornitori.Connection.Close()
-            cm_Fornitori.Dispose()
+            cm_Banche.Connection.Close()
+            cm_Banche.Dispose()
         End Try
 
     End Sub
     Private Sub LoadVBilancio()
-        Dim cm_Clienti As New OleDb.OleDbCommand
-        cm_Clienti.Connection = OperazioniCassaTableAdapter.Connection
+        Dim cm_Voci As New OleDb.OleDbCommand
+        cm_Voci.Connection = OperazioniCassaTableAdapter.Connection
         ' If the shared connection is already open, the list is left unchanged.
-        If Not cm_Clienti.Connection.State = ConnectionState.Open Then
-            cm_Clienti.Connection.Open()
+        If Not cm_Voci.Connection.State = ConnectionState.Open Then
+            cm_Voci.Connection.Open()
         Else
             Exit Sub
         End If
@@ -198,21 +198,21 @@ Public Class OperazioniCassa
         If Me.OperazioneComboBox.Text = "Entrata" Then
             ' Jet stores True as -1 and False as 0. "Entrata" lists income items; "Uscita" and
             ' "Giroconto" list the others.
-            cm_Clienti.CommandText = "select denominazione from vocibilancio where entrata=-1 group by denominazione"
+            cm_Voci.CommandText = "select denominazione from vocibilancio where entrata=-1 group by denominazione"
         Else
-            cm_Clienti.CommandText = "select denominazione from vocibilancio where entrata=0 group by denominazione"
+            cm_Voci.CommandText = "select denominazione from vocibilancio where entrata=0 group by denominazione"
         End If
 
-        Dim R_Clienti As OleDb.OleDbDataReader = cm_Clienti.ExecuteReader
+        Dim R_Voci As OleDb.OleDbDataReader = cm_Voci.ExecuteReader
         Me.VoceBilancioComboBox.Items.Clear()
         ' The empty first item lets the budget item be left blank.
         Me.VoceBilancioComboBox.Items.Add("")
-        While R_Clienti.Read
-            Me.VoceBilancioComboBox.Items.Add(R_Clienti.Item("denominazione"))
+        While R_Voci.Read
+            Me.VoceBilancioComboBox.Items.Add(R_Voci.Item("denominazione"))
         End While
-        R_Clienti.Close()
-        cm_Clienti.Connection.Close()
-        cm_Clienti.Dispose()
+        R_Voci.Close()
+        cm_Voci.Connection.Close()
+        cm_Voci.Dispose()
     End Sub
     Private Sub BtnModifica_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnModifica.Click
         SetEditMode(True)
