@@ -186,7 +186,7 @@ Public Class APrestazioni
         Dim con As New OleDbConnection
         Dim rs As OleDbDataReader = Nothing
         Dim rw As DataRowView = APrestazioniBindingSource.Current
-        Dim ric As Integer
+        Dim Aliquota As Integer
         ' Uses its own connection, so the adapter's connection state is left as it was.
         con.ConnectionString = APrestazioniTableAdapter.Connection.ConnectionString
         cmd.Connection = con
@@ -202,15 +202,15 @@ Public Class APrestazioni
             cmd.Parameters.AddWithValue("@codice", Mid(CStr(rw("aliquota iva")), 7, 2))
             rs = cmd.ExecuteReader
             If Not rs.Read Then
-                ric = 0
+                Aliquota = 0
             Else
                 ' CInt rounds a fractional rate to a whole number.
-                ric = CInt(rs("aliquota"))
+                Aliquota = CInt(rs("aliquota"))
             End If
             rs.Close()
             cmd.Parameters.Clear()
         Else
-            ric = 0
+            Aliquota = 0
         End If
 
         cmd.CommandText = "select * from tariffe"
@@ -222,7 +222,7 @@ Public Class APrestazioni
             ListView1.Items(ListView1.Items.Count - 1).SubItems.Add(Format(rw("costo orario") * (CDbl(rs("ricarico")) + 100) / 100 * ((100 - CDbl(rs("sconto"))) / 100), "#,0.00"))
             ' VAT is applied to the rounded net text, not the raw value: 108.00 at 22% gives
             ' 131.76.
-            ListView1.Items(ListView1.Items.Count - 1).SubItems.Add(Format(CDbl(ListView1.Items(ListView1.Items.Count - 1).SubItems(1).Text) * (ric + 100) / 100, "#,0.00"))
+            ListView1.Items(ListView1.Items.Count - 1).SubItems.Add(Format(CDbl(ListView1.Items(ListView1.Items.Count - 1).SubItems(1).Text) * (Aliquota + 100) / 100, "#,0.00"))
         End While
 
         Finally
