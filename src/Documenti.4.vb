@@ -7,7 +7,7 @@ Partial Public Class Documenti
         Dim percorso As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\ComponenteStampa\Rptdata.mdb"
         Dim AziendaConnection As OleDbConnection = New OleDbConnection()
         Dim Azienda As String
-        Dim Intestazione As String = Nothing
+        Dim Imposte As String = Nothing
         Dim Dettaglio As String = ""
         Dim cmd As OleDbCommand
         Dim Imponibile As String
@@ -24,7 +24,7 @@ Partial Public Class Documenti
         ' insert.
         For i = 0 To ImposteList.Count - 1
             Dettaglio = Dettaglio + (ImposteList.CodAliquota.Items.Item(i) & "   " & Format(ImposteList.ValAliquota.Items.Item(i), "#,0.00") & "   " & ImposteList.DescAliquota.Items.Item(i) & vbNewLine)
-            Intestazione = Intestazione + Format(ImposteList.Imposta.Items.Item(i), "#,0.00") + vbNewLine
+            Imposte = Imposte + Format(ImposteList.Imposta.Items.Item(i), "#,0.00") + vbNewLine
         Next
 
 
@@ -93,7 +93,7 @@ Partial Public Class Documenti
         & Logo.Replace("'", "''") & "','" & Azienda.Replace("'", "''") & "','" & TipoLabel1.Text.Replace("'", "''") & "','" & NumeroTextBox.Text.Replace("'", "''") & "','" & DataTextBox.Text.Replace("'", "''") & "','" _
         & Condizioni_di_pagamentoTextBox.Text.Replace("'", "''") & "','" & DatiCliente.Replace("'", "''") & "','" & DestinazioneTextBox.Text.Replace("'", "''") & "','" _
         & Codice_fiscaleTextBox.Text.Replace("'", "''") & "','" & Partita_IVATextBox.Text.Replace("'", "''") & "','" & Spese_bancarieTextBox.Text.Replace("'", "''") & "','" & Spese_di_trasportoTextBox.Text.Replace("'", "''") & "','" _
-        & Format(CDbl(Spese_bancarieTextBox.Text) + CDbl(Spese_di_trasportoTextBox.Text), "#,0.00").Replace("'", "''") & "','" & Imponibile & "','" & Dettaglio.Replace("'", "''") & "','" & Intestazione & "','" & Format(ImposteList.TotaleImposte, "#,0.00") & "','" & TotNettDaPagare & "','" & NoteTextBox1.Text.Replace("'", "''") & "','" & Aspetto_esteriore_dei_beniTextBox.Text.Replace("'", "''") & "','" & Peso_lordoTextBox.Text.Replace("'", "''") & "','" & ColliTextBox.Text.Replace("'", "''") & "','" _
+        & Format(CDbl(Spese_bancarieTextBox.Text) + CDbl(Spese_di_trasportoTextBox.Text), "#,0.00").Replace("'", "''") & "','" & Imponibile & "','" & Dettaglio.Replace("'", "''") & "','" & Imposte & "','" & Format(ImposteList.TotaleImposte, "#,0.00") & "','" & TotNettDaPagare & "','" & NoteTextBox1.Text.Replace("'", "''") & "','" & Aspetto_esteriore_dei_beniTextBox.Text.Replace("'", "''") & "','" & Peso_lordoTextBox.Text.Replace("'", "''") & "','" & ColliTextBox.Text.Replace("'", "''") & "','" _
         & PortoTextBox.Text.Replace("'", "''") & "','" & Trasporto_a_cura_diTextBox.Text.Replace("'", "''") & "','" & Data_inizio_trasportoTextBox.Text.Replace("'", "''") & "','" & Ora_inizio_trasportoTextBox.Text.Replace("'", "''") & "','" & VettoreTextBox.Text.Replace("'", "''") & "','" & Causale_del_trasportoTextBox.Text.Replace("'", "''") & "','" & Common.ToSql(BancaLabelTextBox.Text) & "','" & Common.ToSql(Codice_IBANTextBox.Text) & "','" & Common.ToSql(Codice_BICTextBox.Text) & "')"
 
         ' Reset before saving, so the label shows "Fattura" again after printing.
@@ -204,12 +204,12 @@ Partial Public Class Documenti
  
 
     Private Sub LoadFields(ByVal Nuovo As Boolean)
-        Dim con As New OleDbCommand
-        con.Connection = DocumentiTableAdapter.Connection
-        con.Connection.Open()
+        Dim cmd As New OleDbCommand
+        cmd.Connection = DocumentiTableAdapter.Connection
+        cmd.Connection.Open()
         ' Group by gives each non-empty description once.
-        con.CommandText = "select [descrizione] from condizionipagamento where [descrizione] <>'' group by [descrizione]"
-        Dim dr As OleDbDataReader = con.ExecuteReader()
+        cmd.CommandText = "select [descrizione] from condizionipagamento where [descrizione] <>'' group by [descrizione]"
+        Dim dr As OleDbDataReader = cmd.ExecuteReader()
         ' Cleared first so repeated loads don't duplicate entries.
         Condizioni_di_pagamentoComboBox.Items.Clear()
         While dr.Read
@@ -221,17 +221,17 @@ Partial Public Class Documenti
             ' The reader is closed before the command runs again, since a connection allows one
             ' open reader at a time.
             dr.Close()
-            con.CommandText = "select banca from aazienda"
-            dr = con.ExecuteReader()
+            cmd.CommandText = "select banca from aazienda"
+            dr = cmd.ExecuteReader()
             If dr.Read AndAlso Not IsDBNull(dr(0)) Then
                 If dr(0) <> "" Then
                     ' The bank code is read from character 7 up to the character before the first
                     ' ")": if ")" is the 12th character, characters 7 to 11 are used. A value with
                     ' no ")" makes pos 0 and Mid throws.
                     Dim pos As Integer = InStr(dr(0), ")")
-                    con.CommandText = "select * from banche where codice='" & Mid(dr(0), 7, pos - 7).Replace("'", "''") & "'"
+                    cmd.CommandText = "select * from banche where codice='" & Mid(dr(0), 7, pos - 7).Replace("'", "''") & "'"
                     dr.Close()
-                    dr = con.ExecuteReader
+                    dr = cmd.ExecuteReader
                     If dr.Read Then
                         If Not (IsDBNull(dr("banca"))) Then BancaLabelTextBox.Text = dr("banca")
                         If Not (IsDBNull(dr("iban"))) Then Codice_IBANTextBox.Text = dr("iban")
@@ -241,8 +241,8 @@ Partial Public Class Documenti
             End If
             dr.Close()
         End If
-        con.Connection.Close()
-        con.Dispose()
+        cmd.Connection.Close()
+        cmd.Dispose()
     End Sub
  
     Private Sub BtnPersonalizza_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnPersonalizza.Click
