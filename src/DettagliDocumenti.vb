@@ -23,9 +23,9 @@ Public Class DettagliDocumenti
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
     End Sub
-    Dim Giacenza As String
+    Dim GiacenzaMinima As String
     ''' <summary>
-    ''' Warns when the stock of the article in TxtCodice has reached the minimum held in Giacenza.
+    ''' Warns when the stock of the article in TxtCodice has reached the minimum held in GiacenzaMinima.
     ''' </summary>
     Public Sub FillGiacenza()
 
@@ -53,12 +53,12 @@ Public Class DettagliDocumenti
         myReader = myCommand.ExecuteReader()
         While (myReader.Read())
             ' An empty minimum stock means no minimum is set, and the check is skipped.
-            If Giacenza <> "" Then
+            If GiacenzaMinima <> "" Then
                 If Not IsDBNull(myReader.Item("giacenza")) Then
-                    If Giacenza >= myReader.Item("giacenza") Then
+                    If GiacenzaMinima >= myReader.Item("giacenza") Then
                         ' This can show one message for each warehouse row at or below the
                         ' minimum.
-                        MsgBox("Avviso di giacenza minima raggiunta." & vbCrLf & vbCrLf & "Giacenza attuale: " & myReader.Item("giacenza") & vbCrLf & "Giacenza minima: " & Giacenza, MsgBoxStyle.Information, Application.ProductName)
+                        MsgBox("Avviso di giacenza minima raggiunta." & vbCrLf & vbCrLf & "Giacenza attuale: " & myReader.Item("giacenza") & vbCrLf & "Giacenza minima: " & GiacenzaMinima, MsgBoxStyle.Information, Application.ProductName)
                     End If
                 End If
             End If
@@ -113,7 +113,7 @@ Public Class DettagliDocumenti
             TxtUM.Text = FrmArt.Unita_di_misuraTextBox.Text
             TxtIva.Text = FrmArt.Aliquota_IVATextBox.Text
             TxtImporto.Text = FrmArt.ValoreTextBox.Text
-            Giacenza = FrmArt.Giacenza_minimaTextBox.Text
+            GiacenzaMinima = FrmArt.Giacenza_minimaTextBox.Text
             ' A bold first row in the article list marks a promotion. The list must hold at least
             ' one row. Supplier orders ignore promotions.
             If FrmArt.ListView1.Items(0).Font.Bold = True And Owner.Text <> "Ordine a fornitore" Then
