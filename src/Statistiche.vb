@@ -8,7 +8,7 @@ Public Class Statistiche
     ''' </summary>
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
         Dim cmd As New OleDbCommand
-        Dim strConn As New OleDbConnection
+        Dim conn As New OleDbConnection
         Dim myReader As OleDbDataReader
         Dim Mesi As String() = New String(11) {}
         Dim TotaleY As Double() = New Double(11) {}
@@ -16,8 +16,8 @@ Public Class Statistiche
         Chart1.Series.Add("Fatturato")
 
         DataGridView2.Rows.Clear()
-        strConn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source='" & PathArchivio & DBName & "'"
-        cmd.Connection = strConn
+        conn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source='" & PathArchivio & DBName & "'"
+        cmd.Connection = conn
 
         cmd.Connection.Open()
         cmd.CommandText = "SELECT month(data) AS mese, sum([dettagli-documenti].importo) AS totale FROM Documenti INNER JOIN [Dettagli-Documenti] ON (Documenti.Numero+ Documenti.Tipo+  Documenti.Anno = [Dettagli-Documenti].IDDocumento)where year(data)= ? and (documenti.tipo='fattura' or documenti.tipo='ricevuta fiscale') and quantita<>'' and [stato documento]='chiuso'  GROUP BY month(data)"
@@ -30,7 +30,7 @@ Public Class Statistiche
 
         cmd.Connection.Close()
         cmd.Dispose()
-        strConn.Dispose()
+        conn.Dispose()
 
         For Mese As Integer = 0 To 11
             Mesi(Mese) = MonthName(Mese + 1)

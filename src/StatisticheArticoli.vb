@@ -5,7 +5,7 @@ Public Class StatisticheArticoli
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
         Dim Indice As Integer
         Dim cmd As New OleDbCommand
-        Dim strConn As New OleDbConnection
+        Dim conn As New OleDbConnection
         Dim myReader As OleDbDataReader
         Dim somma, totale As Double
         Chart1.Series.Clear()
@@ -17,8 +17,8 @@ Public Class StatisticheArticoli
         Dim TotaleY As Double() = New Double(10) {}
 
         DataGridView2.Rows.Clear()
-        strConn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source='" & PathArchivio & DBName & "'"
-        cmd.Connection = strConn
+        conn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source='" & PathArchivio & DBName & "'"
+        cmd.Connection = conn
 
         cmd.Connection.Open()
         ' The same form serves two reports, chosen by the title MDIParent1 sets. Only lines of
@@ -39,7 +39,7 @@ Public Class StatisticheArticoli
 
         cmd.Connection.Close()
         cmd.Dispose()
-        strConn.Dispose()
+        conn.Dispose()
 
         ' Rows 0 to 9 are charted singly, and the rows from 10 onward are summed into slot 10.
         Indice = DataGridView2.RowCount - 1

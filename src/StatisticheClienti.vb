@@ -5,7 +5,7 @@ Public Class StatisticheClienti
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
         Dim Indice As Integer
         Dim cmd As New OleDbCommand
-        Dim strConn As New OleDbConnection
+        Dim conn As New OleDbConnection
         Dim myReader As OleDbDataReader
         Dim somma, totale As Double
         Chart1.Series.Clear()
@@ -17,8 +17,8 @@ Public Class StatisticheClienti
         Dim TotaleY As Double() = New Double(10) {}
 
         DataGridView2.Rows.Clear()
-        strConn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source='" & PathArchivio & DBName & "'"
-        cmd.Connection = strConn
+        conn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source='" & PathArchivio & DBName & "'"
+        cmd.Connection = conn
 
         cmd.Connection.Open()
         ' The same form serves two reports. Any title other than this one switches to closed
@@ -52,7 +52,7 @@ Public Class StatisticheClienti
 
         cmd.Connection.Close()
         cmd.Dispose()
-        strConn.Dispose()
+        conn.Dispose()
 
         ' Example: with 15 rows, Indice is 10. Rows 0 to 9 are charted singly, and rows 10 to 14
         ' are summed into slot 10.
