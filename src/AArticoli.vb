@@ -10,7 +10,7 @@ Public Class AArticoli
     ''' entry and whether warehouse movements are updated.
     ''' </summary>
     Dim NuovoArticolo As Boolean = False
-    Dim ActiveDocument As String
+    Dim CodiceCorrente As String
     Dim CodiceOLD, DescrizioneOLD As String
 
     Private Sub AArticoli_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -898,13 +898,13 @@ Public Class AArticoli
     Private Sub AArticoliDataGridView_ColumnHeaderMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles AArticoliDataGridView.ColumnHeaderMouseClick
         ' Sorting moves rows, so the position is reset to the item that was current before the
         ' header click.
-        Me.AArticoliBindingSource.Position = AArticoliBindingSource.Find("Codice", ActiveDocument)
+        Me.AArticoliBindingSource.Position = AArticoliBindingSource.Find("Codice", CodiceCorrente)
     End Sub
 
     ''' <summary>
     ''' This remembers the current item's code so the selection can be restored after a column sort.
     ''' </summary>
     Private Sub AArticoliBindingSource_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles AArticoliBindingSource.PositionChanged
-        ActiveDocument = CodiceTextBox.Text
+        CodiceCorrente = CodiceTextBox.Text
     End Sub
 End Class
