@@ -12,15 +12,15 @@ Public Class LibroCassa
         OperazioniCassaTableAdapter.Connection.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source='" & Common.PathArchivio & Common.DBName & "'"
         Me.OperazioniCassaTableAdapter.Fill(Me.BaseDataSet.OperazioniCassa)
         ' The filter uses #MM/dd/yyyy# literals because the same string is appended to Jet SQL in
-        ' Button1_Click, so it must stay valid both as a BindingSource filter and as SQL. Both
+        ' CalcolaTotali, so it must stay valid both as a BindingSource filter and as SQL. Both
         ' dates are inclusive.
         OperazioniCassaBindingSource.Filter = "data>=#" & Format(DateTimePicker1.Value, "MM/dd/yyyy") & "# and data<=#" & Format(DateTimePicker2.Value, "MM/dd/yyyy") & "#"
-        ' Button1_Click reads the filter, so the filter must be set before it is called.
-        Button1_Click(sender, e)
+        ' CalcolaTotali reads the filter, so the filter must be set before it is called.
+        CalcolaTotali(sender, e)
         ClientiDataGridView.Sort(ClientiDataGridView.Columns(0), System.ComponentModel.ListSortDirection.Ascending)
 
     End Sub
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CalcolaTotali(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim comando As New System.Data.OleDb.OleDbCommand
         Dim reader3 As System.Data.OleDb.OleDbDataReader
         comando.Connection = OperazioniCassaTableAdapter.Connection
@@ -59,12 +59,12 @@ Public Class LibroCassa
 
     Private Sub DateTimePicker1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DateTimePicker1.ValueChanged
         OperazioniCassaBindingSource.Filter = "data>=#" & Format(DateTimePicker1.Value, "MM/dd/yyyy") & "# and data<=#" & Format(DateTimePicker2.Value, "MM/dd/yyyy") & "#"
-        Button1_Click(sender, e)
+        CalcolaTotali(sender, e)
     End Sub
 
     Private Sub DateTimePicker2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DateTimePicker2.ValueChanged
         OperazioniCassaBindingSource.Filter = "data>=#" & Format(DateTimePicker1.Value, "MM/dd/yyyy") & "# and data<=#" & Format(DateTimePicker2.Value, "MM/dd/yyyy") & "#"
-        Button1_Click(sender, e)
+        CalcolaTotali(sender, e)
     End Sub
 
     Private Sub BtnStampa_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnStampa.Click
