@@ -4,7 +4,7 @@ Public Class AgendaGrafica
     ''' Read by FillOrarioInizio and FillOrarioFine to decide whether the edited appointment's own
     ''' slots count as free.
     ''' </summary>
-    Dim Nv As Boolean                   'Nuovo (true) o modifica (false)
+    Dim NuovoAppuntamento As Boolean                   'Nuovo (true) o modifica (false)
 
     Dim SaveInProgress As Boolean
 
@@ -270,7 +270,7 @@ Public Class AgendaGrafica
 
     Private Sub BtnNuovo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnNuovo.Click
 
-        Nv = True
+        NuovoAppuntamento = True
 
         'RIPRISTINA DataDateTimePicker al punto di partenza
         Me.AppuntamentiBindingSource.AddNew()
@@ -355,7 +355,7 @@ Public Class AgendaGrafica
         SelIniIdx = ""
 
 
-        If Nv = False Then
+        If NuovoAppuntamento = False Then
             SelIniIdx = (Hour(CDate(Me.OraTextBox.Text)) - 8) * 4 + Minute(CDate(Me.OraTextBox.Text)) / 15
 
             ' An empty end is treated as equal to the start, a single-slot appointment.
@@ -382,7 +382,7 @@ Public Class AgendaGrafica
 
             SlotLibero(IdxApp) = True
             ' When editing, the appointment's own start is offered again so it can keep its time.
-            If Nv = False AndAlso IdxApp = SelIniIdx Then SlotLibero(IdxApp) = False
+            If NuovoAppuntamento = False AndAlso IdxApp = SelIniIdx Then SlotLibero(IdxApp) = False
 
             If Not (IsDBNull(Appuntamenti1DV(Appuntamenti1DV.Count - i)("fino"))) Then
                 finoora = Appuntamenti1DV(Appuntamenti1DV.Count - i)("fino")
@@ -396,7 +396,7 @@ Public Class AgendaGrafica
 
                     SlotLibero(j) = True
 
-                    If Nv = False AndAlso IdxApp = SelIniIdx Then SlotLibero(j) = False
+                    If NuovoAppuntamento = False AndAlso IdxApp = SelIniIdx Then SlotLibero(j) = False
 
                 Next
 
@@ -441,7 +441,7 @@ Public Class AgendaGrafica
         SelIniIdx = ""
         SelFinIdx = ""
 
-        If Nv = False Then
+        If NuovoAppuntamento = False Then
             SelIniIdx = (Hour(CDate(Me.OraTextBox.Text)) - 8) * 4 + Minute(CDate(Me.OraTextBox.Text)) / 15
 
             If Me.FinoTextBox.Text = "" Then Me.FinoTextBox.Text = Me.OraTextBox.Text
@@ -478,7 +478,7 @@ Public Class AgendaGrafica
 
             ' When editing, the appointment's own start is pushed to the nearest start found so far
             ' (the sentinel 100 at first) so it does not cap its own end list.
-            If Nv = False AndAlso IdxApp = SelIniIdx Then
+            If NuovoAppuntamento = False AndAlso IdxApp = SelIniIdx Then
                 IdxApp = minappuntamento
 
             End If
@@ -611,7 +611,7 @@ Public Class AgendaGrafica
         oraSelIniIdx = Me.OraTextBox.Text
         oraSelFinIdx = Me.FinoTextBox.Text
 
-        Nv = False
+        NuovoAppuntamento = False
 
         Me.SetEditMode(True)
         Me.ClienteTextBox.Focus()
