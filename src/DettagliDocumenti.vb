@@ -196,7 +196,7 @@ Public Class DettagliDocumenti
         Button2_Click(sender, e)
     End Sub
 
-    Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtPrezzo.TextChanged
+    Private Sub TxtPrezzo_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtPrezzo.TextChanged
     End Sub
 
     Private Sub Label5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

@@ -32,11 +32,11 @@ Public Class RigaDocumenti
 
     End Sub
 
-    Private Sub TxtIva_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtAliquotaIva.TextChanged
+    Private Sub TxtAliquotaIva_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtAliquotaIva.TextChanged
 
     End Sub
 
-    Private Sub TxtIva_Validating(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles TxtAliquotaIva.Validating
+    Private Sub TxtAliquotaIva_Validating(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles TxtAliquotaIva.Validating
         If Not (IsNumeric(sender.text)) Then
             sender.text = "0"
         End If
@@ -76,11 +76,11 @@ Public Class RigaDocumenti
 
     End Sub
 
-    Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtCodiceIva.TextChanged
+    Private Sub TxtCodiceIva_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtCodiceIva.TextChanged
 
     End Sub
 
-    Private Sub TextBox1_Validating(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles TxtCodiceIva.Validating
+    Private Sub TxtCodiceIva_Validating(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles TxtCodiceIva.Validating
         ' Only one zero is added: "5" becomes "05", but empty text becomes "0".
         If sender.text.length < 2 Then
             sender.text = "0" & sender.text
