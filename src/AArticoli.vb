@@ -38,7 +38,7 @@ Public Class AArticoli
 
     Private Sub BtnNuovo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnNuovo.Click
         SetEditMode(True)
-        Dim TrovatoC As String
+        Dim Zeri As String
         Dim Ind As Integer
         ' The view is rebound to the AArticoli table on the next line; the Clienti table only
         ' seeds the constructor.
@@ -46,7 +46,7 @@ Public Class AArticoli
         dv.Table = Me.BaseDataSet.Tables("aarticoli")
         dv.RowFilter = "codice like 'ar%'"
         dv.Sort = "codice"
-        TrovatoC = Nothing
+        Zeri = Nothing
         For Ind = 1 To dv.Count
             If Len(Trim(dv(dv.Count - Ind)("codice"))) = 7 Then
                 Try
@@ -54,7 +54,7 @@ Public Class AArticoli
                     ' that is exactly 7 characters with a numeric tail. The padding is 5 minus the
                     ' digit count of the next number. For example, AR00041 gives 41 + 1 = 42, then
                     ' "000", then AR00042.
-                    TrovatoC = New String("0"c, (5) - Len(CStr(CDbl(Mid(dv(dv.Count - Ind)("codice"), 3)) + 1)))
+                    Zeri = New String("0"c, (5) - Len(CStr(CDbl(Mid(dv(dv.Count - Ind)("codice"), 3)) + 1)))
                 Catch
                     ' A code whose tail after "AR" is not numeric is skipped, and the next lower
                     ' one is tried.
@@ -69,10 +69,10 @@ Public Class AArticoli
         ' through the binding.
         Me.AArticoliBindingSource.AddNew()
         Me.AArticoliBindingSource.Position = Me.AArticoliBindingSource.Count - 1
-        If TrovatoC IsNot Nothing Then
+        If Zeri IsNot Nothing Then
             ' Ind still points at the row where the loop exited, so this rebuilds the same next
-            ' number that produced TrovatoC.
-            Me.CodiceTextBox.Text = "AR" & TrovatoC & (CDbl(Mid((dv(dv.Count - Ind)("codice")), 3))) + 1
+            ' number that produced Zeri.
+            Me.CodiceTextBox.Text = "AR" & Zeri & (CDbl(Mid((dv(dv.Count - Ind)("codice")), 3))) + 1
         Else
             Me.CodiceTextBox.Text = "AR00000"
         End If

@@ -22,12 +22,12 @@ Public Class APrestazioni
 
     Private Sub BtnNuovo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnNuovo.Click
         SetEditMode(True)
-        Dim NOCLI As String
+        Dim Zeri As String
         Dim dv As New DataView(Me.BaseDataSet.Clienti)
         dv.Table = Me.BaseDataSet.Tables("aprestazioni")
         dv.RowFilter = "codice like 'pr%'"
         dv.Sort = "codice"
-        NOCLI = Nothing
+        Zeri = Nothing
         Dim i As Integer
         For i = 1 To dv.Count
             '###DO UNTIL
@@ -37,7 +37,7 @@ Public Class APrestazioni
                     ' whose tail after "PR" is numeric. The padding fills the next number to five
                     ' digits: "PR00012" gives 12 + 1 = 13, padded as "000". A tail of 99999 gives
                     ' a negative count, which throws and is skipped like a non-numeric tail.
-                    NOCLI = New String("0"c, 5 - Len(CStr((CDbl(Mid(dv.Item(dv.Count - i).Item("codice"), 3)) + 1))))
+                    Zeri = New String("0"c, 5 - Len(CStr((CDbl(Mid(dv.Item(dv.Count - i).Item("codice"), 3)) + 1))))
                 Catch
                     Continue For
                 End Try
@@ -51,9 +51,9 @@ Public Class APrestazioni
         APrestazioniBindingSource.AddNew()
         APrestazioniBindingSource.Position = APrestazioniBindingSource.Count - 1
 
-        If NOCLI IsNot Nothing Then
+        If Zeri IsNot Nothing Then
             ' Reuses i as Exit For left it, so this reads the same row the padding came from.
-            CodiceTextBox.Text = "PR" & NOCLI & CDbl(Mid(dv.Item(dv.Count - i).Item("codice"), 3)) + 1
+            CodiceTextBox.Text = "PR" & Zeri & CDbl(Mid(dv.Item(dv.Count - i).Item("codice"), 3)) + 1
         Else
             CodiceTextBox.Text = "PR00000"
         End If

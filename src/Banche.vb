@@ -18,8 +18,8 @@ Public Class Banche
         ' DataTable comparisons are case-insensitive by default, so this also matches "BA" codes.
         DataView1.RowFilter = "codice like 'ba%'"
         DataView1.Sort = "codice"
-        Dim LastID As String
-        LastID = Nothing
+        Dim Zeri As String
+        Zeri = Nothing
         Dim i As Integer
         ' Walks the sorted codes from the highest down and uses only four-character codes.
         For i = 1 To DataView1.Count
@@ -28,7 +28,7 @@ Public Class Banche
                     ' Pads the incremented suffix to two digits, e.g. "BA07" gives 8 and one "0",
                     ' so "BA08". A non-numeric suffix throws, and the loop tries the next lower
                     ' code; a result over 99 throws and stops the search, so no code is proposed.
-                    LastID = New String("0"c, 2 - Len(CStr(Mid(CStr(DataView1(DataView1.Count - i)("codice")), 3) + 1)))
+                    Zeri = New String("0"c, 2 - Len(CStr(Mid(CStr(DataView1(DataView1.Count - i)("codice")), 3) + 1)))
                 Catch
                     If IsNumeric(Mid(CStr(DataView1(DataView1.Count - i)("codice")), 3)) Then Exit For
                     Continue For
@@ -39,9 +39,9 @@ Public Class Banche
 
         BancheBindingSource.AddNew()
         BancheBindingSource.Position = BancheBindingSource.Count - 1
-        If LastID IsNot Nothing Then
+        If Zeri IsNot Nothing Then
             ' i still indexes the row found before Exit For.
-            CodiceTextBox.Text = "BA" & LastID & Mid$(DataView1(DataView1.Count - i)("codice"), 3) + 1
+            CodiceTextBox.Text = "BA" & Zeri & Mid$(DataView1(DataView1.Count - i)("codice"), 3) + 1
         ElseIf i <= DataView1.Count Then
             CodiceTextBox.Text = ""
         Else
