@@ -404,9 +404,9 @@ Partial Public Class Documenti
 
         ClientiDataGridView.Enabled = Not Enabled
         If Enabled Then
-            ' Counter keeps the document number at the start of editing. CInt throws if
+            ' NumeroIniziale keeps the document number at the start of editing. CInt throws if
             ' NumeroTextBox is not numeric.
-            Counter = CInt(NumeroTextBox.Text)
+            NumeroIniziale = CInt(NumeroTextBox.Text)
         End If
         Button2.Enabled = Enabled
         Button5.Enabled = Enabled

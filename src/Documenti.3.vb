@@ -124,9 +124,9 @@ Partial Public Class Documenti
 
     Private Sub NumeroTextBox_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles NumeroTextBox.Validating
         If sender.readonly Then Exit Sub
-        ' A non-numeric entry falls back to Counter, and then it is padded to seven digits, so 42
+        ' A non-numeric entry falls back to NumeroIniziale, and then it is padded to seven digits, so 42
         ' becomes "0000042".
-        If Not IsNumeric(sender.text) Then sender.text = Counter
+        If Not IsNumeric(sender.text) Then sender.text = NumeroIniziale
         sender.text = Format(CDbl(sender.text), "0000000")
     End Sub
 

@@ -22,9 +22,9 @@ Partial Public Class Documenti
     Friend WithEvents StatoDocumentoDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
 
     ''' <summary>
-    ''' Counter is an instance field, so it starts at 0 for every newly opened form.
+    ''' NumeroIniziale is an instance field, so it starts at 0 for every newly opened form.
     ''' </summary>
-    Dim Counter As Integer
+    Dim NumeroIniziale As Integer
     ''' <summary>
     ''' Field initializers run before the constructor body. ImposteList therefore already exists
     ''' when InitializeComponent runs, so any handler raised while the controls are being built can
