@@ -294,7 +294,6 @@ Partial Public Class Documenti
         Dim cmd As New OleDbCommand
         cmd.Connection = Me.DocumentiTableAdapter.Connection
         cmd.Connection.Open()
-        Dim ii As Integer
         Dim jj As Integer
         Dim importorata As Integer
         cmd.CommandText = "select * from condizionipagamento where descrizione=?"
@@ -305,13 +304,13 @@ Partial Public Class Documenti
             ' Schedules are written only for non-immediate payment with a set number of
             ' instalments. If no payment condition matches, nothing is written.
             If dr0.Item("rimessa immediata") = 0 And IsDBNull(dr0.Item("numero rate")) = False Then
-                Dim ultimapar As Integer
+                Dim NumeroRate As Integer
                 Dim distanza As Integer
                 Dim dataScadenza As Date
-                ultimapar = dr0.Item("numero rate")
+                NumeroRate = dr0.Item("numero rate")
                 ' importorata is an Integer, so each instalment is the total divided by the count,
                 ' rounded to whole units. A total of 1000 over 3 instalments gives 333 per row.
-                importorata = Me.TotaleLabel1.Text / ultimapar
+                importorata = Me.TotaleLabel1.Text / NumeroRate
                 ' The distance in days is turned into whole months: 60 gives 2, and 75 also gives
                 ' 2 because 2.5 rounds to even.
                 distanza = dr0.Item("distanza") / 30
@@ -321,8 +320,7 @@ Partial Public Class Documenti
                     ' The reader is closed before the loop because the same command then runs the
                     ' inserts.
                     dr0.Close()
-                    For jj = 1 To ultimapar
-                        ii = ultimapar - jj + 1
+                    For jj = 1 To NumeroRate
                         dataScadenza = Me.DataDateTimePicker.Value.AddMonths(distanza * jj)
 
                         ' Subtracting the day of the month lands on the last day of the previous
@@ -339,14 +337,12 @@ Partial Public Class Documenti
                         End If
                         ImpostaParametri(cmd, Me.NumeroTextBox.Text, Me.TipoLabel1.Text, Me.Ragione_socialeTextBox.Text)
                         cmd.ExecuteNonQuery()
-                        dataScadenza = dataScadenza.AddMonths(distanza)
                     Next
 
                 Else
 
                     dr0.Close()
-                    For jj = 1 To ultimapar
-                        ii = ultimapar - jj + 1
+                    For jj = 1 To NumeroRate
                         dataScadenza = Me.DataDateTimePicker.Value
                         ' Each due date is counted from the document date. 10 January with
                         ' distance 2 gives 10 March, 10 May and 10 July. AddMonths clamps to the
