@@ -28,19 +28,19 @@ Public Class TabAbbonamento
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim cmd As New OleDbCommand
-        Dim v, r As String
-        v = TabControl1.SelectedTab.Text
+        Dim Campo, ValoreInput As String
+        Campo = TabControl1.SelectedTab.Text
         ' Input is cut to 50 characters. Cancel or empty input returns "" and adds nothing.
-        r = Mid(InputBox(TabControl1.SelectedTab.Text, "Descrizione"), 1, 50)
-        If r = "" Then Exit Sub
+        ValoreInput = Mid(InputBox(TabControl1.SelectedTab.Text, "Descrizione"), 1, 50)
+        If ValoreInput = "" Then Exit Sub
         cmd.Connection = DatiArticoliTableAdapter.Connection
         Try
             cmd.Connection.Open()
             ' The tab caption doubles as the column name, so renaming a tab breaks the SQL. The
             ' brackets are needed because "Tipo abbonamento" contains a space.
-            cmd.CommandText = "insert into DatiArticoli ([" & v & "]) values (?)"
+            cmd.CommandText = "insert into DatiArticoli ([" & Campo & "]) values (?)"
             ' OleDb binds "?" placeholders by position, so the parameter name is ignored.
-            cmd.Parameters.AddWithValue("?", r)
+            cmd.Parameters.AddWithValue("?", ValoreInput)
             cmd.ExecuteNonQuery()
         Finally
             cmd.Connection.Close()
@@ -60,13 +60,13 @@ Public Class TabAbbonamento
         If ClientiDataGridView.RowCount = 0 Then Exit Sub
         If MsgBox("Eliminare il record selezionato?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, Application.ProductName) = MsgBoxResult.No Then Exit Sub
         Dim cmd As New OleDbCommand
-        Dim v As String
-        v = TabControl1.SelectedTab.Text
+        Dim Campo As String
+        Campo = TabControl1.SelectedTab.Text
         cmd.Connection = DatiArticoliTableAdapter.Connection
         Try
             cmd.Connection.Open()
             ' Deletes every row holding this description, not only the selected one.
-            cmd.CommandText = "delete * from DatiArticoli where [" & v & "]=?"
+            cmd.CommandText = "delete * from DatiArticoli where [" & Campo & "]=?"
             cmd.Parameters.AddWithValue("?", ClientiDataGridView.CurrentCell.Value.ToString)
             cmd.ExecuteNonQuery()
         Finally
