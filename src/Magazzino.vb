@@ -1,7 +1,7 @@
 Imports System.Data.OleDb
 Public Class Magazzino
 
-    Private TmpQuantita As Double
+    Private GiacenzaArticolo As Double
     Private isNuovo As Boolean
 
     Private Sub MagazzinoBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -65,13 +65,13 @@ Public Class Magazzino
         com.Parameters.AddWithValue("@codice", Me.Codice_articoloTextBox.Text)
         Dim r As OleDbDataReader = com.ExecuteReader
         LblGiacenza.Text = "(Giacenza: 0)"
-        TmpQuantita = 0
+        GiacenzaArticolo = 0
 
         ' The query gives one row per warehouse, and each row overwrites the label, so the label
         ' keeps the value of the last row read. With no rows it stays at 0.
         While r.Read
             LblGiacenza.Text = "(Giacenza: " & r("giacenza") & ")"
-            TmpQuantita += r("giacenza")
+            GiacenzaArticolo += r("giacenza")
         End While
         com.Connection.Close()
         r.Close()
@@ -246,9 +246,9 @@ Public Class Magazzino
             If MovimentoComboBox.Text = "Carico" Then
                 ' VB turns the text into a Double before adding, and the & then builds the
                 ' literal. For example, 5 + "3" writes '8' into the column.
-                com.CommandText = "update aarticoli set [giacenza magazzino]='" & TmpQuantita + QuantitaTextBox.Text & "'where codice =?"
+                com.CommandText = "update aarticoli set [giacenza magazzino]='" & GiacenzaArticolo + QuantitaTextBox.Text & "'where codice =?"
             Else
-                com.CommandText = "update aarticoli set [giacenza magazzino]='" & TmpQuantita - QuantitaTextBox.Text & "'where codice =?"
+                com.CommandText = "update aarticoli set [giacenza magazzino]='" & GiacenzaArticolo - QuantitaTextBox.Text & "'where codice =?"
             End If
             com.Parameters.AddWithValue("@codice", Codice_articoloTextBox.Text)
             com.Connection.Open()
