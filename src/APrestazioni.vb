@@ -298,7 +298,7 @@ Public Class APrestazioni
 
             Dim fltr As New FiltroPrestazioni
             fltr.Owner = Me
-            If CBool(fltr.ShowDialog = Windows.Forms.DialogResult.OK) Then
+            If fltr.ShowDialog = Windows.Forms.DialogResult.OK Then
                 filtro = Nothing
 
                 If fltr.TxtCodice.Text <> "" Then

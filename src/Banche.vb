@@ -56,22 +56,20 @@ Public Class Banche
         Dim ctrl As Control = SplitContainer1.Panel2.GetNextControl(Me, True)
         Do Until ctrl Is Nothing
             If TypeOf ctrl Is TextBox Then
-                ' CInt(True) is -1 and CInt(False) is 0, so adding 1 and converting gives the
-                ' inverse: True becomes 0 (False) and False becomes 1 (True). Text boxes are
-                ' read-only outside edit mode.
-                DirectCast(ctrl, TextBox).ReadOnly = CBool(CInt(Enabled) + 1)
+                ' Text boxes are read-only outside edit mode.
+                DirectCast(ctrl, TextBox).ReadOnly = Not Enabled
                 ' Copies the designer's Window colour from CodiceTextBox so read-only boxes do not
                 ' turn grey.
                 DirectCast(ctrl, TextBox).BackColor = CodiceTextBox.BackColor
             End If
             ctrl = Me.GetNextControl(ctrl, True)
         Loop
-        BtnNuovo.Enabled = CBool(CInt(Enabled) + 1)
-        BtnModifica.Enabled = CBool(CInt(Enabled) + 1)
-        BtnElimina.Enabled = CBool(CInt(Enabled) + 1)
+        BtnNuovo.Enabled = Not Enabled
+        BtnModifica.Enabled = Not Enabled
+        BtnElimina.Enabled = Not Enabled
         BtnSalva.Enabled = Enabled
         BtnAnnulla.Enabled = Enabled
-        ClientiDataGridView.Enabled = CBool(CInt(Enabled) + 1)
+        ClientiDataGridView.Enabled = Not Enabled
     End Sub
 
     Private Sub BtnSalva_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSalva.Click

@@ -5,13 +5,12 @@ Public Class RigaDocumenti
     ''' quantity, price, UM and discount. Description stays enabled.
     ''' </summary>
     Private Sub CheckNote_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckNote.CheckedChanged
-        ' In VB True converts to -1, so checked + 1 gives 0 (False) and unchecked gives 1 (True):
         ' Enabled is the inverse of Checked.
-        GroupBox1.Enabled = sender.checked + 1
-        TxtQuantita.Enabled = sender.checked + 1
-        TxtPrezzo.Enabled = sender.checked + 1
-        TxtUM.Enabled = sender.checked + 1
-        TxtSconto.Enabled = sender.checked + 1
+        GroupBox1.Enabled = Not sender.checked
+        TxtQuantita.Enabled = Not sender.checked
+        TxtPrezzo.Enabled = Not sender.checked
+        TxtUM.Enabled = Not sender.checked
+        TxtSconto.Enabled = Not sender.checked
 
         ' Re-enabled fields get numeric defaults so that later CDbl calls on them do not fail.
         If Not sender.checked Then
