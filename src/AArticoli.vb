@@ -310,7 +310,7 @@ Public Class AArticoli
             ' CodiceTextBox is read-only.
             CodiceTextBox_TextChanged(CodiceTextBox, e)
         Catch ex As System.Data.DBConcurrencyException
-            Dim result As DialogResult = MessageBox.Show("Il record che si vuole aggiornare è stato nel frattempo modificato o eliminato da un altro utente.", "Accesso simultaneo", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            MessageBox.Show("Il record che si vuole aggiornare è stato nel frattempo modificato o eliminato da un altro utente.", "Accesso simultaneo", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Me.AArticoliTableAdapter.Fill(Me.BaseDataSet.AArticoli)
             Exit Sub
         Catch ex As Exception

@@ -102,7 +102,7 @@ Public Class AClienti
             SetEditMode(False)
         Catch ex As System.Data.DBConcurrencyException
             Dim ConcErr As System.Data.DBConcurrencyException = ex
-            Dim rebuildResult As DialogResult = MessageBox.Show("Il record che si vuole aggiornare è stato nel frattempo modificato o eliminato da un altro utente.", "Accesso simultaneo", MessageBoxButtons.OK, MessageBoxIcon.Stop)
+            MessageBox.Show("Il record che si vuole aggiornare è stato nel frattempo modificato o eliminato da un altro utente.", "Accesso simultaneo", MessageBoxButtons.OK, MessageBoxIcon.Stop)
             Me.ClientiTableAdapter.Fill(Me.BaseDataSet.Clienti)
         Catch ex As Exception
             If Err.Number = 5 AndAlso GiaPresente(BaseDataSet.Clienti, "codice", CodiceTextBox.Text) Then

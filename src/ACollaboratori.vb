@@ -132,7 +132,7 @@ Public Class ACollaboratori
             SetEditMode(False)
         Catch ex As System.Data.DBConcurrencyException
             Dim ConcErr As System.Data.DBConcurrencyException = ex
-            Dim rebuildResult As DialogResult = MessageBox.Show("Il record che si vuole aggiornare è stato nel frattempo modificato o eliminato da un altro utente.", "Accesso simultaneo", MessageBoxButtons.OK, MessageBoxIcon.Stop)
+            MessageBox.Show("Il record che si vuole aggiornare è stato nel frattempo modificato o eliminato da un altro utente.", "Accesso simultaneo", MessageBoxButtons.OK, MessageBoxIcon.Stop)
             ' Reloading discards the local edits in favour of the stored data. Edit mode stays on.
             Me.CollaboratoriTableAdapter.Fill(Me.BaseDataSet.Collaboratori)
         Catch ex As Exception

@@ -263,8 +263,7 @@ Public Class APrestazioni
 
         Catch exc As DBConcurrencyException
             'Gestione Errore
-            Dim res As DialogResult
-            res = MessageBox.Show("Il record che si vuole aggiornare è stato nel frattempo modificato o eliminato da un altro utente.", _
+            MessageBox.Show("Il record che si vuole aggiornare è stato nel frattempo modificato o eliminato da un altro utente.", _
                                   "Accesso simultaneo", MessageBoxButtons.OK, MessageBoxIcon.Error)
             ' Refilling drops the local changes and shows the current stored rows.
             Me.APrestazioniTableAdapter.Fill(Me.BaseDataSet.APrestazioni)

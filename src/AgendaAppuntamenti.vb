@@ -99,7 +99,7 @@ Public Class AgendaAppuntamenti
             SetEditMode(False)
 
         Catch DBConcurrencyEx As System.Data.DBConcurrencyException
-            Dim rslt As DialogResult = MessageBox.Show("Il record che si vuole aggiornare è stato nel frattempo modificato o eliminato da un altro utente.", "Accesso simultaneo", MessageBoxButtons.OK, MessageBoxIcon.Stop)
+            MessageBox.Show("Il record che si vuole aggiornare è stato nel frattempo modificato o eliminato da un altro utente.", "Accesso simultaneo", MessageBoxButtons.OK, MessageBoxIcon.Stop)
             ' Reloading drops the local changes, and edit mode stays on.
             Me.AppuntamentiTableAdapter.Fill(Me.BaseDataSet.Appuntamenti)
         Catch ex As System.Exception

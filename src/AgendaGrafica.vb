@@ -538,8 +538,7 @@ Public Class AgendaGrafica
             SetEditMode(False)
 
         Catch exc As DBConcurrencyException
-            Dim msg As DialogResult
-            msg = MessageBox.Show("Il record che si vuole aggiornare è stato nel frattempo modificato o eliminato da un altro utente.", _
+            MessageBox.Show("Il record che si vuole aggiornare è stato nel frattempo modificato o eliminato da un altro utente.", _
                                   "Accesso simultaneo", MessageBoxButtons.OK, MessageBoxIcon.Error)
             ' Reload drops the local changes; edit mode stays on.
             Me.AppuntamentiTableAdapter.Fill(Me.BaseDataSet.Appuntamenti)

@@ -91,7 +91,7 @@ Public Class Banche
             BancheBindingSource.Position = pos
             SetEditMode(False)
         Catch ex As System.Data.DBConcurrencyException
-            Dim dr As DialogResult = MessageBox.Show( _
+            MessageBox.Show( _
                 "Il record che si vuole aggiornare è stato nel frattempo modificato o eliminato da un altro utente.", "Accesso simultaneo", MessageBoxButtons.OK, MessageBoxIcon.Error)
             ' Reloads the database rows over local edits; edit mode stays on.
             Me.BancheTableAdapter.Fill(Me.BaseDataSet.Banche)

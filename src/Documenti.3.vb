@@ -62,7 +62,7 @@ Partial Public Class Documenti
             DocumentiBindingSource.Position = CurrentPosition
             SetEditMode(False)
         Catch ex1 As DBConcurrencyException
-            Dim result As DialogResult = MessageBox.Show("Il record che si vuole aggiornare è stato nel frattempo modificato o eliminato da un altro utente.", "Accesso simultaneo", _
+            MessageBox.Show("Il record che si vuole aggiornare è stato nel frattempo modificato o eliminato da un altro utente.", "Accesso simultaneo", _
             MessageBoxButtons.OK, MessageBoxIcon.Error)
             Me.DocumentiTableAdapter.Fill(Me.BaseDataSet.Documenti)
         Catch ex As Exception

@@ -190,7 +190,7 @@ Partial Public Class Documenti
                     End If
 
                 Catch ex As System.Data.DBConcurrencyException
-                    Dim message = MessageBox.Show("Il record che si vuole aggiornare è stato nel frattempo modificato o eliminato da un altro utente.",
+                    MessageBox.Show("Il record che si vuole aggiornare è stato nel frattempo modificato o eliminato da un altro utente.",
                                                   "Accesso simultaneo",
                                                   MessageBoxButtons.OK,
                                                   MessageBoxIcon.Error)

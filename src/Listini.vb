@@ -47,8 +47,7 @@ Public Class Listini
             Me.ListiniBindingSource.Position = pos
             Me.SetEditMode(False)
         Catch con As System.Data.DBConcurrencyException
-            Dim MErr As DialogResult
-            MErr = MessageBox.Show("Il record che si vuole aggiornare è stato nel frattempo modificato o eliminato da un altro utente.", "Accesso simultaneo", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            MessageBox.Show("Il record che si vuole aggiornare è stato nel frattempo modificato o eliminato da un altro utente.", "Accesso simultaneo", MessageBoxButtons.OK, MessageBoxIcon.Error)
             ' The reload drops the local changes and shows the rows as they now stand in the
             ' database.
             Me.ListiniTableAdapter.Fill(Me.BaseDataSet.Listini)

@@ -77,7 +77,7 @@ Public Class Magazzini
             End If
             SetEditMode(False)
         Catch ex As System.Data.DBConcurrencyException
-            Dim Msg As DialogResult = MessageBox.Show("Il record che si vuole aggiornare è stato nel frattempo modificato o eliminato da un altro utente.", "Accesso simultaneo", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            MessageBox.Show("Il record che si vuole aggiornare è stato nel frattempo modificato o eliminato da un altro utente.", "Accesso simultaneo", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Me.MagazziniTableAdapter.Fill(Me.BaseDataSet.Magazzini)
         Catch ex As Exception
             If Err.Number = 5 AndAlso GiaPresente(BaseDataSet.Magazzini, "nome", NomeTextBox.Text) Then

@@ -286,7 +286,7 @@ Public Class Magazzino
             End If
 
         Catch exDBC As DBConcurrencyException
-            Dim resDialog As DialogResult = MessageBox.Show( _
+            MessageBox.Show( _
                 "Il record che si vuole aggiornare è stato nel frattempo modificato o eliminato da un altro utente.", _
                 "Accesso simultaneo", _
                 MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -114,8 +114,7 @@ Public Class ScadenzarioClienti
             ScadenzarioBindingSource.Position = x
             SetEditMode(False)
         Catch ex As System.Data.DBConcurrencyException
-            Dim result As System.Windows.Forms.DialogResult
-            result = System.Windows.Forms.MessageBox.Show _
+            System.Windows.Forms.MessageBox.Show _
                     ("Il record che si vuole aggiornare è stato nel frattempo modificato o eliminato da un altro utente.", _
                     "Accesso simultaneo", System.Windows.Forms.MessageBoxButtons.OK, _
                     System.Windows.Forms.MessageBoxIcon.Error)
@@ -166,8 +165,7 @@ Public Class ScadenzarioClienti
             Me.ScadenzarioBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
         Catch ex As System.Data.DBConcurrencyException
-            Dim result As System.Windows.Forms.DialogResult
-            result = System.Windows.Forms.MessageBox.Show _
+            System.Windows.Forms.MessageBox.Show _
                     ("Il record che si vuole aggiornare è stato nel frattempo modificato o eliminato da un altro utente.", _
                     "Accesso simultaneo", System.Windows.Forms.MessageBoxButtons.OK, _
                     System.Windows.Forms.MessageBoxIcon.Error)

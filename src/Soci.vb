@@ -349,7 +349,7 @@ Public Class Soci
 
 
         Catch ex As DBConcurrencyException
-            Dim res As DialogResult = MessageBox.Show("Il record che si vuole aggiornare è stato nel frattempo modificato o eliminato da un altro utente.", _
+            MessageBox.Show("Il record che si vuole aggiornare è stato nel frattempo modificato o eliminato da un altro utente.", _
                                   "Accesso simultaneo", _
                                   MessageBoxButtons.OK, _
                                   MessageBoxIcon.Error)

@@ -79,7 +79,7 @@ Public Class TabCausaliMagazzino
             TabCausaliMagazzinoBindingSource.Position = pos
             SetEditMode(False)
         Catch ex As Data.DBConcurrencyException
-            Dim msg As DialogResult = MessageBox.Show("Il record che si vuole aggiornare è stato nel " _
+            MessageBox.Show("Il record che si vuole aggiornare è stato nel " _
                 & "frattempo modificato o eliminato da un altro utente.", "Accesso simultaneo", _
                 MessageBoxButtons.OK, MessageBoxIcon.Error)
             ' Edit mode stays on after the reload.

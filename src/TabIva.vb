@@ -97,7 +97,7 @@ Partial Public Class TabIva
             End If
             SetEditMode(False)
         Catch ex As DBConcurrencyException
-            Dim result As DialogResult = MessageBox.Show _
+            MessageBox.Show _
                         ("Il record che si vuole aggiornare è stato nel frattempo " _
                           + "modificato o eliminato da un altro utente.", _
                             "Accesso simultaneo", _

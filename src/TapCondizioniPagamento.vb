@@ -138,7 +138,7 @@ Public Class TapCondizioniPagamento
             SetEditMode(False)
 
         Catch ex As System.Data.DBConcurrencyException
-            Dim response As DialogResult = MessageBox.Show _
+            MessageBox.Show _
                   ("Il record che si vuole aggiornare è stato nel" _
                                & " frattempo modificato o eliminato da un altro" _
                                & " utente.", _

@@ -71,8 +71,7 @@ Public Class Tariffe
             Exit Sub
         Catch ex As System.Data.DBConcurrencyException
             'Gestione eccezione DBConcurrencyException'
-            Dim res As DialogResult
-            res = MessageBox.Show("Il record che si vuole aggiornare è stato nel frattempo modificato o eliminato da un altro utente.", "Accesso simultaneo", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            MessageBox.Show("Il record che si vuole aggiornare è stato nel frattempo modificato o eliminato da un altro utente.", "Accesso simultaneo", MessageBoxButtons.OK, MessageBoxIcon.Error)
             'Ripristino alla situazione precedente'
             Me.TariffeTableAdapter.Fill(Me.BaseDataSet.Tariffe)
             Exit Sub

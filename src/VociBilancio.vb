@@ -37,8 +37,7 @@ Public Class VociBilancio
             SetEditMode(False)
 
         Catch dbcx As DBConcurrencyException
-            Dim response As DialogResult
-            response = MessageBox.Show("Il record che si vuole aggiornare è stato nel frattempo modificato o eliminato da un altro utente.", _
+            MessageBox.Show("Il record che si vuole aggiornare è stato nel frattempo modificato o eliminato da un altro utente.", _
                                        "Accesso simultaneo", MessageBoxButtons.OK, MessageBoxIcon.Error)
             ' Reloading discards local changes and shows the current database rows; edit mode
             ' stays on.
