@@ -552,7 +552,6 @@ Public Class AArticoli
             Conn.Close()
             Cmd.Dispose()
             Conn.Dispose()
-            Dim dvView As DataRowView = AArticoliBindingSource.Current
             LblPromo1.Text = ""
             GroupBox2.Visible = False
             GroupBox1.Visible = True

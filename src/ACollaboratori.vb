@@ -131,7 +131,6 @@ Public Class ACollaboratori
             Me.CollaboratoriBindingSource.Position = tmpPOS
             SetEditMode(False)
         Catch ex As System.Data.DBConcurrencyException
-            Dim ConcErr As System.Data.DBConcurrencyException = ex
             MessageBox.Show("Il record che si vuole aggiornare è stato nel frattempo modificato o eliminato da un altro utente.", "Accesso simultaneo", MessageBoxButtons.OK, MessageBoxIcon.Stop)
             ' Reloading discards the local edits in favour of the stored data. Edit mode stays on.
             Me.CollaboratoriTableAdapter.Fill(Me.BaseDataSet.Collaboratori)

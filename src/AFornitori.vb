@@ -101,7 +101,6 @@ Public Class AFornitori
             Me.FornitoriBindingSource.Position = tmpPOS
             SetEditMode(False)
         Catch ex As System.Data.DBConcurrencyException
-            Dim ConcErr As System.Data.DBConcurrencyException = ex
             MessageBox.Show("Il record che si vuole aggiornare è stato nel frattempo modificato o eliminato da un altro utente.", "Accesso simultaneo", MessageBoxButtons.OK, MessageBoxIcon.Stop)
             Me.FornitoriTableAdapter.Fill(Me.BaseDataSet.Fornitori)
         Catch ex As Exception

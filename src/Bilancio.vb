@@ -148,14 +148,10 @@ Public Class Bilancio
         cn.Open()
 
 
-        Dim pos As Integer
 
-        pos = Me.OperazioniCassaBindingSource.Position
 
         Dim cm As New OleDbCommand
-        Dim valore1, valore2, valore3, valore4 As String
 
-        Dim differenza As Integer = Me.DataGridView1.Rows.Count - Me.ClientiDataGridView.Rows.Count
 
         cm.Connection = cn
 
@@ -195,10 +191,6 @@ Public Class Bilancio
         For index = 0 To numr
 
 
-            valore1 = ""
-            valore2 = ""
-            valore3 = ""
-            valore4 = ""
 
             Dim dscEntrata As String = ""
             Dim dscUscita As String = ""

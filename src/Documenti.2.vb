@@ -315,8 +315,6 @@ Partial Public Class Documenti
 
     Public Sub BtnNuovo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnNuovo.Click
         Dim DV As New DataView(BaseDataSet.Documenti)
-        Dim Successive As String
-        Successive = Nothing
         DV.Table = BaseDataSet.Tables("documenti")
 
         ' Numbering is per document type and per current year. "anno" is compared as text.

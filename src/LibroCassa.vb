@@ -77,7 +77,6 @@ Public Class LibroCassa
         connessione.Open()
         Try
 
-        Dim nm As Integer = OperazioniCassaBindingSource.Position
         command = New System.Data.OleDb.OleDbCommand
         command.Connection = connessione
 
