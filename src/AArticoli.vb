@@ -567,11 +567,11 @@ Public Class AArticoli
     ''' end is still numeric.
     ''' </summary>
     Private Sub ValoreTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ValoreTextBox.KeyPress
-        If e.KeyChar = Chr(&H8) Then
+        If e.KeyChar = ControlChars.Back Then
             Exit Sub
         End If
         If Not IsNumeric(sender.text & e.KeyChar) Then
-            e.KeyChar = Chr(0)
+            e.KeyChar = ControlChars.NullChar
         End If
     End Sub
     ''' <summary>
@@ -582,11 +582,11 @@ Public Class AArticoli
         sender.text = Format(CDbl(sender.text), "#,0.00")
     End Sub
     Private Sub Giacenza_minimaTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        If e.KeyChar = Chr(&H8) Then
+        If e.KeyChar = ControlChars.Back Then
             Exit Sub
         End If
         If Not IsNumeric(sender.text & e.KeyChar) Then
-            e.KeyChar = Chr(0)
+            e.KeyChar = ControlChars.NullChar
         End If
     End Sub
     Private Sub Giacenza_minimaTextBox_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
@@ -594,11 +594,11 @@ Public Class AArticoli
         sender.text = Format(CDbl(sender.text), "#,0.###")
     End Sub
     Private Sub Giacenza_massimaTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        If e.KeyChar = Chr(&H8) Then
+        If e.KeyChar = ControlChars.Back Then
             Exit Sub
         End If
         If Not IsNumeric(sender.text & e.KeyChar) Then
-            e.KeyChar = Chr(0)
+            e.KeyChar = ControlChars.NullChar
         End If
     End Sub
     Private Sub Giacenza_massimaTextBox_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
@@ -606,11 +606,11 @@ Public Class AArticoli
         sender.text = Format(CDbl(sender.text), "#,0.###")
     End Sub
     Private Sub Giacenza_magazzinoTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        If e.KeyChar = Chr(&H8) Then
+        If e.KeyChar = ControlChars.Back Then
             Exit Sub
         End If
         If Not IsNumeric(sender.text & e.KeyChar) Then
-            e.KeyChar = Chr(0)
+            e.KeyChar = ControlChars.NullChar
         End If
     End Sub
     Private Sub Giacenza_magazzinoTextBox_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
@@ -843,11 +843,11 @@ Public Class AArticoli
     End Sub
 
     Private Sub Giacenza_minimaTextBox_KeyPress1(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Giacenza_minimaTextBox.KeyPress
-        If e.KeyChar = Chr(&H8) Then
+        If e.KeyChar = ControlChars.Back Then
             Exit Sub
         End If
         If Not IsNumeric(sender.text & e.KeyChar) Then
-            e.KeyChar = Chr(0)
+            e.KeyChar = ControlChars.NullChar
         End If
     End Sub
 

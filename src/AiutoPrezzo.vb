@@ -19,11 +19,11 @@ Public Class AiutoPrezzo
     End Sub
 
     Private Sub Txt_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtCosto.KeyPress, TxtSpese.KeyPress, TxtPrezzo.KeyPress, TxtRicarico.KeyPress
-        If e.KeyChar = Chr(&H8) Then
+        If e.KeyChar = ControlChars.Back Then
             Exit Sub
         End If
         If Not IsNumeric(sender.text & e.KeyChar) Then
-            e.KeyChar = Chr(0)
+            e.KeyChar = ControlChars.NullChar
         End If
     End Sub
 

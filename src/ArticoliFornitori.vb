@@ -21,11 +21,11 @@ Public Class ArticoliFornitori
     End Sub
 
     Private Sub TxtPrezzo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtPrezzo.KeyPress
-        If e.KeyChar = Chr(&H8) Then
+        If e.KeyChar = ControlChars.Back Then
             Exit Sub
         End If
         If Not IsNumeric(sender.text & e.KeyChar) Then
-            e.KeyChar = Chr(0)
+            e.KeyChar = ControlChars.NullChar
         End If
     End Sub
 

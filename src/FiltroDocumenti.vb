@@ -38,7 +38,7 @@ Public Class FiltroDocumenti
     Private Sub TxtNumero_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtNumero.KeyPress
 
         ' Backspace (code 8) always passes, so digits can be deleted.
-        If AscW(e.KeyChar) = 8 Then Return
+        If e.KeyChar = ControlChars.Back Then Return
 
         ' Tests the current text with the key appended, not the key alone.
         If Not (IsNumeric(sender.text & e.KeyChar)) Then

@@ -141,15 +141,15 @@ Public Class Listini
 
     Private Sub RicaricoTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles RicaricoTextBox.KeyPress
 
-        ' Backspace is let through because the text plus Chr(8) would never pass IsNumeric.
-        If e.KeyChar = Chr(8) Then
+        ' Backspace is let through because the text plus a backspace would never pass IsNumeric.
+        If e.KeyChar = ControlChars.Back Then
             Exit Sub
         End If
 
         If Not (IsNumeric(sender.text & e.KeyChar)) Then
-            ' Chr(0) swallows the keystroke, so the text only grows when the result is still
+            ' NullChar swallows the keystroke, so the text only grows when the result is still
             ' numeric.
-            e.KeyChar = Chr(0)
+            e.KeyChar = ControlChars.NullChar
         End If
 
     End Sub
@@ -168,12 +168,12 @@ Public Class Listini
 
     Private Sub ScontoTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ScontoTextBox.KeyPress
 
-        If e.KeyChar = Chr(8) Then
+        If e.KeyChar = ControlChars.Back Then
             Exit Sub
         End If
 
         If Not (IsNumeric(sender.text & e.KeyChar)) Then
-            e.KeyChar = Chr(0)
+            e.KeyChar = ControlChars.NullChar
         End If
     End Sub
     Private Sub ScontoTextBox_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles ScontoTextBox.Validating

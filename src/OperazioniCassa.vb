@@ -260,8 +260,8 @@ Public Class OperazioniCassa
     End Sub
 
     Private Sub Cb1TextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Cb1TextBox.KeyPress
-        ' Chr(8) is backspace, which is always allowed.
-        If e.KeyChar = Chr(8) Then Exit Sub
+        ' Backspace is always allowed.
+        If e.KeyChar = ControlChars.Back Then Exit Sub
         ' The key is checked as if appended to the end of the text: "12" plus "a" is rejected,
         ' "12" plus "5" is accepted.
         If Not IsNumeric(sender.text & e.KeyChar) Then

@@ -143,16 +143,16 @@ Public Class Tariffe
     Private Sub RicaricoTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles RicaricoTextBox.KeyPress
         ' Backspace always passes. Any other key is dropped when the text plus that key is not
         ' numeric.
-        If (e.KeyChar = Chr(8)) Then Exit Sub
+        If (e.KeyChar = ControlChars.Back) Then Exit Sub
         If (Not IsNumeric(sender.text & e.KeyChar)) Then
-            e.KeyChar = ChrW(0)
+            e.KeyChar = ControlChars.NullChar
         End If
     End Sub
 
     Private Sub ScontoTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ScontoTextBox.KeyPress
-        If (e.KeyChar = Chr(8)) Then Exit Sub
+        If (e.KeyChar = ControlChars.Back) Then Exit Sub
         If (Not IsNumeric(sender.text & e.KeyChar)) Then
-            e.KeyChar = ChrW(0)
+            e.KeyChar = ControlChars.NullChar
         End If
     End Sub
 
