@@ -603,12 +603,12 @@ Public Class AgendaGrafica
     Private Sub BtnModifica_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnModifica.Click
 
 
-        Dim oraSelIniIdx As String
-        Dim oraSelFinIdx As String
+        Dim OraInizio As String
+        Dim OraFine As String
 
         'memorizzazione degli orari selezionati
-        oraSelIniIdx = Me.OraTextBox.Text
-        oraSelFinIdx = Me.FinoTextBox.Text
+        OraInizio = Me.OraTextBox.Text
+        OraFine = Me.FinoTextBox.Text
 
         NuovoAppuntamento = False
 
@@ -616,9 +616,9 @@ Public Class AgendaGrafica
         Me.ClienteTextBox.Focus()
         ' Selecting the start raises SelectedIndexChanged, which rebuilds the end list before the
         ' end is restored.
-        Me.OraComboBox.Text = oraSelIniIdx
+        Me.OraComboBox.Text = OraInizio
 
-        Me.FinoComboBox.Text = oraSelFinIdx
+        Me.FinoComboBox.Text = OraFine
 
     End Sub
 
