@@ -4,7 +4,7 @@ Partial Public Class Documenti
 
     Private Sub BtnStampa_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnStampa.Click
         'MODIFICA PER INSERIMENTO VETTORE E ACCOMPAGNATORIA
-        Dim percorso As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\ComponenteStampa\Rptdata.mdb"
+        Dim ConnessioneReport As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\ComponenteStampa\Rptdata.mdb"
         Dim AziendaConnection As OleDbConnection = New OleDbConnection()
         Dim Azienda As String
         Dim Imposte As String = Nothing
@@ -79,7 +79,7 @@ Partial Public Class Documenti
         End If
         ' The same connection object now points at the report database, and cmd is still bound to
         ' it, so the inserts below go to Rptdata.mdb, not to the application data.
-        AziendaConnection.ConnectionString = percorso
+        AziendaConnection.ConnectionString = ConnessioneReport
         AziendaConnection.Open()
         Try
         cmd.CommandText = "delete from [documenti-intestazione]"
