@@ -33,7 +33,7 @@ Partial Class FiltroCassa
         Me.Button2 = New System.Windows.Forms.Button
         Me.Button1 = New System.Windows.Forms.Button
         Me.Conto2 = New System.Windows.Forms.TextBox
-        Me.Descriione = New System.Windows.Forms.TextBox
+        Me.Descrizione = New System.Windows.Forms.TextBox
         Me.Conto1 = New System.Windows.Forms.TextBox
         Dim Label2 As System.Windows.Forms.Label
         Dim Label1 As System.Windows.Forms.Label
@@ -97,7 +97,7 @@ Partial Class FiltroCassa
         Me.TabPage1.Controls.Add(Me.Button1)
         Me.TabPage1.Controls.Add(Me.Conto2)
         Me.TabPage1.Controls.Add(Label1)
-        Me.TabPage1.Controls.Add(Me.Descriione)
+        Me.TabPage1.Controls.Add(Me.Descrizione)
         Me.TabPage1.Controls.Add(Ragione_socialeLabel)
         Me.TabPage1.Controls.Add(Me.Conto1)
         Me.TabPage1.Location = New System.Drawing.Point(4, 22)
@@ -212,13 +212,13 @@ Partial Class FiltroCassa
         Me.Conto2.Size = New System.Drawing.Size(243, 20)
         Me.Conto2.TabIndex = 19
         '
-        'Descriione
+        'Descrizione
         '
-        Me.Descriione.Location = New System.Drawing.Point(123, 6)
-        Me.Descriione.MaxLength = 50
-        Me.Descriione.Name = "Descriione"
-        Me.Descriione.Size = New System.Drawing.Size(185, 20)
-        Me.Descriione.TabIndex = 16
+        Me.Descrizione.Location = New System.Drawing.Point(123, 6)
+        Me.Descrizione.MaxLength = 50
+        Me.Descrizione.Name = "Descrizione"
+        Me.Descrizione.Size = New System.Drawing.Size(185, 20)
+        Me.Descrizione.TabIndex = 16
         '
         'Conto1
         '
@@ -257,7 +257,7 @@ Partial Class FiltroCassa
     Friend WithEvents Button2 As System.Windows.Forms.Button
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents Conto2 As System.Windows.Forms.TextBox
-    Friend WithEvents Descriione As System.Windows.Forms.TextBox
+    Friend WithEvents Descrizione As System.Windows.Forms.TextBox
     Friend WithEvents Conto1 As System.Windows.Forms.TextBox
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents Contropartita As System.Windows.Forms.TextBox

@@ -311,7 +311,7 @@ Public Class OperazioniCassa
             n.Owner = Me
             If n.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 Dim f As String = Nothing
-                If n.Descriione.Text <> "" Then f = "descrizione like '%" & EscapeLike(n.Descriione.Text) & "%'"
+                If n.Descrizione.Text <> "" Then f = "descrizione like '%" & EscapeLike(n.Descrizione.Text) & "%'"
                 If n.Operazione.Text <> "" Then
                     ' A Nothing string compares equal to "", so " and " is added only after a
                     ' first condition.

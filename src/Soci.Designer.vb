@@ -53,7 +53,7 @@ Partial Class Soci
         Dim DataGridViewCellStyle1 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Soci))
         Me.SplitContainer1 = New System.Windows.Forms.SplitContainer()
-        Me.AArticoliDataGridView = New System.Windows.Forms.DataGridView()
+        Me.SociDataGridView = New System.Windows.Forms.DataGridView()
         Me.Codice = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.NomeDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.CognomeDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -168,7 +168,7 @@ Partial Class Soci
         Me.SplitContainer1.Panel1.SuspendLayout()
         Me.SplitContainer1.Panel2.SuspendLayout()
         Me.SplitContainer1.SuspendLayout()
-        CType(Me.AArticoliDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.SociDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.SociBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.BaseDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.TabControl1.SuspendLayout()
@@ -435,7 +435,7 @@ Partial Class Soci
         '
         'SplitContainer1.Panel1
         '
-        Me.SplitContainer1.Panel1.Controls.Add(Me.AArticoliDataGridView)
+        Me.SplitContainer1.Panel1.Controls.Add(Me.SociDataGridView)
         '
         'SplitContainer1.Panel2
         '
@@ -445,29 +445,29 @@ Partial Class Soci
         Me.SplitContainer1.TabIndex = 39
         Me.SplitContainer1.TabStop = False
         '
-        'AArticoliDataGridView
+        'SociDataGridView
         '
-        Me.AArticoliDataGridView.AllowUserToAddRows = False
-        Me.AArticoliDataGridView.AllowUserToDeleteRows = False
-        Me.AArticoliDataGridView.AllowUserToOrderColumns = True
+        Me.SociDataGridView.AllowUserToAddRows = False
+        Me.SociDataGridView.AllowUserToDeleteRows = False
+        Me.SociDataGridView.AllowUserToOrderColumns = True
         DataGridViewCellStyle1.BackColor = System.Drawing.SystemColors.ControlLight
-        Me.AArticoliDataGridView.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle1
-        Me.AArticoliDataGridView.AutoGenerateColumns = False
-        Me.AArticoliDataGridView.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
-        Me.AArticoliDataGridView.BackgroundColor = System.Drawing.SystemColors.Window
-        Me.AArticoliDataGridView.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.AArticoliDataGridView.ColumnHeadersBorderStyle = System.Windows.Forms.DataGridViewHeaderBorderStyle.None
-        Me.AArticoliDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Codice, Me.NomeDataGridViewTextBoxColumn, Me.CognomeDataGridViewTextBoxColumn})
-        Me.AArticoliDataGridView.DataSource = Me.SociBindingSource
-        Me.AArticoliDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.AArticoliDataGridView.Location = New System.Drawing.Point(0, 0)
-        Me.AArticoliDataGridView.Name = "AArticoliDataGridView"
-        Me.AArticoliDataGridView.ReadOnly = True
-        Me.AArticoliDataGridView.RowHeadersVisible = False
-        Me.AArticoliDataGridView.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
-        Me.AArticoliDataGridView.Size = New System.Drawing.Size(687, 134)
-        Me.AArticoliDataGridView.TabIndex = 32
-        Me.AArticoliDataGridView.TabStop = False
+        Me.SociDataGridView.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle1
+        Me.SociDataGridView.AutoGenerateColumns = False
+        Me.SociDataGridView.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
+        Me.SociDataGridView.BackgroundColor = System.Drawing.SystemColors.Window
+        Me.SociDataGridView.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.SociDataGridView.ColumnHeadersBorderStyle = System.Windows.Forms.DataGridViewHeaderBorderStyle.None
+        Me.SociDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Codice, Me.NomeDataGridViewTextBoxColumn, Me.CognomeDataGridViewTextBoxColumn})
+        Me.SociDataGridView.DataSource = Me.SociBindingSource
+        Me.SociDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.SociDataGridView.Location = New System.Drawing.Point(0, 0)
+        Me.SociDataGridView.Name = "SociDataGridView"
+        Me.SociDataGridView.ReadOnly = True
+        Me.SociDataGridView.RowHeadersVisible = False
+        Me.SociDataGridView.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.SociDataGridView.Size = New System.Drawing.Size(687, 134)
+        Me.SociDataGridView.TabIndex = 32
+        Me.SociDataGridView.TabStop = False
         '
         'Codice
         '
@@ -1263,7 +1263,7 @@ Partial Class Soci
         Me.SplitContainer1.Panel2.ResumeLayout(False)
         CType(Me.SplitContainer1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.SplitContainer1.ResumeLayout(False)
-        CType(Me.AArticoliDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.SociDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.SociBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.BaseDataSet, System.ComponentModel.ISupportInitialize).EndInit()
         Me.TabControl1.ResumeLayout(False)
@@ -1285,7 +1285,7 @@ Partial Class Soci
 
     End Sub
     Friend WithEvents SplitContainer1 As System.Windows.Forms.SplitContainer
-    Friend WithEvents AArticoliDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents SociDataGridView As System.Windows.Forms.DataGridView
     Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
     Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
     Friend WithEvents TabPage3 As System.Windows.Forms.TabPage

@@ -159,7 +159,7 @@ Public Class Soci
         BtnSalva.Enabled = Enabled
         BtnAnnulla.Enabled = Enabled
 
-        AArticoliDataGridView.Enabled = Not Enabled
+        SociDataGridView.Enabled = Not Enabled
 
         ' With AutoCheck off, clicks in browse mode do not change the stored consent.
         AutDatiPersCheckBox.AutoCheck = Enabled
