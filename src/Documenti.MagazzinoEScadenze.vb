@@ -314,7 +314,6 @@ Partial Public Class Documenti
                 ' The distance in days is turned into whole months: 60 gives 2, and 75 also gives
                 ' 2 because 2.5 rounds to even.
                 distanza = dr0.Item("distanza") / 30
-                dataScadenza = Me.DataDateTimePicker.Value
 
                 If dr0.Item("decorrenzafattura") Then
                     ' The reader is closed before the loop because the same command then runs the
