@@ -295,7 +295,7 @@ Partial Public Class Documenti
         cmd.Connection = Me.DocumentiTableAdapter.Connection
         cmd.Connection.Open()
         Dim jj As Integer
-        Dim importorata As Integer
+        Dim importorata As Decimal
         cmd.CommandText = "select * from condizionipagamento where descrizione=?"
         ImpostaParametri(cmd, Me.Condizioni_di_pagamentoTextBox.Text)
         Dim dr0 As OleDbDataReader
@@ -308,9 +308,9 @@ Partial Public Class Documenti
                 Dim distanza As Integer
                 Dim dataScadenza As Date
                 NumeroRate = dr0.Item("numero rate")
-                ' importorata is an Integer, so each instalment is the total divided by the count,
-                ' rounded to whole units. A total of 1000 over 3 instalments gives 333 per row.
-                importorata = Me.TotaleLabel1.Text / NumeroRate
+                ' Each instalment is the total divided by the count, rounded to the cent; the last one
+                ' takes what is left. A total of 1000 over 3 instalments gives 333,33, 333,33, 333,34.
+                importorata = Math.Round(CDec(Me.TotaleLabel1.Text) / NumeroRate, 2)
                 ' The distance in days is turned into whole months: 60 gives 2, and 75 also gives
                 ' 2 because 2.5 rounds to even.
                 distanza = dr0.Item("distanza") / 30
@@ -320,6 +320,7 @@ Partial Public Class Documenti
                     ' inserts.
                     dr0.Close()
                     For jj = 1 To NumeroRate
+                        If jj = NumeroRate Then importorata = CDec(Me.TotaleLabel1.Text) - importorata * (NumeroRate - 1)
                         dataScadenza = Me.DataDateTimePicker.Value.AddMonths(distanza * jj)
 
                         ' Subtracting the day of the month lands on the last day of the previous
@@ -342,6 +343,7 @@ Partial Public Class Documenti
 
                     dr0.Close()
                     For jj = 1 To NumeroRate
+                        If jj = NumeroRate Then importorata = CDec(Me.TotaleLabel1.Text) - importorata * (NumeroRate - 1)
                         dataScadenza = Me.DataDateTimePicker.Value
                         ' Each due date is counted from the document date. 10 January with
                         ' distance 2 gives 10 March, 10 May and 10 July. AddMonths clamps to the

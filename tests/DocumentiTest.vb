@@ -82,7 +82,7 @@ Public Class DocumentiTest
         Assert.True(Lanciato("printprw.exe", "|Documenti"))
         Assert.Equal("Chiuso", Valore("select [stato documento] from documenti"))
         Assert.Equal("Negozio", Valore("select magazzino from magazzino where movimento='Scarico' and quantita='3'"))
-        Assert.Equal(2, CInt(Valore("select count(*) from scadenzario where numero='0000001' and documento='Fattura' and importo='18' and destinatario='Bianchi'")))
+        Assert.Equal(2, CInt(Valore("select count(*) from scadenzario where numero='0000001' and documento='Fattura' and importo='18,30' and destinatario='Bianchi'")))
     End Sub
 
     <Fact>
@@ -272,7 +272,7 @@ Public Class DocumentiTest
         Valore("update aarticoli set [giacenza minima]='20'")
         Valore("insert into magazzino (movimento,quantita,magazzino,articolo,[codice articolo]) values ('Carico','10','Centrale','Vite','AR00001')")
         Valore("insert into fornitori (codice,[ragione sociale],banca,[codice iban],[codice bic]) values ('F01','Ferramenta Spa','Banca Due','IT02L1234512345123456789012','BDUEITMM')")
-        Valore("insert into [articoli-fornitori] (codice,descrizione,prezzo,[codice articolo]) values ('F01','Ferramenta Spa','7,50','AR00001')")
+        Valore("insert into [articoli-fornitori] (codice,descrizione,prezzo,[codice articolo]) values ('F01','Ferramenta Spa','7,51','AR00001')")
         Valore("insert into condizionipagamento (descrizione,[numero rate],distanza,[rimessa immediata],decorrenzafattura) values ('60 gg fm','2','60',0,-1)")
         Dim f = Apri("Ordine a fornitore")
         f.BtnNuovo.PerformClick()
@@ -299,11 +299,12 @@ Public Class DocumentiTest
         f.Close()
         Assert.Equal("IT02L1234512345123456789012", Valore("select [codice iban] from documenti"))
         Assert.Equal("Banca Due", Report("select banca from [documenti-intestazione]"))
-        Assert.Equal("7,50", Report("select [prezzo unitario] from [documenti-dettagli]"))
+        Assert.Equal("7,51", Report("select [prezzo unitario] from [documenti-dettagli]"))
         Assert.Equal("(Cod. F01) Ferramenta Spa", Valore("select fornitore from magazzino where movimento='Carico' and quantita='4' and magazzino='Centrale'"))
         Dim fineMese = New Date(Today.Year, Today.Month, 1).AddMonths(2).AddDays(-1)
-        Assert.Equal(fineMese, CDate(Valore("select scadenza from scadenzario where clientefornitore='fornitore' and importo='18' and nrata='1' and destinatario='Ferramenta Spa'")))
-        Assert.Equal(fineMese.AddDays(1).AddMonths(2).AddDays(-1), CDate(Valore("select scadenza from scadenzario where nrata='2'")))
+        Assert.Equal(fineMese, CDate(Valore("select scadenza from scadenzario where clientefornitore='fornitore' and importo='18,32' and nrata='1' and destinatario='Ferramenta Spa'")))
+        Assert.Equal(fineMese.AddDays(1).AddMonths(2).AddDays(-1), CDate(Valore("select scadenza from scadenzario where importo='18,33' and nrata='2'")))
+        Assert.Equal("36,65", Valore("select totale from documenti"))
     End Sub
 
     ' The list's column 4 is the document's state, not a yes/no: a click on it asks nothing.
