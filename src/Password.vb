@@ -131,9 +131,7 @@ Public Class Password
         sqlcmd1.CommandText = "select * from [password]"
 
         Using datareader1 As OleDbDataReader = sqlcmd1.ExecuteReader
-        datareader1.Read()
-
-        pwd = datareader1("pwd")
+        If datareader1.Read() Then pwd = datareader1("pwd").ToString Else pwd = ""
         End Using
         Finally
             sqlcmd1.Connection.Close()

@@ -105,6 +105,11 @@ Public Class MenuTest
         End Using
         Assert.Equal("", Valore("select pwd from [password]"))
         Assert.True(f.IsDisposed)
+        ' A null password, or no row at all, is no password: the start asks for none.
+        For Each vuota In {"update [password] set pwd=null", "delete from [password]"}
+            Valore(vuota)
+            Assert.Equal("", New Password().GetPwd())
+        Next
     End Sub
 
     ' Dialogs that close themselves (Dati associazione's Salva e chiudi and Annulla e chiudi, the agenda's Chiudi, the
