@@ -57,7 +57,7 @@ Public Class TabAbbonamento
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        If ClientiDataGridView.RowCount = 0 Then Exit Sub
+        If DatiArticoliBindingSource.Count = 0 Then Exit Sub
         If MsgBox("Eliminare il record selezionato?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, Application.ProductName) = MsgBoxResult.No Then Exit Sub
         Dim cmd As New OleDbCommand
         Dim Campo As String
@@ -67,7 +67,7 @@ Public Class TabAbbonamento
             cmd.Connection.Open()
             ' Deletes every row holding this description, not only the selected one.
             cmd.CommandText = "delete * from DatiArticoli where [" & Campo & "]=?"
-            cmd.Parameters.AddWithValue("?", ClientiDataGridView.CurrentCell.Value.ToString)
+            cmd.Parameters.AddWithValue("?", DatiArticoliBindingSource.Current("Descrizione").ToString)
             cmd.ExecuteNonQuery()
         Finally
             cmd.Connection.Close()

@@ -53,7 +53,7 @@ Public Class TabTipoCarica
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Dim Campo As String
 
-        If ClientiDataGridView.RowCount = 0 Then Exit Sub
+        If DatiArticoliBindingSource.Count = 0 Then Exit Sub
         If MsgBox("Eliminare il record selezionato?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, Application.ProductName) = MsgBoxResult.No Then Exit Sub
         Dim db As New OleDb.OleDbCommand
         Campo = TabControl1.SelectedTab.Text
@@ -62,7 +62,7 @@ Public Class TabTipoCarica
         db.Connection.Open()
         ' Matches by value, so every row with that description in the column is deleted.
         db.CommandText = "delete * from DatiArticoli where [" & Campo & "]=?"
-        db.Parameters.AddWithValue("@Valore", ClientiDataGridView.CurrentCell.Value.ToString)
+        db.Parameters.AddWithValue("@Valore", DatiArticoliBindingSource.Current("Descrizione").ToString)
         db.ExecuteNonQuery()
         Finally
         db.Connection.Close()

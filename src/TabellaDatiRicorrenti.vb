@@ -103,7 +103,7 @@ Public Class TabellaDatiRicorrenti
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
 
-        If ClientiDataGridView.RowCount = 0 Then Exit Sub
+        If DatiArticoliBindingSource.Count = 0 Then Exit Sub
         If MsgBox("Eliminare il record selezionato?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, Application.ProductName) = MsgBoxResult.No Then Exit Sub
 
         Dim MyCmd As New OleDbCommand
@@ -121,7 +121,7 @@ Public Class TabellaDatiRicorrenti
                 ' Every row whose column equals the value is removed, so duplicate descriptions are
                 ' deleted together.
                 .CommandText = "delete * from DatiArticoli where " & NomeCampo & "=?"
-                .Parameters.AddWithValue("?", Me.ClientiDataGridView.CurrentCell.Value.ToString)
+                .Parameters.AddWithValue("?", Me.DatiArticoliBindingSource.Current("Descrizione").ToString)
                 .ExecuteNonQuery()
             Finally
                 .Connection.Close()
