@@ -186,7 +186,7 @@ Public Class Password
 
         Try
 
-            PwdTextBox.Text = ToSql(nuovapwd)
+            PwdTextBox.Text = nuovapwd
             Me.Validate()
             Convalida(Me, Me.PasswordBindingSource)
             Me.PasswordBindingSource.EndEdit()

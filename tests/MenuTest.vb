@@ -96,11 +96,11 @@ Public Class MenuTest
             f.Button2.PerformClick()
             Assert.EndsWith("Password errata", r.Visti(1))
         End Using
-        Using New Risposte(Scrive("segreta"), Scrive("nuova"))
+        Using New Risposte(Scrive("segreta"), Scrive("l'altra"))
             f.Button2.PerformClick()
         End Using
-        Assert.Equal("nuova", Valore("select pwd from [password]"))
-        Using New Risposte(Scrive("nuova"), Scrive(""))
+        Assert.Equal("l'altra", Valore("select pwd from [password]"))
+        Using New Risposte(Scrive("l'altra"), Scrive(""))
             f.Button2.PerformClick()
         End Using
         Assert.Equal("", Valore("select pwd from [password]"))
