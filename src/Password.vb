@@ -199,7 +199,7 @@ Public Class Password
                 MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Try
         Catch ex As Exception
-            If (Err.Number = 5) Then
+            If Err.Number = 5 AndAlso GiaPresente(BaseDataSet.Password, "pwd", PwdTextBox.Text) Then
                 MsgBox("La descrizione inserita è già presente.", MsgBoxStyle.Critical)
             Else
                 MsgBox(ex.Message, MsgBoxStyle.Critical)
