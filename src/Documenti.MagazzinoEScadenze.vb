@@ -315,7 +315,7 @@ Partial Public Class Documenti
                 ' 2 because 2.5 rounds to even.
                 distanza = dr0.Item("distanza") / 30
 
-                If dr0.Item("decorrenzafattura") Then
+                If dr0.Item("decorrenzamese") Then
                     ' The reader is closed before the loop because the same command then runs the
                     ' inserts.
                     dr0.Close()

@@ -273,7 +273,7 @@ Public Class DocumentiTest
         Valore("insert into magazzino (movimento,quantita,magazzino,articolo,[codice articolo]) values ('Carico','10','Centrale','Vite','AR00001')")
         Valore("insert into fornitori (codice,[ragione sociale],banca,[codice iban],[codice bic]) values ('F01','Ferramenta Spa','Banca Due','IT02L1234512345123456789012','BDUEITMM')")
         Valore("insert into [articoli-fornitori] (codice,descrizione,prezzo,[codice articolo]) values ('F01','Ferramenta Spa','7,51','AR00001')")
-        Valore("insert into condizionipagamento (descrizione,[numero rate],distanza,[rimessa immediata],decorrenzafattura) values ('60 gg fm','2','60',0,-1)")
+        Valore("insert into condizionipagamento (descrizione,[numero rate],distanza,[rimessa immediata],decorrenzamese) values ('60 gg fm','2','60',0,-1)")
         Dim f = Apri("Ordine a fornitore")
         f.BtnNuovo.PerformClick()
         Using New Risposte(Su(Of AFornitori)(Sub(d) d.BtnSeleziona.PerformClick()))
